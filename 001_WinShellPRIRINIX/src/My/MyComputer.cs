@@ -1,0 +1,13 @@
+namespace WinShellPRIRINIX.My {
+    /// <summary>
+    /// Backs the My.Computer object; the constructor only runs the base Computer constructor.
+    /// </summary>
+    [global::System.CodeDom.Compiler.GeneratedCodeAttribute("MyTemplate", "8.0.0.0")]
+    [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
+    internal class MyComputer : global::Microsoft.VisualBasic.Devices.Computer {
+        [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
+        [global::System.Diagnostics.DebuggerHidden()]
+        public MyComputer() {
+        }
+    }
+}

@@ -1,0 +1,131 @@
+Module Funzioni
+
+
+    '******************************************************************************************************************************
+    'confronto stringhe a 2 indici
+    '**********************************************************************
+    Public Function AreEquals(ByVal P_NEW As Object, ByVal P_OLD As Object) As Boolean
+        ' Compares two indexed collections item by item. Any error, such as a null argument or one
+        ' without a count member, returns False; two empty collections are equal.
+        AreEquals = False
+        Try
+            If Not P_NEW.count = P_OLD.count Then Exit Function
+            For y As Integer = 1 To P_NEW.count
+                If Not P_NEW(y - 1) = P_OLD(y - 1) Then Exit Function
+            Next
+        Catch
+            Exit Function
+        End Try
+        AreEquals = True
+    End Function
+    '******************************************************************************************************************************
+    '    Save INI File
+    '    SaveINI
+    '
+    '**********************************************************************
+    Public Sub SaveINI()
+
+        Dim num As Integer
+
+        ' FreeFile gives an unused file number. OpenMode.Output replaces any existing file, and
+        ' the relative name resolves against the current directory.
+        num = FreeFile()
+        'Open file for write.
+        FileOpen(num, My.Application.Info.Title & ".ini", OpenMode.Output)
+        'Write the settings, one per line.
+        PrintLine(num, "Port=" & Pcom)
+        PrintLine(num, "Language=" & Language)
+
+        FileClose(num)
+
+    End Sub
+
+    '******************************************************************************************************************************
+    '    Verifica esistenza e apre la COM
+    '    ComOK() 
+    'INPUT
+    'OUTPUT
+    'VARIABILI GLOBALI
+    '**********************************************************************
+    Public Function ComOK() As Boolean
+        ComOK = False
+        Try
+            ' PortName cannot be changed while the port is open, so it is closed first. Any
+            ' failure, including an empty Pcom, shows the message and returns False.
+            If Form2.SP.IsOpen Then Form2.SP.Close()
+            Form2.SP.PortName = Pcom
+            Form2.SP.Open()
+        Catch
+            MsgBox(Mess(17), MsgBoxStyle.Critical, Mess(18))
+            Exit Function
+        End Try
+        ComOK = True
+    End Function
+
+    '******************************************************************************************************************************
+    '    Generazione numero casuale
+    '    GetRND() As Byte
+    'INPUT
+    'OUTPUT
+    'VARIABILI GLOBALI
+    'RND .. è un generatore di numeri casuali che assicura un'uniformità per una sequenza enorme!!! compreso tra 0 - 254
+    '**********************************************************************
+    Public Function GetRND() As Byte
+        ' The upper bound of Random.Next is exclusive, so the result is 0 to 254.
+        GetRND = RND.Next(0, 255)
+    End Function
+
+
+    '******************************************************************************************************************************
+    '    converte in stringa i dati ricevuti in risposta al comando sfruttando il reclutamento
+    '    GetStart(Data() As Byte) As String
+    'INPUT
+    'sub di appoggio
+    'OUTPUT
+    'VARIABILI GLOBALI
+    '**********************************************************************
+    Public Function GetStart(ByVal DATA() As Byte) As String
+
+        ' DATA needs at least 14 bytes. The high nibble of byte 13 is the hardware revision, its
+        ' low nibble the top of the part code, and byte 12 the low byte. Example: DATA(10)=0,
+        ' DATA(12)=&H0B, DATA(13)=&H21 gives 1*256+11, so the result is "0267CA".
+        E_RevSW = DATA(10)
+        E_Cliente = DATA(11)
+        E_RevHW = (DATA(13) >> 4)
+        E_CodSch = Format(((DATA(13) Mod 16) * 256) + DATA(12), "0000")
+        GetStart = E_CodSch & Chr(65 + E_RevHW) & Chr(65 + E_RevSW)
+
+    End Function
+
+    '******************************************************************************************************************************
+    '    Wait for a specified time
+    '    Wait(ByVal time As Double)
+    'INPUT
+    'sub
+    'OUTPUT
+    'VARIABILI GLOBALI
+    '**********************************************************************
+    Public Sub Wait(ByVal time As Double)
+        System.Windows.Forms.Application.DoEvents()
+        ' Sleep takes milliseconds. No messages are processed during the sleep.
+        System.Threading.Thread.Sleep(time * 1000)
+
+    End Sub
+
+    Public Sub Exception267()
+        ' Applies only to code 0267 and cycles the sixth character A, B, C, D, A. The text needs
+        ' at least six characters, and anything after the sixth is dropped.
+        If Form2.Label3.Text.Substring(0, 4) = "0267" Then
+            Select Case Form2.Label3.Text.Substring(5, 1)
+                Case "A"
+                    Form2.Label3.Text = Form2.Label3.Text.Substring(0, 5) & "B"
+                Case "B"
+                    Form2.Label3.Text = Form2.Label3.Text.Substring(0, 5) & "C"
+                Case "C"
+                    Form2.Label3.Text = Form2.Label3.Text.Substring(0, 5) & "D"
+                Case "D"
+                    Form2.Label3.Text = Form2.Label3.Text.Substring(0, 5) & "A"
+            End Select
+        End If
+    End Sub
+End Module

@@ -1,0 +1,63 @@
+Partial Class FrmDosi
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents Slabel1 As System.Windows.Forms.Label
+	Public WithEvents Slabel0 As System.Windows.Forms.Label
+    Private WithEvents Timer1 As System.Windows.Forms.Timer
+	Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+	Friend WithEvents Label1_30 As System.Windows.Forms.Label
+	Friend WithEvents Label1_29 As System.Windows.Forms.Label
+	Friend WithEvents Label1_28 As System.Windows.Forms.Label
+	Friend WithEvents Label1_27 As System.Windows.Forms.Label
+	Friend WithEvents Label1_26 As System.Windows.Forms.Label
+	Friend WithEvents Label1_25 As System.Windows.Forms.Label
+	Friend WithEvents Label1_24 As System.Windows.Forms.Label
+	Friend WithEvents Label1_23 As System.Windows.Forms.Label
+	Friend WithEvents Label1_22 As System.Windows.Forms.Label
+	Friend WithEvents Label1_21 As System.Windows.Forms.Label
+	Friend WithEvents Label1_20 As System.Windows.Forms.Label
+	Friend WithEvents Label1_19 As System.Windows.Forms.Label
+	Friend WithEvents Label1_18 As System.Windows.Forms.Label
+	Friend WithEvents Label1_17 As System.Windows.Forms.Label
+	Friend WithEvents Label1_16 As System.Windows.Forms.Label
+	Friend WithEvents Label1_15 As System.Windows.Forms.Label
+	Friend WithEvents Label1_14 As System.Windows.Forms.Label
+	Friend WithEvents Label1_13 As System.Windows.Forms.Label
+	Friend WithEvents Label1_12 As System.Windows.Forms.Label
+	Friend WithEvents Label1_11 As System.Windows.Forms.Label
+	Friend WithEvents Label1_10 As System.Windows.Forms.Label
+	Friend WithEvents Label1_9 As System.Windows.Forms.Label
+	Friend WithEvents Label1_8 As System.Windows.Forms.Label
+	Friend WithEvents Label1_7 As System.Windows.Forms.Label
+	Friend WithEvents Label1_6 As System.Windows.Forms.Label
+	Friend WithEvents Label1_5 As System.Windows.Forms.Label
+	Friend WithEvents Label1_4 As System.Windows.Forms.Label
+	Friend WithEvents Label1_3 As System.Windows.Forms.Label
+	Friend WithEvents Label1_2 As System.Windows.Forms.Label
+	Friend WithEvents Label1_1 As System.Windows.Forms.Label
+	Friend WithEvents Label2 As System.Windows.Forms.Label
+    Private WithEvents Timer2 As System.Windows.Forms.Timer
+    Private WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Private WithEvents TextBox7_5 As System.Windows.Forms.TextBox
+    Private WithEvents TextBox7_4 As System.Windows.Forms.TextBox
+    Private WithEvents Label3_20 As System.Windows.Forms.Label
+    Private WithEvents Label3_19 As System.Windows.Forms.Label
+    Private WithEvents Label3_18 As System.Windows.Forms.Label
+    Private WithEvents HScrollBar7_1 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox7_1 As System.Windows.Forms.TextBox
+    Private WithEvents Label3_17 As System.Windows.Forms.Label
+    Private WithEvents HScrollBar7_0 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox7_0 As System.Windows.Forms.TextBox
+    Private WithEvents Label3_16 As System.Windows.Forms.Label
+    Private WithEvents Label3_15 As System.Windows.Forms.Label
+    Private WithEvents Label3_14 As System.Windows.Forms.Label
+    Private WithEvents Label3_13 As System.Windows.Forms.Label
+    Private WithEvents Label3_12 As System.Windows.Forms.Label
+    Private WithEvents Label3_11 As System.Windows.Forms.Label
+    Private WithEvents Label3_10 As System.Windows.Forms.Label
+    Private WithEvents Label3_9 As System.Windows.Forms.Label
+    Private WithEvents Label3_8 As System.Windows.Forms.Label
+    Private WithEvents Label3_7 As System.Windows.Forms.Label
+#End Region 
+End Class

@@ -1,0 +1,62 @@
+Partial Class FrmDosi
+    Inherits System.Windows.Forms.Form
+#Region "Codice generato da Progettazione Windows Form "
+    Private WithEvents Label3_6 As System.Windows.Forms.Label
+    Private WithEvents Label3_5 As System.Windows.Forms.Label
+    Private WithEvents Label3_4 As System.Windows.Forms.Label
+    Private WithEvents Label3_3 As System.Windows.Forms.Label
+    Private WithEvents Label3_2 As System.Windows.Forms.Label
+    Private WithEvents Label3_1 As System.Windows.Forms.Label
+    Private WithEvents Label3_0 As System.Windows.Forms.Label
+    Private WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Private WithEvents HScrollBar3_16 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_16 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_15 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_15 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_14 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_14 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_13 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_13 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_12 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_12 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_11 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_11 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_10 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_10 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_9 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_9 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_8 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_8 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_7 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_7 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_6 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_6 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_5 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_5 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_4 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_4 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_3 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_3 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_2 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_2 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_1 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_1 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar3_0 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox3_0 As System.Windows.Forms.TextBox
+    Private WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Private WithEvents HScrollBar2_16 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox2_16 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar2_15 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox2_15 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar2_14 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox2_14 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar2_13 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox2_13 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar2_12 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox2_12 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar2_11 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox2_11 As System.Windows.Forms.TextBox
+    Private WithEvents HScrollBar2_10 As System.Windows.Forms.HScrollBar
+    Private WithEvents TextBox2_10 As System.Windows.Forms.TextBox
+#End Region
+End Class

@@ -1,0 +1,7 @@
+Option Strict Off
+Option Explicit On
+Partial Public Class frmExtratempi2
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+#End Region 
+End Class

@@ -1,0 +1,65 @@
+Partial Class frmExtratempi3
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Public WithEvents Slabel0 As System.Windows.Forms.Label
+	Public WithEvents Slabel1 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents HScrollBar1_70 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_69 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_68 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_67 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_66 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_65 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_64 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_63 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_62 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_61 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_60 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_59 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_58 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_57 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_56 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_55 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_54 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_53 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_52 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_51 As System.Windows.Forms.HScrollBar
+    Friend WithEvents Label2_70 As System.Windows.Forms.Label
+    Friend WithEvents Label2_69 As System.Windows.Forms.Label
+    Friend WithEvents Label2_68 As System.Windows.Forms.Label
+    Friend WithEvents Label2_67 As System.Windows.Forms.Label
+    Friend WithEvents Label2_66 As System.Windows.Forms.Label
+    Friend WithEvents Label2_65 As System.Windows.Forms.Label
+    Friend WithEvents Label2_64 As System.Windows.Forms.Label
+    Friend WithEvents Label2_63 As System.Windows.Forms.Label
+    Friend WithEvents Label2_62 As System.Windows.Forms.Label
+    Friend WithEvents Label2_61 As System.Windows.Forms.Label
+    Friend WithEvents Label2_60 As System.Windows.Forms.Label
+    Friend WithEvents Label2_59 As System.Windows.Forms.Label
+    Friend WithEvents Label2_58 As System.Windows.Forms.Label
+    Friend WithEvents Label2_57 As System.Windows.Forms.Label
+    Friend WithEvents Label2_56 As System.Windows.Forms.Label
+    Friend WithEvents Label2_55 As System.Windows.Forms.Label
+    Friend WithEvents Label2_54 As System.Windows.Forms.Label
+    Friend WithEvents Label2_53 As System.Windows.Forms.Label
+    Friend WithEvents Label2_52 As System.Windows.Forms.Label
+    Friend WithEvents Label2_51 As System.Windows.Forms.Label
+    Friend WithEvents Label1_70 As System.Windows.Forms.Label
+    Friend WithEvents Label1_69 As System.Windows.Forms.Label
+    Friend WithEvents Label1_68 As System.Windows.Forms.Label
+    Friend WithEvents Label1_67 As System.Windows.Forms.Label
+    Friend WithEvents Label1_66 As System.Windows.Forms.Label
+    Friend WithEvents Label1_65 As System.Windows.Forms.Label
+    Friend WithEvents Label1_64 As System.Windows.Forms.Label
+    Friend WithEvents Label1_63 As System.Windows.Forms.Label
+    Friend WithEvents Label1_62 As System.Windows.Forms.Label
+    Friend WithEvents Label1_61 As System.Windows.Forms.Label
+    Friend WithEvents Label1_60 As System.Windows.Forms.Label
+    Friend WithEvents Label1_59 As System.Windows.Forms.Label
+    Friend WithEvents Label1_58 As System.Windows.Forms.Label
+    Friend WithEvents Label1_57 As System.Windows.Forms.Label
+    Friend WithEvents Label1_56 As System.Windows.Forms.Label
+    Friend WithEvents Label1_55 As System.Windows.Forms.Label
+#End Region 
+End Class

@@ -1,0 +1,65 @@
+Partial Class frmItemNumber1
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents Slabel0 As System.Windows.Forms.Label
+    Public WithEvents Slabel1 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents HScrollBar1_60 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_59 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_58 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_57 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_56 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_55 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_54 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_53 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_52 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_51 As System.Windows.Forms.HScrollBar
+    Friend WithEvents Label2_60 As System.Windows.Forms.Label
+    Friend WithEvents Label2_59 As System.Windows.Forms.Label
+    Friend WithEvents Label2_58 As System.Windows.Forms.Label
+    Friend WithEvents Label2_57 As System.Windows.Forms.Label
+    Friend WithEvents Label2_56 As System.Windows.Forms.Label
+    Friend WithEvents Label2_55 As System.Windows.Forms.Label
+    Friend WithEvents Label2_54 As System.Windows.Forms.Label
+    Friend WithEvents Label2_53 As System.Windows.Forms.Label
+    Friend WithEvents Label2_52 As System.Windows.Forms.Label
+    Friend WithEvents Label2_51 As System.Windows.Forms.Label
+    Friend WithEvents Label1_60 As System.Windows.Forms.Label
+    Friend WithEvents Label1_59 As System.Windows.Forms.Label
+    Friend WithEvents Label1_58 As System.Windows.Forms.Label
+    Friend WithEvents Label1_57 As System.Windows.Forms.Label
+    Friend WithEvents Label1_56 As System.Windows.Forms.Label
+    Friend WithEvents Label1_55 As System.Windows.Forms.Label
+    Friend WithEvents Label1_54 As System.Windows.Forms.Label
+    Friend WithEvents Label1_53 As System.Windows.Forms.Label
+    Friend WithEvents Label1_52 As System.Windows.Forms.Label
+    Friend WithEvents Label1_51 As System.Windows.Forms.Label
+    Friend WithEvents HScrollBar1_50 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_49 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_48 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_47 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_46 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_45 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_44 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_43 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_42 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_41 As System.Windows.Forms.HScrollBar
+    Friend WithEvents Label2_50 As System.Windows.Forms.Label
+    Friend WithEvents Label2_49 As System.Windows.Forms.Label
+    Friend WithEvents Label2_48 As System.Windows.Forms.Label
+    Friend WithEvents Label2_47 As System.Windows.Forms.Label
+    Friend WithEvents Label2_46 As System.Windows.Forms.Label
+    Friend WithEvents Label2_45 As System.Windows.Forms.Label
+    Friend WithEvents Label2_44 As System.Windows.Forms.Label
+    Friend WithEvents Label2_43 As System.Windows.Forms.Label
+    Friend WithEvents Label2_42 As System.Windows.Forms.Label
+    Friend WithEvents Label2_41 As System.Windows.Forms.Label
+    Friend WithEvents Label1_50 As System.Windows.Forms.Label
+    Friend WithEvents Label1_49 As System.Windows.Forms.Label
+    Friend WithEvents Label1_48 As System.Windows.Forms.Label
+    Friend WithEvents Label1_47 As System.Windows.Forms.Label
+    Friend WithEvents Label1_46 As System.Windows.Forms.Label
+    Friend WithEvents Label1_45 As System.Windows.Forms.Label
+#End Region 
+End Class

@@ -1,0 +1,67 @@
+Partial Class frmItemNumber1
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Friend WithEvents Label1_44 As System.Windows.Forms.Label
+	Friend WithEvents Label1_43 As System.Windows.Forms.Label
+	Friend WithEvents Label1_42 As System.Windows.Forms.Label
+	Friend WithEvents Label1_41 As System.Windows.Forms.Label
+	Friend WithEvents HScrollBar1_40 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_39 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_38 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_37 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_36 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_35 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_34 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_33 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_32 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_31 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_30 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_29 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_28 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_27 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_26 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_25 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_24 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_23 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_22 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_21 As System.Windows.Forms.HScrollBar
+	Friend WithEvents Label2_40 As System.Windows.Forms.Label
+	Friend WithEvents Label2_39 As System.Windows.Forms.Label
+	Friend WithEvents Label2_38 As System.Windows.Forms.Label
+	Friend WithEvents Label2_37 As System.Windows.Forms.Label
+	Friend WithEvents Label2_36 As System.Windows.Forms.Label
+	Friend WithEvents Label2_35 As System.Windows.Forms.Label
+	Friend WithEvents Label2_34 As System.Windows.Forms.Label
+	Friend WithEvents Label2_33 As System.Windows.Forms.Label
+	Friend WithEvents Label2_32 As System.Windows.Forms.Label
+	Friend WithEvents Label2_31 As System.Windows.Forms.Label
+	Friend WithEvents Label2_30 As System.Windows.Forms.Label
+	Friend WithEvents Label2_29 As System.Windows.Forms.Label
+	Friend WithEvents Label2_28 As System.Windows.Forms.Label
+	Friend WithEvents Label2_27 As System.Windows.Forms.Label
+	Friend WithEvents Label2_26 As System.Windows.Forms.Label
+	Friend WithEvents Label2_25 As System.Windows.Forms.Label
+	Friend WithEvents Label2_24 As System.Windows.Forms.Label
+	Friend WithEvents Label2_23 As System.Windows.Forms.Label
+	Friend WithEvents Label2_22 As System.Windows.Forms.Label
+	Friend WithEvents Label2_21 As System.Windows.Forms.Label
+	Friend WithEvents Label1_40 As System.Windows.Forms.Label
+	Friend WithEvents Label1_39 As System.Windows.Forms.Label
+	Friend WithEvents Label1_38 As System.Windows.Forms.Label
+	Friend WithEvents Label1_37 As System.Windows.Forms.Label
+	Friend WithEvents Label1_36 As System.Windows.Forms.Label
+	Friend WithEvents Label1_35 As System.Windows.Forms.Label
+	Friend WithEvents Label1_34 As System.Windows.Forms.Label
+	Friend WithEvents Label1_33 As System.Windows.Forms.Label
+	Friend WithEvents Label1_32 As System.Windows.Forms.Label
+	Friend WithEvents Label1_31 As System.Windows.Forms.Label
+	Friend WithEvents Label1_30 As System.Windows.Forms.Label
+	Friend WithEvents Label1_29 As System.Windows.Forms.Label
+	Friend WithEvents Label1_28 As System.Windows.Forms.Label
+	Friend WithEvents Label1_27 As System.Windows.Forms.Label
+	Friend WithEvents Label1_26 As System.Windows.Forms.Label
+	Friend WithEvents Label1_25 As System.Windows.Forms.Label
+	Friend WithEvents Label1_24 As System.Windows.Forms.Label
+	Friend WithEvents Label1_23 As System.Windows.Forms.Label
+#End Region
+End Class

@@ -1,0 +1,66 @@
+Partial Class frmItemNumber3
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	Friend WithEvents HScrollBar1_22 As System.Windows.Forms.HScrollBar
+	Friend WithEvents HScrollBar1_21 As System.Windows.Forms.HScrollBar
+    Friend WithEvents Label2_40 As System.Windows.Forms.Label
+    Friend WithEvents Label2_39 As System.Windows.Forms.Label
+    Friend WithEvents Label2_38 As System.Windows.Forms.Label
+    Friend WithEvents Label2_37 As System.Windows.Forms.Label
+	Friend WithEvents Label2_36 As System.Windows.Forms.Label
+    Friend WithEvents Label2_35 As System.Windows.Forms.Label
+    Friend WithEvents Label2_34 As System.Windows.Forms.Label
+    Friend WithEvents Label2_33 As System.Windows.Forms.Label
+	Friend WithEvents Label2_32 As System.Windows.Forms.Label
+    Friend WithEvents Label2_31 As System.Windows.Forms.Label
+    Friend WithEvents Label2_30 As System.Windows.Forms.Label
+    Friend WithEvents Label2_29 As System.Windows.Forms.Label
+	Friend WithEvents Label2_28 As System.Windows.Forms.Label
+    Friend WithEvents Label2_27 As System.Windows.Forms.Label
+    Friend WithEvents Label2_26 As System.Windows.Forms.Label
+    Friend WithEvents Label2_25 As System.Windows.Forms.Label
+	Friend WithEvents Label2_24 As System.Windows.Forms.Label
+    Friend WithEvents Label2_23 As System.Windows.Forms.Label
+    Friend WithEvents Label2_22 As System.Windows.Forms.Label
+    Friend WithEvents Label2_21 As System.Windows.Forms.Label
+    Friend WithEvents Label1_40 As System.Windows.Forms.Label
+    Friend WithEvents Label1_39 As System.Windows.Forms.Label
+    Friend WithEvents Label1_38 As System.Windows.Forms.Label
+    Friend WithEvents Label1_37 As System.Windows.Forms.Label
+    Friend WithEvents Label1_36 As System.Windows.Forms.Label
+    Friend WithEvents Label1_35 As System.Windows.Forms.Label
+    Friend WithEvents Label1_34 As System.Windows.Forms.Label
+    Friend WithEvents Label1_33 As System.Windows.Forms.Label
+    Friend WithEvents Label1_32 As System.Windows.Forms.Label
+    Friend WithEvents Label1_31 As System.Windows.Forms.Label
+    Friend WithEvents Label1_30 As System.Windows.Forms.Label
+    Friend WithEvents Label1_29 As System.Windows.Forms.Label
+    Friend WithEvents Label1_28 As System.Windows.Forms.Label
+    Friend WithEvents Label1_27 As System.Windows.Forms.Label
+    Friend WithEvents Label1_26 As System.Windows.Forms.Label
+    Friend WithEvents Label1_25 As System.Windows.Forms.Label
+    Friend WithEvents Label1_24 As System.Windows.Forms.Label
+    Friend WithEvents Label1_23 As System.Windows.Forms.Label
+    Friend WithEvents Label1_22 As System.Windows.Forms.Label
+    Friend WithEvents Label1_21 As System.Windows.Forms.Label
+    Friend WithEvents HScrollBar1_20 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_19 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_18 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_17 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_16 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_15 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_14 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_13 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_12 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_11 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_10 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_9 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_8 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_7 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_6 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_5 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_4 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_3 As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBar1_2 As System.Windows.Forms.HScrollBar
+#End Region 
+End Class

@@ -1,0 +1,5 @@
+''' <summary>
+''' Controls come from the designer part; the button grid starts hidden.
+''' </summary>
+Public Class TastieraFENNOTO500_AssPPS
+End Class

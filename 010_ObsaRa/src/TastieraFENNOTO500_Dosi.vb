@@ -1,0 +1,6 @@
+''' <summary>
+''' Controls are built in the designer part; the button grid starts hidden.
+''' </summary>
+Public Class TastieraFENNOTO500_Dosi
+
+End Class
