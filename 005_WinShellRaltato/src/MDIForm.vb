@@ -119,8 +119,8 @@ Public Class MDIForm
         'ProgMess
         Dim Basedir As String = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
         ' Drops the last two path segments: "X\A\B\C" becomes "X\A".
-        Basedir = Basedir.Substring(0, Basedir.LastIndexOf("\"))
-        Basedir = Basedir.Substring(0, Basedir.LastIndexOf("\"))
+        Basedir = Basedir.Substring(0, Basedir.LastIndexOf(IO.Path.DirectorySeparatorChar))
+        Basedir = Basedir.Substring(0, Basedir.LastIndexOf(IO.Path.DirectorySeparatorChar))
         Dim f1, f2 As Integer
         If My.Computer.FileSystem.FileExists("C:\Windows\REGD0152.RES") AndAlso My.Computer.FileSystem.GetFileInfo("C:\Windows\REGD0152.RES").Length > 22 Then f1 = 1 Else f1 = 0
         If My.Computer.FileSystem.FileExists(Basedir & "\NewProgMess\REGD0152.RES") AndAlso My.Computer.FileSystem.GetFileInfo(Basedir & "\NewProgMess\REGD0152.RES").Length > 22 Then f2 = 1 Else f2 = 0

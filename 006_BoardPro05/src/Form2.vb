@@ -542,6 +542,14 @@ Fine:
 
     End Sub
 
+    Private Sub CreateMnuLanguage()
+        ' One item per *.lng file beside the exe, named as the file without its extension.
+        mnuLanguage.DropDownItems.Clear()
+        For Each FileLng As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath, FileIO.SearchOption.SearchTopLevelOnly, "*.lng")
+            AddHandler mnuLanguage.DropDownItems.Add(IO.Path.GetFileNameWithoutExtension(FileLng)).Click, AddressOf Me.smnuLanguage_Click
+        Next
+    End Sub
+
     Private Sub CreateMnuCOM()
         Dim ListaCOM As Object
         Dim OggPortNum() As Integer

@@ -1,0 +1,8 @@
+#!/usr/bin/env bash
+# Builds every part into out/ (the shell's layout) and runs every test project under Mono and Xvfb.
+set -eo pipefail
+cd "$(dirname "$0")"
+dotnet build Suite.slnx -v q -nologo
+runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/*/bin/Debug/*.Tests.dll -parallel none -noshadow | tee /tmp/suite-tests.log
+awk '/Total: [0-9]+, Errors/ { gsub(",", ""); t += $3; e += $5; f += $7; s += $9 } END { print (t - e - f - s) " passed, " (e + f) " failed, " s " skipped" }' /tmp/suite-tests.log
