@@ -1,5 +1,6 @@
 Partial Public Class FrmConfCaldo
     Inherits System.Windows.Forms.Form
+    Dim Count As Integer
 
 #Region " Metodi Public "
     ''' <summary>

@@ -1,5 +1,6 @@
 Partial Public Class FrmPrezziSett
     Inherits System.Windows.Forms.Form
+    Dim ae As Integer
 
     ''' <summary>
     ''' Handles a change to either label. Slabel0 carries the register number and Slabel1 the value

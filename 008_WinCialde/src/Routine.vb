@@ -6,7 +6,7 @@ Module Routine
     ''' Clamps the value to the bar's range first, because setting Value outside Minimum..Maximum
     ''' throws.
     ''' </summary>
-    Public Sub EditControl(ByVal txt As System.Windows.Forms.TextBox, ByVal hs As System.Windows.Forms.HScrollBar, ByVal Dato As Long, ByVal Decimale As Boolean, ByVal Word As Boolean)
+    Public Sub EditControl(ByVal txt As System.Windows.Forms.TextBox, ByVal hs As System.Windows.Forms.HScrollBar, ByVal Dato As Long, Optional ByVal Decimale As Boolean = False, Optional ByVal Word As Boolean = False)
 
         If Decimale = False Then
             ax = Dato

@@ -150,4 +150,16 @@ Module Variabili
     ''' </summary>
     Public StringaFissa As New Microsoft.VisualBasic.Compatibility.VB6.FixedLengthString(23, " ")
 
+    'da Variabili.2
+    Public Iloop As Integer
+    Public Dato As Integer
+    Public AddI As String
+    Public AddBin As String
+    Public Addhex As String
+    Public DatoS As String
+    Public DatoStemp As String
+    Public Addk As Integer
+    Public FlagEeprom As Boolean
+    Public FileInit As Boolean
+
 End Module

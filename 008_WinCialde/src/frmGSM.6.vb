@@ -3,9 +3,6 @@ Option Explicit On
 Partial Public Class frmGSM
 	Inherits System.Windows.Forms.Form
 
-	Const MaxLFLFIX As Integer = &H57B
-	Const MaxLFLFIX_old As Integer = &H3DB
-
 	Private Function SalvaFile(ByVal FileONP As String, ByVal FileON As String) As Boolean
 		On Error GoTo Errore
 		Dim i As Integer

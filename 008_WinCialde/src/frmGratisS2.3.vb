@@ -1,5 +1,6 @@
 Partial Public Class frmGratisS2
     Inherits System.Windows.Forms.Form
+    Dim old_R As Byte
 
 #Region " Dati provenienti dalla S2 "
 

@@ -1,5 +1,6 @@
 Partial Public Class frmGratisS3
     Inherits System.Windows.Forms.Form
+    Dim oRPUNTO As Byte
 
     ''' <summary>
     ''' Fires when either label changes, so each event reads both labels; one update can run with

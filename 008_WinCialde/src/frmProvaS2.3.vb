@@ -2,6 +2,7 @@ Imports iStripChartX
 Imports System.Math
 Partial Public Class frmProvaS2
     Inherits System.Windows.Forms.Form
+    Dim ag As Byte
 
     Private Sub LabelA_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slabel0.TextChanged, Slabel1.TextChanged
         ' Text changes made while the sending label is disabled are ignored.

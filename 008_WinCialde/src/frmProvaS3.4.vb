@@ -5,6 +5,7 @@ Imports AxiSTRIPCHARTXLib
 
 Partial Public Class frmProvaS3
 	Inherits System.Windows.Forms.Form
+	Dim PPUNTO As Byte
 	
 	''' <summary>
 	''' Both labels raise this handler. Slabel0 holds the parameter number and Slabel1 its raw

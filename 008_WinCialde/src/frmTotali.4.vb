@@ -2,6 +2,7 @@ Option Strict Off
 Option Explicit On 
 Partial Public Class frmTotali
     Inherits System.Windows.Forms.Form
+    Dim Ardec As Byte
 
     Private Sub LabelA_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slabel0.TextChanged, Slabel1.TextChanged
         ' Both Slabel0 and Slabel1 raise this handler, so it runs once for each. A new code can be
