@@ -1,0 +1,64 @@
+Imports System.IO
+Imports Board
+
+' The shell's WinFENNOTO job: Button_Click probes the COMn ports (GetBoardCode, Read) for the board
+' code at device &H10, address &HA, and starts ObsaRa, NuovaMaster, or shows FrmOffline.
+Public Class ProbeTests
+    ''' <summary>
+    ''' Clicks WinFENNOTO with the working folder holding the COM7 link and returns the caption and
+    ''' text of the dialog that came up (closed here). The children are not in the test folder, so
+    ''' StartSW's Shell fails and its End is never reached.
+    ''' </summary>
+    Private Shared Function ClickWinFennoto(shell As WinShellRaltato.MDIForm) As String
+        Dim seen As String = Nothing
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f IsNot shell AndAlso f.Modal Then
+                                       ' Mono's MessageBox form keeps its text in a private field.
+                                       seen = f.GetType().Name & ": " & CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f))
+                                       f.Close()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        CType(shell.Controls.Find("Button20", True)(0), Button).PerformClick()
+        t.Stop()
+        Return seen
+    End Function
+
+    <Theory>
+    <InlineData("01 00 45 02", "\ObsaRa\ObsaRa.exe")>
+    <InlineData("00 00 45 02", "\SoftwareAperto\NuovaMaster.exe /WinFENNOTO")>
+    <InlineData("01 00 46 02", Nothing)>
+    <InlineData(Nothing, Nothing)>
+    Public Sub WinFennotoStartsTheProgramForTheBoardCode(code As String, child As String)
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "probe" & Guid.NewGuid().ToString("N"))).FullName
+        Dim here = Directory.GetCurrentDirectory()
+        Dim board As BoardStandIn = Nothing
+        If code IsNot Nothing Then
+            board = New BoardStandIn("bus16")
+            Dim b = code.Split(" "c).Select(Function(x) Convert.ToByte(x, 16)).ToArray()
+            Array.Copy(b, 0, board.Mem(&H10), &HA, b.Length)
+        End If
+        Dim shell As New WinShellRaltato.MDIForm
+        Using Line.Open(folder, "COM7", board)
+            Directory.SetCurrentDirectory(folder)
+            Try
+                shell.Show()
+                Dim seen = ClickWinFennoto(shell)
+                If child Is Nothing Then
+                    Assert.StartsWith("FrmOffline", seen)
+                    Assert.Equal("", shell.FileName)
+                Else
+                    Assert.Equal(Path.GetDirectoryName(GetType(WinShellRaltato.MDIForm).Assembly.Location) & child, shell.FileName)
+                    Assert.Contains("Program not available", seen)
+                End If
+            Finally
+                Directory.SetCurrentDirectory(here)
+                shell.Close()
+            End Try
+        End Using
+    End Sub
+End Class
