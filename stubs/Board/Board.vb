@@ -120,7 +120,7 @@ Public Class BoardStandIn
                 last = DateTime.Now
                 Received.AddRange(buf.Take(n))
                 Trace?.WriteLine("< " & BitConverter.ToString(buf, 0, n).Replace("-", " "))
-                Handle()
+                Answer()
             Loop
         Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is ObjectDisposedException
             ' The line was closed.
@@ -131,7 +131,7 @@ Public Class BoardStandIn
         End Try
     End Sub
 
-    Private Sub Handle()
+    Private Sub Answer()
         Do While Received.Count > 0 AndAlso Running
             Dim used = -1
             For Each p In Protocols

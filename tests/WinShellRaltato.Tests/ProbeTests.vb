@@ -43,6 +43,9 @@ Public Class ProbeTests
             Array.Copy(b, 0, board.Mem(&H10), &HA, b.Length)
         End If
         Dim shell As New WinShellRaltato.MDIForm
+        ' StartSW ends the process once Shell starts a child: the children must be absent here.
+        Dim exeDir = Path.GetDirectoryName(GetType(WinShellRaltato.MDIForm).Assembly.Location)
+        Assert.False(File.Exists(exeDir & "/ObsaRa/ObsaRa.exe") OrElse File.Exists(exeDir & "/SoftwareAperto/NuovaMaster.exe"))
         Using Line.Open(folder, "COM7", board)
             Directory.SetCurrentDirectory(folder)
             Try
@@ -52,7 +55,7 @@ Public Class ProbeTests
                     Assert.StartsWith("FrmOffline", seen)
                     Assert.Equal("", shell.FileName)
                 Else
-                    Assert.Equal(Path.GetDirectoryName(GetType(WinShellRaltato.MDIForm).Assembly.Location) & child, shell.FileName)
+                    Assert.Equal(exeDir & child, shell.FileName)
                     Assert.Contains("Program not available", seen)
                 End If
             Finally
@@ -60,5 +63,6 @@ Public Class ProbeTests
                 shell.Close()
             End Try
         End Using
+        Directory.Delete(folder, True)
     End Sub
 End Class
