@@ -19,15 +19,16 @@
 '     own state (a mode, a flash image...) in fields of the class; a test finds the instance with
 '     board.Find(Of MyProtocol)(). Use board.Mem(key) for the memory image.
 '  2. Register it with one line in Shared Sub New below: Register("name", Function() New MyProtocol).
-'     Protocols are tried in that order. The first that returns > 0 takes the frame; the first
-'     that returns 0 makes the board wait for more bytes; a byte no protocol takes is dropped.
+'     Protocols are tried in order. The first that returns > 0 takes the frame; the first that
+'     returns 0 makes the board wait for more bytes; a byte no protocol takes is dropped.
 '  3. Frames of different protocols can collide (ObsaRa's 01 ... 04 frames look like a 16-bit read
-'     of device 0 with n = 2), so a program or test picks the set: New BoardStandIn("bus16", ...)
-'     or --protocols=bus16,... on the command line. With no choice, all registered are used.
+'     of device 0 with n = 2), so a program or test picks the set and its order:
+'     New BoardStandIn("bus16", ...) or --protocols=bus16,... on the command line. With no choice,
+'     all registered are used, in the order registered.
 Imports System.Threading
 
 Public Class BoardStandIn
-    ''' <summary>Every protocol the board knows, by name, in the order they are tried.</summary>
+    ''' <summary>Every protocol the board knows, by name, in the order they are tried by default.</summary>
     Public Shared ReadOnly Registered As New List(Of KeyValuePair(Of String, Func(Of IProtocol)))
 
     Shared Sub New()
@@ -48,13 +49,16 @@ Public Class BoardStandIn
     Private Worker As Thread
     Private Running As Boolean
 
-    ''' <summary>A board that speaks the named protocols, or every registered one when none is named.</summary>
+    ''' <summary>
+    ''' A board that speaks the named protocols, tried in the order named, or every registered one
+    ''' (in the order registered) when none is named.
+    ''' </summary>
     Public Sub New(ParamArray names() As String)
-        For Each r In Registered
-            If names.Length = 0 OrElse names.Contains(r.Key) Then Protocols.Add(r.Value.Invoke())
-        Next
+        If names.Length = 0 Then names = Registered.Select(Function(r) r.Key).ToArray()
         For Each n In names
-            If Not Registered.Any(Function(r) r.Key = n) Then Throw New ArgumentException("Unknown protocol: " & n)
+            Dim make = Registered.FirstOrDefault(Function(r) r.Key = n).Value
+            If make Is Nothing Then Throw New ArgumentException("Unknown protocol: " & n)
+            Protocols.Add(make.Invoke())
         Next
     End Sub
 
