@@ -1,6 +1,7 @@
 Public Class FrmConfGen
 
-    Dim NoWrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Dim NoWrite As Boolean = True
     Dim Prima As Boolean
     Dim ThisForm As Byte
 

@@ -1,6 +1,7 @@
 Public Class FrmPreselezioni
 
-    Dim Nowrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Dim Nowrite As Boolean = True
     Dim Prima As Boolean
     Dim Indice As Byte
     Dim ThisForm As Byte

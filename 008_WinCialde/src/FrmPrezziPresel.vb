@@ -4,7 +4,8 @@ Public Class FrmPrezziPresel
     ''' True while a value read from the machine is applied, so the scroll bar handler does not send
     ''' it back as an operator change.
     ''' </summary>
-    Private Nowrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Private Nowrite As Boolean = True
     ''' <summary>
     ''' Counts replies in the 6905–6916 range, not distinct keys; at 12 the controls unlock.
     ''' </summary>

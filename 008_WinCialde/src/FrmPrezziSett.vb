@@ -9,7 +9,8 @@ Partial Public Class FrmPrezziSett
     ''' A class-level Dim is private to this form. As a Boolean field it starts False on every new
     ''' instance, until code on the form sets it.
     ''' </summary>
-    Dim NoWrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Dim NoWrite As Boolean = True
 
     ''' <summary>
     ''' Every control field stays Nothing until InitializeComponent has run. Any code that reaches a

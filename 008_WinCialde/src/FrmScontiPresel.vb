@@ -48,7 +48,8 @@ Public Class FrmScontiPresel
 
     'Gestione della scrittura contemporanea
 #Region "Sincronizzazione con macchina in scrittura"
-    Private Nowrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Private Nowrite As Boolean = True
     Private an As Byte
     ''' <summary>
     ''' Each value arrives as an address in Slabel0 and a value in Slabel1. Addresses 6929 to 6940

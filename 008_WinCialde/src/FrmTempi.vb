@@ -3,7 +3,8 @@ Public Class FrmTempi
     ''' This is set while a board value is being shown, so the ValueChanged events it causes do not
     ''' write that value back to the board.
     ''' </summary>
-    Dim NoWrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Dim NoWrite As Boolean = True
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The timer runs once: it requests each address a single time, about a second after load
         ' (Interval 1000).

@@ -16,7 +16,8 @@ Imports VB = Microsoft.VisualBasic
     Private FGio As Integer
     Private FModoC As Integer
     Private FGioC As Integer
-    Private Nowrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Private Nowrite As Boolean = True
 
     Private VarOpenFile As Boolean
     Private SaveFile As Boolean

@@ -1,7 +1,8 @@
 Option Explicit On
 
 Public Class frmGruppoCialde
-    Dim NoWrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Dim NoWrite As Boolean = True
     ''' <summary>
     ''' Holds the last value read from 10260, so the toggle writes back the other bits unchanged.
     ''' </summary>

@@ -1,0 +1,99 @@
+Imports System.IO
+Imports WinCialde
+
+''' <summary>Issue 7: start, File > Load of a .prm, offline editing, File > Save, Lingue and Com, through WinCialde's own forms.</summary>
+<Collection("WinCialde")>
+Public Class FileJobTests
+    Private Shared ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "wincialde-tests")
+
+    Private Shared Function Image() As Byte()
+        Dim e(12927) As Byte
+        e(0) = 1 : e(1) = 1 : e(2) = 0        ' slave flags of units 1-3
+        e(6) = 1                              ' version (FrmSave writes "A" + it after "0331A")
+        Return e
+    End Function
+
+    Private Shared Function LoadPrm(ByVal f As MDIForm, ByVal name As String, ByVal e As Byte(), Optional ByVal board As String = "0331AB", Optional ByVal bad As Boolean = False) As String
+        Directory.CreateDirectory(Dir)
+        Dim p = Path.Combine(Dir, name)
+        WritePrm(p, e, board, bad)
+        Dim answer As New ModalAnswerer(p)
+        f.smnuLoad.PerformClick()
+        Pump(1500)
+        answer.Stop()
+        Return answer.All
+    End Function
+
+    <Fact>
+    Public Sub StartOpensInDemoWithOnlyLoadLingueComAndInfo()
+        Dim f = Start()
+        CloseChildren()
+        ' The window may already hold a file another test loaded (closing it would end the
+        ' process): its Load, the program's start sequence, runs again.
+        f.GetType.GetMethod("MDIForm_Load", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {f, EventArgs.Empty})
+        Pump(300)
+        Assert.EndsWith(" - DEMO", f.Text)
+        Assert.True(f.smnuLoad.Enabled)
+        Assert.False(f.smnuConnect.Enabled)
+        Assert.False(f.smnuWriteBoard.Enabled)
+        Assert.False(f.mnuConfigurazione.Enabled)
+        Assert.True(f.mnuLingue.Enabled)
+        ' The language file's menu row is applied: column 2 is Load.
+        Assert.Equal("Load", f.smnuLoad.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LoadAcceptsAPrmAndRefusesABadChecksumOrBoard()
+        Dim f = Start()
+        CloseChildren()
+        Dim e = Image()
+        Assert.Contains("Checksum Errato", LoadPrm(f, "bad.prm", e, bad:=True))
+        Assert.Contains("Scheda non Compatibile", LoadPrm(f, "other.prm", e, board:="0202AB"))
+        LoadPrm(f, "good.prm", e)
+        Assert.Contains("FileOpen : ", f.Text)
+        Assert.Equal(1, CInt(Variabili.Slave(1)))
+        Assert.True(f.mnuConfigurazione.Enabled)
+        ' DEMO keeps Write Board and Save off.
+        Assert.False(f.smnuWriteBoard.Enabled)
+        CloseChildren()
+    End Sub
+
+    <Fact>
+    Public Sub OfflineFormsShowTheFileAndEditTheImage()
+        Dim f = Start()
+        CloseChildren()
+        Dim e = Image()
+        e(Routine.GetAddr(6611)) = 42          ' FrmConfGen: speed of motor 0
+        e(Routine.GetAddr(6610)) = 6           ' FrmConfGen: ABILGEN, bit 0 off
+        e(Routine.GetAddr(6844)) = 17          ' FrmTempi: first time
+        e(Routine.GetAddr(440)) = 1            ' FrmPreselezioni: type of key 1
+        e(Routine.GetAddr(6642)) = 244 : e(Routine.GetAddr(6642) + 1) = 1   ' FrmMoneteBanconote: coin 0 = 500
+        LoadPrm(f, "edit.prm", e)
+        Pump(1500)
+
+        Dim gen = OpenForm(f.ssmnuGenerale, "FrmConfGen")
+        Assert.Equal("42", Ctl(gen, "TextBox1_0").Text)
+        Dim bar = Ctl(gen, "HScrollBar1_0")
+        bar.Value = 60
+        Assert.Equal(CByte(bar.Value), DatiEeprom(Routine.GetAddr(6611)))
+        Assert.NotEqual(CByte(42), DatiEeprom(Routine.GetAddr(6611)))
+        ' Issue 6: a click on the toggle flips it, and its OnChange writes ABILGEN bit 0 through WriteControl.
+        Dim toggle = Ctl(gen, "AxiSwitchToggleX2_0")
+        Assert.False(toggle.Active)
+        UserClick(toggle)
+        Assert.True(toggle.Active)
+        Assert.Equal(CByte(7), DatiEeprom(Routine.GetAddr(6610)))
+        gen.Close()
+
+        Dim tempi = OpenForm(f.smnuTempiSoglie, "FrmTempi")
+        Assert.Equal("17", Ctl(tempi, "TextBox1_1").Text)
+        tempi.Close()
+        Dim presel = OpenForm(f.smnuPreselezioni, "FrmPreselezioni")
+        Assert.Equal("1", Ctl(presel, "TextBox1_0").Text)
+        presel.Close()
+        Dim monete = OpenForm(f.smnuMoneteBanconote, "FrmMoneteBanconote")
+        Assert.Equal("500", Ctl(monete, "TextBox1_0").Text)
+        monete.Close()
+        CloseChildren()
+    End Sub
+End Class
