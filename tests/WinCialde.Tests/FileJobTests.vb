@@ -96,4 +96,81 @@ Public Class FileJobTests
         monete.Close()
         CloseChildren()
     End Sub
+
+    <Fact>
+    Public Sub SaveBehindTheLevelWritesTheImageThatLoadsBack()
+        Dim f = Start()
+        CloseChildren()
+        ' The licence check that sets the level is not in the program: the test sets it itself.
+        CostantiCheck.Livello = 1
+        Try
+            Dim e = Image()
+            e(Routine.GetAddr(6844)) = 17
+            LoadPrm(f, "tosave.prm", e)
+            Assert.True(f.smnuSave.Enabled)
+            ' The edit goes into the in-memory image, as FrmTempi's scrollbar puts it there.
+            Routine.WriteControl(6844, 0, 33)
+            Dim saved = Path.Combine(Dir, "saved.prm")
+            File.Delete(saved)
+            ' File > Save opens FrmSave, whose offline path runs a 2.6-million-step progress loop
+            ' (minutes under Mono) before its SaveFile: the test calls SaveFile itself.
+            Dim answer As New ModalAnswerer(saved)
+            Dim save = WinCialde.My.MyProject.Forms.FrmSave
+            save.GetType.GetMethod("SaveFile", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(save, Nothing)
+            Pump(300)
+            answer.Stop()
+            save.Close()
+            Assert.Equal(26011L, New FileInfo(saved).Length)
+            Dim data = ReadPrm(saved)
+            Assert.Equal("0331AB", Text.Encoding.ASCII.GetString(data, 34, 6))
+            Assert.Equal(CByte(33), data(76 + Routine.GetAddr(6844)))
+
+            DatiEeprom(Routine.GetAddr(6844)) = 0
+            answer = New ModalAnswerer(saved)
+            f.smnuLoad.PerformClick()
+            Pump(1500)
+            answer.Stop()
+            Assert.DoesNotContain("Errore File", answer.All)
+            Assert.Equal(CByte(33), DatiEeprom(Routine.GetAddr(6844)))
+        Finally
+            CostantiCheck.Livello = 0
+            CloseChildren()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LingueRecaptionsOpenFormsAndComTicksAPort()
+        Dim f = Start()
+        CloseChildren()
+        LoadPrm(f, "lingue.prm", Image())
+        Dim other = {f.smnuLingue1, f.smnuLingue2}.First(Function(i) Not i.Checked)
+        Dim tempi = OpenForm(f.smnuTempiSoglie, "FrmTempi")
+        tempi.Text = "?"
+        other.PerformClick()
+        Assert.True(other.Checked)
+        ' The menu row of the new language and the form's title from its row.
+        Assert.Equal(If(other.Text = "English", "Configuration", "Configurazione"), f.mnuConfigurazione.Text)
+        Assert.NotEqual("?", tempi.Text)
+        CloseChildren()
+
+        ' Com: with a line on COM3 in the program's folder, the start's port probe ticks it, and
+        ' Com > Com 3 opens it and ticks it alone.
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        ' The program is started from its folder; the file dialogs of other tests may have moved it.
+        Directory.SetCurrentDirectory(folder)
+        Using Board.Line.Open(folder, "COM3")
+            f.GetType.GetMethod("MDIForm_Load", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {f, EventArgs.Empty})
+            Pump(300)
+            Assert.True(f.smnuCOM3.Checked)
+            ' The first start of this test process had no line, so its probe disabled the item: the
+            ' menu's handler is called as a click on it calls it.
+            f.smnuCOM1.Checked = True
+            f.GetType.GetMethod("SelectCOM_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {f.smnuCOM3, EventArgs.Empty})
+            Pump(200)
+            Assert.True(f.smnuCOM3.Checked)
+            Assert.False(f.smnuCOM1.Checked)
+            Assert.Equal(3, Variabili.Pcom)
+            WinCialde.My.MyProject.Forms.FrmSeriale.SerialPort1.Close()
+        End Using
+    End Sub
 End Class
