@@ -1,0 +1,44 @@
+Imports System.IO
+Imports WinCialde
+
+''' <summary>Issue 6: the ActiveX stand-ins on WinCialde's forms (the toggle's OnChange is in FileJobTests' offline test).</summary>
+<Collection("WinCialde")>
+Public Class ControlTests
+    <Fact>
+    Public Sub SliderPositionRaisesOnPositionChangeThatFrmGsmStores()
+        Dim f = Start()
+        CloseChildren()
+        Dim e(12927) As Byte
+        e(0) = 1 : e(6) = 1
+        Dim p = Path.Combine(Path.GetTempPath(), "wincialde-gsm.prm")
+        WritePrm(p, e)
+        Dim answer As New ModalAnswerer(p)
+        f.smnuLoad.PerformClick()
+        Pump(1500)
+        answer.Stop()
+        Dim gsm = OpenForm(f.smnuModemGSM, "frmGSM")
+        ' Offline the form waits for OPEN of a .tlm: 492 bytes, each followed by a filler byte,
+        ' then chkLow, 7, chkHigh (987 bytes, the older of the two lengths OpenFile takes).
+        Dim tlm = Path.Combine(Path.GetTempPath(), "wincialde.tlm")
+        Dim data As New List(Of Byte)
+        Dim chk = 0
+        For i = 0 To 491
+            Dim b As Byte = If(i = 279, 1, 0)
+            data.Add(b) : data.Add(&H33)
+            chk = (chk + b + &H33) And &HFFFF
+        Next
+        data.Add(CByte(chk And 255)) : data.Add(7) : data.Add(CByte(chk >> 8))
+        File.WriteAllBytes(tlm, data.ToArray)
+        answer = New ModalAnswerer(tlm)
+        CType(Ctl(gsm, "ButtonOPEN"), ToolStripButton).PerformClick()
+        Pump(1500)
+        answer.Stop()
+        Dim slider = Ctl(gsm, "AxiSwitchSliderX0")
+        Assert.Equal(1, slider.Position)
+        slider.Position = 2
+        ' frmGSM's OnPositionChange handler sends mode 10212 through its labels into DatoX(279).
+        Dim datoX = CType(gsm.GetType.GetField("DatoX", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(gsm), Byte())
+        Assert.Equal(CByte(2), datoX(279))
+        CloseChildren()
+    End Sub
+End Class
