@@ -65,7 +65,7 @@ Partial Class FrmOrologio
     ''' Runs when the form closes. It holds the UI thread until Variabili.Aggiorna is False, and
     ''' only then makes the Offdat calls.
     ''' </summary>
-    Private Sub FrmOrologio_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub FrmOrologio_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Do...Loop While tests its condition after the body, so DoEvents runs at least once even
         ' when Variabili.Aggiorna is already False. Pending window messages, including other event
         ' handlers, can run inside this loop while the form is closing. If Aggiorna never becomes

@@ -2,7 +2,7 @@ Partial Public Class frmBattuteS1
     Inherits System.Windows.Forms.Form
 
 #Region "DichiarazioneEventi"
-    Private Sub frmBattuteS1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmBattuteS1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The link is opened from the first timer tick rather than here, so the form finishes
         ' loading before the 120 Ondat calls run.
         Timer1.Enabled = True
@@ -80,7 +80,7 @@ Partial Public Class frmBattuteS1
     ''' Releases exactly the 120 addresses that Timer1_Tick opened, so a change to either range must
     ''' be made in both places.
     ''' </summary>
-    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' A Byte is enough for 0 to 59, and 9791 + Contatore is computed as an Integer, so the sum
         ' does not overflow.
         Dim Contatore As Byte

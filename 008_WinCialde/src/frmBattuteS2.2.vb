@@ -1,7 +1,7 @@
 Partial Public Class frmBattuteS2
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmBattuteS2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmBattuteS2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The exchange starts on the first timer tick, not here, so the form loads before the 140
         ' calls run.
         Timer1.Enabled = True
@@ -63,7 +63,7 @@ Partial Public Class frmBattuteS2
 
     End Sub
 
-    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Dim i As Byte
         Dim j As Integer
         ' These must be the same ranges that Timer1_Tick started, or addresses stay active after

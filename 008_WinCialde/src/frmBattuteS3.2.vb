@@ -5,7 +5,7 @@ Partial Public Class frmBattuteS3
     ''' The serial subscriptions wait for the first Timer1 tick, so they are sent only after the
     ''' form has finished loading.
     ''' </summary>
-    Private Sub frmBattuteS3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmBattuteS3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Timer1.Enabled = True
         InitMessaggi()
         Me.TopMost = True
@@ -70,7 +70,7 @@ Partial Public Class frmBattuteS3
 
     End Sub
 
-    Private Sub frmItemNumber1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmItemNumber1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Dim Cont As Byte
         ' Cont never goes above 69, so the Byte counter is wide enough.
         For Cont = 0 To 69

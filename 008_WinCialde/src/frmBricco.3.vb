@@ -5,7 +5,7 @@ Partial Public Class frmBricco
     Private WithEvents Timer1 As System.Windows.Forms.Timer
     Public WithEvents Slabel1 As System.Windows.Forms.Label
 
-    Private Sub frmBricco_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmBricco_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Timer1.Enabled = True
         InitMessaggi()
         Me.TopMost = True
@@ -62,7 +62,7 @@ Partial Public Class frmBricco
     ''' Must release exactly the addresses requested in Timer1_Tick; any address left out here stays
     ''' requested after the screen closes.
     ''' </summary>
-    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Byte is enough, since the counter only reaches 59.
         Dim i As Byte
         Seriale.Offdat(50) '' Tappo1

@@ -3,7 +3,7 @@ Partial Public Class frmGratisS1
 
     Private WithEvents Timer1 As System.Windows.Forms.Timer
 
-    Private Sub frmGratisS1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmGratisS1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The first tick can only run once Load has returned and the message loop is running, so
         ' subscribing waits until the screen is up.
         Timer1.Enabled = True
@@ -59,7 +59,7 @@ Partial Public Class frmGratisS1
 
     End Sub
 
-    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' This must release exactly the points that Timer1_Tick subscribed.
         Call Offdat(50)
         Call Offdat(8987)

@@ -1,7 +1,7 @@
 Partial Public Class frmGratisS2
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmGratisS2_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmGratisS2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The serial requests go out on the first timer tick, after this handler has returned, not
         ' during loading.
         Timer1.Enabled = True
@@ -70,7 +70,7 @@ Partial Public Class frmGratisS2
     ''' This handler must stop exactly the items Timer1_Tick started, so both lists have to be kept
     ''' in step. If the form closes before the first tick, these Offdat calls still run.
     ''' </summary>
-    Private Sub frmItemNumber1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmItemNumber1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Dim i As Byte
         Call Seriale.Offdat(50)
         Call Seriale.Offdat(8987)

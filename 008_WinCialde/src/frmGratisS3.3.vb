@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Partial Public Class frmGratisS3
   Inherits System.Windows.Forms.Form
 
-  Private Sub frmGratisS3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub frmGratisS3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Timer1.Enabled = True
     Call InitMessaggi()
     Me.TopMost = True
@@ -66,7 +66,7 @@ Partial Public Class frmGratisS3
 
   End Sub
 
-  Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+  Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
     ' Must cancel exactly the points Timer1_Tick subscribes, in the same set. Any change to one
     ' list needs the same change here.

@@ -1,7 +1,7 @@
 Partial Public Class frmItemNumber3
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmItemNumber3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmItemNumber3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Only direct children of GroupBox1 are checked, so scroll bars nested in other containers
         ' stay enabled.
@@ -42,7 +42,7 @@ Partial Public Class frmItemNumber3
 
 
     End Sub
-    Private Sub frmItemNumber3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmItemNumber3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Dim i As Byte
         ' Sends the switch-off to addresses 8267 through 8336 (8267 + 69), one call per address,
         ' in ascending order.

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Partial Public Class frmProvaS1
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmProvaS1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmProvaS1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Timer1.Enabled = True
         InitMessaggi()
         TopMost = True
@@ -66,7 +66,7 @@ Partial Public Class frmProvaS1
         Next
     End Sub
 
-    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         'Disattivazione settaggio
         Offdat(50)

@@ -1,7 +1,7 @@
 Partial Public Class frmProvaS2
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmProvaS2_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmProvaS2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The serial switch-on is deferred to the first Timer1 tick rather than done here.
         Timer1.Enabled = True
         InitMessaggi()
@@ -70,7 +70,7 @@ Partial Public Class frmProvaS2
         Next
     End Sub
 
-    Private Sub frmItemNumber1_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmItemNumber1_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' This must switch off exactly the signals Timer1_Tick switched on, so the two lists have
         ' to change together.
         Seriale.Offdat(50)

@@ -1,7 +1,7 @@
 Partial Public Class frmProvaS3
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmProvaS3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmProvaS3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This only arms the timer. The serial requests go out from Timer1_Tick.
         Timer1.Enabled = True
         InitMessaggi()
@@ -70,7 +70,7 @@ Partial Public Class frmProvaS3
     ''' This must cancel exactly the set requested in Timer1_Tick. Change both lists together when
     ''' points are added or removed.
     ''' </summary>
-    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Seriale.Offdat(50)  '0x32  comando vetto principale + masse
         Seriale.Offdat(9389)
         ' Byte holds 0 to 69. The sum with 9520 is computed as Integer, so it cannot overflow.

@@ -4,7 +4,7 @@ Partial Public Class frmTotali
     Public WithEvents Slabel0 As System.Windows.Forms.Label
     Public WithEvents Slabel1 As System.Windows.Forms.Label
 
-    Private Sub frmTotali_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmTotali_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Controls lists only direct children, so labels nested in a panel inside GroupBox2 are
         ' not relabeled.
         For Each ctrl In GroupBox2.Controls

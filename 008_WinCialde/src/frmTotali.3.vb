@@ -86,7 +86,7 @@ Partial Public Class frmTotali
             Ondat(8773 + myInd)
         Next
     End Sub
-    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+    Private Sub frmItemNumber1_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         Dim i As Byte
         ' Must stop exactly the points requested in Timer1_Tick, so keep both lists in step.
         Offdat(50)
