@@ -180,8 +180,9 @@ Public Class FrmSeriale
         Try
             If Saving Then Exit Sub
             ' A reply is handled only once more than NUdat+1 bytes are waiting, meaning the data
-            ' bytes plus one checksum byte. With NUdat = 3, at least 5 bytes must be waiting.
-            If NUdat + 1 >= SerialPort1.BytesToRead Then Exit Sub
+            ' bytes plus one checksum byte. With NUdat = 3, at least 5 bytes must be waiting. A
+            ' write (command of 128 or more) is answered with one byte.
+            If If(Asc(Tcmd) < 128, NUdat + 1, 0) >= SerialPort1.BytesToRead Then Exit Sub
             ' There are characters in the buffer
 
             Timer2.Enabled = False
