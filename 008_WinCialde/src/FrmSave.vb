@@ -46,7 +46,7 @@ Public Class FrmSave
         Dim i, Nr, Nint
         If Connect = True Then
             Saving = True
-            FrmSeriale.SerialPort1.ReceivedBytesThreshold = 100
+            ' FrmSeriale.SerialPort1.ReceivedBytesThreshold = 100: left out, Mono's SerialPort does not implement it (Saving holds DataReceived off meanwhile)
             FrmSeriale.Timer1.Stop()
             FrmSeriale.Timer6.Stop()
             ' Each call reads Nr*16 + 15 bytes: 0..0x78E, 0x9B0..0xA7E, 0xC00..0xEFE,
@@ -64,7 +64,7 @@ Public Class FrmSave
             Nint = &HF
             Call ReadEEpromData(&H1370, Nr, Nint)
             Saving = False
-            FrmSeriale.SerialPort1.ReceivedBytesThreshold = 1
+            ' FrmSeriale.SerialPort1.ReceivedBytesThreshold = 1: left out, Mono's SerialPort does not implement it (Saving holds DataReceived off meanwhile)
             FrmSeriale.Timer1.Start()
 
         Else

@@ -56,7 +56,7 @@ Public Class FrmWriting
 
         ' With a threshold of 100, DataReceived does not fire for these short replies while
         ' writing. It is set back to 1 afterwards.
-        FrmSeriale.SerialPort1.ReceivedBytesThreshold = 100
+        ' FrmSeriale.SerialPort1.ReceivedBytesThreshold = 100: left out, Mono's SerialPort does not implement it (Saving holds DataReceived off meanwhile)
         Saving = True
         FrmSeriale.Timer1.Stop()
         FrmSeriale.Timer6.Stop()
@@ -70,7 +70,7 @@ Public Class FrmWriting
 
 
         Saving = False
-        FrmSeriale.SerialPort1.ReceivedBytesThreshold = 1
+        ' FrmSeriale.SerialPort1.ReceivedBytesThreshold = 1: left out, Mono's SerialPort does not implement it (Saving holds DataReceived off meanwhile)
         FrmSeriale.Timer1.Start()
 
     End Sub

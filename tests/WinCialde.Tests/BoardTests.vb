@@ -78,4 +78,113 @@ Public Class BoardTests
             CloseChildren()
         End Try
     End Sub
+
+    ''' <summary>A board of client 18, type 331, version 1, slave 1 present, the rest of its EEPROM (device &H50) filled with a pattern.</summary>
+    Private Shared Function PatternBoard() As Global.Board.BoardStandIn
+        Dim stand As New Global.Board.BoardStandIn("bus16")
+        Dim m = stand.Mem(&H50)
+        For a = 0 To &H3280
+            m(a) = CByte((a * 7 + a \ 256) And 255)
+        Next
+        m(0) = 1 : m(1) = 0 : m(2) = 0
+        ' Version 1, revision 0 (W0331AB00.inx), client 18, type 331.
+        m(6) = 1 : m(7) = 0 : m(8) = 18 : m(12) = &H4B : m(13) = 1
+        Return stand
+    End Function
+
+    ''' <summary>The addresses File > Save reads: the 16-byte blocks and the single bytes after them.</summary>
+    Private Shared Function SavedAddresses() As IEnumerable(Of Integer)
+        Return Enumerable.Range(0, &H78F).Concat(Enumerable.Range(&H9B0, &HCF)).Concat(Enumerable.Range(&HC00, &H2FF)).Concat(Enumerable.Range(&H1370, &H1F0F))
+    End Function
+
+    <Fact>
+    Public Sub SaveWhileConnectedWritesTheBoardsMemory()
+        Dim f = Start()
+        CloseChildren()
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        Directory.SetCurrentDirectory(folder)
+        Dim stand = PatternBoard()
+        Dim m = stand.Mem(&H50)
+        CostantiCheck.Livello = 1
+        Dim saved = Path.Combine(Path.GetTempPath(), "wincialde-board.prm")
+        File.Delete(saved)
+        Dim answer As ModalAnswerer = Nothing
+        Try
+            Using Global.Board.Line.Open(folder, "COM4", stand)
+                Variabili.Pcom = 4
+                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
+                answer = New ModalAnswerer(Nothing)
+                ClickConnect(f)
+                Pump(2500)
+                answer.Stop()
+                Assert.True(Variabili.Connect, answer.All)
+                answer = New ModalAnswerer(saved)
+                f.smnuSave.PerformClick()
+                Dim t = Environment.TickCount
+                Do
+                    Pump(200)
+                Loop Until File.Exists(saved) OrElse Environment.TickCount - t > 30000
+                Pump(500)
+                answer.Stop()
+                Dim data = ReadPrm(saved)
+                Dim wrong = SavedAddresses().Where(Function(a) data(76 + a) <> m(a)).ToList
+                Assert.True(wrong.Count = 0, wrong.Count & " bytes differ, first at " & Hex(wrong.FirstOrDefault))
+                ClickConnect(f)
+                Pump(300)
+            End Using
+        Finally
+            answer?.Stop()
+            CostantiCheck.Livello = 0
+            Variabili.Connect = False
+            CloseChildren()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WriteBoardAfterLoadWritesTheFileToTheBoard()
+        Dim f = Start()
+        CloseChildren()
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        CostantiCheck.Livello = 1
+        Dim e(12927) As Byte
+        For a = 0 To 12927
+            e(a) = CByte((a * 13 + 5) And 255)
+        Next
+        e(0) = 1 : e(1) = 0 : e(2) = 0 : e(6) = 1 : e(7) = 0 : e(8) = 18 : e(12) = &H4B : e(13) = 1
+        Dim p = Path.Combine(Path.GetTempPath(), "wincialde-write.prm")
+        WritePrm(p, e)
+        Dim answer As New ModalAnswerer(p)
+        Try
+            ' A refused Connect leaves File > Load disabled (the program's own way): a start's state.
+            f.smnuLoad.Enabled = True
+            f.smnuLoad.PerformClick()
+            Pump(1500)
+            answer.Stop()
+            Directory.SetCurrentDirectory(folder)
+            Dim stand = PatternBoard()
+            Dim m = stand.Mem(&H50)
+            Using Global.Board.Line.Open(folder, "COM4", stand)
+                Variabili.Pcom = 4
+                answer = New ModalAnswerer(Nothing)
+                Assert.True(f.smnuWriteBoard.Enabled)
+                f.smnuWriteBoard.PerformClick()
+                Dim t = Environment.TickCount
+                Do
+                    Pump(200)
+                Loop Until Application.OpenForms("FrmWriting") Is Nothing OrElse Environment.TickCount - t > 60000
+                answer.Stop()
+                ' The 16-byte blocks FrmWriting sends (0xDF): 0x0000-0x077F, 0x09B0-0x0A6F, 0x0C00-0x0EEF, 0x1370-0x326F.
+                Dim blocks = Enumerable.Range(0, &H780).Concat(Enumerable.Range(&H9B0, &HC0)).Concat(Enumerable.Range(&HC00, &H2F0)).Concat(Enumerable.Range(&H1370, &H1F00))
+                Dim wrong = blocks.Where(Function(a) m(a) <> e(a)).ToList
+                Assert.True(wrong.Count = 0, wrong.Count & " bytes differ, first at " & Hex(wrong.FirstOrDefault))
+                ClickConnect(f)
+                Pump(300)
+            End Using
+        Finally
+            answer.Stop()
+            CostantiCheck.Livello = 0
+            Variabili.Connect = False
+            CloseChildren()
+        End Try
+    End Sub
 End Class
