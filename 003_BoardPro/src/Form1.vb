@@ -5,9 +5,9 @@ Public Class Form1
 
         Text = My.Application.Info.Title
 
-        CreateMnuLanguage()
-        CreateMnuCOM()
-        LoadINI()
+        CreateMnuLanguage(mnuLanguage, AddressOf smnuLanguage_Click)
+        CreateMnuCOM(mnuCOM, AddressOf smnuCOM_Click)
+        LoadINI(mnuLanguage, mnuCOM, AddressOf smnuLanguage_Click, AddressOf smnuCOM_Click)
         Try
 
             texto = Command()
@@ -66,7 +66,7 @@ Public Class Form1
 
     Private Sub nmuCOM_Click(sender As System.Object, e As System.EventArgs) Handles mnuCOM.Click
 
-        CreateMnuCOM()
+        CreateMnuCOM(mnuCOM, AddressOf smnuCOM_Click)
 
     End Sub
 
@@ -174,11 +174,11 @@ Public Class Form1
 
         End Try
         Try
-            TMP = Read(0, 16, 16)
+            TMP = Read(0, 16, 16, SP)
             ' The model is a 12-bit value: the low nibble of byte 13 is the high part and byte 12
             ' is the low part. For example, 0x01 and 0x35 give 256 + 53 = 309.
             HH = ((TMP(13) Mod 16) * 256) + TMP(12)
-            TMP = Read(13, 1, 0)
+            TMP = Read(13, 1, 0, SP)
 
             chr6 = TMP(0)
             ' Bit 7 of the byte at address 13 selects the BoardPro05 tool.

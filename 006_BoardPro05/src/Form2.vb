@@ -25,10 +25,10 @@ Public Class Form2
 
         ' The menus must be built before LoadINI, because LoadINI matches the saved language and
         ' port against these items.
-        CreateMnuLanguage()
-        CreateMnuCOM()
+        CreateMnuLanguage(mnuLanguage, AddressOf smnuLanguage_Click)
+        CreateMnuCOM(mnuCOM, AddressOf smnuCOM_Click)
 
-        LoadINI()
+        LoadINI(mnuLanguage, mnuCOM, AddressOf smnuLanguage_Click, AddressOf smnuCOM_Click)
 
         Try
             ApriParametro = Microsoft.VisualBasic.Command
@@ -94,7 +94,7 @@ Public Class Form2
     End Sub
 
     Private Sub nmuCOM_Click(sender As Object, e As EventArgs) Handles mnuCOM.Click
-        CreateMnuCOM()
+        CreateMnuCOM(mnuCOM, AddressOf smnuCOM_Click)
     End Sub
 
     Public Sub smnuCOM_Click(sender As Object, e As EventArgs)
@@ -541,126 +541,6 @@ Fine:
         MsgBox(Mess(10), MsgBoxStyle.Information, My.Application.Info.Title)
 
     End Sub
-
-    Private Sub CreateMnuLanguage()
-        ' One item per *.lng file beside the exe, named as the file without its extension.
-        mnuLanguage.DropDownItems.Clear()
-        For Each FileLng As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath, FileIO.SearchOption.SearchTopLevelOnly, "*.lng")
-            AddHandler mnuLanguage.DropDownItems.Add(IO.Path.GetFileNameWithoutExtension(FileLng)).Click, AddressOf Me.smnuLanguage_Click
-        Next
-    End Sub
-
-    Private Sub CreateMnuCOM()
-        Dim ListaCOM As Object
-        Dim OggPortNum() As Integer
-        Dim OggPort As Object
-        Dim i, PrecoedenteDi As Integer
-        Dim NomePorta As String
-        Dim StrApp As String
-        Static PrecPort As Object
-
-        ListaCOM = My.Computer.Ports.SerialPortNames
-        If ListaCOM.count = 0 Then
-            mnuCOM.DropDownItems.Clear()
-            Pcom = ""
-            GoTo Fine
-        End If
-
-        ' PrecPort is Static, so the menu is rebuilt only when the port list changes. mnuCOM.Click
-        ' calls this every time the menu opens.
-        If AreEquals(ListaCOM, PrecPort) = True Then GoTo Fine
-
-
-        PrecPort = ListaCOM
-        ReDim OggPortNum(ListaCOM.count - 1)
-        'lista seriali disponibili
-        For i = 1 To ListaCOM.count
-            ' Port numbers come from the text after "COM" and are sorted numerically, so COM10
-            ' follows COM9.
-            OggPortNum(i - 1) = Val(ListaCOM(i - 1).substring(3))
-        Next
-        ReDim Preserve OggPortNum(ListaCOM.count - 1)
-        Array.Sort(OggPortNum)
-
-        'verifico se porta in USB
-        StrApp = GetUSBT.GetUSB()
-        PrecoedenteDi = 0
-        If StrApp <> "" Then
-            ' PrecoedenteDi stays 0 when GetUSB returns an empty string.
-            PrecoedenteDi = Val(StrApp.Substring(3))
-        End If
-
-        mnuCOM.DropDownItems.Clear()
-
-        For i = 1 To OggPortNum.Length
-            mnuCOM.DropDownItems.Add("COM" & OggPortNum(i - 1))
-            If OggPortNum(i - 1) = PrecoedenteDi Then
-                With mnuCOM.DropDownItems(i - 1)
-                    .Text = .Text & " (USB)"
-                End With
-            End If
-            ' Items are recreated after Clear, so each new item gets its own handler.
-            AddHandler mnuCOM.DropDownItems(i - 1).Click, AddressOf Me.smnuCOM_Click
-        Next
-
-        If Pcom <> "" Then
-            For Each OggPort In mnuCOM.DropDownItems
-                NomePorta = OggPort.Text
-                If OggPort.Text.Contains("USB") Then NomePorta = OggPort.text.remove(OggPort.text.indexof(" "))
-                If NomePorta = Pcom Then OggPort.checked = True
-            Next
-        End If
-
-Fine:
-
-
-    End Sub
-
-
-    Private Sub LoadINI()
-
-        Dim FileN As Integer
-
-        If Not My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & My.Application.Info.Title & ".ini") Then GoTo Carica
-
-        FileN = FreeFile()
-        FileOpen(FileN, My.Application.Info.DirectoryPath & "\" & My.Application.Info.Title & ".ini", OpenMode.Input)
-
-        ' The first line is read from character 5 on as the port, the second from character 9 on
-        ' as the language.
-        Pcom = LineInput(FileN).Substring(5)
-        Language = LineInput(FileN).Substring(9)
-        FileClose(FileN)
-
-
-        For i As Integer = 1 To Me.mnuLanguage.DropDownItems.Count
-            If Me.mnuLanguage.DropDownItems.Item(i - 1).ToString() = Language Then Me.smnuLanguage_Click(Language, Nothing)
-        Next
-
-
-        Dim sStr As String
-        For i As Integer = 1 To Me.mnuCOM.DropDownItems.Count
-            sStr = ""
-            sStr = Me.mnuCOM.DropDownItems.Item(i - 1).ToString()
-            If sStr.Contains("USB") = True Then sStr = sStr.Remove(sStr.IndexOf(" "))
-            If sStr = Pcom Then Me.smnuCOM_Click(Pcom, Nothing)
-        Next
-
-        ' An empty language falls through to the first language item as the default.
-        If Language <> "" Then Exit Sub
-
-Carica:
-
-        Try
-            ' This throws if there are no language items or the language file cannot be opened,
-            ' and the application then ends.
-            smnuLanguage_Click(mnuLanguage.DropDownItems.Item(0), Nothing)
-        Catch
-            MsgBox("Language file missing!", MsgBoxStyle.Critical, "ERROR")
-            End
-        End Try
-    End Sub
-
 
     Private Sub Form2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Dim szApp As String

@@ -27,11 +27,11 @@ Module Funzioni
 
         Dim num As Integer
 
-        ' FreeFile gives an unused file number. OpenMode.Output replaces any existing file, and
-        ' the relative name resolves against the current directory.
+        ' FreeFile gives an unused file number. OpenMode.Output replaces any existing file, written
+        ' beside the exe, where LoadINI reads it.
         num = FreeFile()
         'Open file for write.
-        FileOpen(num, My.Application.Info.Title & ".ini", OpenMode.Output)
+        FileOpen(num, My.Application.Info.DirectoryPath & "\" & My.Application.Info.Title & ".ini", OpenMode.Output)
         'Write the settings, one per line.
         PrintLine(num, "Port=" & Pcom)
         PrintLine(num, "Language=" & Language)
@@ -127,5 +127,125 @@ Module Funzioni
                     Form2.Label3.Text = Form2.Label3.Text.Substring(0, 5) & "A"
             End Select
         End If
+    End Sub
+
+    ' The menus of the calling form (006 Form2, 003 Form1) are filled and read here.
+    Public Sub CreateMnuLanguage(ByVal mnuLanguage As System.Windows.Forms.ToolStripMenuItem, ByVal smnuLanguage_Click As EventHandler)
+        ' One item per *.lng file beside the exe, named as the file without its extension.
+        mnuLanguage.DropDownItems.Clear()
+        For Each FileLng As String In My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath, FileIO.SearchOption.SearchTopLevelOnly, "*.lng")
+            AddHandler mnuLanguage.DropDownItems.Add(IO.Path.GetFileNameWithoutExtension(FileLng)).Click, smnuLanguage_Click
+        Next
+    End Sub
+
+    Public Sub CreateMnuCOM(ByVal mnuCOM As System.Windows.Forms.ToolStripMenuItem, ByVal smnuCOM_Click As EventHandler)
+        Dim ListaCOM As Object
+        Dim OggPortNum() As Integer
+        Dim OggPort As Object
+        Dim i, PrecoedenteDi As Integer
+        Dim NomePorta As String
+        Dim StrApp As String
+        Static PrecPort As Object
+
+        ListaCOM = My.Computer.Ports.SerialPortNames
+        If ListaCOM.count = 0 Then
+            mnuCOM.DropDownItems.Clear()
+            Pcom = ""
+            GoTo Fine
+        End If
+
+        ' PrecPort is Static, so the menu is rebuilt only when the port list changes. mnuCOM.Click
+        ' calls this every time the menu opens.
+        If AreEquals(ListaCOM, PrecPort) = True Then GoTo Fine
+
+
+        PrecPort = ListaCOM
+        ReDim OggPortNum(ListaCOM.count - 1)
+        'lista seriali disponibili
+        For i = 1 To ListaCOM.count
+            ' Port numbers come from the text after "COM" and are sorted numerically, so COM10
+            ' follows COM9.
+            OggPortNum(i - 1) = Val(ListaCOM(i - 1).substring(3))
+        Next
+        ReDim Preserve OggPortNum(ListaCOM.count - 1)
+        Array.Sort(OggPortNum)
+
+        'verifico se porta in USB
+        StrApp = GetUSBT.GetUSB()
+        PrecoedenteDi = 0
+        If StrApp <> "" Then
+            ' PrecoedenteDi stays 0 when GetUSB returns an empty string.
+            PrecoedenteDi = Val(StrApp.Substring(3))
+        End If
+
+        mnuCOM.DropDownItems.Clear()
+
+        For i = 1 To OggPortNum.Length
+            mnuCOM.DropDownItems.Add("COM" & OggPortNum(i - 1))
+            If OggPortNum(i - 1) = PrecoedenteDi Then
+                With mnuCOM.DropDownItems(i - 1)
+                    .Text = .Text & " (USB)"
+                End With
+            End If
+            ' Items are recreated after Clear, so each new item gets its own handler.
+            AddHandler mnuCOM.DropDownItems(i - 1).Click, smnuCOM_Click
+        Next
+
+        If Pcom <> "" Then
+            For Each OggPort In mnuCOM.DropDownItems
+                NomePorta = OggPort.Text
+                If OggPort.Text.Contains("USB") Then NomePorta = OggPort.text.remove(OggPort.text.indexof(" "))
+                If NomePorta = Pcom Then OggPort.checked = True
+            Next
+        End If
+
+Fine:
+
+
+    End Sub
+
+
+    Public Sub LoadINI(ByVal mnuLanguage As System.Windows.Forms.ToolStripMenuItem, ByVal mnuCOM As System.Windows.Forms.ToolStripMenuItem, ByVal smnuLanguage_Click As EventHandler, ByVal smnuCOM_Click As EventHandler)
+
+        Dim FileN As Integer
+
+        If Not My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & My.Application.Info.Title & ".ini") Then GoTo Carica
+
+        FileN = FreeFile()
+        FileOpen(FileN, My.Application.Info.DirectoryPath & "\" & My.Application.Info.Title & ".ini", OpenMode.Input)
+
+        ' The first line is read from character 5 on as the port, the second from character 9 on
+        ' as the language.
+        Pcom = LineInput(FileN).Substring(5)
+        Language = LineInput(FileN).Substring(9)
+        FileClose(FileN)
+
+
+        For i As Integer = 1 To mnuLanguage.DropDownItems.Count
+            If mnuLanguage.DropDownItems.Item(i - 1).ToString() = Language Then smnuLanguage_Click(Language, Nothing)
+        Next
+
+
+        Dim sStr As String
+        For i As Integer = 1 To mnuCOM.DropDownItems.Count
+            sStr = ""
+            sStr = mnuCOM.DropDownItems.Item(i - 1).ToString()
+            If sStr.Contains("USB") = True Then sStr = sStr.Remove(sStr.IndexOf(" "))
+            If sStr = Pcom Then smnuCOM_Click(Pcom, Nothing)
+        Next
+
+        ' An empty language falls through to the first language item as the default.
+        If Language <> "" Then Exit Sub
+
+Carica:
+
+        Try
+            ' This throws if there are no language items or the language file cannot be opened,
+            ' and the application then ends.
+            smnuLanguage_Click(mnuLanguage.DropDownItems.Item(0), Nothing)
+        Catch
+            MsgBox("Language file missing!", MsgBoxStyle.Critical, "ERROR")
+            End
+        End Try
     End Sub
 End Module

@@ -19,7 +19,7 @@ Module Seriale
     '    RxByte2 =    Data2
     '    RxByte3 =  Checksum
     '--------------------------------------------------------------------
-    Function Read(ByVal StartAddr As Long, ByVal NumByte As Integer, ByVal Device As Byte)
+    Function Read(ByVal StartAddr As Long, ByVal NumByte As Integer, ByVal Device As Byte, Optional ByVal Porta As System.IO.Ports.SerialPort = Nothing)
         Dim TxByte1 As Byte
         Dim TxByte2 As Byte
         Dim TxByte3 As Byte
@@ -28,6 +28,8 @@ Module Seriale
         Dim Checksum As Long
         Dim RW As Byte          'Tipo RW
         Read = False
+        ' BoardPro (003) passes its own port; here the port is Form2's.
+        If Porta Is Nothing Then Porta = Form2.SP
         RW = 0
         ' Subtraction binds tighter than Or, so NumByte - 1 is merged into the device byte; e.g. 2
         ' bytes adds 1.
@@ -48,13 +50,13 @@ Module Seriale
         TxBytes(3) = TxByte2
         TxBytes(4) = TxByte4
 
-        Form2.SP.Write(TxBytes, 0, 5)       'Scrivo la sequenza
+        Porta.Write(TxBytes, 0, 5)       'Scrivo la sequenza
         ' DoEvents keeps the form responsive while polling, so UI events can run before the reply
         ' arrives.
         Dim T As Double = Timer + WAIT_RISPOSTA
 
         Do : Application.DoEvents()         'Mi metto in attesa della risposta 
-        Loop Until Form2.SP.BytesToRead > NumByte Or Timer > T
+        Loop Until Porta.BytesToRead > NumByte Or Timer > T
 
         If Timer > T Then
             Exit Function
@@ -62,7 +64,7 @@ Module Seriale
 
         ' The reply is NumByte data bytes plus one checksum byte, hence the wait for more than
         ' NumByte.
-        ReDim RxBytes(NumByte) : Form2.SP.Read(RxBytes, 0, NumByte + 1)
+        ReDim RxBytes(NumByte) : Porta.Read(RxBytes, 0, NumByte + 1)
         Checksum = 0
 
         For i = 0 To NumByte - 1
