@@ -145,7 +145,7 @@ Module Funzioni
         Dim i, PrecoedenteDi As Integer
         Dim NomePorta As String
         Dim StrApp As String
-        Static PrecPort As Object
+        Dim PrecPort As Object = mnuCOM.Tag
 
         ListaCOM = My.Computer.Ports.SerialPortNames
         If ListaCOM.count = 0 Then
@@ -154,12 +154,12 @@ Module Funzioni
             GoTo Fine
         End If
 
-        ' PrecPort is Static, so the menu is rebuilt only when the port list changes. mnuCOM.Click
-        ' calls this every time the menu opens.
+        ' PrecPort is kept in the menu's Tag, so the menu is rebuilt only when the port list changes.
+        ' mnuCOM.Click calls this every time the menu opens.
         If AreEquals(ListaCOM, PrecPort) = True Then GoTo Fine
 
 
-        PrecPort = ListaCOM
+        PrecPort = ListaCOM : mnuCOM.Tag = PrecPort
         ReDim OggPortNum(ListaCOM.count - 1)
         'lista seriali disponibili
         For i = 1 To ListaCOM.count

@@ -151,13 +151,13 @@ Public Class BoardPro05Tests
             Assert.Equal("COM7", Pcom)
             Assert.Equal("COM7", F.SP.PortName)
             Assert.True(CType(F.mnuCOM.DropDownItems(0), ToolStripMenuItem).Checked)
-            Assert.Equal({"Port=COM7", "Language=English"}, IO.File.ReadAllLines(Path.Combine(BoardPro05.My.MyProject.Application.Info.DirectoryPath, "BoardPro05.ini")))
+            Assert.Equal({"Port=COM7", "Language=English"}, IO.File.ReadAllLines(Path.Combine(Path.GetDirectoryName(GetType(Form2).Assembly.Location), "BoardPro05.ini")))
         End Using
     End Sub
 
     <Fact>
     Public Sub WithoutArgumentsItStartsInDemo()
-        Dim exe = Path.Combine(BoardPro05.My.MyProject.Application.Info.DirectoryPath, "BoardPro05.exe")
+        Dim exe = Path.Combine(Path.GetDirectoryName(GetType(Form2).Assembly.Location), "BoardPro05.exe")
         Assert.Equal("BoardPro05 - DEMO", Ui.StartedTitle(exe, "", "BoardPro05"))
         Assert.Equal("BoardPro05", Ui.StartedTitle(exe, "/FA7", "BoardPro05"))
     End Sub

@@ -1,0 +1,148 @@
+Imports System.IO
+
+''' <summary>
+''' The jobs of BoardPro (003) through its window, Form1, with the serial line (and the board
+''' stand-in) linked as COM7 in a working folder of the test's own. In-process the test sets the
+''' level itself (Livello 1, not demo); the starts and Connect, which ends in End, run the program
+''' as its own process with the arguments the shell passes.
+''' </summary>
+Public Class BoardProTests
+    Implements IDisposable
+
+    Private ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "bp-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly OldDir As String = Environment.CurrentDirectory
+    Private ReadOnly Ui As New Ui
+    Private ReadOnly Forms As New List(Of Form)
+    Private Shared ReadOnly Bin As String = Path.GetDirectoryName(GetType(Form1).Assembly.Location)
+
+    Public Sub New()
+        Directory.CreateDirectory(Work)
+        Environment.CurrentDirectory = Work
+        Livello = 1
+        Demo = False
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Forms
+            f.Hide()
+        Next
+        Ui.Dispose()
+        Environment.CurrentDirectory = OldDir
+        Directory.Delete(Work, True)
+    End Sub
+
+    Private Function Start() As Form1
+        Dim f As New Form1
+        Forms.Add(f)
+        f.Show()
+        Return f
+    End Function
+
+    Private Shared Sub PickCom7(f As Form1)
+        f.mnuCOM.PerformClick()
+        f.mnuCOM.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "COM7").PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub StartWithLevelOneIsNotDemo()
+        Assert.Equal("BoardPro", Ui.StartedTitle(Path.Combine(Bin, "BoardPro.exe"), "/FA1", "BoardPro"))
+    End Sub
+
+    <Fact>
+    Public Sub StartWithoutArgumentsIsDemo()
+        Assert.Equal("BoardPro - DEMO", Ui.StartedTitle(Path.Combine(Bin, "BoardPro.exe"), "", "BoardPro"))
+    End Sub
+
+    <Fact>
+    Public Sub ComPickTicksThePortAndARestartReadsItBack()
+        Using line = Board.Line.Open(Work, "COM7")
+            Dim f = Start()
+            PickCom7(f)
+            Assert.Equal("COM7", Pcom)
+            Assert.True(CType(f.mnuCOM.DropDownItems(0), ToolStripMenuItem).Checked)
+            Pcom = ""
+            Dim again = Start()
+            Assert.Equal("COM7", Pcom)
+            Assert.Equal("COM7", again.SP.PortName)
+            Assert.True(CType(again.mnuCOM.DropDownItems(0), ToolStripMenuItem).Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConnectToAPortWithNoBoardShowsTheCommunicationError()
+        Using line = Board.Line.Open(Work, "COM7")
+            Dim f = Start()
+            PickCom7(f)
+            f.mnuConnect.PerformClick()
+            Assert.Equal({"Communication error"}, Ui.Messages)
+            Assert.True(f.MenuStrip1.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InfoOpensProgramsAndAbout()
+        Dim f = Start()
+        f.smnuPrograms.PerformClick()
+        f.smnuAbout.PerformClick()
+        Dim open = Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).ToList()
+        Assert.Contains(open, Function(x) TypeOf x Is FrmInfoPRG)
+        Assert.Contains(open, Function(x) TypeOf x Is FrmInfo AndAlso x.Text = "Info BoardPro")
+        For Each x In open.Where(Function(o) TypeOf o Is FrmInfo OrElse TypeOf o Is FrmInfoPRG)
+            x.Close()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The built layout (out/BoardPro, BoardPro05 below it) is copied to the working folder; the port
+    ''' is COM7 by BoardPro.ini; the board reports model 256 at device &amp;H10 and bit 7 at address 13.
+    ''' Connect (clicked with xdotool) then starts BoardPro05 with "/FA7" and BoardPro ends.
+    ''' </summary>
+    <Fact>
+    Public Sub ConnectStartsBoardPro05WithTheLevelAndPort()
+        Dim built = Path.GetFullPath(Path.Combine(Bin, "..", "..", "..", "..", "out", "BoardPro"))
+        Dim dir = Path.Combine(Work, "BoardPro")
+        For Each file In Directory.GetFiles(built, "*", SearchOption.AllDirectories)
+            Dim target = Path.Combine(dir, file.Substring(built.Length + 1))
+            Directory.CreateDirectory(Path.GetDirectoryName(target))
+            IO.File.Copy(file, target)
+        Next
+        IO.File.Delete(Path.Combine(dir, "BoardPro05", "BoardPro05.ini"))
+        IO.File.WriteAllLines(Path.Combine(dir, "BoardPro.ini"), {"Port=COM7", "Language=English"})
+        Dim b As New BoardStandIn("bus16")
+        b.Mem(&H10)(12) = &H0
+        b.Mem(&H10)(13) = &H1
+        b.Mem(&H0)(13) = &H80
+        Using line = Board.Line.Open(dir, "COM7", b)
+            Dim before = Ui.Run("xdotool", "search --onlyvisible --name ^BoardPro05").Split(CChar(vbLf))
+            Dim psi As New ProcessStartInfo("mono", "BoardPro.exe /FA1") With {.UseShellExecute = False, .WorkingDirectory = dir}
+            psi.EnvironmentVariables("MONO_IOMAP") = "all"
+            Dim p = Process.Start(psi)
+            Try
+                Dim win = Ui.Run("timeout", "20 xdotool search --sync --onlyvisible --name ^BoardPro$").Split(CChar(vbLf))(0)
+                Threading.Thread.Sleep(1000)
+                Ui.Run("xdotool", "mousemove --window " & win & " 30 12")
+                Threading.Thread.Sleep(300)
+                Ui.Run("xdotool", "click 1")
+                Assert.True(p.WaitForExit(15000))
+                Dim ini = Path.Combine(dir, "BoardPro05", "BoardPro05.ini")
+                Assert.True(Ui.WaitFor(Function() IO.File.Exists(ini), 20))
+                Assert.Equal("Port=COM7", IO.File.ReadAllLines(ini)(0))
+                Dim child = ""
+                Ui.WaitFor(Function()
+                               child = Ui.Run("xdotool", "search --onlyvisible --name ^BoardPro05").Split(CChar(vbLf)).Except(before).FirstOrDefault()
+                               Return child <> ""
+                           End Function, 20)
+                Assert.Equal("BoardPro05", Ui.Run("xdotool", "getwindowname " & child))
+            Finally
+                If Not p.HasExited Then p.Kill()
+                ' BoardPro05, started by BoardPro from this folder.
+                For Each proc In Directory.GetDirectories("/proc").Select(Function(d) Path.GetFileName(d)).Where(Function(n) n.All(AddressOf Char.IsDigit))
+                    Try
+                        If IO.File.ReadAllText("/proc/" & proc & "/cmdline").Contains(dir) Then Process.GetProcessById(CInt(proc)).Kill()
+                    Catch
+                    End Try
+                Next
+            End Try
+        End Using
+    End Sub
+End Class
