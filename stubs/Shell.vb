@@ -1,10 +1,23 @@
 ' Stand-in for one member of the VB run time, Interaction.Shell. Under Mono a program started by a
 ' path with backslashes (the suite's Shell calls, e.g. "...\BoardPro05\BoardPro05.exe /FA7") runs
 ' without its .exe.config and with the wrong base folder, so its resources and libraries fail to
-' load. Linked into a VB part, this Shell (found before the imported one) turns the backslashes of
-' the command into the platform's separator and calls the run time's Shell.
+' load; and the file name must match the disk's case ("..\WINRALTATO.EXE" is WINRALTATO.exe).
+' Linked into a VB part, this Shell (found before the imported one) turns the backslashes of the
+' command into the platform's separator, takes the exe's name as it stands in its folder, and calls
+' the run time's Shell.
 Module ShellPaths
     Public Function Shell(ByVal PathName As String, Optional ByVal Style As AppWinStyle = AppWinStyle.MinimizedFocus, Optional ByVal Wait As Boolean = False, Optional ByVal Timeout As Integer = -1) As Integer
-        Return Interaction.Shell(PathName.Replace("\"c, System.IO.Path.DirectorySeparatorChar), Style, Wait, Timeout)
+        PathName = PathName.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
+        Dim exeEnd As Integer = PathName.IndexOf(".exe", StringComparison.OrdinalIgnoreCase) + 4
+        If exeEnd > 4 Then
+            Dim exe As String = PathName.Substring(0, exeEnd)
+            Dim folder As String = System.IO.Path.GetDirectoryName(exe)
+            If Not System.IO.File.Exists(exe) AndAlso System.IO.Directory.Exists(folder) Then
+                For Each f As String In System.IO.Directory.GetFiles(folder)
+                    If String.Equals(System.IO.Path.GetFileName(f), System.IO.Path.GetFileName(exe), StringComparison.OrdinalIgnoreCase) Then PathName = System.IO.Path.Combine(folder, System.IO.Path.GetFileName(f)) & PathName.Substring(exeEnd)
+                Next
+            End If
+        End If
+        Return Interaction.Shell(PathName, Style, Wait, Timeout)
     End Function
 End Module

@@ -43,6 +43,29 @@ Public Class BoardProTests
         f.mnuCOM.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "COM7").PerformClick()
     End Sub
 
+    ''' <summary>The built shell's folder (out/: the shell, BoardPro below it) copied to the working folder.</summary>
+    Private Function Layout() As String
+        Dim built = Path.GetFullPath(Path.Combine(Bin, "..", "..", "..", "..", "out"))
+        For Each file In Directory.GetFiles(built).Concat(Directory.GetFiles(Path.Combine(built, "BoardPro"), "*", SearchOption.AllDirectories))
+            Dim target = Path.Combine(Work, file.Substring(built.Length + 1))
+            Directory.CreateDirectory(Path.GetDirectoryName(target))
+            IO.File.Copy(file, target)
+        Next
+        IO.File.Delete(Path.Combine(Work, "BoardPro", "BoardPro.ini"))
+        IO.File.Delete(Path.Combine(Work, "BoardPro", "BoardPro05", "BoardPro05.ini"))
+        Return Path.Combine(Work, "BoardPro")
+    End Function
+
+    ''' <summary>Stops the programs that a started program started from the folder (by their id).</summary>
+    Private Shared Sub StopStartedFrom(folder As String)
+        For Each proc In Directory.GetDirectories("/proc").Select(Function(d) Path.GetFileName(d)).Where(Function(n) n.All(AddressOf Char.IsDigit))
+            Try
+                If IO.File.ReadAllText("/proc/" & proc & "/cmdline").Contains(folder) Then Process.GetProcessById(CInt(proc)).Kill()
+            Catch
+            End Try
+        Next
+    End Sub
+
     <Fact>
     Public Sub StartWithLevelOneIsNotDemo()
         Assert.Equal("BoardPro", Ui.StartedTitle(Path.Combine(Bin, "BoardPro.exe"), "/FA1", "BoardPro"))
@@ -92,6 +115,26 @@ Public Class BoardProTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub CloseStartsTheShell()
+        Dim dir = Layout()
+        Dim before = Ui.Windows("BoardPro").Concat(Ui.Windows("WSW0012")).ToArray()
+        Dim psi As New ProcessStartInfo("mono", "BoardPro.exe /FA1") With {.UseShellExecute = False, .WorkingDirectory = dir}
+        psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        Dim p = Process.Start(psi)
+        Try
+            Dim win = Ui.NewWindow("BoardPro$", before)
+            Assert.NotEqual("", win)
+            Threading.Thread.Sleep(1000)
+            Ui.CloseWindow(win)
+            Assert.True(p.WaitForExit(15000))
+            Assert.NotEqual("", Ui.NewWindow("WSW0012", before))
+        Finally
+            If Not p.HasExited Then p.Kill()
+            StopStartedFrom(Work)
+        End Try
+    End Sub
+
     ''' <summary>
     ''' The built layout (out/BoardPro, BoardPro05 below it) is copied to the working folder; the port
     ''' is COM7 by BoardPro.ini; the board reports model 256 at device &amp;H10 and bit 7 at address 13.
@@ -99,49 +142,32 @@ Public Class BoardProTests
     ''' </summary>
     <Fact>
     Public Sub ConnectStartsBoardPro05WithTheLevelAndPort()
-        Dim built = Path.GetFullPath(Path.Combine(Bin, "..", "..", "..", "..", "out", "BoardPro"))
-        Dim dir = Path.Combine(Work, "BoardPro")
-        For Each file In Directory.GetFiles(built, "*", SearchOption.AllDirectories)
-            Dim target = Path.Combine(dir, file.Substring(built.Length + 1))
-            Directory.CreateDirectory(Path.GetDirectoryName(target))
-            IO.File.Copy(file, target)
-        Next
-        IO.File.Delete(Path.Combine(dir, "BoardPro05", "BoardPro05.ini"))
+        Dim dir = Layout()
         IO.File.WriteAllLines(Path.Combine(dir, "BoardPro.ini"), {"Port=COM7", "Language=English"})
         Dim b As New BoardStandIn("bus16")
         b.Mem(&H10)(12) = &H0
         b.Mem(&H10)(13) = &H1
         b.Mem(&H0)(13) = &H80
         Using line = Board.Line.Open(dir, "COM7", b)
-            Dim before = Ui.Run("xdotool", "search --onlyvisible --name ^BoardPro05").Split(CChar(vbLf))
+            Dim before = Ui.Windows("BoardPro")
             Dim psi As New ProcessStartInfo("mono", "BoardPro.exe /FA1") With {.UseShellExecute = False, .WorkingDirectory = dir}
             psi.EnvironmentVariables("MONO_IOMAP") = "all"
             Dim p = Process.Start(psi)
             Try
-                Dim win = Ui.Run("timeout", "20 xdotool search --sync --onlyvisible --name ^BoardPro$").Split(CChar(vbLf))(0)
+                Dim win = Ui.NewWindow("BoardPro$", before)
+                Assert.NotEqual("", win)
                 Threading.Thread.Sleep(1000)
                 Ui.Run("xdotool", "mousemove --window " & win & " 30 12")
                 Threading.Thread.Sleep(300)
                 Ui.Run("xdotool", "click 1")
                 Assert.True(p.WaitForExit(15000))
                 Dim ini = Path.Combine(dir, "BoardPro05", "BoardPro05.ini")
-                Assert.True(Ui.WaitFor(Function() IO.File.Exists(ini), 20))
-                Assert.Equal("Port=COM7", IO.File.ReadAllLines(ini)(0))
-                Dim child = ""
-                Ui.WaitFor(Function()
-                               child = Ui.Run("xdotool", "search --onlyvisible --name ^BoardPro05").Split(CChar(vbLf)).Except(before).FirstOrDefault()
-                               Return child <> ""
-                           End Function, 20)
-                Assert.Equal("BoardPro05", Ui.Run("xdotool", "getwindowname " & child))
+                ' BoardPro05 saves its .ini when "/FA7" picks COM7.
+                Assert.True(Ui.WaitFor(Function() IO.File.Exists(ini) AndAlso IO.File.ReadAllText(ini).StartsWith("Port=COM7"), 20))
+                Assert.Equal("BoardPro05", Ui.Run("xdotool", "getwindowname " & Ui.NewWindow("BoardPro05", before)))
             Finally
                 If Not p.HasExited Then p.Kill()
-                ' BoardPro05, started by BoardPro from this folder.
-                For Each proc In Directory.GetDirectories("/proc").Select(Function(d) Path.GetFileName(d)).Where(Function(n) n.All(AddressOf Char.IsDigit))
-                    Try
-                        If IO.File.ReadAllText("/proc/" & proc & "/cmdline").Contains(dir) Then Process.GetProcessById(CInt(proc)).Kill()
-                    Catch
-                    End Try
-                Next
+                StopStartedFrom(Work)
             End Try
         End Using
     End Sub

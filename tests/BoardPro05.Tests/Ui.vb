@@ -71,12 +71,7 @@ Public Class Ui
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
         Dim p = Process.Start(psi)
         Try
-            Dim sw = Stopwatch.StartNew()
-            Dim win = ""
-            Do While win = "" AndAlso sw.Elapsed.TotalSeconds < 20
-                Threading.Thread.Sleep(200)
-                win = Windows(windowName).Except(before).FirstOrDefault()
-            Loop
+            Dim win = NewWindow(windowName, before)
             Threading.Thread.Sleep(1000)
             Return Run("xdotool", "getwindowname " & win)
         Finally
@@ -85,7 +80,18 @@ Public Class Ui
         End Try
     End Function
 
-    Private Shared Function Windows(name As String) As String()
+    ''' <summary>Waits for a window whose name starts with name and that is not among before.</summary>
+    Public Shared Function NewWindow(name As String, before As String(), Optional seconds As Integer = 20) As String
+        Dim sw = Stopwatch.StartNew()
+        Dim win = ""
+        Do While win = "" AndAlso sw.Elapsed.TotalSeconds < seconds
+            Threading.Thread.Sleep(200)
+            win = Windows(name).Except(before).FirstOrDefault()
+        Loop
+        Return If(win, "")
+    End Function
+
+    Public Shared Function Windows(name As String) As String()
         Return Run("xdotool", "search --onlyvisible --name ^" & name).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
     End Function
 
@@ -95,4 +101,32 @@ Public Class Ui
         p.WaitForExit()
         Return text.Trim()
     End Function
+
+    ''' <summary>Closes a window as a window manager does: sends it WM_DELETE_WINDOW.</summary>
+    Public Shared Sub CloseWindow(window As String)
+        Dim display = XOpenDisplay(IntPtr.Zero)
+        Dim ev As New XClientMessageEvent With {.type = 33, .window = New IntPtr(CLng(window)), .format = 32,
+            .message_type = XInternAtom(display, "WM_PROTOCOLS", False), .l0 = XInternAtom(display, "WM_DELETE_WINDOW", False)}
+        XSendEvent(display, ev.window, False, IntPtr.Zero, ev)
+        XFlush(display)
+        XCloseDisplay(display)
+    End Sub
+
+    <Runtime.InteropServices.StructLayout(Runtime.InteropServices.LayoutKind.Sequential, Size:=192)>
+    Private Structure XClientMessageEvent
+        Public type As Integer
+        Public serial As IntPtr
+        Public send_event As Integer
+        Public display As IntPtr
+        Public window As IntPtr
+        Public message_type As IntPtr
+        Public format As Integer
+        Public l0, l1, l2, l3, l4 As IntPtr
+    End Structure
+
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
+    Private Declare Function XInternAtom Lib "libX11.so.6" (display As IntPtr, name As String, onlyIfExists As Boolean) As IntPtr
+    Private Declare Function XSendEvent Lib "libX11.so.6" (display As IntPtr, window As IntPtr, propagate As Boolean, mask As IntPtr, ByRef ev As XClientMessageEvent) As Integer
+    Private Declare Function XFlush Lib "libX11.so.6" (display As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (display As IntPtr) As Integer
 End Class
