@@ -3,7 +3,8 @@ Imports System.Reflection
 ''' <summary>
 ''' What a user does with the modal windows the programs open: a message box is read and closed, a
 ''' file dialog gets the file name typed and its OK button pressed. Also starts a program as its own
-''' process and reads its window title (xdotool). Linked into BoardPro.Tests too.
+''' process, reads its window title (xdotool) and closes it as a window manager does. Linked into
+''' BoardPro.Tests too.
 ''' </summary>
 Public Class Ui
     Implements IDisposable
