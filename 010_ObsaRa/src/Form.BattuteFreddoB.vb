@@ -73,7 +73,7 @@ Partial Public Class FrmBattuteFreddoB
 	End Sub
 	
 	
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If ReadWrite.busy Then Exit Sub
 
         ' The timer is stopped while reading, so a slow read cannot overlap the next tick.

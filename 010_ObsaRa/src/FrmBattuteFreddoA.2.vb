@@ -1,8 +1,8 @@
 Partial Public Class FrmBattuteFreddoA
     Inherits System.Windows.Forms.Form
 
-    Private ListPar1 As ArrayList
-    Private ListPar2 As ArrayList
+    Private ListPar1 As New ArrayList
+    Private ListPar2 As New ArrayList
 
     Private Sub EnabComp(ByVal flag As Boolean)
 

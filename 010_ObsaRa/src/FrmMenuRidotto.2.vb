@@ -62,7 +62,7 @@ Partial Public Class FrmMenuRidotto
     Friend WithEvents CheckBox783 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox784 As System.Windows.Forms.CheckBox
 
-    Private Sub FrmMenuRidotto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmMenuRidotto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MdiParent = MDIForm
         ' Numbers and labels are set before the change handlers below are attached.
         InitMessaggi()

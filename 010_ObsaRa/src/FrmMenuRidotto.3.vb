@@ -4,7 +4,7 @@ Partial Public Class FrmMenuRidotto
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 
-    Dim OnInit As Boolean               'flag utilizzato per evitare segnali di riscrittura non voluti
+    Dim OnInit As Boolean = True        'flag utilizzato per evitare segnali di riscrittura non voluti
     Dim ParLong As Long                'reg. per i parametri
     Dim ParArray() As Byte             'reg. di conversione
     Dim ParID As Long                  'reg. registro da leggere/scrivere

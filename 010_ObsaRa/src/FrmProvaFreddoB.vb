@@ -83,7 +83,7 @@ Partial Public Class FrmProvaFreddoB
     '    TIMER TICK                '
     '                              '
     ''''''''''''''''''''''''''''''''
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' When the device link is busy the tick is skipped but the timer keeps running, so the
         ' read is retried on the next tick.
         If ReadWrite.busy Then Exit Sub

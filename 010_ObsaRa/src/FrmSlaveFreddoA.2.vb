@@ -4,7 +4,7 @@ Partial Public Class FrmSlaveFreddoA
     ''' <summary>
     ''' EXECUTE FORM LOAD
     ''' </summary>
-    Private Sub FrmSlaveFreddoA_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub FrmSlaveFreddoA_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The assigned form must be an MDI container, or Windows Forms throws when this is set.
         ' Once set, this form opens inside that window as a child.
         MdiParent = MDIForm

@@ -141,11 +141,10 @@ Partial Class FrmSlaveFreddoA
 
     ''' <summary>
     ''' The class-level Dim makes this field Private and shared by both parts of the partial class.
-    ''' It starts as Nothing, so any use before it is assigned raises NullReferenceException. As a
-    ''' non-generic ArrayList it holds Object items, so each read needs a cast back to the stored
-    ''' type.
+    ''' It is made with the form, so makeList can fill it at Load. As a non-generic ArrayList it
+    ''' holds Object items, so each read needs a cast back to the stored type.
     ''' </summary>
-    Dim ListPar As System.Collections.ArrayList
+    Dim ListPar As New System.Collections.ArrayList
     ''' <summary>
     ''' This starts as False until code in the class sets it.
     ''' </summary>

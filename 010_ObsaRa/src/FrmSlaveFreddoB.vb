@@ -50,12 +50,12 @@ Partial Public Class FrmSlaveFreddoB
     Friend WithEvents Label232 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' ListPar is Nothing until it is assigned, so any use before then raises
-    ''' NullReferenceException. As an ArrayList it holds Object items, so every read needs a cast,
+    ''' ListPar is made with the form, so makeList can fill it at Load. As an ArrayList it holds
+    ''' Object items, so every read needs a cast,
     ''' and a wrong element type fails only at run time. Unlike the controls, this field and the
     ''' ones below are Private, so other forms cannot reach them.
     ''' </summary>
-    Private ListPar As ArrayList
+    Private ListPar As New ArrayList
     ''' <summary>
     ''' OnInit is a Boolean field, so it reads False until something sets it.
     ''' </summary>

@@ -17,7 +17,7 @@ Module LingueAndCOM
         Dim startUpPath As String = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
         ' The ini file sits in the parent folder of the user application data path. Lingua_Click
         ' cuts the path the same way, so the two must stay in step.
-        startUpPath = startUpPath.Substring(0, startUpPath.LastIndexOf("\"))
+        startUpPath = startUpPath.Substring(0, startUpPath.LastIndexOf(IO.Path.DirectorySeparatorChar))
 
         Dim index_en As Integer = -1
         ' The fallback language is the first enabled item in file order, whatever its name.
@@ -203,7 +203,7 @@ Module LingueAndCOM
 
             ' leggo il numero di righe file 
             Dim rige_totali As Integer = 0
-            Dim i_start As Integer = currentFile.LastIndexOf("\")
+            Dim i_start As Integer = currentFile.LastIndexOf(IO.Path.DirectorySeparatorChar)
             Dim i_end As Integer = currentFile.LastIndexOf(".lng")
             ' The language name is the file name without ".lng", e.g. "C:\App\en.lng" gives "en".
             Dim nome_lingua As String = currentFile.Substring(i_start + 1, i_end - i_start - 1)
@@ -246,7 +246,7 @@ Module LingueAndCOM
         aggiorna_lingua(lingua)
 
         Dim startUpPath As String = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
-        startUpPath = startUpPath.Substring(0, startUpPath.LastIndexOf("\"))
+        startUpPath = startUpPath.Substring(0, startUpPath.LastIndexOf(IO.Path.DirectorySeparatorChar))
 
         'memorizza lingua scelta in file settaggi temporaneo
         My.Computer.FileSystem.WriteAllText(startUpPath & "\" & My.Application.Info.ProductName & ".ini", lingua, False)

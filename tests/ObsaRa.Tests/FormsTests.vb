@@ -1,0 +1,48 @@
+Imports ObsaRa
+
+''' <summary>
+''' Issue 13: every form of ObsaRa is created and shown with its controls (offline, so the
+''' timers' group reads return at once).
+''' </summary>
+Public Class FormsTests
+    Private Shared Function Tutti(Of T As Control)(ByVal c As Control) As List(Of T)
+        Dim r As New List(Of T)
+        For Each x As Control In c.Controls
+            If TypeOf x Is T Then r.Add(x)
+            r.AddRange(Tutti(Of T)(x))
+        Next
+        Return r
+    End Function
+
+    <Fact>
+    Public Sub EveryFormIsCreatedAndShownWithItsControls()
+        Costanti.offline = True
+        LingueAndCOM.aggiorna_lingua("Italiano")
+        Assert.Equal(2051, Costanti.lista.Count)
+        Dim tipi = GetType(MDIForm).Assembly.GetTypes().Where(Function(t) t.IsSubclassOf(GetType(Form))).OrderBy(Function(t) t.Name).ToList()
+        Assert.True(tipi.Count >= 36)
+        Dim mancanti As New List(Of String)
+        For Each t In tipi
+            If t Is GetType(MDIForm) Then Continue For
+            Dim f As Form = Activator.CreateInstance(t)
+            f.Show()
+            Application.DoEvents()
+            If Tutti(Of Control)(f).Count = 0 Then mancanti.Add(t.Name)
+            Select Case t.Name
+                Case "FrmSlaveFreddoA", "FrmSlaveFreddoB"
+                    Assert.Equal(4, Tutti(Of TabPage)(f).Count)
+                    Assert.True(Tutti(Of FullCtr)(f).Count > 200, t.Name)
+                Case "FrmMenuRidotto"
+                    Dim pagine = Tutti(Of TabPage)(f)
+                    Assert.Equal(24, pagine.Count)
+                    Assert.All(pagine, Sub(p) Assert.NotEmpty(Tutti(Of CheckBox)(p)))
+                    Assert.Equal(768, Tutti(Of CheckBox)(f).Count)
+                Case "FrmBattuteFreddoA", "FrmBattuteFreddoB", "FrmGratisFreddoA", "FrmGratisFreddoB", "FrmProvaFreddoA", "FrmProvaFreddoB"
+                    Assert.True(Tutti(Of TextBox)(f).Count = 144, t.Name & " " & Tutti(Of TextBox)(f).Count)
+                    Assert.True(Tutti(Of Label)(f).Count >= 140, t.Name)
+            End Select
+            f.Close()
+        Next
+        Assert.Empty(mancanti)
+    End Sub
+End Class
