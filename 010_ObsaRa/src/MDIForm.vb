@@ -56,9 +56,6 @@ Public Class MDIForm
     ''' it gives the packet size DimBuffer that ReadGroup and WriteBoard use.
     ''' </summary>
     Public Sub ConnectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConnectToolStripMenuItem.Click
-        For Each frm As Form In MdiChildren
-            If frm IsNot FrmLog Then frm.Close()
-        Next
         If Connect Then
             Connect = False
             Try

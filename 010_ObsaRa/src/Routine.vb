@@ -80,7 +80,7 @@ Module Routine
             CompleteBuffer(i * 2) = buffer(i)
             CompleteBuffer(i * 2 + 1) = rand.Next(0, 255)
             ' Filler bytes count in the sum, so a checked file must keep them.
-            cont += CompleteBuffer(i * 2) + CompleteBuffer(i * 2 + 1)
+            cont += CInt(CompleteBuffer(i * 2)) + CompleteBuffer(i * 2 + 1)
             cont = cont And &HFFFF
         Next
 

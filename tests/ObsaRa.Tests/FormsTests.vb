@@ -4,6 +4,7 @@ Imports ObsaRa
 ''' Issue 13: every form of ObsaRa is created and shown with its controls (offline, so the
 ''' timers' group reads return at once).
 ''' </summary>
+<Collection("ObsaRa")>
 Public Class FormsTests
     Private Shared Function Tutti(Of T As Control)(ByVal c As Control) As List(Of T)
         Dim r As New List(Of T)
@@ -17,7 +18,7 @@ Public Class FormsTests
     <Fact>
     Public Sub EveryFormIsCreatedAndShownWithItsControls()
         Costanti.offline = True
-        LingueAndCOM.aggiorna_lingua("Italiano")
+        Finestra()
         Assert.Equal(2051, Costanti.lista.Count)
         Dim tipi = GetType(MDIForm).Assembly.GetTypes().Where(Function(t) t.IsSubclassOf(GetType(Form))).OrderBy(Function(t) t.Name).ToList()
         Assert.True(tipi.Count >= 36)
@@ -41,7 +42,12 @@ Public Class FormsTests
                     Assert.True(Tutti(Of TextBox)(f).Count = 144, t.Name & " " & Tutti(Of TextBox)(f).Count)
                     Assert.True(Tutti(Of Label)(f).Count >= 140, t.Name)
             End Select
-            f.Close()
+            ' Mono's MDI does not survive closing many children: each is hidden with its timers stopped.
+            For Each campo In t.GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(Timer))
+                CType(campo.GetValue(f), Timer)?.Stop()
+            Next
+            f.Hide()
+            Nascoste.Add(f)
         Next
         Assert.Empty(mancanti)
     End Sub

@@ -1,0 +1,181 @@
+Imports System.IO
+Imports Board
+Imports ObsaRa
+
+''' <summary>
+''' Issue 14: the main window's jobs (start, File > Open / Save, Connect, Read board > file, Write
+''' board, COM and Lingua), through MDIForm's menus, against the board stand-in on a pty.
+''' </summary>
+<Collection("ObsaRa")>
+Public Class MainWindowTests
+    Private Shared Function Gruppi() As Dictionary(Of Integer, Dictionary(Of Integer, Long))
+        Return New Dictionary(Of Integer, Dictionary(Of Integer, Long)) From {
+            {0, New Dictionary(Of Integer, Long) From {{4, 300}, {52, 1}}},
+            {3, New Dictionary(Of Integer, Long) From {{0, 7}, {5, 1234}}}}
+    End Function
+
+    Private Shared Sub Disconnetti()
+        If Costanti.Connect Then Finestra().ConnectToolStripMenuItem_Click(Nothing, Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsTheMainWindowWithItsMenusDisabled()
+        Dim w = Finestra()
+        Disconnetti()
+        Assert.True(w.Visible)
+        Assert.StartsWith("WinFENNOTO2Cup", w.Text)
+        Assert.Contains("Italiano", w.Lingua.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Text))
+        Assert.Contains("COM7", w.COM.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Text))
+        If Not Costanti.offline Then Assert.False(w.ParametriToolStripMenuItem.Enabled)
+        Assert.True(w.OpenToolStripMenuItem.Enabled)
+        Assert.NotNull(w.ToolStripStatusLabel1.Image)
+    End Sub
+
+    <Fact>
+    Public Sub OpenLoadsACheckedFileOfflineAndRefusesABadChecksum()
+        Dim w = Finestra()
+        Disconnetti()
+        Dim buono = FilePrm("buono.prm", Gruppi())
+        Dim cattivo = FilePrm("cattivo.prm", Gruppi())
+        Dim b = File.ReadAllBytes(cattivo)
+        b(10) = CByte(b(10) Xor &HFF)
+        File.WriteAllBytes(cattivo, b)
+        Costanti.ListVal(3, 5) = 0
+        Using r As New Risposte(cattivo)
+            w.OpenToolStripMenuItem.PerformClick()
+            Assert.Contains("Checksum Error", r.Messaggi.Single())
+        End Using
+        Assert.Equal(0, Costanti.ListVal(3, 5))
+        Using r As New Risposte(buono)
+            w.OpenToolStripMenuItem.PerformClick()
+            Assert.Empty(r.Messaggi)
+        End Using
+        Assert.True(Costanti.offline)
+        Assert.Equal(1234, Costanti.ListVal(3, 5))
+        Assert.Equal(300, Costanti.ListVal(0, 4))
+        Assert.EndsWith("buono.prm", w.Text)
+        Assert.True(w.ParametriToolStripMenuItem.Enabled)
+        Assert.True(w.TouchToolStripMenuItem.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheValuesThatOpenReadsBack()
+        Dim w = Finestra()
+        Disconnetti()
+        Dim salvato = Path.Combine(Cartella, "salvato.prm")
+        Using r As New Risposte(FilePrm("origine.prm", Gruppi()), salvato)
+            w.OpenToolStripMenuItem.PerformClick()
+            Routine.writePar(3, 5, 4321)
+            w.SaveToolStripMenuItem.PerformClick()
+            Assert.Empty(r.Messaggi)
+        End Using
+        Assert.True(Routine.verifyCheck(salvato))
+        Costanti.ListVal(3, 5) = 0
+        Using r As New Risposte(salvato)
+            w.OpenToolStripMenuItem.PerformClick()
+            Assert.Empty(r.Messaggi)
+        End Using
+        Assert.Equal(4321, Costanti.ListVal(3, 5))
+        Assert.Equal(7, Costanti.ListVal(3, 0))
+    End Sub
+
+    <Fact>
+    Public Sub ConnectSetsTheLinkUpAndWithNoBoardShowsTheError()
+        Dim w = Finestra()
+        Disconnetti()
+        Using Line.Open(Cartella, "COM7")
+            Using r As New Risposte()
+                w.ConnectToolStripMenuItem.PerformClick()
+                Assert.Contains("Board not ready!", r.Messaggi)
+            End Using
+            Assert.False(Costanti.Connect)
+        End Using
+        Dim board As New BoardStandIn("obsara")
+        Dim obsa = board.Find(Of ObsaRaProtocol)()
+        obsa.Params(0).Values(52) = 1
+        obsa.Params(0).Values(7) = 99
+        Using Line.Open(Cartella, "COM7", board)
+            w.ConnectToolStripMenuItem.PerformClick()
+            Try
+                Assert.True(Costanti.Connect)
+                Assert.False(Costanti.offline)
+                Assert.Equal(64, Costanti.DimBuffer)
+                Assert.True(Costanti.RTC)
+                Assert.Equal(99, Costanti.ListVal(0, 7))
+                Assert.True(w.ParametriToolStripMenuItem.Enabled AndAlso w.TouchToolStripMenuItem.Enabled AndAlso w.ReadBoardToolStripMenuItem.Enabled)
+                Assert.Equal(1, obsa.Changes)
+            Finally
+                Disconnetti()
+            End Try
+            Assert.False(obsa.Active)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReadBoardWritesAFileOfTheBoardsImage()
+        Dim w = Finestra()
+        Disconnetti()
+        Dim board As New BoardStandIn("obsara")
+        Dim obsa = board.Find(Of ObsaRaProtocol)()
+        For g = 4 To 29
+            obsa.Params.Remove(g)
+        Next
+        obsa.Params(3).Values(5) = 1234
+        Dim letto = Path.Combine(Cartella, "letto.prm")
+        Using Line.Open(Cartella, "COM7", board)
+            w.ConnectToolStripMenuItem.PerformClick()
+            Try
+                Using r As New Risposte(letto)
+                    w.ReadBoardToolStripMenuItem.PerformClick()
+                    Assert.Contains("File successfully saved!", r.Messaggi)
+                End Using
+            Finally
+                Disconnetti()
+            End Try
+        End Using
+        Costanti.ListVal(3, 5) = 0
+        Using r As New Risposte(letto)
+            w.OpenToolStripMenuItem.PerformClick()
+            Assert.Empty(r.Messaggi)
+        End Using
+        Assert.Equal(1234, Costanti.ListVal(3, 5))
+    End Sub
+
+    <Fact>
+    Public Sub WriteBoardSendsTheFileImageThatTheBoardThenHolds()
+        Dim w = Finestra()
+        Disconnetti()
+        Dim board As New BoardStandIn("obsara")
+        Dim obsa = board.Find(Of ObsaRaProtocol)()
+        Using r As New Risposte(FilePrm("scrivi.prm", Gruppi()))
+            w.OpenToolStripMenuItem.PerformClick()
+        End Using
+        Using Line.Open(Cartella, "COM7", board)
+            Using r As New Risposte()
+                w.WriteBoardToolStripMenuItem.PerformClick()
+                Assert.DoesNotContain("Board not ready!", r.Messaggi)
+            End Using
+            Finestra().SerialPort1.Close()
+        End Using
+        Assert.Equal(1234, obsa.Params(3).Values(5))
+        Assert.Equal(300, obsa.Params(0).Values(4))
+        Assert.Equal(2, obsa.Params(3).Width)
+    End Sub
+
+    <Fact>
+    Public Sub ComAndLinguaMenusChooseThePortAndTheLanguage()
+        Dim w = Finestra()
+        Dim com7 = w.COM.DropDownItems.Cast(Of ToolStripMenuItem).First(Function(i) i.Text = "COM7")
+        Costanti.Pcom = ""
+        com7.PerformClick()
+        Assert.Equal("COM7", Costanti.Pcom)
+        Assert.True(com7.Checked)
+        Dim ita = w.Lingua.DropDownItems.Cast(Of ToolStripMenuItem).First(Function(i) i.Text = "Italiano")
+        w.Text = ""
+        ita.PerformClick()
+        Assert.Equal("WinFENNOTO2Cup", w.Text)
+        Assert.Equal("Open", w.OpenToolStripMenuItem.Text)
+        Dim ini = Directory.GetFiles(Path.Combine(Cartella, "config"), "ObsaRa.ini", SearchOption.AllDirectories)
+        Assert.Equal("Italiano", File.ReadAllText(ini.Single()))
+    End Sub
+End Class
