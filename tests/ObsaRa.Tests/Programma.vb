@@ -30,7 +30,12 @@ Friend Module Programma
     End Function
 
     Public Function Voce(nome As String) As ToolStripMenuItem
-        Return Finestra().MenuStrip1.Items.Find(nome, True)(0)
+        Dim tutte As New List(Of ToolStripItem)
+        For Each v As ToolStripMenuItem In Finestra().MenuStrip1.Items
+            tutte.Add(v)
+            tutte.AddRange(v.DropDownItems.Cast(Of ToolStripItem))
+        Next
+        Return tutte.First(Function(v) v.Name = nome)
     End Function
 
     ''' <summary>The plain stream of a .prm: header, then [count LE16][width][group LE16] and count × [ID][value LE].</summary>
