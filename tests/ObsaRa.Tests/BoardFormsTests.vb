@@ -27,7 +27,7 @@ Public Class BoardFormsTests
         Voce(nome & "ToolStripMenuItem").PerformClick()
         Dim f As Form = ObsaRa.My.MyProject.Forms.GetType().GetProperty(nome).GetValue(ObsaRa.My.MyProject.Forms, Nothing)
         Dim sw = Diagnostics.Stopwatch.StartNew()
-        Do While sw.ElapsedMilliseconds < 10000 AndAlso Not If(cond Is Nothing, False, cond(f))
+        Do While sw.ElapsedMilliseconds < If(cond Is Nothing, 0, 10000) AndAlso Not If(cond Is Nothing, False, cond(f))
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
