@@ -2,9 +2,11 @@
 ' path with backslashes (the suite's Shell calls, e.g. "...\BoardPro05\BoardPro05.exe /FA7") runs
 ' without its .exe.config and with the wrong base folder, so its resources and libraries fail to
 ' load; and the file name must match the disk's case ("..\WINRALTATO.EXE" is WINRALTATO.exe).
-' Linked into a VB part, this Shell (found before the imported one) turns the backslashes of the
-' command into the platform's separator, takes the exe's name as it stands in its folder, and calls
-' the run time's Shell.
+' Compiled into 006 (BoardPro05) in the global namespace, this Shell is found before the imported one
+' by 006 and by every part that joins 006 (003, 005, 010): it turns the backslashes of the command
+' into the platform's separator, takes the exe's name as it stands in its folder, and calls the run
+' time's Shell.
+Namespace Global
 Module ShellPaths
     Public Function Shell(ByVal PathName As String, Optional ByVal Style As AppWinStyle = AppWinStyle.MinimizedFocus, Optional ByVal Wait As Boolean = False, Optional ByVal Timeout As Integer = -1) As Integer
         PathName = PathName.Replace("\"c, System.IO.Path.DirectorySeparatorChar)
@@ -21,3 +23,4 @@ Module ShellPaths
         Return Interaction.Shell(PathName, Style, Wait, Timeout)
     End Function
 End Module
+End Namespace
