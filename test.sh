@@ -6,6 +6,11 @@ dotnet build Suite.slnx -v q -nologo
 # Preloaded into the test runner: the serial line's modem-ioctl shim for ptys (stubs/ptyshim.c) and
 # the empty-registry stand-in for Advapi32.dll (stubs/advapi32.c).
 gcc -shared -fPIC -Wl,-soname,Advapi32.dll -o stubs/ptyshim.so stubs/ptyshim.c stubs/advapi32.c -ldl
+log=$(mktemp)
+status=0
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" env LD_PRELOAD="$PWD/stubs/ptyshim.so" mono "$runner" tests/*/bin/Debug/*.Tests.dll -parallel none -noshadow | tee /tmp/suite-tests.log
-awk '/Total: [0-9]+, Errors/ { gsub(",", ""); t += $3; e += $5; f += $7; s += $9 } END { print (t - e - f - s) " passed, " (e + f) " failed, " s " skipped" }' /tmp/suite-tests.log
+MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" env LD_PRELOAD="$PWD/stubs/ptyshim.so" mono "$runner" tests/*/bin/Debug/*.Tests.dll -parallel none -noshadow | tee "$log" || status=$?
+awk '/ Total:/ { gsub(",", ""); for (i = 1; i < NF; i++) { if ($i == "Total:") t += $(i+1); if ($i == "Errors:") e += $(i+1); if ($i == "Failed:") f += $(i+1); if ($i == "Skipped:") s += $(i+1) } }
+     END { print (t - e - f - s) " passed, " (e + f) " failed, " s " skipped" }' "$log"
+rm -f "$log"
+exit $status
