@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.IO
 Imports WinCialde
 
@@ -177,6 +178,52 @@ Public Class BoardTests
                 Dim blocks = Enumerable.Range(0, &H780).Concat(Enumerable.Range(&H9B0, &HC0)).Concat(Enumerable.Range(&HC00, &H2F0)).Concat(Enumerable.Range(&H1370, &H1F00))
                 Dim wrong = blocks.Where(Function(a) m(a) <> e(a)).ToList
                 Assert.True(wrong.Count = 0, wrong.Count & " bytes differ, first at " & Hex(wrong.FirstOrDefault))
+                ClickConnect(f)
+                Pump(300)
+            End Using
+        Finally
+            answer.Stop()
+            CostantiCheck.Livello = 0
+            Variabili.Connect = False
+            CloseChildren()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub InOutAndGraficoShowTheBoardsValues()
+        Dim f = Start()
+        CloseChildren()
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        Directory.SetCurrentDirectory(folder)
+        Dim stand = PatternBoard()
+        Dim m = stand.Mem(&H50)
+        m(0) = 1 : m(1) = 1 : m(2) = 1                  ' units 1-3 present: the chart gets four channels
+        m(Routine.GetAddr(10471)) = &HFE                ' input 0 active (0), input 1 not (1)
+        m(Routine.GetAddr(10393)) = 21 : m(Routine.GetAddr(10394)) = 34
+        CostantiCheck.Livello = 1
+        Dim answer As New ModalAnswerer(Nothing)
+        Try
+            Using Global.Board.Line.Open(folder, "COM4", stand)
+                Variabili.Pcom = 4
+                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
+                ClickConnect(f)
+                Pump(2500)
+                Assert.True(Variabili.Connect)
+
+                Dim io = OpenForm(f.InOutToolStripMenuItem, "frmInOut")
+                Pump(1500)
+                Assert.Equal(Color.Lime, CType(Ctl(io, "LabelLedX0"), Control).BackColor)
+                Assert.NotEqual(Color.Lime, CType(Ctl(io, "LabelLedX1"), Control).BackColor)
+                io.Close()
+
+                Dim chart = OpenForm(f.smnuGrafico, "frmGrafico")
+                Pump(9000)
+                Dim strip = Ctl(chart, "AxiStripChartX1")
+                Dim channels = CType(strip.GetType.GetField("Channels", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(strip), IList)
+                Assert.Equal(4, channels.Count)
+                Dim data = CType(channels(0).GetType.GetField("Data").GetValue(channels(0)), Dictionary(Of Integer, Double))
+                Assert.Equal(21.0, data(0))
+                chart.Close()
                 ClickConnect(f)
                 Pump(300)
             End Using
