@@ -56,16 +56,6 @@ Public Class BoardProTests
         Return Path.Combine(Work, "BoardPro")
     End Function
 
-    ''' <summary>Stops the programs that a started program started from the folder (by their id).</summary>
-    Private Shared Sub StopStartedFrom(folder As String)
-        For Each proc In Directory.GetDirectories("/proc").Select(Function(d) Path.GetFileName(d)).Where(Function(n) n.All(AddressOf Char.IsDigit))
-            Try
-                If IO.File.ReadAllText("/proc/" & proc & "/cmdline").Contains(folder) Then Process.GetProcessById(CInt(proc)).Kill()
-            Catch
-            End Try
-        Next
-    End Sub
-
     <Fact>
     Public Sub StartWithLevelOneIsNotDemo()
         Assert.Equal("BoardPro", Ui.StartedTitle(Path.Combine(Bin, "BoardPro.exe"), "/FA1", "BoardPro"))
@@ -131,7 +121,7 @@ Public Class BoardProTests
             Assert.NotEqual("", Ui.NewWindow("WSW0012", before))
         Finally
             If Not p.HasExited Then p.Kill()
-            StopStartedFrom(Work)
+            Ui.StopStartedFrom(Work)
         End Try
     End Sub
 
@@ -167,7 +157,7 @@ Public Class BoardProTests
                 Assert.Equal("BoardPro05", Ui.Run("xdotool", "getwindowname " & Ui.NewWindow("BoardPro05", before)))
             Finally
                 If Not p.HasExited Then p.Kill()
-                StopStartedFrom(Work)
+                Ui.StopStartedFrom(Work)
             End Try
         End Using
     End Sub

@@ -4,7 +4,7 @@ Imports System.Reflection
 ''' What a user does with the modal windows the programs open: a message box is read and closed, a
 ''' file dialog gets the file name typed and its OK button pressed. Also starts a program as its own
 ''' process, reads its window title (xdotool) and closes it as a window manager does. Linked into
-''' BoardPro.Tests too.
+''' BoardPro.Tests and WinShellRaltato.Tests too.
 ''' </summary>
 Public Class Ui
     Implements IDisposable
@@ -95,6 +95,16 @@ Public Class Ui
     Public Shared Function Windows(name As String) As String()
         Return Run("xdotool", "search --onlyvisible --name ^" & name).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
     End Function
+
+    ''' <summary>Stops the programs that a started program started from the folder (by their id).</summary>
+    Public Shared Sub StopStartedFrom(folder As String)
+        For Each proc In IO.Directory.GetDirectories("/proc").Select(Function(d) IO.Path.GetFileName(d)).Where(Function(n) n.All(AddressOf Char.IsDigit))
+            Try
+                If IO.File.ReadAllText("/proc/" & proc & "/cmdline").Contains(folder) Then Process.GetProcessById(CInt(proc)).Kill()
+            Catch
+            End Try
+        Next
+    End Sub
 
     Public Shared Function Run(file As String, args As String) As String
         Dim p = Process.Start(New ProcessStartInfo(file, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})

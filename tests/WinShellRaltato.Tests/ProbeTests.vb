@@ -4,30 +4,6 @@ Imports Board
 ' The shell's WinFENNOTO job: Button_Click probes the COMn ports (GetBoardCode, Read) for the board
 ' code at device &H10, address &HA, and starts ObsaRa, NuovaMaster, or shows FrmOffline.
 Public Class ProbeTests
-    ''' <summary>
-    ''' Clicks WinFENNOTO with the working folder holding the COM7 link and returns the caption and
-    ''' text of the dialog that came up (closed here). The children are not in the test folder, so
-    ''' StartSW's Shell fails and its End is never reached.
-    ''' </summary>
-    Private Shared Function ClickWinFennoto(shell As WinShellRaltato.MDIForm) As String
-        Dim seen As String = Nothing
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   If f IsNot shell AndAlso f.Modal Then
-                                       ' Mono's MessageBox form keeps its text in a private field.
-                                       seen = f.GetType().Name & ": " & CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f))
-                                       f.Close()
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        CType(shell.Controls.Find("Button20", True)(0), Button).PerformClick()
-        t.Stop()
-        Return seen
-    End Function
-
     <Theory>
     <InlineData("01 00 45 02", "\ObsaRa\ObsaRa.exe")>
     <InlineData("00 00 45 02", "\SoftwareAperto\NuovaMaster.exe /WinFENNOTO")>
@@ -50,13 +26,15 @@ Public Class ProbeTests
             Directory.SetCurrentDirectory(folder)
             Try
                 shell.Show()
-                Dim seen = ClickWinFennoto(shell)
+                ' The children are not in the test folder, so StartSW's Shell fails and its End is never reached.
+                Dim seen = ShellTests.CloseNextModal(shell)
+                CType(shell.Controls.Find("Button20", True)(0), Button).PerformClick()
                 If child Is Nothing Then
-                    Assert.StartsWith("FrmOffline", seen)
+                    Assert.StartsWith("Offline|", seen())
                     Assert.Equal("", shell.FileName)
                 Else
                     Assert.Equal(exeDir & child, shell.FileName)
-                    Assert.Contains("Program not available", seen)
+                    Assert.Contains("Program not available", seen())
                 End If
             Finally
                 Directory.SetCurrentDirectory(here)

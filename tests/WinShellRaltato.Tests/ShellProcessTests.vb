@@ -8,25 +8,18 @@ Imports System.IO
 Public Class ShellProcessTests
     Private Shared ReadOnly OutDir As String = Path.GetFullPath(Path.Combine(My.Application.Info.DirectoryPath, "..", "..", "..", "..", "out"))
 
-    Private Shared Function Run(ByVal file As String, ByVal args As String) As String
-        Dim p = Process.Start(New ProcessStartInfo(file, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim text = p.StandardOutput.ReadToEnd()
-        p.WaitForExit()
-        Return text.Trim()
-    End Function
-
     Private Shared Function StartShell() As Tuple(Of Process, String)
         Dim psi As New ProcessStartInfo("mono", "WINRALTATO.exe") With {.WorkingDirectory = OutDir, .UseShellExecute = False, .RedirectStandardOutput = True}
         Dim shell = Process.Start(psi)
-        Dim win = Run("timeout", "20 xdotool search --sync --onlyvisible --name WSW0012").Split(CChar(vbLf))(0)
+        Dim win = Ui.Run("timeout", "20 xdotool search --sync --onlyvisible --name WSW0012").Split(CChar(vbLf))(0)
         Threading.Thread.Sleep(2000)
         Return Tuple.Create(shell, win)
     End Function
 
     Private Shared Sub Click(ByVal win As String, ByVal x As Integer, ByVal y As Integer)
-        Run("xdotool", "mousemove --window " & win & " " & x & " " & y)
+        Ui.Run("xdotool", "mousemove --window " & win & " " & x & " " & y)
         Threading.Thread.Sleep(300)
-        Run("xdotool", "click 1")
+        Ui.Run("xdotool", "click 1")
     End Sub
 
     <Fact>
@@ -47,11 +40,11 @@ Public Class ShellProcessTests
             ' BoardPro packs into the tenth slot, at (527, 253).
             Click(s.Item2, 600, 280)
             Assert.True(s.Item1.WaitForExit(10000))
-            Assert.NotEqual("", Run("timeout", "20 xdotool search --sync --onlyvisible --name BoardPro"))
-            Assert.Contains("BoardPro.exe /F01", Run("pgrep", "-af BoardPro.exe"))
+            Assert.NotEqual("", Ui.Run("timeout", "20 xdotool search --sync --onlyvisible --name BoardPro"))
+            Assert.Contains("BoardPro.exe /F01", Ui.Run("pgrep", "-af BoardPro.exe"))
         Finally
             If Not s.Item1.HasExited Then s.Item1.Kill()
-            Run("pkill", "-f BoardPro.exe")
+            Ui.StopStartedFrom(OutDir & "/BoardPro/")
         End Try
     End Sub
 End Class

@@ -2,7 +2,7 @@ Imports System.Reflection
 
 Public Class ShellTests
     ''' <summary>Closes the next modal window (a MsgBox or a dialog) once it opens, and keeps its text.</summary>
-    Private Shared Function CloseNextModal(ByVal owner As Form) As Func(Of String)
+    Friend Shared Function CloseNextModal(ByVal owner As Form) As Func(Of String)
         Dim seen As String = Nothing
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
