@@ -123,7 +123,8 @@ End Class
 
 ''' <summary>
 ''' Disposes the forms while the display is there: left to the finalizers at unload, Mono's
-''' double buffers can fail and the runner then ends without its summary.
+''' double buffers can fail and the runner then ends without its summary. Then removes the
+''' working folder.
 ''' </summary>
 Public Class FineProgramma
     Implements IDisposable
@@ -132,5 +133,6 @@ Public Class FineProgramma
         For Each f In Nascoste.Concat(Application.OpenForms.Cast(Of Form)).Reverse().ToList()
             f.Dispose()
         Next
+        Directory.Delete(Cartella, True)
     End Sub
 End Class
