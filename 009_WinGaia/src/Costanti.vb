@@ -39,6 +39,9 @@ Module Costanti
     Public TAddL As String = " "
     Public TAddH As String = " "
     Public Tdat As String = " "
+    ' Only Costanti.2.vb (the other copy of this module, left out of the build) held these two.
+    Public Tcmd10 As String
+    Public DatoEeprom(100) As String
     Public Rdat As String = " "
     Public TipoMacchina As Integer
     ''' <summary>

@@ -4,11 +4,6 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Partial Public Class FrmConfCaldo
     Inherits System.Windows.Forms.Form
 
-    Private Property GroupBox4 As System.Windows.Forms.GroupBox
-    Private Property GroupBox6 As System.Windows.Forms.GroupBox
-    Private Property GroupBox5 As System.Windows.Forms.GroupBox
-    Private Property GroupBox3 As System.Windows.Forms.GroupBox
-    Private Property GroupBox2 As System.Windows.Forms.GroupBox
 
     ''' <summary>
     ''' Locks the panels when connected, then subscribes to every reading the form shows.

@@ -36,6 +36,8 @@ Partial Public Class FrmMoneteBanconote
     Dim Prima As Boolean    ' Variabile che viene usata per non scattare alla prima 
     '' applicata al Timer1.. Da non superare il valoRe MASSIVO 40 gg
     Dim ABIMONETA As Integer     ' Valore di moneta in eccesso da Erogare come RESTO
+    Dim J As Integer             ' Numero di decimali applicato per ultimo alle caselle
+    Dim H As Integer             ' Conteggio dei valori ricevuti (16 monete + 16 banconote)
     ''' <summary>
     ''' Integer arithmetic in Visual Basic is checked by default, so a total above 2,147,483,647
     ''' raises OverflowException instead of wrapping, unless the project turns overflow checks off.

@@ -63,7 +63,7 @@ Partial Class FrmItemNumberSpirali
 
     Public WithEvents Slabel1 As System.Windows.Forms.Label
 
-    Friend WithEvents Timer1 As Timer
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents TextBox9 As TextBox
     Friend WithEvents TextBox8 As TextBox
     Friend WithEvents TextBox7 As TextBox

@@ -610,7 +610,7 @@ Public Class MDIForm
         fnum = FreeFile()
 
         For i = OpenFileDialog1.FileName.Length To 1 Step -1
-            If InStr(i, OpenFileDialog1.FileName, "\") <> 0 Then
+            If InStr(CInt(i), OpenFileDialog1.FileName, "\") <> 0 Then
 
                 filename = Mid(OpenFileDialog1.FileName, i + 1, OpenFileDialog1.FileName.Length - i)
                 Exit For

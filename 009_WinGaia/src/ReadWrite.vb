@@ -154,7 +154,7 @@ Module ReadWrite
         Return True
     End Function
     ' Formatta una stringa
-    Public Function Formatta(ByVal stringa As String, ByVal lunghezza As Integer, ByVal complemento As String, ByVal append As Boolean) As String
+    Public Function Formatta(ByVal stringa As String, ByVal lunghezza As Integer, Optional ByVal complemento As String = " ", Optional ByVal append As Boolean = True) As String
 
         If stringa.Length = lunghezza Then Return (stringa)
         If stringa.Length > lunghezza Then

@@ -3,7 +3,7 @@ Module Routine
     Dim App As Object
     Dim Lapp As Long
 
-    Public Sub EditControl(ByVal txt As TextBox, ByVal hs As HScrollBar, ByVal Dato As Long, ByVal Decimale As Boolean, ByVal Word As Boolean)
+    Public Sub EditControl(ByVal txt As TextBox, ByVal hs As HScrollBar, ByVal Dato As Long, Optional ByVal Decimale As Boolean = False, Optional ByVal Word As Boolean = False)
         If Not Decimale Then
             App = Dato
             If app > hs.Maximum Then app = hs.Maximum
