@@ -12,7 +12,7 @@ Module LingueAndCOM
         Dim s = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
         ' Drops the last folder (the version one) of the per-user data path, so the .ini sits one
         ' level up.
-        s = s.Substring(0, s.LastIndexOf("\"))
+        s = s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))
         Dim j As Integer = -1
         For i = 0 To tutte_lingue.Count - 1
             If CType(tutte_lingue(i), ToolStripMenuItem).Enabled Then
@@ -149,7 +149,7 @@ Module LingueAndCOM
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(STR, FileIO.SearchOption.SearchTopLevelOnly, "*.lng")
             Dim j As Integer = 0
             'cerco il nome della lingua
-            Dim sep As Integer = foundFile.LastIndexOf("\") : Dim sep2 As Integer = foundFile.LastIndexOf(".lng")
+            Dim sep As Integer = foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar) : Dim sep2 As Integer = foundFile.LastIndexOf(".lng")
             ' The language name is the file name between the last "\" and ".lng"; the menu item
             ' goes into tutte_lingue at index i, which the code below relies on.
             Dim nome = foundFile.Substring(sep + 1, sep2 - sep - 1) : tutte_lingue.Add(MDIForm.Lingua.DropDownItems.Add(nome))
@@ -189,7 +189,7 @@ Module LingueAndCOM
         aggiorna_lingua(pp)
         'salvataggio
         Dim s = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
-        s = s.Substring(0, s.LastIndexOf("\"))
+        s = s.Substring(0, s.LastIndexOf(IO.Path.DirectorySeparatorChar))
         ' Overwrites the .ini with the language name; InitMDIForm reads it back from the first
         ' line.
         My.Computer.FileSystem.WriteAllText(s & "\" & My.Application.Info.ProductName & ".ini", pp, False)

@@ -675,7 +675,7 @@ Partial Class MDIForm
         'SerialPort1
         '
         Me.SerialPort1.BaudRate = 19200
-        Me.SerialPort1.ParityReplace = CType(0, Byte)
+        ' ParityReplace = 0 left out: Mono's SerialPort does not implement it (and with Parity None it has no effect).
         Me.SerialPort1.ReadBufferSize = 1024
         Me.SerialPort1.WriteBufferSize = 512
         '

@@ -443,7 +443,7 @@ Public Class MDIForm
         Me.Enabled = True
 
         Dim name As String
-        name = SaveFileDialog1.FileName.Substring(SaveFileDialog1.FileName.LastIndexOf("\") + 1)
+        name = SaveFileDialog1.FileName.Substring(SaveFileDialog1.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
 
         ' The last 4 characters (the ".prm" extension) are dropped. The name is then cut or padded
         ' to exactly 13 characters for header bytes 0-12.

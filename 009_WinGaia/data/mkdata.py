@@ -1,0 +1,67 @@
+#!/usr/bin/env python3
+"""Writes WinGaia's data files, in their plainest working form, from the first commit's sources:
+W0506.inx (5-byte identity records), W0506AA00.inx (9-byte loop records, one per entry number) and
+Italiano.lng (993 lines: each form's "***Name" header, then its designer texts at their Tag offsets).
+Run from this folder: python3 mkdata.py"""
+import re, glob, collections
+SRC = "../src/"
+
+# --- entry -> address map. The kind of an entry is the prefix of the Costanti.vb constant at or
+# before it (EPMA = EPROM, RAMA/RAM/CKMA/TEM = RAM). EPROM entries fill the 4 KB image from 0x020
+# up (0x038 = byte 56 is the machine type, entry 1); RAM entries go from 0x1000 up. Prices,
+# discounts, coin/note values and masks, and the money totals/audit are words, the rest bytes.
+const = {}
+for l in open(SRC + "Costanti.vb", encoding="latin-1"):
+    m = re.match(r"\s*Public Const ((?:EPMA|RAMA|RAM|CKMA|TEM|LINGUA)\w*)\s*=\s*(\d+)", l)
+    if m and m.group(1) not in ("EPMA", "RAMA"):
+        const.setdefault(int(m.group(2)), m.group(1))
+WORD = re.compile(r"PREZ|SCONT|MONETA|BANCONOTA|ABIMONETA|ABIBANCONOTE|IMP_|AUDIT")
+last = max(const)
+epr, ram = 0x20, 0x1000
+cur = "EPMA_"
+rec = bytearray()
+for n in range(1, last + 1):
+    cur = const.get(n, cur)
+    size = 2 if WORD.search(cur) else 1
+    if n == 1:
+        addr = 56
+    elif cur.startswith(("EPMA", "LINGUA")):
+        if epr <= 56 < epr + size: epr = 57
+        addr, epr = epr, epr + size
+    else:
+        addr, ram = ram, ram + size
+    cmd = 0x50 | (size - 1)          # device bits | byte count - 1
+    rec += bytes([addr >> 8, addr & 0xFF, cmd, 0, 0, 0, 0, 0, 0])
+assert epr <= 0x1000, hex(epr)
+open("W0506AA00.inx", "wb").write(rec)
+
+# Identity cells (Addinf 1..20): 10 Rev, 11 Ver, 12 customer, 13/14 board low/high, 18 cRev.
+info = bytearray()
+for n in range(1, 21):
+    addr = 0xFF00 + n
+    info += bytes([addr >> 8, addr & 0xFF, 0x50, 0, 0])
+open("W0506.inx", "wb").write(info)
+
+# --- Italiano.lng: the designers' own texts.
+tags, texts = collections.defaultdict(dict), collections.defaultdict(dict)
+for f in sorted(glob.glob(SRC + "*.vb")):
+    s = open(f, encoding="utf-8", errors="replace").read()
+    m = re.search(r"Class (\w+)", s)
+    if not m: continue
+    c = m.group(1)
+    for mm in re.finditer(r'Me\.(\w+)\.Tag = "(\d+)"', s): tags[c][mm.group(1)] = int(mm.group(2))
+    for mm in re.finditer(r'\n\s*Me\.Tag = "(\d+)"', s): tags[c]["$this"] = int(mm.group(1))
+    for mm in re.finditer(r'Me\.(\w+)\.Text = "((?:[^"]|"")*)"', s): texts[c][mm.group(1)] = mm.group(2).replace('""', '"')
+    for mm in re.finditer(r'\n\s*Me\.Text = "((?:[^"]|"")*)"', s): texts[c]["$this"] = mm.group(1).replace('""', '"')
+lines = []
+for c in sorted(tags):
+    if not tags[c]: continue
+    sec = [""] * (max(tags[c].values()) + 1)
+    sec[0] = "***" + c
+    for ctl, t in tags[c].items():
+        if t > 0 and not sec[t]: sec[t] = texts[c].get(ctl, ctl)
+    if c == "MDIForm": sec[1] = texts[c].get("$this", c)   # the title line
+    lines += sec
+assert len(lines) <= 993
+lines = [l or "-" for l in lines] + ["-"] * (993 - len(lines))
+open("Italiano.lng", "w", encoding="latin-1", newline="\r\n").write("\n".join(lines) + "\n")
