@@ -46,8 +46,16 @@ Friend Module Gaia
                                        For Each c As Control In f.Controls
                                            text &= "|" & c.Text
                                        Next
+                                       ' Mono's message box draws its text: it is in a private field.
+                                       For Each fi In f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                                           If fi.FieldType Is GetType(String) Then text &= "|" & CStr(fi.GetValue(f))
+                                       Next
                                        seen.Add(text)
-                                       f.DialogResult = answer
+                                       ' A file dialog is answered with its own Open/Save button.
+                                       For Each b In AllButtons(f)
+                                           If b.Text = "Open" Or b.Text = "Save" Then b.PerformClick() : Exit For
+                                       Next
+                                       If f.Visible Then f.DialogResult = answer
                                        Exit For
                                    End If
                                Next
@@ -59,6 +67,15 @@ Friend Module Gaia
             t.Stop()
         End Try
         Return seen
+    End Function
+
+    Private Function AllButtons(ByVal c As Control) As List(Of Button)
+        Dim l As New List(Of Button)
+        For Each x As Control In c.Controls
+            If TypeOf x Is Button Then l.Add(x)
+            l.AddRange(AllButtons(x))
+        Next
+        Return l
     End Function
 
     Public Sub Pump(Optional ByVal ms As Integer = 200)
@@ -74,5 +91,45 @@ Friend Module Controlli
     ' A control of a form by its name (the designers' controls are private).
     Public Function Ctl(ByVal f As Form, ByVal name As String) As Control
         Return f.Controls.Find(name, True)(0)
+    End Function
+End Module
+
+Friend Module Prm
+    ' A .prm as the notes and MDIForm's Load read it: 76-byte header ("0506AA" at 34-39, machine
+    ' type at 67), memory 32..4095, 32 zeros; each byte followed by a filler byte; then
+    ' [sum lo][7][sum hi] over everything before. 8347 bytes.
+    Public Function Make(ByVal memory() As Byte, Optional ByVal board As String = "0506AA") As Byte()
+        Dim y(76 + 4096 - 1) As Byte
+        For i = 0 To 75 : y(i) = 32 : Next
+        For i = 0 To 5 : y(34 + i) = AscW(board(i)) : Next
+        y(67) = memory(56)
+        For i = 32 To 4095 : y(76 + i - 32) = memory(i) : Next
+        Dim k(y.Length * 2 + 2) As Byte
+        Dim sum As Integer
+        For i = 0 To y.Length - 1
+            k(2 * i) = y(i) : k(2 * i + 1) = CByte(i Mod 251)
+        Next
+        For i = 0 To k.Length - 4 : sum = (sum + k(i)) And &HFFFF : Next
+        k(k.Length - 3) = sum And &HFF : k(k.Length - 2) = 7 : k(k.Length - 1) = sum \ 256
+        Return k
+    End Function
+
+    ' Runs Load or Save through the program's own menu, with the file dialog answered by name.
+    Public Function WithFile(ByVal menuName As String, ByVal path As String, ByVal dialogField As String) As List(Of String)
+        ' A fresh dialog each time: Mono disposes a file dialog's form once it is answered.
+        Dim dlg As FileDialog = If(dialogField = "OpenFileDialog1", New OpenFileDialog(), New SaveFileDialog())
+        dlg.FileName = path
+        GetType(MDIForm).GetProperty(dialogField, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).SetValue(Main, dlg)
+        Pump()
+        ' Mono's MdiClient sometimes loses its parent after MDI children were closed, and the title
+        ' that Load sets last then throws in MdiClient.SetParentText (a Mono fault, after the job's
+        ' work is done): only that one is let through here.
+        Dim seen = Dialogs(Sub()
+                               Try
+                                   Menu(menuName)
+                               Catch ex As NullReferenceException When ex.StackTrace.Contains("MdiClient.SetParentText")
+                               End Try
+                           End Sub, DialogResult.OK)
+        Return seen
     End Function
 End Module
