@@ -1,8 +1,9 @@
+<Collection("Gaia")>
 Public Class FileJobs
     <Fact>
     Public Sub NewFileOpensMachineChoiceAndEnablesMenus()
         Dim m = Main
-        Menu("NewFileToolStripMenuItem")
+        NewFile()
         Dim sel As ForSelOffline = Forms.ForSelOffline
         Assert.True(sel.Visible)
         Assert.True(m.mnuConfigurazione.Enabled)
@@ -14,6 +15,7 @@ Public Class FileJobs
     End Sub
 End Class
 
+<Collection("Gaia")>
 Public Class PrmJobs
     Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "wingaia-tests")
 

@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Linq
 
 ''' <summary>
 ''' Test helpers: the licence check is left in force, so the tests begin behind it: they set the
@@ -78,6 +79,21 @@ Friend Module Gaia
         Return l
     End Function
 
+    ' Makes a form an MDI child of MDIForm before it is shown (its own Load sets the same parent):
+    ' under Mono a form re-parented after its window exists keeps getting paints once closed.
+    Public Sub Child(ByVal f As Form)
+        If f.MdiParent Is Nothing Then f.MdiParent = Main
+    End Sub
+
+    ' File > New, with the machine-type form it opens made a child beforehand (a previous one is
+    ' closed first, so New shows a fresh one).
+    Public Sub NewFile()
+        Dim m = Main
+        If Application.OpenForms.OfType(Of ForSelOffline).Any() Then Forms.ForSelOffline.Close() : Pump()
+        Child(Forms.ForSelOffline)
+        Menu("NewFileToolStripMenuItem")
+    End Sub
+
     Public Sub Pump(Optional ByVal ms As Integer = 200)
         Dim sw = Stopwatch.StartNew()
         While sw.ElapsedMilliseconds < ms
@@ -133,3 +149,22 @@ Friend Module Prm
         Return seen
     End Function
 End Module
+
+' All test classes share one MDIForm: one collection, whose fixture disposes every form at the end
+' (Dispose raises no FormClosed, so MDIForm's End is not reached) and runs the finalizers while the
+' display is still there.
+<CollectionDefinition("Gaia")>
+Public Class GaiaCollection
+    Implements ICollectionFixture(Of GaiaFixture)
+End Class
+
+Public Class GaiaFixture
+    Implements IDisposable
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            f.Dispose()
+        Next
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+    End Sub
+End Class

@@ -1,0 +1,80 @@
+Imports System.Reflection
+
+''' <summary>
+''' Offline forms after File > New: each shows the value the image holds at its entry's address
+''' (through Ondat/SendDato and its own Slabel handler), and an edit of its control goes back into
+''' the image (WriteControl).
+''' </summary>
+<Collection("Gaia")>
+Public Class OfflineForms
+    Public Sub New()
+        Dim m = Main
+        NewFile()
+        Pump()
+    End Sub
+
+    Private Shared Sub Poke(ByVal entry As Integer, ByVal value As Integer, Optional ByVal word As Boolean = False)
+        Dim a = GetAddr(entry)
+        Costanti.DatiEeprom(a) = value And &HFF
+        If word Then Costanti.DatiEeprom(a + 1) = value \ 256
+    End Sub
+
+    Private Shared Function Peek(ByVal entry As Integer, Optional ByVal word As Boolean = False) As Integer
+        Dim a = GetAddr(entry)
+        Return Costanti.DatiEeprom(a) + If(word, 256 * Costanti.DatiEeprom(a + 1), 0)
+    End Function
+
+    Private Shared Function Open(ByVal item As String, ByVal f As Form) As Form
+        Child(f)
+        Menu(item)
+        Pump(400)
+        Assert.True(f.Visible)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CaldoShowsAndWritesTheCanisterCount()
+        Poke(EPMA_ES1NEV, 2)
+        Dim f = Open("ssmnuSlave1", Forms.FrmConfCaldo)
+        Assert.Equal("2", Ctl(f, "TextBox1_0").Text)
+        CType(Ctl(f, "HScrollBar1_0"), HScrollBar).Value = 3
+        Assert.Equal(3, Peek(EPMA_ES1NEV))
+        f.Close() : Pump()
+    End Sub
+
+    <Fact>
+    Public Sub OpzioniShowsAndWritesTheSerialNumber()
+        Poke(EPMA_MATRICOLADIS, 42)
+        Dim f = Open("smnuOpzioni", Forms.FrmOpzioni)
+        Dim box = Ctl(f, "TextBox1_0")
+        Assert.Equal("42", box.Text)
+        box.Text = "77"
+        ' Enter in the box writes it (the form's own KeyPress handler).
+        f.GetType().GetMethod("TextBox_KeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {box, New KeyPressEventArgs(ChrW(13))})
+        Assert.Equal(77, Peek(EPMA_MATRICOLADIS))
+        f.Close() : Pump()
+    End Sub
+
+    <Fact>
+    Public Sub MoneteBanconoteShowsAndWritesACoinValue()
+        ' Coin values are words offset by 32768 (the slider shows value - 32768).
+        Poke(EPMA_MONETA, 32768 + 250, True)
+        Dim f = Open("smnuMoneteBanconote", Forms.FrmMoneteBanconote)
+        Assert.Equal(250, CType(Ctl(f, "HScrollBar1_0"), HScrollBar).Value)
+        CType(Ctl(f, "HScrollBar1_0"), HScrollBar).Value = 300
+        Assert.Equal(32768 + 300, Peek(EPMA_MONETA, True))
+        f.Close() : Pump()
+    End Sub
+
+    <Fact>
+    Public Sub DosiShowsAndWritesADrinkParameter()
+        Poke(EPMA_DOSE1 + 1, 5)
+        Dim f = Open("smnuDosi", Forms.FrmDosi)
+        CType(CType(Ctl(f, "FlowLayoutPanel1"), FlowLayoutPanel).Controls(0), Button).PerformClick()
+        Pump()
+        Assert.Equal("5", Ctl(f, "TextBox0_0").Text)
+        CType(Ctl(f, "HScrollBar0_0"), HScrollBar).Value = 7
+        Assert.Equal(7, Peek(EPMA_DOSE1 + 1))
+        f.Close() : Pump()
+    End Sub
+End Class
