@@ -64,4 +64,4 @@ for c in sorted(tags):
     lines += sec
 assert len(lines) <= 993
 lines = [l or "-" for l in lines] + ["-"] * (993 - len(lines))
-open("Italiano.lng", "w", encoding="latin-1", newline="\r\n").write("\n".join(lines) + "\n")
+open("Italiano.lng", "w", encoding="utf-8", newline="\r\n").write("\n".join(lines) + "\n")
