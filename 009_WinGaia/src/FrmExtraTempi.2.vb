@@ -40,7 +40,7 @@ Partial Public Class FrmExtraTempi
     ''' <summary>
     ''' Slabel0 carries the address of each reply and Slabel1 carries its value.
     ''' </summary>
-    Private Sub LabelA_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LabelA_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Slabel0.TextChanged, Slabel1.TextChanged
         Dim Val1 As Long
         Dim CurIndex As Long
         Dim Value As Long

@@ -33,7 +33,7 @@ Friend Module Gaia
     Public Sub Menu(ByVal name As String)
         Dim it As ToolStripMenuItem = GetType(MDIForm).GetField("_" & name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Main)
         it.PerformClick()
-        Application.DoEvents()
+        Events()
     End Sub
 
     ' Runs an action; every modal box it opens is closed and its text recorded.
@@ -94,10 +94,19 @@ Friend Module Gaia
         Menu("NewFileToolStripMenuItem")
     End Sub
 
+    ' DoEvents, letting through one Mono fault: FrmSeriale makes its window 0 x 0, and Mono's
+    ' classic theme then fails to draw its 3D border (GDI+ GenericError).
+    Public Sub Events()
+        Try
+            Application.DoEvents()
+        Catch ex As Exception When ex.StackTrace IsNot Nothing AndAlso ex.StackTrace.Contains("CPDrawBorder3D")
+        End Try
+    End Sub
+
     Public Sub Pump(Optional ByVal ms As Integer = 200)
         Dim sw = Stopwatch.StartNew()
         While sw.ElapsedMilliseconds < ms
-            Application.DoEvents()
+            Events()
             Threading.Thread.Sleep(10)
         End While
     End Sub

@@ -1,0 +1,69 @@
+Imports Board
+Imports System.Linq
+
+''' <summary>
+''' Board jobs (File > Connect and what runs connected), against the board stand-in on a pty: the
+''' program's COM7 in its working folder is one end of the line, the stand-in answers on the other.
+''' </summary>
+<Collection("Gaia")>
+Public Class BoardJobs
+    ' The identity cells of W0506.inx (device 0x50, 0xFF00 + cell): 10 revision, 11 version,
+    ' 12 customer, 13/14 board low/high, 18 copy revision.
+    Public Shared Function MakeBoard(Optional ByVal customer As Byte = 18) As BoardStandIn
+        Dim b As New BoardStandIn("bus16") With {.Trace = Console.Out}
+        Dim m = b.Mem(&H50)
+        m(&HFF0A) = 0 : m(&HFF0B) = 0 : m(&HFF0C) = customer
+        m(&HFF0D) = 506 And &HFF : m(&HFF0E) = 506 \ 256 : m(&HFF12) = 1
+        Return b
+    End Function
+
+    Private Shared Function Connect() As List(Of String)
+        Costanti.Pcom = 7
+        ' FrmSeriale makes its window 0 x 0; Mono's own frame drawing fails on a window that
+        ' small (GDI+ GenericError in CPDrawBorder3D), so the test shows it without a frame.
+        Forms.FrmSeriale.FormBorderStyle = FormBorderStyle.None
+        Return Dialogs(Sub()
+                           Menu("smnuConnect")
+                           Pump(1500)
+                       End Sub, DialogResult.Cancel)
+    End Function
+
+    Private Shared Sub Disconnect()
+        If Costanti.Connect Then Menu("smnuConnect")
+        Pump()
+    End Sub
+
+    <Fact>
+    Public Sub ConnectChecksTheIdentityAndPolls()
+        Dim m = Main
+        Dim b = MakeBoard()
+        Dim a = GetAddr(EPMA_TIPOMACCHINA)
+        Using Line.Open(CurDir(), "COM7", b)
+            Child(Forms.FrmRead)
+            Dim seen = Connect()
+            Try
+                Assert.Empty(seen)
+                Assert.True(Costanti.Connect)
+                Assert.Equal("Disconnect", m.smnuConnect.Text)
+                Assert.Equal(506, Costanti.CSch)
+                Assert.Equal(18, Costanti.CCli)
+            Finally
+                Disconnect()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConnectWithoutABoardGivesTheCodesMessage()
+        Dim m = Main
+        Using Line.Open(CurDir(), "COM7")
+            Dim seen = Connect()
+            Try
+                Assert.Contains(seen, Function(s) s.Contains("Board Not Ready"))
+                Assert.False(Costanti.Connect)
+            Finally
+                Disconnect()
+            End Try
+        End Using
+    End Sub
+End Class
