@@ -167,9 +167,10 @@ Public Class FrmSeriale
 
             If Saving Then Exit Sub
             ' Proceeds only once more than NUdat+1 bytes are waiting, i.e. the NUdat+1 data bytes
-            ' plus a checksum byte; for NUdat = 3 that means at least 5 bytes. Otherwise it
-            ' returns and the next DataReceived event checks again.
-            If NUdat + 1 >= Me.SerialPort1.BytesToRead Then Exit Sub
+            ' plus a checksum byte; for NUdat = 3 that means at least 5 bytes. A write (command of
+            ' 128 or more) is answered with one byte. Otherwise it returns and the next
+            ' DataReceived event checks again.
+            If If(Asc(Tcmd) < 128, NUdat + 1, 0) >= Me.SerialPort1.BytesToRead Then Exit Sub
             ' A full reply stops the Timer6 watchdog so it does not report the board as not
             ' answering.
             Timer2.Enabled = False : Timer6.Enabled = False : Timer6.Stop()

@@ -54,6 +54,59 @@ Public Class BoardJobs
     End Sub
 
     <Fact>
+    Public Sub ConnectedCaldoShowsTheBoardsValueAndWritesAnEdit()
+        Dim m = Main
+        Dim b = MakeBoard()
+        Dim a = GetAddr(EPMA_ES1NEV)
+        b.Mem(&H50)(a) = 2
+        Using Line.Open(CurDir(), "COM7", b)
+            Child(Forms.FrmRead)
+            Connect()
+            Try
+                Assert.True(Costanti.Connect)
+                Dim f = Forms.FrmConfCaldo
+                Child(f)
+                Menu("ssmnuSlave1")
+                Pump(1500)
+                Assert.Equal("2", Ctl(f, "TextBox1_0").Text)
+                CType(Ctl(f, "HScrollBar1_0"), HScrollBar).Value = 3
+                Pump(1500)
+                Assert.Equal(3, CInt(b.Mem(&H50)(a)))
+                Assert.Equal(3, CInt(b.Mem(&H50)(GetAddr(RAMA_ES1NEV))))
+                f.Close() : Pump()
+            Finally
+                Disconnect()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveWhileConnectedReadsTheBoardsImage()
+        Dim m = Main
+        Dim b = MakeBoard()
+        For i = 0 To 4095 : b.Mem(&H50)(i) = CByte((i * 13 + 5) And &HFF) : Next
+        Dim out = Path.Combine(Path.GetTempPath(), "wingaia-tests", "scheda.prm")
+        Directory.CreateDirectory(Path.GetDirectoryName(out))
+        File.Delete(out)
+        Using Line.Open(CurDir(), "COM7", b)
+            Child(Forms.FrmRead)
+            Connect()
+            Try
+                Assert.True(Costanti.Connect)
+                Dim seen = WithFile("smnuSave", out, "SaveFileDialog1")
+                Assert.Contains(seen, Function(s) s.Contains("Salvataggio avvenuto con successo"))
+                Dim k = File.ReadAllBytes(out)
+                Assert.Equal(8347, k.Length)
+                For i = 32 To 4095
+                    Assert.Equal(b.Mem(&H50)(i), k(2 * (76 + i - 32)))
+                Next
+            Finally
+                Disconnect()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConnectWithoutABoardGivesTheCodesMessage()
         Dim m = Main
         Using Line.Open(CurDir(), "COM7")
