@@ -107,6 +107,34 @@ Public Class BoardJobs
     End Sub
 
     <Fact>
+    Public Sub WriteBoardAfterLoadLeavesTheImageOnTheBoard()
+        Dim m = Main
+        Dim mem(4095) As Byte
+        For i = 32 To 4095 : mem(i) = CByte((i * 3 + 1) And &HFF) : Next
+        Dim src = Path.Combine(Path.GetTempPath(), "wingaia-tests", "scrivi.prm")
+        Directory.CreateDirectory(Path.GetDirectoryName(src))
+        File.WriteAllBytes(src, Prm.Make(mem))
+        WithFile("smnuLoad", src, "OpenFileDialog1")
+        Dim b = MakeBoard()
+        Using Line.Open(CurDir(), "COM7", b)
+            Costanti.Pcom = 7
+            Forms.FrmSeriale.FormBorderStyle = FormBorderStyle.None
+            Dim seen = Dialogs(Sub()
+                                   Menu("smnuWriteBoard")
+                                   Pump(500)
+                               End Sub)
+            Try
+                Assert.Contains(seen, Function(s) s.Contains("Writing successfull!"))
+                For i = 32 To 4095
+                    Assert.Equal(mem(i), b.Mem(&H50)(i))
+                Next
+            Finally
+                Disconnect()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConnectWithoutABoardGivesTheCodesMessage()
         Dim m = Main
         Using Line.Open(CurDir(), "COM7")
