@@ -77,4 +77,31 @@ Public Class OfflineForms
         Assert.Equal(7, Peek(EPMA_DOSE1 + 1))
         f.Close() : Pump()
     End Sub
+
+    <Fact>
+    Public Sub OrologioShowsAndWritesATimeSlotAndCopiesThePcTime()
+        Poke(EPMA_ORAI1, 7)
+        Dim f = Open("mnuOrologio", Forms.FrmOrologio)
+        Assert.Equal("7", Ctl(f, "TextBox3_0").Text)
+        CType(Ctl(f, "HScrollBar3_0"), HScrollBar).Value = 9
+        Assert.Equal(9, Peek(EPMA_ORAI1))
+        CType(Ctl(f, "Button1"), Button).PerformClick()
+        Assert.Equal(Now.Day, Peek(CKMA_DAY))
+        Assert.Equal(Now.Year Mod 100, Peek(CKMA_YEAR))
+        f.Close() : Pump()
+    End Sub
+
+    <Fact>
+    Public Sub ItemNumberVegaShowsAndWritesASectorCode()
+        ' The Vega menus follow slaveC when the menus are enabled (a loaded file's slave flag).
+        Costanti.slaveC = True
+        NewFile()
+        Pump()
+        Poke(EPMA_IN_2 + 1, 12)
+        Dim f = Open("smnuItemNumberSlave2", Forms.FrmItemNumberSpirali)
+        Assert.Equal("12", Ctl(f, "TextBox2").Text)
+        CType(Ctl(f, "HScrollBar2"), HScrollBar).Value = 20
+        Assert.Equal(20, Peek(EPMA_IN_2 + 1))
+        f.Close() : Pump()
+    End Sub
 End Class
