@@ -18,7 +18,8 @@ Public Class FrmPagamento
     ''' <summary>
     ''' True only while the reply handler is applying a received value.
     ''' </summary>
-    Dim Nowrite As Boolean ' Per discriminare l'arrivo del CNC di inizializzazione
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Dim Nowrite As Boolean = True ' Per discriminare l'arrivo del CNC di inizializzazione
     Dim RPUNTO As Integer
     Dim ENASGETT As Integer
     Dim ENAMDB As Integer

@@ -1,6 +1,7 @@
 Public Class FrmPreselezioni
 
-    Private Nowrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Private Nowrite As Boolean = True
     Dim Indice As Byte
     Dim selezionato As Integer
     Dim mess As New ArrayList

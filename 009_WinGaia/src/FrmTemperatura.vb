@@ -1,5 +1,6 @@
 Public Class FrmTemperatura
-    Private NoWrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Private NoWrite As Boolean = True
 
     Private ABIL As Byte
     Private TipoEspansione As Byte

@@ -1,5 +1,6 @@
 Public Class FrmTempi
-    Private NoWrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Private NoWrite As Boolean = True
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Stops the timer first, so the addresses are requested only once, about one second after
         ' Load.

@@ -85,6 +85,20 @@ Friend Module Gaia
         If f.MdiParent Is Nothing Then f.MdiParent = Main
     End Sub
 
+    ' Every form the program shows as an MDI child (its Load sets MdiParent) made a child before a
+    ' menu shows it (see Child).
+    Public Sub Children()
+        Dim notChildren = {"MDIForm", "FrmSeriale", "FrmCheck", "FrmInfo", "frmGrafico", "FrmConfFreddo", "FrmPrezziPresel", "FrmInOut"}
+        For Each p In GetType(WinGaia.My.MyProject.MyForms).GetProperties()
+            If Not GetType(Form).IsAssignableFrom(p.PropertyType) OrElse notChildren.Contains(p.Name) Then Continue For
+            Try
+                Child(CType(p.GetValue(Forms), Form))
+            Catch ex As Exception
+                ' A form that cannot be made fails where its menu opens it.
+            End Try
+        Next
+    End Sub
+
     ' File > New, with the machine-type form it opens made a child beforehand (a previous one is
     ' closed first, so New shows a fresh one).
     Public Sub NewFile()
