@@ -104,4 +104,24 @@ Public Class OfflineForms
         Assert.Equal(20, Peek(EPMA_IN_2 + 1))
         f.Close() : Pump()
     End Sub
+
+    <Fact>
+    Public Sub SlaveVegaShowsAndWritesASectorAndTheMode()
+        Costanti.slaveC = True
+        NewFile()
+        Pump()
+        Poke(EPMA_ASSSETT, 5)
+        Poke(EPMA_TIPOFR, 2)
+        Dim f = Open("ssmnuSlave2", Forms.FrmConfFreddo)
+        Dim box = Ctl(f, "TextBox2")
+        Assert.Equal("5", box.Text)
+        Assert.True(CType(Ctl(f, "RadioButton3"), RadioButton).Checked)
+        Assert.True(Ctl(f, "GroupBox1").Enabled)
+        box.Text = "9"
+        f.GetType().GetMethod("TextBox_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {box, New KeyEventArgs(Keys.Enter)})
+        Assert.Equal(9, Peek(EPMA_ASSSETT))
+        CType(Ctl(f, "RadioButton1"), RadioButton).Checked = True
+        Assert.Equal(0, Peek(EPMA_TIPOFR))
+        f.Close() : Pump()
+    End Sub
 End Class
