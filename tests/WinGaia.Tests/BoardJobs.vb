@@ -10,10 +10,10 @@ Public Class BoardJobs
     ' The identity cells of W0506.inx (device 0x50, 0xFF00 + cell): 10 revision, 11 version,
     ' 12 customer, 13/14 board low/high, 18 copy revision.
     Public Shared Function MakeBoard(Optional ByVal customer As Byte = 18) As BoardStandIn
-        Dim b As New BoardStandIn("bus16") With {.Trace = Console.Out}
+        Dim b As New BoardStandIn("gaia")
         Dim m = b.Mem(&H50)
         m(&HFF0A) = 0 : m(&HFF0B) = 0 : m(&HFF0C) = customer
-        m(&HFF0D) = 506 And &HFF : m(&HFF0E) = 506 \ 256 : m(&HFF12) = 1
+        m(&HFF0D) = 506 And &HFF : m(&HFF0E) = 506 \ 256 : m(&HFF12) = 4
         Return b
     End Function
 
