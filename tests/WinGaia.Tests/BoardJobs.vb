@@ -135,6 +135,33 @@ Public Class BoardJobs
     End Sub
 
     <Fact>
+    Public Sub GraficoChartsThePolledTemperatures()
+        Dim m = Main
+        Dim b = MakeBoard()
+        b.Mem(&H50)(GetAddr(TEM_SON)) = 85
+        b.Mem(&H50)(GetAddr(TEM_SON2)) = 60
+        Using Line.Open(CurDir(), "COM7", b)
+            Child(Forms.FrmRead)
+            Connect()
+            Try
+                Assert.True(Costanti.Connect)
+                Dim f = Forms.frmGrafico
+                m.smnuGrafico.Enabled = True
+                Menu("smnuGrafico")
+                Pump(1500)
+                ' One tick of its 4 s timer adds a point per series.
+                f.GetType().GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+                Dim chart = CType(Ctl(f, "Chart1"), System.Windows.Forms.DataVisualization.Charting.Chart)
+                Assert.Equal(85.0, chart.Series("HOT1").Points(0).YValues(0))
+                Assert.Equal(60.0, chart.Series("HOT2").Points(0).YValues(0))
+                f.Close() : Pump()
+            Finally
+                Disconnect()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConnectWithoutABoardGivesTheCodesMessage()
         Dim m = Main
         Using Line.Open(CurDir(), "COM7")
