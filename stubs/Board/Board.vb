@@ -33,6 +33,8 @@ Public Class BoardStandIn
 
     Shared Sub New()
         Register("bus16", Function() New Bus16)
+        Register("cmd8", Function() New Cmd8)
+        Register("obsara", Function() New ObsaRaProtocol)
         Register("gaia", Function() New Gaia)
     End Sub
 
