@@ -7,6 +7,7 @@ Imports System.Linq
 ''' ends the process through its End statement).
 ''' </summary>
 Friend Module Gaia
+    Public UiErrors As Integer
     ' The boxes MDIForm showed while it loaded.
     Public Started As List(Of String)
 
@@ -14,6 +15,14 @@ Friend Module Gaia
         Get
             Static f As MDIForm
             If f Is Nothing Then
+                ' An error raised while messages are pumped (Mono sends paints to forms already
+                ' closed, this program's or another test project's) would otherwise come out of
+                ' the program's own DoEvents loops, e.g. OpenSconf's, whose error path ends the
+                ' process. It is reported once and let pass.
+                AddHandler Application.ThreadException, Sub(s, e)
+                                                           UiErrors += 1
+                                                           If UiErrors = 1 Then Console.WriteLine("UI thread: " & e.Exception.Message)
+                                                       End Sub
                 CostantiCheck.Livello = 9
                 f = WinGaia.My.MyProject.Forms.MDIForm
                 Started = Dialogs(Sub()
