@@ -162,6 +162,30 @@ Public Class BoardJobs
     End Sub
 
     <Fact>
+    Public Sub TotaliShowsTheBoardsCounters()
+        Dim m = Main
+        Dim b = MakeBoard()
+        Dim a = GetAddr(EPMA_IMP_TOT)
+        b.Mem(&H50)(a) = 1234 And &HFF : b.Mem(&H50)(a + 1) = 1234 \ 256
+        Using Line.Open(CurDir(), "COM7", b)
+            Child(Forms.FrmRead)
+            Connect()
+            Try
+                Assert.True(Costanti.Connect)
+                Dim f = Forms.frmTotali
+                Child(f)
+                m.smnuDatiVendita.Enabled = True
+                Menu("smnuTotali")
+                Pump(1500)
+                Assert.Equal("1234", Ctl(f, "Label4_1").Text)
+                f.Close() : Pump()
+            Finally
+                Disconnect()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConnectWithoutABoardGivesTheCodesMessage()
         Dim m = Main
         Using Line.Open(CurDir(), "COM7")
