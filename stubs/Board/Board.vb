@@ -35,6 +35,7 @@ Public Class BoardStandIn
         Register("bus16", Function() New Bus16)
         Register("cmd8", Function() New Cmd8)
         Register("obsara", Function() New ObsaRaProtocol)
+        Register("gaia", Function() New Gaia)
     End Sub
 
     Public Shared Sub Register(name As String, make As Func(Of IProtocol))
