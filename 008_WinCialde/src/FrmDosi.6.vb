@@ -10,6 +10,90 @@ Partial Public Class FrmDosi
 #End Region
 
 #Region " --- CONTROLLI --- "
+
+    ''' <summary>
+    ''' The table (Costanti EPMA_*) a dose control shows, for drink 1; drink n is n - 1 further on.
+    ''' Groups 1-3 (Bevanda Calda, Elettrovalvola 1-3): _0.._4 EPN/EPT/EPR/EPTMX/EPRM nEVB, _5.._16 the
+    ''' three steps EPTS/EPRS/TONS/TOFFS s,nE. Groups 4-6 (Bevanda Fredda, Elettrovalvola 1-3): TEF/REF 1..6 En.
+    ''' Group 7: ENUMBRIC, TIMEZE, CODSPIR, CODBEV. 0 where no table is read (the _17 of groups 1-3).
+    ''' </summary>
+    Private Function Tabella(ByVal G As Integer, ByVal N As Integer) As Integer
+        Select Case G
+            Case 1 To 3
+                If N <= 4 Then Return EPMA_EPN1EVB + 300 * (G - 1) + 60 * N
+                If N <= 16 Then Return EPMA_EPTS11E + 720 * (G - 1) + 240 * ((N - 5) \ 4) + 60 * ((N - 5) Mod 4)
+            Case 4 To 6
+                If N <= 11 Then Return EPMA_TEF1E1 + 720 * (G - 4) + 60 * N
+            Case 7
+                Select Case N
+                    Case 0 : Return EPMA_ENUMBRIC
+                    Case 1 : Return EPMA_TIMEZE
+                    Case 4 : Return EPMA_CODSPIR
+                    Case 5 : Return EPMA_CODBEV
+                End Select
+        End Select
+        Return 0
+    End Function
+
+    Private Sub LabelA_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slabel1.TextChanged, Slabel0.TextChanged
+        If sender.Enabled = False Then Exit Sub
+        Dim Add As Long = Val(Slabel0.Text)
+        Dim Valore As Long = Val(Slabel1.Text)
+        NoWrite = True
+        If Add = EPMA_ABIMACC1S1 Then ABIMACC1S1 = Valore
+        If IndexBevanda <> "" Then
+            Dim k As Integer = CInt(IndexBevanda) - 1
+            If Add = EPMA_ENBGEN + k Then
+                ENBGEN = Valore
+                For i As Integer = 0 To 5
+                    CType(GroupBox8.Controls("AxiSwitchToggleX1_" & i), AxisDigitalLibrary.AxiSwitchToggleX).Active = (ENBGEN And (2 ^ i)) <> 0
+                Next
+                ContaDati += 1
+            End If
+            For G As Integer = 1 To 7
+                For N As Integer = 0 To 17
+                    If Tabella(G, N) <> 0 And Tabella(G, N) + k = Add Then
+                        EditControl(Controls.Find("TextBox" & G & "_" & N, True)(0), Controls.Find("HScrollBar" & G & "_" & N, True)(0), Valore)
+                        ContaDati += 1
+                    End If
+                Next
+            Next
+            ' Timer2 asks for 92 values (ENBGEN, 89 tables, CODSPIR, CODBEV): with the last one the form is usable again.
+            If Prima And ContaDati >= 92 Then
+                Prima = False
+                EnableALL()
+                ControlBox = True
+                EnableComponentFreddo()
+            End If
+        End If
+        NoWrite = False
+    End Sub
+
+    Private Sub Dosi_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollBar1_0.ValueChanged, HScrollBar1_1.ValueChanged, HScrollBar1_2.ValueChanged, HScrollBar1_3.ValueChanged, HScrollBar1_4.ValueChanged, HScrollBar1_5.ValueChanged, _
+        HScrollBar1_6.ValueChanged, HScrollBar1_7.ValueChanged, HScrollBar1_8.ValueChanged, HScrollBar1_9.ValueChanged, HScrollBar1_10.ValueChanged, HScrollBar1_11.ValueChanged, _
+        HScrollBar1_12.ValueChanged, HScrollBar1_13.ValueChanged, HScrollBar1_14.ValueChanged, HScrollBar1_15.ValueChanged, HScrollBar1_16.ValueChanged, HScrollBar2_0.ValueChanged, _
+        HScrollBar2_1.ValueChanged, HScrollBar2_2.ValueChanged, HScrollBar2_3.ValueChanged, HScrollBar2_4.ValueChanged, HScrollBar2_5.ValueChanged, HScrollBar2_6.ValueChanged, _
+        HScrollBar2_7.ValueChanged, HScrollBar2_8.ValueChanged, HScrollBar2_9.ValueChanged, HScrollBar2_10.ValueChanged, HScrollBar2_11.ValueChanged, HScrollBar2_12.ValueChanged, _
+        HScrollBar2_13.ValueChanged, HScrollBar2_14.ValueChanged, HScrollBar2_15.ValueChanged, HScrollBar2_16.ValueChanged, HScrollBar3_0.ValueChanged, HScrollBar3_1.ValueChanged, _
+        HScrollBar3_2.ValueChanged, HScrollBar3_3.ValueChanged, HScrollBar3_4.ValueChanged, HScrollBar3_5.ValueChanged, HScrollBar3_6.ValueChanged, HScrollBar3_7.ValueChanged, _
+        HScrollBar3_8.ValueChanged, HScrollBar3_9.ValueChanged, HScrollBar3_10.ValueChanged, HScrollBar3_11.ValueChanged, HScrollBar3_12.ValueChanged, HScrollBar3_13.ValueChanged, _
+        HScrollBar3_14.ValueChanged, HScrollBar3_15.ValueChanged, HScrollBar3_16.ValueChanged, HScrollBar4_0.ValueChanged, HScrollBar4_1.ValueChanged, HScrollBar4_2.ValueChanged, _
+        HScrollBar4_3.ValueChanged, HScrollBar4_4.ValueChanged, HScrollBar4_5.ValueChanged, HScrollBar4_6.ValueChanged, HScrollBar4_7.ValueChanged, HScrollBar4_8.ValueChanged, _
+        HScrollBar4_9.ValueChanged, HScrollBar4_10.ValueChanged, HScrollBar4_11.ValueChanged, HScrollBar5_0.ValueChanged, HScrollBar5_1.ValueChanged, HScrollBar5_2.ValueChanged, _
+        HScrollBar5_3.ValueChanged, HScrollBar5_4.ValueChanged, HScrollBar5_5.ValueChanged, HScrollBar5_6.ValueChanged, HScrollBar5_7.ValueChanged, HScrollBar5_8.ValueChanged, _
+        HScrollBar5_9.ValueChanged, HScrollBar5_10.ValueChanged, HScrollBar5_11.ValueChanged, HScrollBar6_0.ValueChanged, HScrollBar6_1.ValueChanged, HScrollBar6_2.ValueChanged, _
+        HScrollBar6_3.ValueChanged, HScrollBar6_4.ValueChanged, HScrollBar6_5.ValueChanged, HScrollBar6_6.ValueChanged, HScrollBar6_7.ValueChanged, HScrollBar6_8.ValueChanged, _
+        HScrollBar6_9.ValueChanged, HScrollBar6_10.ValueChanged, HScrollBar6_11.ValueChanged, HScrollBar7_0.ValueChanged, HScrollBar7_1.ValueChanged, HScrollBar7_4.ValueChanged, _
+        HScrollBar7_5.ValueChanged
+        If NoWrite Or IndexBevanda = "" Then Exit Sub
+        Nome = sender.Name
+        Dim G As Integer = Val(Mid(Nome, 11, 1))
+        Dim N As Integer = Val(Mid(Nome, InStr(Nome, "_") + 1))
+        Controls.Find("TextBox" & G & "_" & N, True)(0).Text = CStr(sender.Value)
+        NAdd = Tabella(G, N) + CInt(IndexBevanda) - 1
+        NAddR = 0
+        WriteControl(NAdd, NAddR, sender.Value)
+    End Sub
 #End Region
 
 #Region " --- EVENTI --- "

@@ -55,7 +55,8 @@ Partial Public Class FrmDosi
     ''' start as Nothing, so calling a String or Control member on them before they are first set
     ''' throws NullReferenceException.
     ''' </summary>
-    Dim NoWrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Dim NoWrite As Boolean = True
     Dim IndexBevanda As String
     Dim ContaDati As Integer
     Dim Prima As Boolean

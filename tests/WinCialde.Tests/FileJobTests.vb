@@ -98,6 +98,35 @@ Public Class FileJobTests
     End Sub
 
     <Fact>
+    Public Sub DosiShowsADrinksDosesAndAScrollBarWritesTheImage()
+        Dim f = Start()
+        CloseChildren()
+        Dim e = Image()
+        e(Routine.GetAddr(860 + 4)) = 8                ' drink 5: ENBGEN, bit 3
+        e(Routine.GetAddr(1040 + 4)) = 3               ' EPN1EVB: group 1, field 0
+        e(Routine.GetAddr(2660 + 4)) = 55              ' EPTS12E: group 2, field 5
+        e(Routine.GetAddr(4880 + 4)) = 66              ' REF1E2: group 5, field 1
+        e(Routine.GetAddr(8567 + 4)) = 120             ' CODBEV: 7_5
+        LoadPrm(f, "dosi.prm", e)
+        Pump(500)
+        Dim d = OpenForm(f.smnuDosi, "FrmDosi")
+        UserClick(Ctl(d, "Label1_5"))
+        Pump(800)
+        Assert.Equal("3", Ctl(d, "TextBox1_0").Text)
+        Assert.Equal(3, Ctl(d, "HScrollBar1_0").Value)
+        Assert.Equal("55", Ctl(d, "TextBox2_5").Text)
+        Assert.Equal("66", Ctl(d, "TextBox5_1").Text)
+        Assert.Equal(120, Ctl(d, "HScrollBar7_5").Value)
+        Assert.True(Ctl(d, "AxiSwitchToggleX1_3").Active)
+        Assert.True(Ctl(d, "TabPage1").Enabled)
+        Ctl(d, "HScrollBar2_5").Value = 77
+        Assert.Equal(CByte(77), DatiEeprom(Routine.GetAddr(2660 + 4)))
+        Assert.Equal(e(Routine.GetAddr(2660 + 3)), DatiEeprom(Routine.GetAddr(2660 + 3)))    ' drink 4's stays
+        d.Close()
+        CloseChildren()
+    End Sub
+
+    <Fact>
     Public Sub SaveBehindTheLevelWritesTheImageThatLoadsBack()
         Dim f = Start()
         CloseChildren()
