@@ -234,4 +234,41 @@ Public Class BoardTests
             CloseChildren()
         End Try
     End Sub
+    <Fact>
+    Public Sub InOutOutputButtonChangesTheOutputWord()
+        Dim f = Start()
+        CloseChildren()
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        Directory.SetCurrentDirectory(folder)
+        Dim stand = PatternBoard()
+        Dim m = stand.Mem(&H50)
+        m(Routine.GetAddr(10483)) = 1                   ' the board is in test: the outputs are enabled
+        m(Routine.GetAddr(10477)) = 0                   ' output readback: all off
+        m(Routine.GetAddr(10479)) = 4 : m(Routine.GetAddr(10479) + 1) = 0   ' output word: Out3 on
+        CostantiCheck.Livello = 1
+        Dim answer As New ModalAnswerer(Nothing)
+        Try
+            Using Global.Board.Line.Open(folder, "COM4", stand)
+                Variabili.Pcom = 4
+                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
+                ClickConnect(f)
+                Pump(2500)
+                Assert.True(Variabili.Connect)
+                Dim io = OpenForm(f.InOutToolStripMenuItem, "frmInOut")
+                Pump(2000)
+                Assert.Equal("STOP TEST", Ctl(io, "Button1").Text)
+                UserClick(Ctl(io, "Out1"))
+                Pump(1500)
+                Assert.Equal(CByte(5), m(Routine.GetAddr(10479)))
+                io.Close()
+                ClickConnect(f)
+                Pump(300)
+            End Using
+        Finally
+            answer.Stop()
+            CostantiCheck.Livello = 0
+            Variabili.Connect = False
+            CloseChildren()
+        End Try
+    End Sub
 End Class
