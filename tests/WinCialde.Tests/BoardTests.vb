@@ -271,4 +271,44 @@ Public Class BoardTests
             CloseChildren()
         End Try
     End Sub
+    <Fact>
+    Public Sub AuditAndTotaliShowTheBoardsCounters()
+        Dim f = Start()
+        CloseChildren()
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        Directory.SetCurrentDirectory(folder)
+        Dim stand = PatternBoard()
+        Dim m = stand.Mem(&H50)
+        m(Routine.GetAddr(50)) = 2                                                      ' two decimals
+        m(Routine.GetAddr(8833)) = &H34 : m(Routine.GetAddr(8833) + 1) = &H12           ' Audit: permanent amount 1 = 4660
+        m(Routine.GetAddr(8840)) = 99 : m(Routine.GetAddr(8840) + 1) = 0                ' Audit: a plain count
+        m(Routine.GetAddr(8687)) = &HD2 : m(Routine.GetAddr(8687) + 1) = 4              ' Totali: first amount = 1234
+        CostantiCheck.Livello = 1
+        Dim answer As New ModalAnswerer(Nothing)
+        Try
+            Using Global.Board.Line.Open(folder, "COM4", stand)
+                Variabili.Pcom = 4
+                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
+                ClickConnect(f)
+                Pump(2500)
+                Assert.True(Variabili.Connect)
+                Dim audit = OpenForm(f.smnuAudit, "frmAudit")
+                Pump(2500)
+                Assert.Equal(CStr(46.6), Ctl(audit, "Label4_1").Text)
+                Assert.Equal("99", Ctl(audit, "Label4_8").Text)
+                audit.Close()
+                Dim tot = OpenForm(f.smnuTotali, "frmTotali")
+                Pump(3000)
+                Assert.Equal(CStr(12.34), Ctl(tot, "Label4_1").Text)
+                tot.Close()
+                ClickConnect(f)
+                Pump(300)
+            End Using
+        Finally
+            answer.Stop()
+            CostantiCheck.Livello = 0
+            Variabili.Connect = False
+            CloseChildren()
+        End Try
+    End Sub
 End Class
