@@ -311,4 +311,45 @@ Public Class BoardTests
             CloseChildren()
         End Try
     End Sub
+    <Fact>
+    Public Sub GsmWriteAllSendsEveryFieldToTheBoard()
+        Dim f = Start()
+        CloseChildren()
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        Directory.SetCurrentDirectory(folder)
+        Dim stand = PatternBoard()
+        Dim m = stand.Mem(&H50)
+        CostantiCheck.Livello = 1
+        Dim answer As New ModalAnswerer(Nothing)
+        Try
+            Using Global.Board.Line.Open(folder, "COM4", stand)
+                Variabili.Pcom = 4
+                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
+                ClickConnect(f)
+                Pump(2500)
+                Assert.True(Variabili.Connect)
+                Dim gsm = OpenForm(f.smnuModemGSM, "frmGSM")
+                Dim t = Environment.TickCount
+                Do
+                    Pump(200)
+                Loop Until Ctl(gsm, "ToolStrip1").Enabled OrElse Environment.TickCount - t > 15000
+                Assert.True(Ctl(gsm, "ToolStrip1").Enabled, "the 31 GSM values did not all arrive")
+                Ctl(gsm, "TextBox1_1").Text = "apn.test"       ' 10200
+                Ctl(gsm, "TextBox5_1").Text = "smtp.test"      ' 10191
+                CType(Ctl(gsm, "ButtonWRITEALL"), ToolStripButton).PerformClick()
+                Pump(4000)
+                Dim field = Function(n As Integer) System.Text.Encoding.ASCII.GetString(m, Routine.GetAddr(n), 16).TrimEnd(Chr(0))
+                Assert.Equal("apn.test", field(10200))
+                Assert.Equal("smtp.test", field(10191))
+                gsm.Close()
+                ClickConnect(f)
+                Pump(300)
+            End Using
+        Finally
+            answer.Stop()
+            CostantiCheck.Livello = 0
+            Variabili.Connect = False
+            CloseChildren()
+        End Try
+    End Sub
 End Class
