@@ -5,7 +5,7 @@ Imports WinCialde
 <Collection("WinCialde")>
 Public Class ControlTests
     <Fact>
-    Public Sub SliderPositionRaisesOnPositionChangeThatFrmGsmStores()
+    Public Sub SliderPositionRaisesOnPositionChangeThatFrmGsmStoresAndSaves()
         Dim f = Start()
         CloseChildren()
         Dim e(12927) As Byte
@@ -16,6 +16,8 @@ Public Class ControlTests
         f.smnuLoad.PerformClick()
         Pump(1500)
         answer.Stop()
+        ' The licence check that sets the level is not in the program: the test sets it itself (SAVE is behind it).
+        CostantiCheck.Livello = 1
         Dim gsm = OpenForm(f.smnuModemGSM, "frmGSM")
         ' Offline the form waits for OPEN of a .tlm: 492 bytes, each followed by a filler byte,
         ' then chkLow, 7, chkHigh (987 bytes, the older of the two lengths OpenFile takes).
@@ -39,6 +41,23 @@ Public Class ControlTests
         ' frmGSM's OnPositionChange handler sends mode 10212 through its labels into DatoX(279).
         Dim datoX = CType(gsm.GetType.GetField("DatoX", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(gsm), Byte())
         Assert.Equal(CByte(2), datoX(279))
+        ' SAVE writes the form's fields into a .tlm of the same layout.
+        Dim save = CType(Ctl(gsm, "ButtonSAVE"), ToolStripButton)
+        Assert.True(save.Enabled)
+        Ctl(gsm, "TextBox1_1").Text = "apn.saved"
+        Dim saved = Path.Combine(Path.GetTempPath(), "wincialde-saved.tlm")
+        File.Delete(saved)
+        answer = New ModalAnswerer(saved)
+        save.PerformClick()
+        Pump(500)
+        answer.Stop()
+        CostantiCheck.Livello = 0
+        Dim raw = File.ReadAllBytes(saved)
+        Dim logical = Enumerable.Range(0, (raw.Length - 3) \ 2).Select(Function(i) raw(2 * i)).ToArray
+        Assert.Equal(CByte(2), logical(279))
+        Assert.Contains("apn.saved", System.Text.Encoding.ASCII.GetString(logical))
+        Dim sum = raw.Take(raw.Length - 3).Sum(Function(b) CInt(b)) And &HFFFF
+        Assert.Equal(sum, raw(raw.Length - 3) + 256 * raw(raw.Length - 1))
         CloseChildren()
     End Sub
 End Class
