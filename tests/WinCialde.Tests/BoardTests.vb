@@ -306,6 +306,7 @@ Public Class BoardTests
             End Using
         Finally
             answer.Stop()
+            Variabili.RPUNTO = 0                        ' the decimals Audit and Totali keep for every form
             CostantiCheck.Livello = 0
             Variabili.Connect = False
             CloseChildren()
