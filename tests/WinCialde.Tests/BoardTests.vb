@@ -234,4 +234,123 @@ Public Class BoardTests
             CloseChildren()
         End Try
     End Sub
+    <Fact>
+    Public Sub InOutOutputButtonChangesTheOutputWord()
+        Dim f = Start()
+        CloseChildren()
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        Directory.SetCurrentDirectory(folder)
+        Dim stand = PatternBoard()
+        Dim m = stand.Mem(&H50)
+        m(Routine.GetAddr(10483)) = 1                   ' the board is in test: the outputs are enabled
+        m(Routine.GetAddr(10477)) = 0                   ' output readback: all off
+        m(Routine.GetAddr(10479)) = 4 : m(Routine.GetAddr(10479) + 1) = 0   ' output word: Out3 on
+        CostantiCheck.Livello = 1
+        Dim answer As New ModalAnswerer(Nothing)
+        Try
+            Using Global.Board.Line.Open(folder, "COM4", stand)
+                Variabili.Pcom = 4
+                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
+                ClickConnect(f)
+                Pump(2500)
+                Assert.True(Variabili.Connect)
+                Dim io = OpenForm(f.InOutToolStripMenuItem, "frmInOut")
+                Pump(2000)
+                Assert.Equal("STOP TEST", Ctl(io, "Button1").Text)
+                UserClick(Ctl(io, "Out1"))
+                Pump(1500)
+                Assert.Equal(CByte(5), m(Routine.GetAddr(10479)))
+                io.Close()
+                ClickConnect(f)
+                Pump(300)
+            End Using
+        Finally
+            answer.Stop()
+            CostantiCheck.Livello = 0
+            Variabili.Connect = False
+            CloseChildren()
+        End Try
+    End Sub
+    <Fact>
+    Public Sub AuditAndTotaliShowTheBoardsCounters()
+        Dim f = Start()
+        CloseChildren()
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        Directory.SetCurrentDirectory(folder)
+        Dim stand = PatternBoard()
+        Dim m = stand.Mem(&H50)
+        m(Routine.GetAddr(50)) = 2                                                      ' two decimals
+        m(Routine.GetAddr(8833)) = &H34 : m(Routine.GetAddr(8833) + 1) = &H12           ' Audit: permanent amount 1 = 4660
+        m(Routine.GetAddr(8840)) = 99 : m(Routine.GetAddr(8840) + 1) = 0                ' Audit: a plain count
+        m(Routine.GetAddr(8687)) = &HD2 : m(Routine.GetAddr(8687) + 1) = 4              ' Totali: first amount = 1234
+        CostantiCheck.Livello = 1
+        Dim answer As New ModalAnswerer(Nothing)
+        Try
+            Using Global.Board.Line.Open(folder, "COM4", stand)
+                Variabili.Pcom = 4
+                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
+                ClickConnect(f)
+                Pump(2500)
+                Assert.True(Variabili.Connect)
+                Dim audit = OpenForm(f.smnuAudit, "frmAudit")
+                Pump(2500)
+                Assert.Equal(CStr(46.6), Ctl(audit, "Label4_1").Text)
+                Assert.Equal("99", Ctl(audit, "Label4_8").Text)
+                audit.Close()
+                Dim tot = OpenForm(f.smnuTotali, "frmTotali")
+                Pump(3000)
+                Assert.Equal(CStr(12.34), Ctl(tot, "Label4_1").Text)
+                tot.Close()
+                ClickConnect(f)
+                Pump(300)
+            End Using
+        Finally
+            answer.Stop()
+            Variabili.RPUNTO = 0                        ' the decimals Audit and Totali keep for every form
+            CostantiCheck.Livello = 0
+            Variabili.Connect = False
+            CloseChildren()
+        End Try
+    End Sub
+    <Fact>
+    Public Sub GsmWriteAllSendsEveryFieldToTheBoard()
+        Dim f = Start()
+        CloseChildren()
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        Directory.SetCurrentDirectory(folder)
+        Dim stand = PatternBoard()
+        Dim m = stand.Mem(&H50)
+        CostantiCheck.Livello = 1
+        Dim answer As New ModalAnswerer(Nothing)
+        Try
+            Using Global.Board.Line.Open(folder, "COM4", stand)
+                Variabili.Pcom = 4
+                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
+                ClickConnect(f)
+                Pump(2500)
+                Assert.True(Variabili.Connect)
+                Dim gsm = OpenForm(f.smnuModemGSM, "frmGSM")
+                Dim t = Environment.TickCount
+                Do
+                    Pump(200)
+                Loop Until Ctl(gsm, "ToolStrip1").Enabled OrElse Environment.TickCount - t > 15000
+                Assert.True(Ctl(gsm, "ToolStrip1").Enabled, "the 31 GSM values did not all arrive")
+                Ctl(gsm, "TextBox1_1").Text = "apn.test"       ' 10200
+                Ctl(gsm, "TextBox5_1").Text = "smtp.test"      ' 10191
+                CType(Ctl(gsm, "ButtonWRITEALL"), ToolStripButton).PerformClick()
+                Pump(4000)
+                Dim field = Function(n As Integer) System.Text.Encoding.ASCII.GetString(m, Routine.GetAddr(n), 16).TrimEnd(Chr(0))
+                Assert.Equal("apn.test", field(10200))
+                Assert.Equal("smtp.test", field(10191))
+                gsm.Close()
+                ClickConnect(f)
+                Pump(300)
+            End Using
+        Finally
+            answer.Stop()
+            CostantiCheck.Livello = 0
+            Variabili.Connect = False
+            CloseChildren()
+        End Try
+    End Sub
 End Class
