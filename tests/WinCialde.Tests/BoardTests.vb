@@ -107,7 +107,7 @@ Public Class BoardTests
         Dim stand = PatternBoard()
         Dim m = stand.Mem(&H50)
         CostantiCheck.Livello = 1
-        Dim saved = Path.Combine(Path.GetTempPath(), "wincialde-board.prm")
+        Dim saved = Path.Combine(Temp, "wincialde-board.prm")
         File.Delete(saved)
         Dim answer As ModalAnswerer = Nothing
         Try
@@ -152,7 +152,7 @@ Public Class BoardTests
             e(a) = CByte((a * 13 + 5) And 255)
         Next
         e(0) = 1 : e(1) = 0 : e(2) = 0 : e(6) = 1 : e(7) = 0 : e(8) = 18 : e(12) = &H4B : e(13) = 1
-        Dim p = Path.Combine(Path.GetTempPath(), "wincialde-write.prm")
+        Dim p = Path.Combine(Temp, "wincialde-write.prm")
         WritePrm(p, e)
         Dim answer As New ModalAnswerer(p)
         Try

@@ -10,7 +10,7 @@ Public Class ControlTests
         CloseChildren()
         Dim e(12927) As Byte
         e(0) = 1 : e(6) = 1
-        Dim p = Path.Combine(Path.GetTempPath(), "wincialde-gsm.prm")
+        Dim p = Path.Combine(Temp, "wincialde-gsm.prm")
         WritePrm(p, e)
         Dim answer As New ModalAnswerer(p)
         f.smnuLoad.PerformClick()
@@ -21,7 +21,7 @@ Public Class ControlTests
         Dim gsm = OpenForm(f.smnuModemGSM, "frmGSM")
         ' Offline the form waits for OPEN of a .tlm: 492 bytes, each followed by a filler byte,
         ' then chkLow, 7, chkHigh (987 bytes, the older of the two lengths OpenFile takes).
-        Dim tlm = Path.Combine(Path.GetTempPath(), "wincialde.tlm")
+        Dim tlm = Path.Combine(Temp, "wincialde.tlm")
         Dim data As New List(Of Byte)
         Dim chk = 0
         For i = 0 To 491
@@ -45,7 +45,7 @@ Public Class ControlTests
         Dim save = CType(Ctl(gsm, "ButtonSAVE"), ToolStripButton)
         Assert.True(save.Enabled)
         Ctl(gsm, "TextBox1_1").Text = "apn.saved"
-        Dim saved = Path.Combine(Path.GetTempPath(), "wincialde-saved.tlm")
+        Dim saved = Path.Combine(Temp, "wincialde-saved.tlm")
         File.Delete(saved)
         answer = New ModalAnswerer(saved)
         save.PerformClick()

@@ -4,6 +4,9 @@ Imports WinCialde
 
 ''' <summary>Drives WinCialde's main window from a test: its default instance, modal windows, file dialogs and .prm files.</summary>
 Public Module Driver
+    ''' <summary>This run's own folder for the files the tests make, so that two runs at once do not meet.</summary>
+    Public ReadOnly Temp As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "wincialde-" & Guid.NewGuid().ToString("N"))).FullName
+
     Public ReadOnly Property Main As MDIForm
         Get
             Return WinCialde.My.MyProject.Forms.MDIForm

@@ -4,7 +4,7 @@ Imports WinCialde
 ''' <summary>Issue 7: start, File > Load of a .prm, offline editing, File > Save, Lingue and Com, through WinCialde's own forms.</summary>
 <Collection("WinCialde")>
 Public Class FileJobTests
-    Private Shared ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "wincialde-tests")
+    Private Shared ReadOnly Dir As String = Path.Combine(Temp, "wincialde-tests")
 
     Private Shared Function Image() As Byte()
         Dim e(12927) As Byte

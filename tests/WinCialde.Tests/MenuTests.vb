@@ -10,7 +10,7 @@ Public Class MenuTests
         CloseChildren()
         Dim e(12927) As Byte
         e(0) = 1 : e(1) = 1 : e(2) = 1 : e(6) = 1
-        Dim p = Path.Combine(Path.GetTempPath(), "wincialde-menu.prm")
+        Dim p = Path.Combine(Temp, "wincialde-menu.prm")
         WritePrm(p, e)
         Dim answer As New ModalAnswerer(p)
         f.smnuLoad.PerformClick()
@@ -71,7 +71,7 @@ Public Class MenuTests
         CloseChildren()
         Dim e(12927) As Byte
         e(0) = 1 : e(6) = 1
-        Dim p = Path.Combine(Path.GetTempPath(), "wincialde-clock.prm")
+        Dim p = Path.Combine(Temp, "wincialde-clock.prm")
         WritePrm(p, e)
         Dim answer As New ModalAnswerer(p)
         f.smnuLoad.PerformClick()
