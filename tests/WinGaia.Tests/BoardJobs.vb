@@ -186,6 +186,41 @@ Public Class BoardJobs
     End Sub
 
     <Fact>
+    Public Sub AuditShowsTheBoardsCountersAndCancellaWritesItsCommand()
+        Dim m = Main
+        Dim b = MakeBoard()
+        Dim a = GetAddr(3904)
+        b.Mem(&H50)(a) = 4321 And &HFF : b.Mem(&H50)(a + 1) = 4321 \ 256
+        Using Line.Open(CurDir(), "COM7", b)
+            Child(Forms.FrmRead)
+            Connect()
+            Try
+                Assert.True(Costanti.Connect)
+                Dim f = Forms.frmAudit
+                Child(f)
+                m.smnuDatiVendita.Enabled = True
+                Menu("smnuAudit")
+                Assert.True(Until(Function() Ctl(f, "Label4_1").Text = "4321"), Ctl(f, "Label4_1").Text)
+                f.Close() : Pump()
+                ' Cancella > dati azzerabili: asked Yes, then command 7 in the command cell.
+                Dim c = Forms.FrmCancella
+                Child(c)
+                Menu("ToolStripMenuItem3")
+                Pump()
+                Dim seen = Dialogs(Sub()
+                                       CType(Ctl(c, "Button1"), Button).PerformClick()
+                                       Until(Function() b.Mem(&H50)(GetAddr(4035)) = 7)
+                                   End Sub, DialogResult.Yes)
+                Assert.Single(seen)
+                Assert.Equal(7, CInt(b.Mem(&H50)(GetAddr(4035))))
+                c.Close() : Pump()
+            Finally
+                Disconnect()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConnectWithoutABoardGivesTheCodesMessage()
         Dim m = Main
         Using Line.Open(CurDir(), "COM7")

@@ -126,6 +126,17 @@ Friend Module Gaia
         End Try
     End Sub
 
+    ' Pumps messages until a state is reached (or ms pass): the board's replies come at their own pace.
+    Public Function Until(ByVal cond As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean
+        Dim sw = Stopwatch.StartNew()
+        While sw.ElapsedMilliseconds < ms
+            If cond() Then Return True
+            Events()
+            Threading.Thread.Sleep(10)
+        End While
+        Return cond()
+    End Function
+
     Public Sub Pump(Optional ByVal ms As Integer = 200)
         Dim sw = Stopwatch.StartNew()
         While sw.ElapsedMilliseconds < ms
