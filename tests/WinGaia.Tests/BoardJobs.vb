@@ -221,6 +221,35 @@ Public Class BoardJobs
     End Sub
 
     <Fact>
+    Public Sub DosiTestButtonWritesTheDrinkAndCommand()
+        Dim m = Main
+        Dim b = MakeBoard()
+        Using Line.Open(CurDir(), "COM7", b)
+            Child(Forms.FrmRead)
+            Connect()
+            Try
+                Assert.True(Costanti.Connect)
+                Dim f = Forms.FrmDosi
+                Child(f)
+                Menu("smnuDosi")
+                ' The test buttons open once the twelve preselection entries have come in (first
+                ' drink chosen, board copy revision 4 or later).
+                Dim prova = CType(Ctl(f, "Button26"), Button)
+                Assert.True(Until(Function() prova.Enabled))
+                prova.PerformClick()
+                Assert.False(prova.Enabled)
+                Assert.True(Until(Function() b.Mem(&H50)(GetAddr(4035)) = 2))
+                Assert.Equal(1, CInt(b.Mem(&H50)(GetAddr(4034))))
+                ' The board now reports busy (4041 bit 1), which the form asked for once.
+                Assert.Equal(2, b.Mem(&H50)(GetAddr(4041)) And 2)
+                f.Close() : Pump()
+            Finally
+                Disconnect()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConnectWithoutABoardGivesTheCodesMessage()
         Dim m = Main
         Using Line.Open(CurDir(), "COM7")
