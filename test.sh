@@ -9,11 +9,19 @@ gcc -shared -fPIC -Wl,-soname,Advapi32.dll -o stubs/ptyshim.so stubs/ptyshim.c s
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 log=$(mktemp)
 status=0
+# One X server for the whole run, on a display number it picks itself.
+dfile=$(mktemp)
+Xvfb -displayfd 9 -screen 0 1280x1024x24 -nolisten tcp 9>"$dfile" 2>/dev/null &
+xvfb=$!
+trap 'kill $xvfb 2>/dev/null' EXIT
+for i in $(seq 100); do [ -s "$dfile" ] && break; sleep 0.1; done
+export DISPLAY=:$(cat "$dfile")
+rm -f "$dfile"
 # One runner a test project, in a session of its own: a program's End or a hang ends only that
 # project's run, and whatever it left running (a serial line, a child program) is stopped with it.
 for dll in tests/*/bin/Debug/*.Tests.dll; do
   one=$(mktemp)
-  MONO_IOMAP=all timeout 1200 setsid xvfb-run -a -s "-screen 0 1280x1024x24" env LD_PRELOAD="$PWD/stubs/ptyshim.so" \
+  MONO_IOMAP=all LD_PRELOAD="$PWD/stubs/ptyshim.so" setsid timeout 1200 \
     mono "$runner" "$dll" -parallel none -noshadow > "$one" 2>&1 &
   pid=$!
   wait $pid || status=1

@@ -85,7 +85,7 @@ Public Class BoardJobs
         Dim m = Main
         Dim b = MakeBoard()
         For i = 0 To 4095 : b.Mem(&H50)(i) = CByte((i * 13 + 5) And &HFF) : Next
-        Dim out = Path.Combine(Path.GetTempPath(), "wingaia-tests", "scheda.prm")
+        Dim out = Path.Combine(Temp, "scheda.prm")
         Directory.CreateDirectory(Path.GetDirectoryName(out))
         File.Delete(out)
         Using Line.Open(CurDir(), "COM7", b)
@@ -111,7 +111,7 @@ Public Class BoardJobs
         Dim m = Main
         Dim mem(4095) As Byte
         For i = 32 To 4095 : mem(i) = CByte((i * 3 + 1) And &HFF) : Next
-        Dim src = Path.Combine(Path.GetTempPath(), "wingaia-tests", "scrivi.prm")
+        Dim src = Path.Combine(Temp, "scrivi.prm")
         Directory.CreateDirectory(Path.GetDirectoryName(src))
         File.WriteAllBytes(src, Prm.Make(mem))
         WithFile("smnuLoad", src, "OpenFileDialog1")

@@ -17,7 +17,7 @@ End Class
 
 <Collection("Gaia")>
 Public Class PrmJobs
-    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "wingaia-tests")
+    Private ReadOnly Dir As String = Temp
 
     Public Sub New()
         Directory.CreateDirectory(Dir)

@@ -8,6 +8,8 @@ Imports System.Linq
 ''' </summary>
 Friend Module Gaia
     Public UiErrors As Integer
+    ' This run's own folder for the files the tests make, so that two runs at once do not meet.
+    Public ReadOnly Temp As String = Path.Combine(Path.GetTempPath(), "wingaia-" & Guid.NewGuid().ToString("N"))
     ' The boxes MDIForm showed while it loaded.
     Public Started As List(Of String)
 
