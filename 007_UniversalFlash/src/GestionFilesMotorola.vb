@@ -523,7 +523,7 @@ nob:
                     If address < ind_lim Then
                         My.Computer.FileSystem.WriteAllText(outfile & ".HEX", line & vbCrLf, True, System.Text.ASCIIEncoding.Default)
                     End If
-                    If microFile = 5 Or microFile = 6 Or microFile = 7 And address < ind_upg Then
+                    If (microFile = 5 Or microFile = 6 Or microFile = 7) And address < ind_upg Then
 
                         ' correzione CHECKSUM UPG
 

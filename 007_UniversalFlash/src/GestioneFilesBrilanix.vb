@@ -308,10 +308,10 @@ errorefile:
             For n = 0 To 4
                 If (SubBlock(j) And (2 ^ n)) Then
                     bs = TopBlock(j, n) - TabAddrBlock(j, n).ini
-                    ' Counts 128-byte write blocks, rounding up. A span of 255 gives 2 blocks, and
-                    ' 256 gives 3.
-                    snum = (bs + 1) \ 128
-                    ii = (bs + 1) Mod 128
+                    ' Counts 128-byte write blocks, rounding up as SendBlock does (TopBlock is one
+                    ' past the last byte, so bs is the byte count). 256 bytes give 2 blocks, 257 give 3.
+                    snum = bs \ 128
+                    ii = bs Mod 128
                     If ii Then snum = snum + 1
                     T = T + snum
                 End If
