@@ -95,6 +95,8 @@ Public Class MDIForm
 
     Friend Sub ApriFile(ByVal FilePath As String)
         Dim ok As Boolean
+        ' I moduli fanno avanzare la barra da 0 (dopo una programmazione resta piena).
+        ProgressBar1.Value = 0
         Button3.Enabled = False
         TextBox1.Text = ""
         ListBox2.Items.Clear()

@@ -33,6 +33,7 @@ Public Class BoardStandIn
 
     Shared Sub New()
         Register("bus16", Function() New Bus16)
+        Register("flash007", Function() New Flash007)
     End Sub
 
     Public Shared Sub Register(name As String, make As Func(Of IProtocol))

@@ -1,0 +1,88 @@
+' Jobs 4-5 of 007 against the board stand-in (stubs/Board, protocol flash007) on a pty line COM7.
+Public Class BoardJobTests
+
+    Private Shared ReadOnly Data As Byte() = Enumerable.Range(0, 32).Select(Function(i) CByte(&H30 + i)).ToArray()
+
+    ' A board with code 581 (&H245), HW rev 0, SW rev 0 (type bytes 12-13), customer code at 11.
+    Private Shared Function NewBoard(ByVal customer As Byte) As BoardStandIn
+        Dim b As New BoardStandIn("flash007")
+        b.Mem(&H10)(11) = customer
+        b.Mem(&H10)(12) = &H45
+        b.Mem(&H10)(13) = &H2
+        Return b
+    End Function
+
+    Private Shared Sub OnLine(ByVal folder As String, ByVal board As BoardStandIn, ByVal work As Action)
+        Dim here = Directory.GetCurrentDirectory()
+        Using Line.Open(folder, "COM7", board)
+            Directory.SetCurrentDirectory(folder)
+            Try
+                work()
+            Finally
+                If MainForm().SerialPort1.IsOpen Then MainForm().SerialPort1.Close()
+                Directory.SetCurrentDirectory(here)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConnectChecksCustomerAndListsMatchingSlaves()
+        Dim f = MainForm()
+        Dim d = TempDir()
+        Dim p = Path.Combine(d, "S10304B.mhx")
+        File.WriteAllLines(p, {SRec(0, 0, Ascii("FW0304B")), SRec(2, &H100, Data), SRec(8, 0, {})})
+        f.ApriFile(p)
+        Dim board = NewBoard(5)
+        Dim fl = board.Find(Of Flash007)()
+        fl.Slaves.Add({&H30, &H11, 0, 0})   ' 304B
+        fl.Slaves.Add({&H99, &H0, 0, 0})    ' 153A
+        fl.Slaves.Add({&H30, &H11, 0, 7})   ' 304B, code 7
+        OnLine(d, board,
+            Sub()
+                Using c As New DialogCloser
+                    Assert.False(connetti(f.SerialPort1, False))
+                    Assert.Contains("Wrong client code: Unauthorized operation!", c.Seen)
+                End Using
+                Assert.Equal(0, f.ListBox1.Items.Count)
+                board.Mem(&H10)(11) = 18
+                Assert.True(connetti(f.SerialPort1, False))
+                Assert.Equal("COM7", f.SerialPort1.PortName)
+                Assert.Equal({"Slave 1", "Slave 3 (7)"}, f.ListBox1.Items.Cast(Of String)().ToArray())
+                Assert.Equal({1, 7}, SlaveOK.Cast(Of Object)().Select(Function(x) CInt(x)).ToArray())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StartProgramsTheImageIntoTheBoard()
+        Dim f = MainForm()
+        Dim d = TempDir()
+        Dim p = Path.Combine(d, "P10581A.mhx")
+        File.WriteAllLines(p, {SRec(0, 0, Ascii("FW0581A")), SRec(2, &H10100, Data), SRec(2, &H24000, Data.Take(16).ToArray()), SRec(8, 0, {})})
+        f.ApriFile(p)
+        Dim board = NewBoard(18)
+        Dim fl = board.Find(Of Flash007)()
+        fl.Pages(0, 1)(&H10) = 0       ' flashed earlier: erased by the new image
+        Dim ctx = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Try
+            OnLine(d, board,
+                Sub()
+                    f.Button1.PerformClick()
+                    Dim sw = Stopwatch.StartNew()
+                    Do While f.Button1.Text <> "START" AndAlso sw.ElapsedMilliseconds < 30000
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(10)
+                    Loop
+                End Sub)
+        Finally
+            Threading.SynchronizationContext.SetSynchronizationContext(ctx)
+        End Try
+        Assert.Equal("Programming OK", f.Label5.Text)
+        Assert.Equal(100, f.ProgressBar1.Value)
+        Assert.False(fl.Boot)
+        Assert.Equal(Data, fl.Pages(0, 1).Skip(&H100).Take(32).ToArray())
+        Assert.Equal(255, CInt(fl.Pages(0, 1)(&H10)))
+        Assert.Equal(Data.Take(16).ToArray(), fl.Pages(0, 2).Skip(&H4000).Take(16).ToArray())
+        Assert.Equal(255, CInt(fl.Pages(0, 2)(&H4010)))
+    End Sub
+End Class
