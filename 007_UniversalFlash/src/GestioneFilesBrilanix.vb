@@ -218,8 +218,8 @@ errorefile:
                 ret = ReadS("A", 4, 16, MDIForm.SerialPort1)
                 If TypeOf (ret) Is Array Then
                     ' Bytes 2 and 3 form a little-endian number printed as four decimal digits,
-                    ' e.g. 11 and 1 give "0267".
-                    ris = Format(ret(2) + ret(3) * &H100, "0000")
+                    ' e.g. 11 and 1 give "0267". The high nibble of byte 3 is the HW revision.
+                    ris = Format(ret(2) + (ret(3) And 15) * &H100, "0000")
                     cc = ""
                     If ris = "0267" Then
                         Select Case ret(0)

@@ -85,4 +85,30 @@ Public Class BoardJobTests
         Assert.Equal(Data.Take(16).ToArray(), fl.Pages(0, 2).Skip(&H4000).Take(16).ToArray())
         Assert.Equal(255, CInt(fl.Pages(0, 2)(&H4010)))
     End Sub
+    ' A first S2 record with a bad checksum is taken only when the board on the line (GetCode, HW
+    ' revision nibble left out) is the 0256/0267 board named by the file name from its third character.
+    <Fact>
+    Public Sub BadChecksumImageIsTakenOnlyForTheBoardItNames()
+        Dim f = MainForm()
+        Dim d = TempDir()
+        Dim rec = SRec(2, &H10100, Data)
+        Dim lines = {SRec(0, 0, Ascii("FW0267A")), rec.Substring(0, rec.Length - 2) & "00", SRec(8, 0, {})}
+        ' The code cuts the file name at its last "\" (MONO_IOMAP=all opens the path as written).
+        Dim p = d.Replace("/", "\") & "\P10267AB.mhx"
+        File.WriteAllLines(Path.Combine(d, "P10267AB.mhx"), lines)
+        Dim board = NewBoard(18)
+        board.Mem(&H10)(&HA) = 0       ' revision letter: 0267 with 0 is "AB"
+        board.Mem(&H10)(&HC) = &HB
+        board.Mem(&H10)(&HD) = &H11    ' HW revision 1, code high nibble 1: 0x10B = 267
+        OnLine(d, board,
+            Sub()
+                Using c As New DialogCloser
+                    Assert.True(OpenMHX(p))
+                    Assert.Equal(&H30, CInt(FlashMem(1, &H100)))
+                    board.Mem(&H10)(&HC) = &HC  ' 0268: another board
+                    Assert.False(OpenMHX(p))
+                    Assert.Equal({"Error: Not a valid file"}, c.Seen)
+                End Using
+            End Sub)
+    End Sub
 End Class
