@@ -52,20 +52,12 @@ Public Class BoardJobTests
             End Sub)
     End Sub
 
-    <Fact>
-    Public Sub StartProgramsTheImageIntoTheBoard()
-        Dim f = MainForm()
-        Dim d = TempDir()
-        Dim p = Path.Combine(d, "P10581A.mhx")
-        File.WriteAllLines(p, {SRec(0, 0, Ascii("FW0581A")), SRec(2, &H10100, Data), SRec(2, &H24000, Data.Take(16).ToArray()), SRec(8, 0, {})})
-        f.ApriFile(p)
-        Dim board = NewBoard(18)
-        Dim fl = board.Find(Of Flash007)()
-        fl.Pages(0, 1)(&H10) = 0       ' flashed earlier: erased by the new image
+    ' START: connect, then the BackgroundWorker's bootloader steps, until the button is START again.
+    Private Shared Sub PressStart(ByVal f As MDIForm, ByVal folder As String, ByVal board As BoardStandIn)
         Dim ctx = Threading.SynchronizationContext.Current
         Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Try
-            OnLine(d, board,
+            OnLine(folder, board,
                 Sub()
                     f.Button1.PerformClick()
                     Dim sw = Stopwatch.StartNew()
@@ -77,6 +69,19 @@ Public Class BoardJobTests
         Finally
             Threading.SynchronizationContext.SetSynchronizationContext(ctx)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub StartProgramsTheImageIntoTheBoard()
+        Dim f = MainForm()
+        Dim d = TempDir()
+        Dim p = Path.Combine(d, "P10581A.mhx")
+        File.WriteAllLines(p, {SRec(0, 0, Ascii("FW0581A")), SRec(2, &H10100, Data), SRec(2, &H24000, Data.Take(16).ToArray()), SRec(8, 0, {})})
+        f.ApriFile(p)
+        Dim board = NewBoard(18)
+        Dim fl = board.Find(Of Flash007)()
+        fl.Pages(0, 1)(&H10) = 0       ' flashed earlier: erased by the new image
+        PressStart(f, d, board)
         Assert.Equal("Programming OK", f.Label5.Text)
         Assert.Equal(100, f.ProgressBar1.Value)
         Assert.False(fl.Boot)
@@ -85,6 +90,25 @@ Public Class BoardJobTests
         Assert.Equal(Data.Take(16).ToArray(), fl.Pages(0, 2).Skip(&H4000).Take(16).ToArray())
         Assert.Equal(255, CInt(fl.Pages(0, 2)(&H4010)))
     End Sub
+
+    ' An image for a slave: START selects the first matching slave (by its code) and programs it.
+    <Fact>
+    Public Sub StartProgramsTheFirstMatchingSlave()
+        Dim f = MainForm()
+        Dim d = TempDir()
+        Dim p = Path.Combine(d, "S10304B.mhx")
+        File.WriteAllLines(p, {SRec(0, 0, Ascii("FW0304B")), SRec(2, &H100, Data), SRec(8, 0, {})})
+        f.ApriFile(p)
+        Dim board = NewBoard(18)
+        Dim fl = board.Find(Of Flash007)()
+        fl.Slaves.Add({&H99, &H0, 0, 0})    ' 153A
+        fl.Slaves.Add({&H30, &H11, 0, 9})   ' 304B, code 9
+        PressStart(f, d, board)
+        Assert.Equal("Programming OK", f.Label5.Text)
+        Assert.Equal(Data, fl.Pages(9, 0).Skip(&H100).Take(32).ToArray())
+        Assert.False(fl.Flash.ContainsKey(0))
+    End Sub
+
     ' A first S2 record with a bad checksum is taken only when the board on the line (GetCode, HW
     ' revision nibble left out) is the 0256/0267 board named by the file name from its third character.
     <Fact>
