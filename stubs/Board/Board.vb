@@ -33,6 +33,7 @@ Public Class BoardStandIn
 
     Shared Sub New()
         Register("bus16", Function() New Bus16)
+        Register("obsara", Function() New ObsaRaProtocol)
         Register("flash007", Function() New Flash007)
     End Sub
 
