@@ -1,13 +1,15 @@
 ' Board stand-in: what 007 (UniversalFlash) speaks to a board, as one protocol. Register it alone
 ' (New BoardStandIn("flash007"), or --protocols=flash007): it answers the 16-bit reads and writes
-' through Bus16, and before them the frames Bus16 can't tell apart from its own (the bootloader's).
+' through Bus16 and the 60 frames through Cmd8, and before them the frames they can't tell apart
+' from their own (the bootloader's).
 '   ReadS/WriteS:  the 16-bit protocol (Bus16). A write that leaves "PrFl" at device 0 address 4, or
 '                  "Pf" at &H68, starts the bootloader for the board itself (target 0).
-'   SendCommand:   60 LEN 00 02 data ckH ckL -> LEN 00 02 ST payload ckH ckL (16-bit sums, ST 0 = done)
+'   SendCommand:   60 LEN 00 02 data ckH ckL, answered by Cmd8, whose CMD 2 asks Slave below:
 '                  data {1}:    the slave list, 4 bytes a slave (Slaves: id low, rev << 4 | id high, 0,
 '                               code)
-'                  data {2, n}: selects slave n (its code, or its 1-based place when its code is 0),
-'                               then sends &HAA and starts the bootloader for that slave (target n)
+'                  data {2, n}: selects slave n (its code, or its 1-based place when its code is 0);
+'                               after the answer the board sends &HAA and starts the bootloader for
+'                               that slave (target n)
 '   Bootloader:    FF hdr 00 ck      new block: page hdr of the target               -> 4F
 '                  m m               erase the 16K sub-blocks set in mask m to FF     -> 4F 4F
 '                  lo hi 80 ck       the next 128-byte packet goes at hi*256+lo       -> 4F
@@ -22,6 +24,7 @@ Public Class Flash007
     Public ReadOnly Flash As New Dictionary(Of Integer, Byte())
     Public Boot As Boolean
     Private ReadOnly Bus As New Bus16
+    Private ReadOnly Cmd As New Cmd8
     Private Target, Page, Addr As Integer
     Private Expect As String = "cmd"
 
@@ -36,9 +39,15 @@ Public Class Flash007
     Public Function Handle(buffer As List(Of Byte), board As BoardStandIn) As Integer Implements IProtocol.Handle
         If Boot Then Return Bootloader(buffer, board)
         If buffer(0) = &H60 Then
-            Dim used = Command(buffer, board)
+            Dim used = Cmd.Handle(buffer, board)
+            ' A slave select that was answered as done: that slave's bootloader takes over.
+            If used > 0 AndAlso buffer(1) = 2 AndAlso buffer(3) = 2 AndAlso buffer(4) = 2 AndAlso Slave({2, buffer(5)}) IsNot Nothing Then
+                board.Send(New Byte() {&HAA})
+                StartBoot(buffer(5))
+            End If
             If used <> -1 Then Return used
         End If
+
         Dim n = Bus.Handle(buffer, board)
         If n > 0 AndAlso (buffer(0) And &H80) <> 0 Then
             Dim m = board.Mem(0)
@@ -59,41 +68,16 @@ Public Class Flash007
         Boot = True
     End Sub
 
-    Private Function Command(buffer As List(Of Byte), board As BoardStandIn) As Integer
-        If buffer.Count < 2 Then Return 0
-        Dim length = buffer(1) + 6
-        If buffer.Count < length Then Return 0
-        Dim sum = 0
-        For i = 0 To length - 3
-            sum += buffer(i)
-        Next
-        If buffer(3) <> 2 OrElse (sum And &HFFFF) <> buffer(length - 2) * 256 + buffer(length - 1) Then Return -1
-        Dim data = buffer.GetRange(4, buffer(1)).ToArray()
-        Dim payload As New List(Of Byte)
-        Dim status As Byte = &H30
-        Dim selected = -1
-        If data.Length = 1 AndAlso data(0) = 1 Then
-            For Each s In Slaves
-                payload.AddRange(s)
-            Next
-            status = 0
-        ElseIf data.Length = 2 AndAlso data(0) = 2 Then
+    ''' <summary>CMD 2 of the 60 frames (asked by Cmd8): the slave list, or an empty answer to a
+    ''' select of a slave that is there; Nothing refuses.</summary>
+    Public Function Slave(data As Byte()) As Byte()
+        If data.Length = 1 AndAlso data(0) = 1 Then Return Slaves.SelectMany(Function(x) x).ToArray()
+        If data.Length = 2 AndAlso data(0) = 2 Then
             For i = 0 To Slaves.Count - 1
-                If If(Slaves(i)(3) <> 0, Slaves(i)(3), i + 1) = data(1) Then selected = data(1)
+                If If(Slaves(i)(3) <> 0, Slaves(i)(3), i + 1) = data(1) Then Return New Byte() {}
             Next
-            If selected >= 0 Then status = 0
         End If
-        Dim frame As New List(Of Byte) From {CByte(payload.Count), 0, 2, status}
-        frame.AddRange(payload)
-        Dim ck = frame.Sum(Function(b) CInt(b)) And &HFFFF
-        frame.Add(CByte(ck \ 256))
-        frame.Add(CByte(ck And &HFF))
-        board.Send(frame.ToArray())
-        If selected >= 0 Then
-            StartBoot(selected)
-            board.Send(New Byte() {&HAA})
-        End If
-        Return length
+        Return Nothing
     End Function
 
     Private Function Bootloader(buffer As List(Of Byte), board As BoardStandIn) As Integer
