@@ -443,7 +443,7 @@ Public Class MDIForm
         Me.Enabled = True
 
         Dim name As String
-        name = SaveFileDialog1.FileName.Substring(SaveFileDialog1.FileName.LastIndexOf("\") + 1)
+        name = SaveFileDialog1.FileName.Substring(SaveFileDialog1.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
 
         ' The last 4 characters (the ".prm" extension) are dropped. The name is then cut or padded
         ' to exactly 13 characters for header bytes 0-12.
@@ -610,7 +610,7 @@ Public Class MDIForm
         fnum = FreeFile()
 
         For i = OpenFileDialog1.FileName.Length To 1 Step -1
-            If InStr(i, OpenFileDialog1.FileName, "\") <> 0 Then
+            If InStr(CInt(i), OpenFileDialog1.FileName, "\") <> 0 Then
 
                 filename = Mid(OpenFileDialog1.FileName, i + 1, OpenFileDialog1.FileName.Length - i)
                 Exit For

@@ -1,0 +1,202 @@
+Imports System.Reflection
+Imports System.Linq
+
+''' <summary>
+''' Test helpers: the licence check is left in force, so the tests begin behind it: they set the
+''' level themselves and open the program's own MDIForm (one instance for the whole run: closing it
+''' ends the process through its End statement).
+''' </summary>
+Friend Module Gaia
+    Public UiErrors As Integer
+    ' The boxes MDIForm showed while it loaded.
+    Public Started As List(Of String)
+
+    Public ReadOnly Property Main As MDIForm
+        Get
+            Static f As MDIForm
+            If f Is Nothing Then
+                ' An error raised while messages are pumped (Mono sends paints to forms already
+                ' closed, this program's or another test project's) would otherwise come out of
+                ' the program's own DoEvents loops, e.g. OpenSconf's, whose error path ends the
+                ' process. It is reported once and let pass.
+                AddHandler Application.ThreadException, Sub(s, e)
+                                                           UiErrors += 1
+                                                           If UiErrors = 1 Then Console.WriteLine("UI thread: " & e.Exception.Message)
+                                                       End Sub
+                CostantiCheck.Livello = 9
+                f = WinGaia.My.MyProject.Forms.MDIForm
+                Started = Dialogs(Sub()
+                                      f.Show()
+                                      Pump(300)
+                                  End Sub)
+            End If
+            Return f
+        End Get
+    End Property
+
+    Public Function Forms As WinGaia.My.MyProject.MyForms
+        Return WinGaia.My.MyProject.Forms
+    End Function
+
+    ' Clicks a menu item of MDIForm by its field name.
+    Public Sub Menu(ByVal name As String)
+        Dim it As ToolStripMenuItem = GetType(MDIForm).GetField("_" & name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Main)
+        it.PerformClick()
+        Events()
+    End Sub
+
+    ' Runs an action; every modal box it opens is closed and its text recorded.
+    Public Function Dialogs(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.Cancel) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Modal Then
+                                       Dim text As String = f.Text
+                                       For Each c As Control In f.Controls
+                                           text &= "|" & c.Text
+                                       Next
+                                       ' Mono's message box draws its text: it is in a private field.
+                                       For Each fi In f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                                           If fi.FieldType Is GetType(String) Then text &= "|" & CStr(fi.GetValue(f))
+                                       Next
+                                       seen.Add(text)
+                                       ' A file dialog is answered with its own Open/Save button.
+                                       For Each b In AllButtons(f)
+                                           If b.Text = "Open" Or b.Text = "Save" Then b.PerformClick() : Exit For
+                                       Next
+                                       If f.Visible Then f.DialogResult = answer
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+        End Try
+        Return seen
+    End Function
+
+    Private Function AllButtons(ByVal c As Control) As List(Of Button)
+        Dim l As New List(Of Button)
+        For Each x As Control In c.Controls
+            If TypeOf x Is Button Then l.Add(x)
+            l.AddRange(AllButtons(x))
+        Next
+        Return l
+    End Function
+
+    ' Makes a form an MDI child of MDIForm before it is shown (its own Load sets the same parent):
+    ' under Mono a form re-parented after its window exists keeps getting paints once closed.
+    Public Sub Child(ByVal f As Form)
+        If f.MdiParent Is Nothing Then f.MdiParent = Main
+    End Sub
+
+    ' Every form the program shows as an MDI child (its Load sets MdiParent) made a child before a
+    ' menu shows it (see Child).
+    Public Sub Children()
+        Dim notChildren = {"MDIForm", "FrmSeriale", "FrmCheck", "FrmInfo", "frmGrafico", "FrmPrezziPresel", "FrmInOut"}
+        For Each p In GetType(WinGaia.My.MyProject.MyForms).GetProperties()
+            If Not GetType(Form).IsAssignableFrom(p.PropertyType) OrElse notChildren.Contains(p.Name) Then Continue For
+            Try
+                Child(CType(p.GetValue(Forms), Form))
+            Catch ex As Exception
+                ' A form that cannot be made fails where its menu opens it.
+            End Try
+        Next
+    End Sub
+
+    ' File > New, with the machine-type form it opens made a child beforehand (a previous one is
+    ' closed first, so New shows a fresh one).
+    Public Sub NewFile()
+        Dim m = Main
+        If Application.OpenForms.OfType(Of ForSelOffline).Any() Then Forms.ForSelOffline.Close() : Pump()
+        Child(Forms.ForSelOffline)
+        Menu("NewFileToolStripMenuItem")
+    End Sub
+
+    ' DoEvents, letting through one Mono fault: FrmSeriale makes its window 0 x 0, and Mono's
+    ' classic theme then fails to draw its 3D border (GDI+ GenericError).
+    Public Sub Events()
+        Try
+            Application.DoEvents()
+        Catch ex As Exception When ex.StackTrace IsNot Nothing AndAlso ex.StackTrace.Contains("CPDrawBorder3D")
+        End Try
+    End Sub
+
+    Public Sub Pump(Optional ByVal ms As Integer = 200)
+        Dim sw = Stopwatch.StartNew()
+        While sw.ElapsedMilliseconds < ms
+            Events()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+End Module
+
+Friend Module Controlli
+    ' A control of a form by its name (the designers' controls are private).
+    Public Function Ctl(ByVal f As Form, ByVal name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+End Module
+
+Friend Module Prm
+    ' A .prm as the notes and MDIForm's Load read it: 76-byte header ("0506AA" at 34-39, machine
+    ' type at 67), memory 32..4095, 32 zeros; each byte followed by a filler byte; then
+    ' [sum lo][7][sum hi] over everything before. 8347 bytes.
+    Public Function Make(ByVal memory() As Byte, Optional ByVal board As String = "0506AA") As Byte()
+        Dim y(76 + 4096 - 1) As Byte
+        For i = 0 To 75 : y(i) = 32 : Next
+        For i = 0 To 5 : y(34 + i) = AscW(board(i)) : Next
+        y(67) = memory(56)
+        For i = 32 To 4095 : y(76 + i - 32) = memory(i) : Next
+        Dim k(y.Length * 2 + 2) As Byte
+        Dim sum As Integer
+        For i = 0 To y.Length - 1
+            k(2 * i) = y(i) : k(2 * i + 1) = CByte(i Mod 251)
+        Next
+        For i = 0 To k.Length - 4 : sum = (sum + k(i)) And &HFFFF : Next
+        k(k.Length - 3) = sum And &HFF : k(k.Length - 2) = 7 : k(k.Length - 1) = sum \ 256
+        Return k
+    End Function
+
+    ' Runs Load or Save through the program's own menu, with the file dialog answered by name.
+    Public Function WithFile(ByVal menuName As String, ByVal path As String, ByVal dialogField As String) As List(Of String)
+        ' A fresh dialog each time: Mono disposes a file dialog's form once it is answered.
+        Dim dlg As FileDialog = If(dialogField = "OpenFileDialog1", New OpenFileDialog(), New SaveFileDialog())
+        dlg.FileName = path
+        GetType(MDIForm).GetProperty(dialogField, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).SetValue(Main, dlg)
+        Pump()
+        ' Mono's MdiClient sometimes loses its parent after MDI children were closed, and the title
+        ' that Load sets last then throws in MdiClient.SetParentText (a Mono fault, after the job's
+        ' work is done): only that one is let through here.
+        Dim seen = Dialogs(Sub()
+                               Try
+                                   Menu(menuName)
+                               Catch ex As NullReferenceException When ex.StackTrace.Contains("MdiClient.SetParentText")
+                               End Try
+                           End Sub, DialogResult.OK)
+        Return seen
+    End Function
+End Module
+
+' All test classes share one MDIForm: one collection, whose fixture disposes every form at the end
+' (Dispose raises no FormClosed, so MDIForm's End is not reached) and runs the finalizers while the
+' display is still there.
+<CollectionDefinition("Gaia")>
+Public Class GaiaCollection
+    Implements ICollectionFixture(Of GaiaFixture)
+End Class
+
+Public Class GaiaFixture
+    Implements IDisposable
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            f.Dispose()
+        Next
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+    End Sub
+End Class
