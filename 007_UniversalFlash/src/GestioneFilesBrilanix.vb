@@ -218,8 +218,8 @@ errorefile:
                 ret = ReadS("A", 4, 16, MDIForm.SerialPort1)
                 If TypeOf (ret) Is Array Then
                     ' Bytes 2 and 3 form a little-endian number printed as four decimal digits,
-                    ' e.g. 11 and 1 give "0267".
-                    ris = Format(ret(2) + ret(3) * &H100, "0000")
+                    ' e.g. 11 and 1 give "0267". The high nibble of byte 3 is the HW revision.
+                    ris = Format(ret(2) + (ret(3) And 15) * &H100, "0000")
                     cc = ""
                     If ris = "0267" Then
                         Select Case ret(0)
@@ -308,10 +308,10 @@ errorefile:
             For n = 0 To 4
                 If (SubBlock(j) And (2 ^ n)) Then
                     bs = TopBlock(j, n) - TabAddrBlock(j, n).ini
-                    ' Counts 128-byte write blocks, rounding up. A span of 255 gives 2 blocks, and
-                    ' 256 gives 3.
-                    snum = (bs + 1) \ 128
-                    ii = (bs + 1) Mod 128
+                    ' Counts 128-byte write blocks, rounding up as SendBlock does (TopBlock is one
+                    ' past the last byte, so bs is the byte count). 256 bytes give 2 blocks, 257 give 3.
+                    snum = bs \ 128
+                    ii = bs Mod 128
                     If ii Then snum = snum + 1
                     T = T + snum
                 End If

@@ -36,6 +36,7 @@ Public Class BoardStandIn
         Register("cmd8", Function() New Cmd8)
         Register("obsara", Function() New ObsaRaProtocol)
         Register("gaia", Function() New Gaia)
+        Register("flash007", Function() New Flash007)
     End Sub
 
     Public Shared Sub Register(name As String, make As Func(Of IProtocol))

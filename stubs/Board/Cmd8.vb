@@ -64,6 +64,8 @@ Public Class Cmd8
                         Array.Copy(data, 3, m, addr, size)
                         Return New Byte() {}
                 End Select
+            Case 2
+                Return board.Find(Of Flash007)()?.Slave(data)
         End Select
         Return Nothing
     End Function
