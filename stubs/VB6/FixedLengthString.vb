@@ -25,9 +25,5 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
                 Text = If(v.Length >= Length, v.Substring(0, Length), v.PadRight(Length))
             End Set
         End Property
-
-        Public Overrides Function ToString() As String
-            Return Text
-        End Function
     End Class
 End Namespace
