@@ -16,13 +16,19 @@ for l in open(SRC + "Costanti.vb", encoding="latin-1"):
     if m and m.group(1) not in ("EPMA", "RAMA"):
         const.setdefault(int(m.group(2)), m.group(1))
 WORD = re.compile(r"PREZ|SCONT|MONETA|BANCONOTA|ABIMONETA|ABIBANCONOTE|IMP_|AUDIT")
+# The I/O test's input and output words carry bits 0-31 (FrmInOut); its step command is 15361.
+LONG = ("RAMA_IN_TEST", "RAMA_OUT_TEST_R", "RAMA_OUT_TEST_W")
+# Entries read again while subscribed (period 1): the board's busy flag, which the Dosi test
+# buttons wait on, and the I/O test's live cells; every other entry is read once (period 0).
+LIVE = ("RAMA_REALPCFLO", "RAMA_IN_TEST", "RAMA_OUT_TEST_R", "RAMA_OUT_TEST_GETT", "RAMA_IO_TEMPC1",
+        "RAMA_IO_TEMPC2", "RAMA_IO_STARTSTOP")
 last = max(const)
 epr, ram = 0x20, 0x1000
 cur = "EPMA_"
 rec = bytearray()
 for n in range(1, last + 1):
     cur = const.get(n, cur)
-    size = 2 if WORD.search(cur) else 1
+    size = 4 if const.get(n) in LONG else 2 if WORD.search(cur) or const.get(n) == "RAMA_CMDTEST" else 1
     if n == 1:
         addr = 56
     elif cur.startswith(("EPMA", "LINGUA")):
@@ -31,7 +37,7 @@ for n in range(1, last + 1):
     else:
         addr, ram = ram, ram + size
     cmd = 0x50 | (size - 1)          # device bits | byte count - 1
-    rec += bytes([addr >> 8, addr & 0xFF, cmd, 0, 0, 0, 0, 0, 0])
+    rec += bytes([addr >> 8, addr & 0xFF, cmd, 1 if const.get(n) in LIVE else 0, 0, 0, 0, 0, 0])
 assert epr <= 0x1000, hex(epr)
 open("W0506AA00.inx", "wb").write(rec)
 

@@ -240,8 +240,45 @@ Public Class BoardJobs
                 Assert.False(prova.Enabled)
                 Assert.True(Until(Function() b.Mem(&H50)(GetAddr(4035)) = 2))
                 Assert.Equal(1, CInt(b.Mem(&H50)(GetAddr(4034))))
-                ' The board now reports busy (4041 bit 1), which the form asked for once.
-                Assert.Equal(2, b.Mem(&H50)(GetAddr(4041)) And 2)
+                ' The board reports busy (4041 bit 1) and then done; the form polls 4041 until done
+                ' and opens its test buttons again.
+                Assert.True(Until(Function() prova.Enabled, 5000))
+                Assert.Equal(0, b.Mem(&H50)(GetAddr(4041)) And 2)
+                f.Close() : Pump()
+            Finally
+                Disconnect()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InOutShowsTheInputsAndWritesAnOutput()
+        Dim m = Main
+        Dim b = MakeBoard()
+        Dim mem = b.Mem(&H50)
+        ' Inputs 3 and 22 on (32-bit word at 4867); the board reports its I/O test running (4873).
+        Dim a = GetAddr(RAMA_IN_TEST)
+        mem(a) = 8 : mem(a + 2) = &H40
+        mem(GetAddr(RAMA_IO_STARTSTOP)) = 1
+        Using Line.Open(CurDir(), "COM7", b)
+            Child(Forms.FrmRead)
+            Connect()
+            Try
+                Assert.True(Costanti.Connect)
+                Dim f = Forms.FrmInOut
+                Child(f)
+                ' What MDIForm's activation does while connected (Xvfb activates no window).
+                m.EnableMenu()
+                Menu("MnuTest")
+                Dim ig22 = CType(Ctl(f, "IG_22"), CheckBox)
+                Assert.True(Until(Function() ig22.ImageIndex = 1))
+                Assert.Equal(1, CType(Ctl(f, "IM_3"), CheckBox).ImageIndex)
+                Assert.Equal(0, CType(Ctl(f, "IM_2"), CheckBox).ImageIndex)
+                Assert.True(Until(Function() Ctl(f, "Button1").Text = "STOP TEST"))
+                ' Output 3 on: the output word (4869) and the test step (4881, 15361) are written.
+                CType(Ctl(f, "OM_3"), CheckBox).Checked = True
+                Assert.True(Until(Function() mem(GetAddr(RAMA_OUT_TEST_W)) = 8))
+                Assert.True(Until(Function() mem(GetAddr(RAMA_CMDTEST)) + mem(GetAddr(RAMA_CMDTEST) + 1) * 256 = 15361))
                 f.Close() : Pump()
             Finally
                 Disconnect()

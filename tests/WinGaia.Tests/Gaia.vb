@@ -99,7 +99,7 @@ Friend Module Gaia
     ' Every form the program shows as an MDI child (its Load sets MdiParent) made a child before a
     ' menu shows it (see Child).
     Public Sub Children()
-        Dim notChildren = {"MDIForm", "FrmSeriale", "FrmCheck", "FrmInfo", "frmGrafico", "FrmPrezziPresel", "FrmInOut"}
+        Dim notChildren = {"MDIForm", "FrmSeriale", "FrmCheck", "FrmInfo", "frmGrafico", "FrmPrezziPresel"}
         For Each p In GetType(WinGaia.My.MyProject.MyForms).GetProperties()
             If Not GetType(Form).IsAssignableFrom(p.PropertyType) OrElse notChildren.Contains(p.Name) Then Continue For
             Try
