@@ -1,8 +1,10 @@
+Imports Board
 Imports System.Linq
 
 ''' <summary>
-''' Offline after File > New (with the slave flag, so the Vega items are on): every menu item that
-''' opens a form opens it without an error, each form then closed.
+''' Every menu item that opens a form opens it without an error, each form then closed: offline
+''' after File > New and connected to the board stand-in (with the slave flag, so the Vega items
+''' are on).
 ''' </summary>
 <Collection("Gaia")>
 Public Class EveryMenu
@@ -14,15 +16,10 @@ Public Class EveryMenu
         Return l
     End Function
 
-    <Fact>
-    Public Sub EveryFormOpensOffline()
+    ' Clicks every enabled menu item but the skipped ones and closes what each opens; returns the
+    ' items that opened no form or failed.
+    Private Shared Function OpenEvery(ByVal skip As String()) As List(Of String)
         Dim m = Main
-        Costanti.slaveC = True
-        NewFile()
-        Pump()
-        Forms.ForSelOffline.Close() : Pump()
-        ' File, Lingua and COM items are jobs of their own; Grafico and Test need the board.
-        Dim skip = {"mnuFile", "Lingua", "COM", "smnuGrafico", "MnuTest"}
         Dim failed As New List(Of String)
         For Each top In m.MenuStrip1.Items.OfType(Of ToolStripMenuItem)().ToList()
             If skip.Contains(top.Name) Then Continue For
@@ -46,6 +43,39 @@ Public Class EveryMenu
                 End Try
             Next
         Next
+        Return failed
+    End Function
+
+    <Fact>
+    Public Sub EveryFormOpensOffline()
+        Dim m = Main
+        Costanti.slaveC = True
+        NewFile()
+        Pump()
+        Forms.ForSelOffline.Close() : Pump()
+        ' File, Lingua and COM items are jobs of their own; Grafico and Test need the board.
+        Dim failed = OpenEvery({"mnuFile", "Lingua", "COM", "smnuGrafico", "MnuTest"})
         Assert.True(failed.Count = 0, String.Join(vbLf, failed))
+    End Sub
+
+    ' Connected to the board stand-in, with the menus MDIForm's activation turns on (sales data,
+    ' Grafico, Test).
+    <Fact>
+    Public Sub EveryFormOpensConnected()
+        Dim m = Main
+        Costanti.slaveC = True
+        Using Line.Open(CurDir(), "COM7", BoardJobs.MakeBoard())
+            Child(Forms.FrmRead)
+            BoardJobs.Connect()
+            Try
+                Assert.True(Costanti.Connect)
+                Pump(2500)
+                GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {EventArgs.Empty})
+                Dim failed = OpenEvery({"mnuFile", "Lingua", "COM"})
+                Assert.True(failed.Count = 0, String.Join(vbLf, failed))
+            Finally
+                BoardJobs.Disconnect()
+            End Try
+        End Using
     End Sub
 End Class
