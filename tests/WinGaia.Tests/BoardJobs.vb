@@ -80,6 +80,54 @@ Public Class BoardJobs
         End Using
     End Sub
 
+    ' Orologio, Item Number > Vega and Slave Vega, connected: each shows the board's value and an
+    ' edit reaches the board's memory.
+    <Fact>
+    Public Sub ConnectedOrologioItemNumberAndSlaveVegaShowAndWrite()
+        Dim m = Main
+        Dim b = MakeBoard()
+        Dim mem = b.Mem(&H50)
+        mem(GetAddr(EPMA_ORAI1)) = 7
+        mem(GetAddr(EPMA_IN_2 + 1)) = 12
+        mem(GetAddr(EPMA_ASSSETT)) = 5
+        Costanti.slaveC = True
+        Using Line.Open(CurDir(), "COM7", b)
+            Child(Forms.FrmRead)
+            Connect()
+            Try
+                Assert.True(Costanti.Connect)
+                m.EnableMenu()
+                Dim f As Form = Forms.FrmOrologio
+                Child(f)
+                Menu("mnuOrologio")
+                Assert.True(Until(Function() Ctl(f, "TextBox3_0").Text = "7"))
+                CType(Ctl(f, "HScrollBar3_0"), HScrollBar).Value = 9
+                Assert.True(Until(Function() mem(GetAddr(EPMA_ORAI1)) = 9))
+                f.Close() : Pump()
+
+                f = Forms.FrmItemNumberSpirali
+                Child(f)
+                Menu("smnuItemNumberSlave2")
+                Assert.True(Until(Function() Ctl(f, "TextBox2").Text = "12"))
+                CType(Ctl(f, "HScrollBar2"), HScrollBar).Value = 20
+                Assert.True(Until(Function() mem(GetAddr(EPMA_IN_2 + 1)) = 20))
+                f.Close() : Pump()
+
+                f = Forms.FrmConfFreddo
+                Child(f)
+                Menu("ssmnuSlave2")
+                Dim box = Ctl(f, "TextBox2")
+                Assert.True(Until(Function() box.Text = "5"))
+                box.Text = "9"
+                f.GetType().GetMethod("TextBox_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {box, New KeyEventArgs(Keys.Enter)})
+                Assert.True(Until(Function() mem(GetAddr(EPMA_ASSSETT)) = 9))
+                f.Close() : Pump()
+            Finally
+                Disconnect()
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub SaveWhileConnectedReadsTheBoardsImage()
         Dim m = Main
