@@ -101,24 +101,6 @@ Public Class FrmRead
     End Sub
 End Class
 
-Public Class frmMenuRidotto
-    Inherits FrmValori
-    Public Sub New()
-        Me.Text = "Menu Ridotto"
-        Aggiungi("Menu", EPMA_SCELTAMENU, EPMA_PRESELEZIONI12 - EPMA_SCELTAMENU + 1)
-    End Sub
-End Class
-
-Public Class FrmConfGen
-    Inherits FrmValori
-    Public Sub New()
-        Me.Text = "Configurazione Generale"
-        Aggiungi("Tipo Macchina", EPMA_TIPOMACCHINA, 1, RAMA_TIPOMACCHINA)
-        Aggiungi("Bricco Unico", EPMA_BRICCOUNICO, 1, RAMA_BRICCOUNICO)
-        Aggiungi("Vel. Motoriduttore", EPMA_VELMOTORID, 1, RAMA_VELMOTORID)
-    End Sub
-End Class
-
 Public Class FrmPrezzi
     Inherits FrmValori
     Public Sub New()
@@ -156,15 +138,6 @@ Public Class FrmScontiKey
     Public Sub New()
         Me.Text = "Sconti Chiave"
         Aggiungi("Sconto Chiave", EPMA_SCONT1KEY, RAMA_SCONT1KEY - EPMA_SCONT1KEY, RAMA_SCONT1KEY)
-    End Sub
-End Class
-
-Public Class FrmTecnico
-    Inherits FrmValori
-    Public Sub New()
-        Me.Text = "Tecnico"
-        Aggiungi("Abilita Password", EPMA_ABPASSW, 1)
-        Aggiungi("Password", EPMA_PASSWORD, 6, RAMA_PASSWORD)
     End Sub
 End Class
 
