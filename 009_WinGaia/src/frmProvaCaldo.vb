@@ -1,0 +1,82 @@
+''' <summary>
+''' Battute prova caldo (read only): the 24 not resettable counters and their total on the first
+''' tab, the 24 resettable ones and their total on the second. The counters are shown with the
+''' machine's decimal point (RAMA_PUNTO), the totals as received.
+''' </summary>
+Public Class frmProvaCaldo
+
+    Private Sub frmProvaCaldo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MdiParent = MDIForm
+        Timer1.Enabled = True
+        InitMessaggi()
+    End Sub
+
+    ''' <summary>
+    ''' Label1_n and Label5_n get the number n after the text AggiornaLabel leaves on them.
+    ''' </summary>
+    Public Sub InitMessaggi()
+        Dim Ctrl As Control
+        Call LingueAndCOM.AggiornaLabel(Me)
+        For Each Ctrl In GroupBox2.Controls
+            If Ctrl.Name(5) = "1" Then Ctrl.Text = Ctrl.Text & " " & Ctrl.Name.Substring(7)
+        Next
+        For Each Ctrl In GroupBox3.Controls
+            If Ctrl.Name(5) = "5" Then Ctrl.Text = Ctrl.Text & " " & Ctrl.Name.Substring(7)
+        Next
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' The timer fires once, only to request the decimal point after the form has loaded.
+        Timer1.Enabled = False
+        Seriale.Ondat(RAMA_PUNTO)
+    End Sub
+
+    Private Sub frmProvaCaldo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Seriale.Offdat(RAMA_PUNTO)
+        Seriale.Offdat(EPMA_BATTUTEPROVA_NA)
+        Seriale.Offdat(EPMA_BATTUTEPROVA_A)
+        For i = 0 To 23
+            Seriale.Offdat(EPMA_BATTUTEPROVA_NA_S1 + i)
+            Seriale.Offdat(EPMA_BATTUTEPROVA_A_S1 + i)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The entry is read from Slabel0 and the value from Slabel1; entry n of a block fills the
+    ''' value label numbered n + 1 (Label2_ on the first tab, Label6_ on the second).
+    ''' </summary>
+    Private Sub LabelA_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slabel0.TextChanged, Slabel1.TextChanged
+        If sender.Enabled = False Then Exit Sub
+        Dim Codice As Long = Val(Slabel0.Text)
+        Dim dato As Long = Val(Slabel1.Text)
+        Select Case Codice
+            Case RAMA_PUNTO
+                ' Any value above 3 falls back to 0 decimals; the counters are requested once
+                ' RPUNTO is set, so they are scaled with the machine's own decimals.
+                If dato > 3 Then dato = 0
+                RPUNTO = dato
+                Seriale.Ondat(EPMA_BATTUTEPROVA_NA)
+                Seriale.Ondat(EPMA_BATTUTEPROVA_A)
+                For i = 0 To 23
+                    Seriale.Ondat(EPMA_BATTUTEPROVA_NA_S1 + i)
+                    Seriale.Ondat(EPMA_BATTUTEPROVA_A_S1 + i)
+                Next
+            Case EPMA_BATTUTEPROVA_NA
+                Label3.Text = dato
+            Case EPMA_BATTUTEPROVA_A
+                Label4.Text = dato
+            Case EPMA_BATTUTEPROVA_NA_S1 To EPMA_BATTUTEPROVA_NA_S1 + 23
+                GroupBox2.Controls("Label2_" & CStr(Codice - EPMA_BATTUTEPROVA_NA_S1 + 1)).Text = EditPunto(dato)
+            Case EPMA_BATTUTEPROVA_A_S1 To EPMA_BATTUTEPROVA_A_S1 + 23
+                GroupBox3.Controls("Label6_" & CStr(Codice - EPMA_BATTUTEPROVA_A_S1 + 1)).Text = EditPunto(dato)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' For example, 1250 with RPUNTO = 2 gives 12.5.
+    ''' </summary>
+    Function EditPunto(ByVal CGdat) As Double
+        EditPunto = CGdat / (10 ^ RPUNTO)
+    End Function
+
+End Class
