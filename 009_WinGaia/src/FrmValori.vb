@@ -119,46 +119,6 @@ Public Class FrmConfGen
     End Sub
 End Class
 
-Public Class FrmPrezzi
-    Inherits FrmValori
-    Public Sub New()
-        Me.Text = "Prezzi"
-        Aggiungi("Prezzo", EPMA_PREZ1, RAMA_PREZ1 - EPMA_PREZ1, RAMA_PREZ1)
-    End Sub
-End Class
-
-Public Class FrmPrezziSel
-    Inherits FrmValori
-    Public Sub New()
-        Me.Text = "Prezzi Selezioni"
-        Aggiungi("Selezione", EPMA_PREZZOSEL, RAMA_PREZZOSEL - EPMA_PREZZOSEL, RAMA_PREZZOSEL)
-    End Sub
-End Class
-
-Public Class FrmPrezziBricco
-    Inherits FrmValori
-    Public Sub New()
-        Me.Text = "Prezzi Bricco"
-        Aggiungi("Bricco", EPMA_PREZZOBRI, RAMA_PREZZOBRI - EPMA_PREZZOBRI, RAMA_PREZZOBRI)
-    End Sub
-End Class
-
-Public Class FrmSconti
-    Inherits FrmValori
-    Public Sub New()
-        Me.Text = "Sconti"
-        Aggiungi("Sconto", EPMA_SCONT1, RAMA_SCONT1 - EPMA_SCONT1, RAMA_SCONT1)
-    End Sub
-End Class
-
-Public Class FrmScontiKey
-    Inherits FrmValori
-    Public Sub New()
-        Me.Text = "Sconti Chiave"
-        Aggiungi("Sconto Chiave", EPMA_SCONT1KEY, RAMA_SCONT1KEY - EPMA_SCONT1KEY, RAMA_SCONT1KEY)
-    End Sub
-End Class
-
 Public Class FrmTecnico
     Inherits FrmValori
     Public Sub New()
