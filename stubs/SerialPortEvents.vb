@@ -1,8 +1,11 @@
 ' Stand-in for the DataReceived event of System.IO.Ports.SerialPort, which Mono's SerialPort never
 ' raises (its OnDataReceived is never called). Watch(port) watches the port from a background
 ' thread and, whenever bytes are waiting and more have come since the last time, raises the event
-' through the port's own OnDataReceived, as .NET raises it from a worker thread. Linked into each
-' VB part whose forms handle DataReceived; the watch ends when the port is disposed.
+' through the port's own OnDataReceived, on the thread that called Watch (the forms' thread): the
+' handlers start and stop their form's timers, which .NET hands over to the timers' own thread
+' when another thread does so, while Mono's X11 driver keeps them in a list that a second thread
+' breaks (its timer check then throws in the program's DoEvents). Linked into each VB part whose
+' forms handle DataReceived; the watch ends when the port is disposed.
 Imports System.IO.Ports
 Imports System.Reflection
 Imports System.Threading
@@ -13,6 +16,7 @@ Friend Module SerialPortEvents
     Public Sub Watch(ByVal port As SerialPort)
         Dim disposed As Boolean
         AddHandler port.Disposed, Sub() disposed = True
+        Dim ui = If(SynchronizationContext.Current, New SynchronizationContext())
         Dim args = Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Object() {SerialData.Chars}, Nothing)
         Dim t As New Thread(Sub()
                                 Dim last As Integer
@@ -24,8 +28,8 @@ Friend Module SerialPortEvents
                                     End Try
                                     If n > 0 AndAlso n <> last Then
                                         Try
-                                            Raise.Invoke(port, New Object() {args})
-                                        Catch ex As TargetInvocationException
+                                            ui.Send(Sub(o) Raise.Invoke(port, New Object() {args}), Nothing)
+                                        Catch ex As Exception When TypeOf ex Is TargetInvocationException OrElse TypeOf ex Is InvalidOperationException OrElse TypeOf ex Is ObjectDisposedException
                                         End Try
                                         Try
                                             n = If(port.IsOpen, port.BytesToRead, 0)
