@@ -84,23 +84,6 @@ Public Class FrmValori
     End Sub
 End Class
 
-' Shown after Connect while the first values come in; it closes itself.
-Public Class FrmRead
-    Inherits FrmValori
-    Private WithEvents Timer1 As New System.Windows.Forms.Timer With {.Interval = 2000}
-    Public Sub New()
-        Me.Text = "Reading..."
-        Me.Size = New Size(300, 120)
-        SoloLettura = True
-        Aggiungi("Machine", EPMA_TIPOMACCHINA, 1)
-        Timer1.Enabled = True
-    End Sub
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Timer1.Enabled = False
-        Me.Close()
-    End Sub
-End Class
-
 Public Class frmMenuRidotto
     Inherits FrmValori
     Public Sub New()
@@ -229,32 +212,5 @@ Public Class frmBanconote
         Me.Text = "Banconote" : SoloLettura = True
         Aggiungi("Banconota", EPMA_BATTUTEBAN_NA_S1, EPMA_BATTUTEBAN_A_S1 - EPMA_BATTUTEBAN_NA_S1)
         Aggiungi("Banconota Az.", EPMA_BATTUTEBAN_A_S1, EPMA_BATTUTEBAN_A_S1 - EPMA_BATTUTEBAN_NA_S1)
-    End Sub
-End Class
-
-Public Class FrmBattureSpirali
-    Inherits FrmValori
-    Public Sub New()
-        Me.Text = "Battute Spirali" : SoloLettura = True
-        Aggiungi("Settore", EPMA_BATTUTE_NA_S2, EPMA_BATTUTE_A_S2 - EPMA_BATTUTE_NA_S2)
-        Aggiungi("Settore Az.", EPMA_BATTUTE_A_S2, EPMA_BATTUTEGRATIS_NA_S2 - EPMA_BATTUTE_A_S2)
-    End Sub
-End Class
-
-Public Class FrmGratisSpirali
-    Inherits FrmValori
-    Public Sub New()
-        Me.Text = "Gratis Spirali" : SoloLettura = True
-        Aggiungi("Settore", EPMA_BATTUTEGRATIS_NA_S2, EPMA_BATTUTEGRATIS_A_S2 - EPMA_BATTUTEGRATIS_NA_S2)
-        Aggiungi("Settore Az.", EPMA_BATTUTEGRATIS_A_S2, EPMA_BATTUTEPROVA_NA_S2 - EPMA_BATTUTEGRATIS_A_S2)
-    End Sub
-End Class
-
-Public Class FrmProvaSpirali
-    Inherits FrmValori
-    Public Sub New()
-        Me.Text = "Prova Spirali" : SoloLettura = True
-        Aggiungi("Settore", EPMA_BATTUTEPROVA_NA_S2, EPMA_BATTUTEPROVA_A_S2 - EPMA_BATTUTEPROVA_NA_S2)
-        Aggiungi("Settore Az.", EPMA_BATTUTEPROVA_A_S2, EPMA_BATTUTEPROVA_A_S2 - EPMA_BATTUTEPROVA_NA_S2)
     End Sub
 End Class

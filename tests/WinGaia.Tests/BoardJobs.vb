@@ -17,7 +17,7 @@ Public Class BoardJobs
         Return b
     End Function
 
-    Private Shared Function Connect() As List(Of String)
+    Friend Shared Function Connect() As List(Of String)
         Costanti.Pcom = 7
         ' FrmSeriale makes its window 0 x 0; Mono's own frame drawing fails on a window that
         ' small (GDI+ GenericError in CPDrawBorder3D), so the test shows it without a frame.
@@ -28,7 +28,7 @@ Public Class BoardJobs
                        End Sub, DialogResult.Cancel)
     End Function
 
-    Private Shared Sub Disconnect()
+    Friend Shared Sub Disconnect()
         If Costanti.Connect Then Menu("smnuConnect")
         Pump()
     End Sub

@@ -1,0 +1,31 @@
+''' <summary>
+''' Shown by MDIForm after Connect while the first values come in: it requests the machine type
+''' (EPMA_TIPOMACCHINA), shows it, and closes itself after 2 s.
+''' </summary>
+Public Class FrmRead
+
+    Private Sub FrmRead_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MdiParent = MDIForm
+        InitMessaggi()
+        Seriale.Ondat(EPMA_TIPOMACCHINA)
+        Timer1.Enabled = True
+    End Sub
+
+    Public Sub InitMessaggi()
+        Call AggiornaLabel(Me)
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
+        Me.Close()
+    End Sub
+
+    Private Sub FrmRead_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Seriale.Offdat(EPMA_TIPOMACCHINA)
+    End Sub
+
+    Private Sub LabelA_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slabel0.TextChanged, Slabel1.TextChanged
+        If sender.Enabled = False Then Exit Sub
+        If Val(Slabel0.Text) = EPMA_TIPOMACCHINA Then TextBox1.Text = Val(Slabel1.Text)
+    End Sub
+End Class
