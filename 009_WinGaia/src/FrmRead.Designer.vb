@@ -29,9 +29,9 @@ Partial Class FrmRead
         '
         'Label1
         '
+        Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(12, 15)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(160, 13)
         Me.Label1.Text = "Machine"
         '
         'TextBox1

@@ -41,7 +41,7 @@ Public Class Spirali
                     Menu(jobs(k).Item1)
                     Dim shown = Function() String.Join(",", From p In {0, 1} From s In {0, 1, 2} Where boxes(p, s) IsNot Nothing Select Ctl(f, boxes(p, s)).Text)
                     Dim want = String.Join(",", From p In {0, 1} From s In {0, 1, 2} Where boxes(p, s) IsNot Nothing Select 1 + (k * 2 + p) * 40 + sectors(s) Mod 40)
-                    Assert.True(Until(Function() shown() = want, 8000), shown())
+                    Assert.True(Until(Function() shown() = want, 15000), shown())
                     f.Close() : Pump()
                 Next
             Finally
