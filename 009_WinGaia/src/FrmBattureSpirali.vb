@@ -2,9 +2,22 @@
 ''' Battute of the 70 Vega sectors, read only: EPMA_BATTUTE_NA_S2 + i (not resettable, first tab)
 ''' and EPMA_BATTUTE_A_S2 + i (resettable, second tab). Laid out as ObsaRa's FrmBattuteFreddoA:
 ''' makeList (ListeFreddo) puts the boxes in entry order, sector i at ListPar1(i) and ListPar2(i).
+''' FrmGratisSpirali and FrmProvaSpirali are this layout with their own entries (see Voci).
 ''' </summary>
 Partial Public Class FrmBattureSpirali
     Private ListPar1 As ArrayList, ListPar2 As ArrayList
+    ''' <summary>
+    ''' First entry of the not resettable part and of the resettable part.
+    ''' </summary>
+    Protected Voce1 As Integer = EPMA_BATTUTE_NA_S2
+    Protected Voce2 As Integer = EPMA_BATTUTE_A_S2
+
+    ''' <summary>
+    ''' Gives a form of this layout its entries, its name and title.
+    ''' </summary>
+    Protected Sub Voci(ByVal Primo1 As Integer, ByVal Primo2 As Integer, ByVal Nome As String, ByVal Titolo As String)
+        Voce1 = Primo1 : Voce2 = Primo2 : Name = Nome : Text = Titolo
+    End Sub
 
     Private Sub FrmBattureSpirali_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MdiParent = MDIForm
@@ -28,15 +41,15 @@ Partial Public Class FrmBattureSpirali
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
         For j = 0 To 69
-            Seriale.Ondat(EPMA_BATTUTE_NA_S2 + j)
-            Seriale.Ondat(EPMA_BATTUTE_A_S2 + j)
+            Seriale.Ondat(Voce1 + j)
+            Seriale.Ondat(Voce2 + j)
         Next
     End Sub
 
     Private Sub FrmBattureSpirali_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         For j = 0 To 69
-            Seriale.Offdat(EPMA_BATTUTE_NA_S2 + j)
-            Seriale.Offdat(EPMA_BATTUTE_A_S2 + j)
+            Seriale.Offdat(Voce1 + j)
+            Seriale.Offdat(Voce2 + j)
         Next
     End Sub
 
@@ -48,10 +61,32 @@ Partial Public Class FrmBattureSpirali
         Dim nn As Long = Val(Slabel0.Text)
         Dim dato As Long = Val(Slabel1.Text)
         Select Case nn
-            Case EPMA_BATTUTE_NA_S2 To EPMA_BATTUTE_NA_S2 + 69
-                ListPar1(nn - EPMA_BATTUTE_NA_S2).Text = dato
-            Case EPMA_BATTUTE_A_S2 To EPMA_BATTUTE_A_S2 + 69
-                ListPar2(nn - EPMA_BATTUTE_A_S2).Text = dato
+            Case Voce1 To Voce1 + 69
+                ListPar1(nn - Voce1).Text = dato
+            Case Voce2 To Voce2 + 69
+                ListPar2(nn - Voce2).Text = dato
         End Select
+    End Sub
+End Class
+
+''' <summary>
+''' Gratis (free vends) of the 70 Vega sectors: FrmBattureSpirali on EPMA_BATTUTEGRATIS_NA_S2 and
+''' EPMA_BATTUTEGRATIS_A_S2, as ObsaRa's FrmGratisFreddoA.
+''' </summary>
+Public Class FrmGratisSpirali
+    Inherits FrmBattureSpirali
+    Public Sub New()
+        Voci(EPMA_BATTUTEGRATIS_NA_S2, EPMA_BATTUTEGRATIS_A_S2, "FrmGratisSpirali", "Gratis Vega")
+    End Sub
+End Class
+
+''' <summary>
+''' Prova (test vends) of the 70 Vega sectors: FrmBattureSpirali on EPMA_BATTUTEPROVA_NA_S2 and
+''' EPMA_BATTUTEPROVA_A_S2, as ObsaRa's FrmProvaFreddoA.
+''' </summary>
+Public Class FrmProvaSpirali
+    Inherits FrmBattureSpirali
+    Public Sub New()
+        Voci(EPMA_BATTUTEPROVA_NA_S2, EPMA_BATTUTEPROVA_A_S2, "FrmProvaSpirali", "Prova Vega")
     End Sub
 End Class
