@@ -1,8 +1,31 @@
 ''' <summary>
 ''' Battute caldo (read only): the 24 not resettable counters on the first tab, the 24 resettable
-''' ones on the second.
+''' ones on the second. frmBattutePre, frmMonete and frmBanconote are this layout with their own
+''' entries (see Voci).
 ''' </summary>
 Public Class frmBattuteCaldo
+
+    ''' <summary>
+    ''' First not resettable entry, first resettable entry and number of rows a tab; rows past the
+    ''' last entry are hidden.
+    ''' </summary>
+    Protected Voce As Integer = EPMA_BATTUTE_NA_S1
+    Protected VoceA As Integer = EPMA_BATTUTE_A_S1
+    Protected Numero As Integer = 24
+
+    ''' <summary>
+    ''' Gives a form of this layout its entries, its name and title, and the caption of its rows.
+    ''' </summary>
+    Protected Sub Voci(ByVal Primo As Integer, ByVal PrimoA As Integer, ByVal Quanti As Integer, ByVal Nome As String, ByVal Titolo As String, ByVal Dicitura As String)
+        Voce = Primo : VoceA = PrimoA : Numero = Quanti
+        Name = Nome : Text = Titolo
+        For Each g In {GroupBox2, GroupBox3}
+            For Each Ctrl As Control In g.Controls
+                If Ctrl.Name(5) = "1" Or Ctrl.Name(5) = "5" Then Ctrl.Text = Dicitura
+                If Val(Ctrl.Name.Substring(7)) > Quanti Then Ctrl.Visible = False
+            Next
+        Next
+    End Sub
 
     Private Sub frmBattuteCaldo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MdiParent = MDIForm
@@ -27,16 +50,16 @@ Public Class frmBattuteCaldo
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The timer fires once, so the entries are requested after the form has loaded.
         Timer1.Enabled = False
-        For i = 0 To 23
-            Seriale.Ondat(EPMA_BATTUTE_NA_S1 + i)
-            Seriale.Ondat(EPMA_BATTUTE_A_S1 + i)
+        For i = 0 To Numero - 1
+            Seriale.Ondat(Voce + i)
+            Seriale.Ondat(VoceA + i)
         Next
     End Sub
 
     Private Sub frmBattuteCaldo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        For i = 0 To 23
-            Seriale.Offdat(EPMA_BATTUTE_NA_S1 + i)
-            Seriale.Offdat(EPMA_BATTUTE_A_S1 + i)
+        For i = 0 To Numero - 1
+            Seriale.Offdat(Voce + i)
+            Seriale.Offdat(VoceA + i)
         Next
     End Sub
 
@@ -49,11 +72,41 @@ Public Class frmBattuteCaldo
         Dim Codice As Long = Val(Slabel0.Text)
         Dim dato As Long = Val(Slabel1.Text)
         Select Case Codice
-            Case EPMA_BATTUTE_NA_S1 To EPMA_BATTUTE_NA_S1 + 23
-                GroupBox2.Controls("Label2_" & CStr(Codice - EPMA_BATTUTE_NA_S1 + 1)).Text = dato
-            Case EPMA_BATTUTE_A_S1 To EPMA_BATTUTE_A_S1 + 23
-                GroupBox3.Controls("Label6_" & CStr(Codice - EPMA_BATTUTE_A_S1 + 1)).Text = dato
+            Case Voce To Voce + Numero - 1
+                GroupBox2.Controls("Label2_" & CStr(Codice - Voce + 1)).Text = dato
+            Case VoceA To VoceA + Numero - 1
+                GroupBox3.Controls("Label6_" & CStr(Codice - VoceA + 1)).Text = dato
         End Select
     End Sub
 
+End Class
+
+''' <summary>
+''' Battute preselezioni: frmBattuteCaldo on the 12 entries from EPMA_BATTUTEPRE_NA_S1 and EPMA_BATTUTEPRE_A_S1.
+''' </summary>
+Public Class frmBattutePre
+    Inherits frmBattuteCaldo
+    Public Sub New()
+        Voci(EPMA_BATTUTEPRE_NA_S1, EPMA_BATTUTEPRE_A_S1, 12, "frmBattutePre", "Battute Preselezioni", "Preselezione")
+    End Sub
+End Class
+
+''' <summary>
+''' Monete: frmBattuteCaldo on the 16 entries from EPMA_BATTUTEMON_NA_S1 and EPMA_BATTUTEMON_A_S1.
+''' </summary>
+Public Class frmMonete
+    Inherits frmBattuteCaldo
+    Public Sub New()
+        Voci(EPMA_BATTUTEMON_NA_S1, EPMA_BATTUTEMON_A_S1, 16, "frmMonete", "Monete", "Moneta")
+    End Sub
+End Class
+
+''' <summary>
+''' Banconote: frmBattuteCaldo on the 16 entries from EPMA_BATTUTEBAN_NA_S1 and EPMA_BATTUTEBAN_A_S1.
+''' </summary>
+Public Class frmBanconote
+    Inherits frmBattuteCaldo
+    Public Sub New()
+        Voci(EPMA_BATTUTEBAN_NA_S1, EPMA_BATTUTEBAN_A_S1, 16, "frmBanconote", "Banconote", "Banconota")
+    End Sub
 End Class

@@ -1,9 +1,26 @@
 ''' <summary>
 ''' Battute prova caldo (read only): the 24 not resettable counters and their total on the first
 ''' tab, the 24 resettable ones and their total on the second. The counters are shown with the
-''' machine's decimal point (RAMA_PUNTO), the totals as received.
+''' machine's decimal point (RAMA_PUNTO), the totals as received. frmGratisCaldo and frmBricco are
+''' this layout with their own entries (see Voci).
 ''' </summary>
 Public Class frmProvaCaldo
+
+    ''' <summary>
+    ''' First not resettable and first resettable counter, and the two totals.
+    ''' </summary>
+    Protected Voce As Integer = EPMA_BATTUTEPROVA_NA_S1
+    Protected VoceA As Integer = EPMA_BATTUTEPROVA_A_S1
+    Protected Totale As Integer = EPMA_BATTUTEPROVA_NA
+    Protected TotaleA As Integer = EPMA_BATTUTEPROVA_A
+
+    ''' <summary>
+    ''' Gives a form of this layout its entries, its name and title, and the caption of its totals.
+    ''' </summary>
+    Protected Sub Voci(ByVal Primo As Integer, ByVal PrimoA As Integer, ByVal Tot As Integer, ByVal TotA As Integer, ByVal Nome As String, ByVal Titolo As String, ByVal Dicitura As String)
+        Voce = Primo : VoceA = PrimoA : Totale = Tot : TotaleA = TotA
+        Name = Nome : Text = Titolo : Label7.Text = Dicitura : Label8.Text = Dicitura
+    End Sub
 
     Private Sub frmProvaCaldo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MdiParent = MDIForm
@@ -33,11 +50,11 @@ Public Class frmProvaCaldo
 
     Private Sub frmProvaCaldo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Seriale.Offdat(RAMA_PUNTO)
-        Seriale.Offdat(EPMA_BATTUTEPROVA_NA)
-        Seriale.Offdat(EPMA_BATTUTEPROVA_A)
+        Seriale.Offdat(Totale)
+        Seriale.Offdat(TotaleA)
         For i = 0 To 23
-            Seriale.Offdat(EPMA_BATTUTEPROVA_NA_S1 + i)
-            Seriale.Offdat(EPMA_BATTUTEPROVA_A_S1 + i)
+            Seriale.Offdat(Voce + i)
+            Seriale.Offdat(VoceA + i)
         Next
     End Sub
 
@@ -55,20 +72,20 @@ Public Class frmProvaCaldo
                 ' RPUNTO is set, so they are scaled with the machine's own decimals.
                 If dato > 3 Then dato = 0
                 RPUNTO = dato
-                Seriale.Ondat(EPMA_BATTUTEPROVA_NA)
-                Seriale.Ondat(EPMA_BATTUTEPROVA_A)
+                Seriale.Ondat(Totale)
+                Seriale.Ondat(TotaleA)
                 For i = 0 To 23
-                    Seriale.Ondat(EPMA_BATTUTEPROVA_NA_S1 + i)
-                    Seriale.Ondat(EPMA_BATTUTEPROVA_A_S1 + i)
+                    Seriale.Ondat(Voce + i)
+                    Seriale.Ondat(VoceA + i)
                 Next
-            Case EPMA_BATTUTEPROVA_NA
+            Case Totale
                 Label3.Text = dato
-            Case EPMA_BATTUTEPROVA_A
+            Case TotaleA
                 Label4.Text = dato
-            Case EPMA_BATTUTEPROVA_NA_S1 To EPMA_BATTUTEPROVA_NA_S1 + 23
-                GroupBox2.Controls("Label2_" & CStr(Codice - EPMA_BATTUTEPROVA_NA_S1 + 1)).Text = EditPunto(dato)
-            Case EPMA_BATTUTEPROVA_A_S1 To EPMA_BATTUTEPROVA_A_S1 + 23
-                GroupBox3.Controls("Label6_" & CStr(Codice - EPMA_BATTUTEPROVA_A_S1 + 1)).Text = EditPunto(dato)
+            Case Voce To Voce + 23
+                GroupBox2.Controls("Label2_" & CStr(Codice - Voce + 1)).Text = EditPunto(dato)
+            Case VoceA To VoceA + 23
+                GroupBox3.Controls("Label6_" & CStr(Codice - VoceA + 1)).Text = EditPunto(dato)
         End Select
     End Sub
 
@@ -79,4 +96,24 @@ Public Class frmProvaCaldo
         EditPunto = CGdat / (10 ^ RPUNTO)
     End Function
 
+End Class
+
+''' <summary>
+''' Battute gratis caldo: frmProvaCaldo on the EPMA_BATTUTEGRATIS_ entries.
+''' </summary>
+Public Class frmGratisCaldo
+    Inherits frmProvaCaldo
+    Public Sub New()
+        Voci(EPMA_BATTUTEGRATIS_NA_S1, EPMA_BATTUTEGRATIS_A_S1, EPMA_BATTUTEGRATIS_NA, EPMA_BATTUTEGRATIS_A, "frmGratisCaldo", "Gratis Caldo", "Battute Gratis")
+    End Sub
+End Class
+
+''' <summary>
+''' Battute bricco: frmProvaCaldo on the EPMA_BATTUTEBRICCO_ entries.
+''' </summary>
+Public Class frmBricco
+    Inherits frmProvaCaldo
+    Public Sub New()
+        Voci(EPMA_BATTUTEBRICCO_NA_S1, EPMA_BATTUTEBRICCO_A_S1, EPMA_BATTUTEBRICCO_NA, EPMA_BATTUTEBRICCO_A, "frmBricco", "Bricco", "Battute Bricco")
+    End Sub
 End Class
