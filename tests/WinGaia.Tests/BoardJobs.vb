@@ -334,6 +334,33 @@ Public Class BoardJobs
         End Using
     End Sub
 
+    ' The code's own refusal of another customer's board or another board type ends the program
+    ' (End), so each is tried in a run of its own: this test again, in a child runner told which
+    ' board to meet (GAIA_CHILD); the child shows the message and ends before its test finishes.
+    <Fact>
+    Public Sub ConnectToAnotherBoardSaysNotCompatibleAndEnds()
+        Dim child = Environment.GetEnvironmentVariable("GAIA_CHILD")
+        If child Is Nothing Then
+            For Each c In {"customer", "type"}
+                Dim psi As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" -method WinGaia.Tests.BoardJobs.ConnectToAnotherBoardSaysNotCompatibleAndEnds -noshadow -parallel none", Environment.GetCommandLineArgs()(0), GetType(BoardJobs).Assembly.Location)) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+                psi.EnvironmentVariables("GAIA_CHILD") = c
+                Dim p = Process.Start(psi)
+                Dim out = p.StandardOutput.ReadToEndAsync()
+                If Not p.WaitForExit(60000) Then p.Kill()
+                Assert.Contains(If(c = "customer", "|Board", "|Board Type") & vbLf & "Not Compatible", out.Result)
+                Assert.DoesNotContain("Total:", out.Result)
+            Next
+            Return
+        End If
+        Dim m = Main
+        Dim b = MakeBoard(If(child = "customer", CByte(17), CByte(18)))
+        If child = "type" Then b.Mem(&H50)(&HFF0D) = 0
+        Dim l = Line.Open(CurDir(), "COM7", b)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() l.Dispose()
+        Echo = True
+        Connect()
+    End Sub
+
     <Fact>
     Public Sub ConnectWithoutABoardGivesTheCodesMessage()
         Dim m = Main

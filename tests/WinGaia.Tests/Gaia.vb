@@ -8,6 +8,8 @@ Imports System.Linq
 ''' </summary>
 Friend Module Gaia
     Public UiErrors As Integer
+    ' Each box's text is also written out as it is seen (for a run that the program ends).
+    Public Echo As Boolean
     ' This run's own folder for the files the tests make, so that two runs at once do not meet.
     Public ReadOnly Temp As String = Path.Combine(Path.GetTempPath(), "wingaia-" & Guid.NewGuid().ToString("N"))
     ' The boxes MDIForm showed while it loaded.
@@ -63,6 +65,7 @@ Friend Module Gaia
                                            If fi.FieldType Is GetType(String) Then text &= "|" & CStr(fi.GetValue(f))
                                        Next
                                        seen.Add(text)
+                                       If Echo Then Console.WriteLine("BOX " & text)
                                        ' A file dialog is answered with its own Open/Save button.
                                        For Each b In AllButtons(f)
                                            If b.Text = "Open" Or b.Text = "Save" Then b.PerformClick() : Exit For
