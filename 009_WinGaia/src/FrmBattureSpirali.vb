@@ -1,40 +1,41 @@
+' What FrmBattuteFreddoA.2.vb, left out here, declares for the form's own Load (makeList).
+Partial Public Class FrmBattuteFreddoA
+    Protected ListPar1 As New ArrayList
+    Protected ListPar2 As New ArrayList
+End Class
+
 ''' <summary>
 ''' Battute of the 70 Vega sectors, read only: EPMA_BATTUTE_NA_S2 + i (not resettable, first tab)
-''' and EPMA_BATTUTE_A_S2 + i (resettable, second tab). Laid out as ObsaRa's FrmBattuteFreddoA:
-''' makeList (ListeFreddo) puts the boxes in entry order, sector i at ListPar1(i) and ListPar2(i).
-''' FrmGratisSpirali and FrmProvaSpirali are this layout with their own entries (see Voci).
+''' and EPMA_BATTUTE_A_S2 + i (resettable, second tab). It is ObsaRa's FrmBattuteFreddoA, whose
+''' own Load makes it an MDI child, puts the boxes in sector order (ListPar1, ListPar2), numbers
+''' the labels and starts Timer1; its "Colonna" totals have no WinGaia entry and are hidden.
+''' FrmGratisSpirali and FrmProvaSpirali are this form with their own entries (see Voci).
 ''' </summary>
-Partial Public Class FrmBattureSpirali
-    Private ListPar1 As ArrayList, ListPar2 As ArrayList
+Public Class FrmBattureSpirali
+    Inherits FrmBattuteFreddoA
+
+    Public WithEvents Slabel0 As New Label With {.Visible = False}
+    Public WithEvents Slabel1 As New Label With {.Visible = False}
     ''' <summary>
     ''' First entry of the not resettable part and of the resettable part.
     ''' </summary>
     Protected Voce1 As Integer = EPMA_BATTUTE_NA_S2
     Protected Voce2 As Integer = EPMA_BATTUTE_A_S2
 
+    Public Sub New()
+        Voci(Voce1, Voce2, "FrmBattureSpirali", "Battute Vega")
+        Controls.Add(Slabel0)
+        Controls.Add(Slabel1)
+        For Each c As Control In {TextBoxNAC1, TextBoxNAC2, TextBoxAC1, TextBoxAC2, Label141, Label142, Label143, Label144}
+            c.Visible = False
+        Next
+    End Sub
+
     ''' <summary>
     ''' Gives a form of this layout its entries, its name and title.
     ''' </summary>
     Protected Sub Voci(ByVal Primo1 As Integer, ByVal Primo2 As Integer, ByVal Nome As String, ByVal Titolo As String)
         Voce1 = Primo1 : Voce2 = Primo2 : Name = Nome : Text = Titolo
-    End Sub
-
-    Private Sub FrmBattureSpirali_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        MdiParent = MDIForm
-        Call makeList(Me, ListPar1, ListPar2)
-        Call InitMessaggi()
-        Timer1.Enabled = True
-    End Sub
-
-    Public Sub InitMessaggi()
-        AggiornaLabel(Me)
-        ' Each label gets its selection number, TabIndex minus 1083 (first tab) or 1103 (second): 10 to 79.
-        For Each ff In GroupBox1.Controls
-            If TypeOf ff Is Label Then ff.text = ff.text & " " & (ff.tabindex - 1083)
-        Next
-        For Each ff In GroupBox2.Controls
-            If TypeOf ff Is Label Then ff.text = ff.text & " " & (ff.tabindex - 1103)
-        Next
     End Sub
 
     ' One-shot: the 140 entries are requested once, the poll loop keeps them coming.
