@@ -1,9 +1,15 @@
 ''' <summary>
 ''' Battute caldo (read only): the 24 not resettable counters on the first tab, the 24 resettable
-''' ones on the second. frmBattutePre, frmMonete and frmBanconote are this layout with their own
-''' entries (see Voci).
+''' ones on the second. It is WinCialde's frmBattuteS1 (60 rows a tab) with the rows past its
+''' entries hidden. frmBattutePre, frmMonete and frmBanconote are this form with their own entries
+''' (see Voci).
 ''' </summary>
 Public Class frmBattuteCaldo
+    Inherits frmBattuteS1
+
+    Public Sub New()
+        Voci(Voce, VoceA, Numero, "frmBattuteCaldo", "Battute Caldo", "Selezione")
+    End Sub
 
     ''' <summary>
     ''' First not resettable entry, first resettable entry and number of rows a tab; rows past the
@@ -29,8 +35,11 @@ Public Class frmBattuteCaldo
 
     Private Sub frmBattuteCaldo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MdiParent = MDIForm
-        Timer1.Enabled = True
         InitMessaggi()
+        For i = 0 To Numero - 1
+            Seriale.Ondat(Voce + i)
+            Seriale.Ondat(VoceA + i)
+        Next
     End Sub
 
     ''' <summary>
@@ -44,15 +53,6 @@ Public Class frmBattuteCaldo
         Next
         For Each Ctrl In GroupBox3.Controls
             If Ctrl.Name(5) = "5" Then Ctrl.Text = Ctrl.Text & " " & Ctrl.Name.Substring(7)
-        Next
-    End Sub
-
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' The timer fires once, so the entries are requested after the form has loaded.
-        Timer1.Enabled = False
-        For i = 0 To Numero - 1
-            Seriale.Ondat(Voce + i)
-            Seriale.Ondat(VoceA + i)
         Next
     End Sub
 

@@ -1,10 +1,22 @@
 ''' <summary>
 ''' Battute prova caldo (read only): the 24 not resettable counters and their total on the first
 ''' tab, the 24 resettable ones and their total on the second. The counters are shown with the
-''' machine's decimal point (RAMA_PUNTO), the totals as received. frmGratisCaldo and frmBricco are
-''' this layout with their own entries (see Voci).
+''' machine's decimal point (RAMA_PUNTO), the totals as received. It is WinCialde's frmProvaS1
+''' (60 rows a tab) with the rows past the 24th hidden. frmGratisCaldo and frmBricco are this form
+''' with their own entries (see Voci).
 ''' </summary>
 Public Class frmProvaCaldo
+    Inherits frmProvaS1
+
+    Public Sub New()
+        Voci(Voce, VoceA, Totale, TotaleA, "frmProvaCaldo", "Prova Caldo", "Battute Prova")
+        For Each g In {GroupBox2, GroupBox3}
+            For Each Ctrl As Control In g.Controls
+                If Ctrl.Name(5) = "1" Or Ctrl.Name(5) = "5" Then Ctrl.Text = "Selezione"
+                If Val(Mid(Ctrl.Name, 8)) > 24 Then Ctrl.Visible = False
+            Next
+        Next
+    End Sub
 
     ''' <summary>
     ''' First not resettable and first resettable counter, and the two totals.
@@ -24,8 +36,8 @@ Public Class frmProvaCaldo
 
     Private Sub frmProvaCaldo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MdiParent = MDIForm
-        Timer1.Enabled = True
         InitMessaggi()
+        Seriale.Ondat(RAMA_PUNTO)
     End Sub
 
     ''' <summary>
@@ -40,12 +52,6 @@ Public Class frmProvaCaldo
         For Each Ctrl In GroupBox3.Controls
             If Ctrl.Name(5) = "5" Then Ctrl.Text = Ctrl.Text & " " & Ctrl.Name.Substring(7)
         Next
-    End Sub
-
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' The timer fires once, only to request the decimal point after the form has loaded.
-        Timer1.Enabled = False
-        Seriale.Ondat(RAMA_PUNTO)
     End Sub
 
     Private Sub frmProvaCaldo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
