@@ -1,7 +1,8 @@
 ' Stand-in for the DataReceived event of System.IO.Ports.SerialPort, which Mono's SerialPort never
 ' raises (its OnDataReceived is never called). Watch(port) watches the port from a background
 ' thread and, whenever bytes are waiting and more have come since the last time, raises the event
-' through the port's own OnDataReceived, on the thread that called Watch (the forms' thread): the
+' through the port's own OnDataReceived, on the forms' thread (a WindowsFormsSynchronizationContext
+' hands it there, whatever context the caller has; a test runner sets its own): the
 ' handlers start and stop their form's timers, which .NET hands over to the timers' own thread
 ' when another thread does so, while Mono's X11 driver keeps them in a list that a second thread
 ' breaks (its timer check then throws in the program's DoEvents). Linked into each VB part whose
@@ -16,7 +17,7 @@ Friend Module SerialPortEvents
     Public Sub Watch(ByVal port As SerialPort)
         Dim disposed As Boolean
         AddHandler port.Disposed, Sub() disposed = True
-        Dim ui = If(SynchronizationContext.Current, New SynchronizationContext())
+        Dim ui As SynchronizationContext = New Windows.Forms.WindowsFormsSynchronizationContext()
         Dim args = Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Object() {SerialData.Chars}, Nothing)
         Dim t As New Thread(Sub()
                                 Dim last As Integer
