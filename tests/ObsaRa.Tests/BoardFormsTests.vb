@@ -57,7 +57,7 @@ Public Class BoardFormsTests
         End Using
     End Sub
 
-    Private Shared Sub Attendi(cond As Func(Of Boolean), Optional ms As Integer = 5000)
+    Friend Shared Sub Attendi(cond As Func(Of Boolean), Optional ms As Integer = 5000)
         Dim sw = Diagnostics.Stopwatch.StartNew()
         Do While sw.ElapsedMilliseconds < ms AndAlso Not cond()
             Application.DoEvents()

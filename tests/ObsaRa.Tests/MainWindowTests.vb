@@ -107,6 +107,8 @@ Public Class MainWindowTests
             Finally
                 Disconnetti()
             End Try
+            ' The board reads the protocol change back from its own thread.
+            BoardFormsTests.Attendi(Function() Not obsa.Active)
             Assert.False(obsa.Active)
         End Using
     End Sub
