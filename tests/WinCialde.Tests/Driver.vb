@@ -15,6 +15,9 @@ Public Module Driver
 
     ''' <summary>Shows the main window (its Load runs OpenSconf and the language setup) and lets its timers run.</summary>
     Public Function Start() As MDIForm
+        ' Mono's file dialog first shows the Desktop folder and refuses Open while that folder is
+        ' missing, as in a new machine's empty home.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim f = Main
         If Not f.Visible Then f.Show()
         Pump(300)
