@@ -34,6 +34,29 @@ Public Class ShellProcessTests
     End Sub
 
     <Fact>
+    Public Sub WinGaiaLabelShowsAndStartsWinGaia()
+        Dim s = StartShell()
+        Try
+            ' The label lies on the WinGaia button: it is seen where its window is stacked over the
+            ' button's (xwininfo lists a window's children topmost first).
+            Dim stack = Ui.Run("xwininfo", "-tree -id " & s.Item2)
+            Assert.True(stack.IndexOf("""WinGaia FennotoSa Fennoto200""") < stack.IndexOf("""WinGaia"":"), stack)
+            ' The label follows the WinGaia button (at 1024, 253) by 86 right and 8 down.
+            Click(s.Item2, 1140, 285)
+            Dim started = ""
+            Dim sw = Stopwatch.StartNew()
+            Do While started = "" AndAlso sw.Elapsed.TotalSeconds < 20
+                started = Ui.Run("pgrep", "-f " & OutDir & "/WinGaia/WinGaia.exe")
+            Loop
+            Assert.NotEqual("", started)
+            Assert.True(s.Item1.WaitForExit(10000))
+        Finally
+            If Not s.Item1.HasExited Then s.Item1.Kill()
+            Ui.StopStartedFrom(OutDir & "/WinGaia/")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub BoardProButtonStartsTheChildWithTheLevelAndClosesTheShell()
         Dim s = StartShell()
         Try

@@ -59,6 +59,10 @@ Public Class ShellTests
 
     <Fact>
     Public Sub InfoMenuOpensProgramsAndAbout()
+        ' As in out/: BoardPro05.exe in its own folder, and its copy beside the shell, which joins it.
+        Dim program = My.Application.Info.DirectoryPath & "/BoardPro"
+        IO.Directory.CreateDirectory(program & "/BoardPro05")
+        IO.File.Copy(My.Application.Info.DirectoryPath & "/BoardPro05.exe", program & "/BoardPro05/BoardPro05.exe", True)
         Dim f As New WinShellRaltato.MDIForm
         f.Show()
         Try
@@ -69,10 +73,13 @@ Public Class ShellTests
             Dim open = Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType.Name).ToList
             Assert.Contains("FrmInfoPRG", open)
             Assert.Contains("FrmInfo", open)
+            Dim listed = Application.OpenForms.OfType(Of WinShellRaltato.FrmInfoPRG).First.Controls.OfType(Of ListBox).First.Items.Cast(Of String).ToList
+            Assert.Equal(listed.Distinct, listed)
         Finally
             For Each o As Form In Application.OpenForms.Cast(Of Form).ToArray
                 o.Close()
             Next
+            IO.Directory.Delete(program, True)
         End Try
     End Sub
 End Class
