@@ -8,8 +8,8 @@
 Public Class FrmParametri
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Slabel0 As New Label
-    Friend WithEvents Slabel1 As New Label
+    Public WithEvents Slabel0 As New Label
+    Public WithEvents Slabel1 As New Label
     Friend Parametri() As Integer
     Friend Etichette As New Collection
     Friend Caselle As New List(Of TextBox)

@@ -1,8 +1,8 @@
 Partial Class FrmSave
     ' WriteControl and SendDato set Slabel0/Slabel1 on every open form, the language menu calls
     ' InitMessaggi on it: FrmSave shows no value and has only its title to translate.
-    Friend Slabel0 As New System.Windows.Forms.Label
-    Friend Slabel1 As New System.Windows.Forms.Label
+    Public WithEvents Slabel0 As New System.Windows.Forms.Label
+    Public WithEvents Slabel1 As New System.Windows.Forms.Label
 
     Public Sub InitMessaggi()
         Titolo(Me)

@@ -3,7 +3,8 @@ Option Explicit On
 
 Public Class FrmTemperatura
 	
-    Private NoWrite As Boolean
+    ' True until the form's first value arrives: Mono raises ValueChanged when InitializeComponent sets a Minimum.
+    Private NoWrite As Boolean = True
     ''' <summary>
     ''' Runs only once: the timer is switched off first, so the 18 reads are requested a single
     ''' time, one second after the form loads.

@@ -464,11 +464,11 @@ Public Class MDIForm
             Exit Sub
         Else
             FResult = FreeFile()
-            ' Scanning down from the end, the first L where InStr finds a backslash at or after L
-            ' is the position of the last backslash, so LenString gets the bare file name. With no
-            ' backslash LenString stays empty.
+            ' Scanning down from the end, the first L where InStr finds a separator at or after L
+            ' is the position of the last separator, so LenString gets the bare file name. With no
+            ' separator LenString stays empty.
             For L = OpenFileDialog1.FileName.Length To 1 Step -1
-                If InStr(L, OpenFileDialog1.FileName, "\") <> 0 Then
+                If InStr(L, OpenFileDialog1.FileName, IO.Path.DirectorySeparatorChar) <> 0 Then
                     LenString = Mid(OpenFileDialog1.FileName, L + 1, OpenFileDialog1.FileName.Length - L)
                     Exit For
                 End If

@@ -88,17 +88,21 @@ Namespace AxiStripChartXControl
             For Each c As Channel In Channels
                 all.AddRange(c.Data.Values)
             Next
-            If all.Count = 0 OrElse Times.Count < 2 Then Exit Sub
+            If all.Count = 0 OrElse Times.Count = 0 Then Exit Sub
             Dim lo As Double = Math.Min(0, all.Min()), hi As Double = Math.Max(lo + 1, all.Max())
-            Dim w As Single = Width - 20, h As Single = Height - 40
+            Dim w As Single = Width - 20, h As Single = Height - 40, n As Integer = Math.Max(1, Times.Count - 1)
             For k As Integer = 0 To Channels.Count - 1
                 Dim c As Channel = Channels(k)
                 Dim p As New Pen(c.Color, 2)
                 g.DrawString(c.Title, Font, New SolidBrush(c.Color), 10 + k * 120, Height - 16)
-                For i As Integer = 1 To Times.Count - 1
-                    If c.Data.ContainsKey(i - 1) AndAlso c.Data.ContainsKey(i) Then
-                        g.DrawLine(p, 10 + (i - 1) * w / (Times.Count - 1), 20 + h - CSng((c.Data(i - 1) - lo) / (hi - lo) * h),
-                                   10 + i * w / (Times.Count - 1), 20 + h - CSng((c.Data(i) - lo) / (hi - lo) * h))
+                ' Each point gets a mark, so the first one shows before there is a line.
+                For i As Integer = 0 To Times.Count - 1
+                    If c.Data.ContainsKey(i) Then
+                        g.FillRectangle(p.Brush, 8 + i * w / n, 18 + h - CSng((c.Data(i) - lo) / (hi - lo) * h), 4, 4)
+                    End If
+                    If i > 0 AndAlso c.Data.ContainsKey(i - 1) AndAlso c.Data.ContainsKey(i) Then
+                        g.DrawLine(p, 10 + (i - 1) * w / n, 20 + h - CSng((c.Data(i - 1) - lo) / (hi - lo) * h),
+                                   10 + i * w / n, 20 + h - CSng((c.Data(i) - lo) / (hi - lo) * h))
                     End If
                 Next
             Next

@@ -20,6 +20,7 @@ Public Class BoardTests
         m(0) = 1                                          ' slave 1 answers present
         m(6) = 1 : m(8) = 18 : m(12) = &H4B : m(13) = 1   ' version 1, client 18, type 331
         m(Routine.GetAddr(6611)) = 42
+        m(Routine.GetAddr(10501)) = &HD2 : m(Routine.GetAddr(10501) + 1) = 4   ' FrmPrezzi: price 1 = 1234
         ' The licence check that sets the level is not in the program: the test sets it itself.
         CostantiCheck.Livello = 1
         Dim answer As New ModalAnswerer(Nothing)
@@ -42,6 +43,14 @@ Public Class BoardTests
                 Pump(2000)
                 Assert.Equal(CByte(60), m(Routine.GetAddr(6611)))
                 gen.Close()
+                ' Issue 21: a plain form (FrmParametri) shows the board's value and writes its edit.
+                Dim prezzi = OpenForm(f.ssmnuImpostaPrezzi, "FrmPrezzi")
+                Pump(2000)
+                Assert.Equal("1234", prezzi.Controls("TextBox0").Text)
+                CType(prezzi.Controls("HScrollBar0"), HScrollBar).Value = 2000
+                Pump(2000)
+                Assert.Equal(2000, m(Routine.GetAddr(10501)) + 256 * m(Routine.GetAddr(10501) + 1))
+                prezzi.Close()
                 ClickConnect(f)
                 Pump(300)
                 Assert.False(Variabili.Connect)
@@ -214,6 +223,8 @@ Public Class BoardTests
                 Pump(1500)
                 Assert.Equal(Color.Lime, CType(Ctl(io, "LabelLedX0"), Control).BackColor)
                 Assert.NotEqual(Color.Lime, CType(Ctl(io, "LabelLedX1"), Control).BackColor)
+                ' Issue 21: the outputs' captions come from the form's row of the language file.
+                Assert.Equal("Motoriduttore 1", Ctl(io, "Label18").Text)
                 io.Close()
 
                 Dim chart = OpenForm(f.smnuGrafico, "frmGrafico")

@@ -50,7 +50,7 @@ Public Class FileJobTests
         Assert.Contains("Checksum Errato", LoadPrm(f, "bad.prm", e, bad:=True))
         Assert.Contains("Scheda non Compatibile", LoadPrm(f, "other.prm", e, board:="0202AB"))
         LoadPrm(f, "good.prm", e)
-        Assert.Contains("FileOpen : ", f.Text)
+        Assert.Contains("FileOpen : good.prm", f.Text)
         Assert.Equal(1, CInt(Variabili.Slave(1)))
         Assert.True(f.mnuConfigurazione.Enabled)
         ' DEMO keeps Write Board and Save off.
@@ -68,6 +68,7 @@ Public Class FileJobTests
         e(Routine.GetAddr(6844)) = 17          ' FrmTempi: first time
         e(Routine.GetAddr(440)) = 1            ' FrmPreselezioni: type of key 1
         e(Routine.GetAddr(6642)) = 244 : e(Routine.GetAddr(6642) + 1) = 1   ' FrmMoneteBanconote: coin 0 = 500
+        e(Routine.GetAddr(10501)) = &HD2 : e(Routine.GetAddr(10501) + 1) = 4   ' FrmPrezzi (FrmParametri): price 1 = 1234
         LoadPrm(f, "edit.prm", e)
         Pump(1500)
 
@@ -94,7 +95,37 @@ Public Class FileJobTests
         Dim monete = OpenForm(f.smnuMoneteBanconote, "FrmMoneteBanconote")
         Assert.Equal("500", Ctl(monete, "TextBox1_0").Text)
         monete.Close()
+        ' Issue 21: a plain form shows the file's value, and its bar writes the image.
+        Dim prezzi = OpenForm(f.ssmnuImpostaPrezzi, "FrmPrezzi")
+        Assert.Equal("1234", prezzi.Controls("TextBox0").Text)
+        CType(prezzi.Controls("HScrollBar0"), HScrollBar).Value = 2000
+        Assert.Equal(2000, DatiEeprom(Routine.GetAddr(10501)) + 256 * DatiEeprom(Routine.GetAddr(10501) + 1))
+        prezzi.Close()
         CloseChildren()
+    End Sub
+
+    <Fact>
+    Public Sub OpeningAFormLeavesTheLastEditAsItStands()
+        Dim f = Start()
+        CloseChildren()
+        Dim e = Image()
+        e(Routine.GetAddr(6844)) = 17
+        LoadPrm(f, "lastedit.prm", e)
+        Dim tempi = OpenForm(f.smnuTempiSoglie, "FrmTempi")
+        Ctl(tempi, "HScrollBar1_1").Value = 33
+        tempi.Close()
+        Assert.Equal(CByte(33), DatiEeprom(Routine.GetAddr(6844)))
+        ' Mono raises a scroll bar's ValueChanged while InitializeComponent sets its Minimum.
+        Dim wrote As New List(Of String)
+        For Each t In {GetType(FrmTemperatura), GetType(FrmAzPre), GetType(FrmMess), GetType(FrmMoneteBanconote), GetType(frmExtratempi2), GetType(frmExtratempi3), GetType(frmInOut), GetType(frmItemNumber1), GetType(frmItemNumber2), GetType(frmItemNumber3)}
+            Dim form = CType(Activator.CreateInstance(t), Form)
+            form.Show()
+            Pump(300)
+            If DatiEeprom(Routine.GetAddr(6844)) <> 33 Then wrote.Add(form.Name & ": " & DatiEeprom(Routine.GetAddr(6844)))
+            DatiEeprom(Routine.GetAddr(6844)) = 33
+            form.Close()
+        Next
+        Assert.True(wrote.Count = 0, String.Join(vbLf, wrote))
     End Sub
 
     <Fact>
