@@ -187,13 +187,13 @@ Public Class FrmSave
             CkSep = 7
             s1 = ""
             N = ""
-            ' InStr from i finds a backslash at or after i, so scanning down from the end stops at
-            ' the last backslash. N keeps the name with its extension, and s1 keeps the part
+            ' InStr from i finds a separator at or after i, so scanning down from the end stops at
+            ' the last separator. N keeps the name with its extension, and s1 keeps the part
             ' before the first dot.
             For i = SaveFileDialog1.FileName.Length To 1 Step -1
                 'InStr() 'incomincia la ricerca dalla posizione 1 di input,
                 'cominciando la ricerca dalla fine verso l'inizio troviamo prima la Directory, e' su questa che dobbiamo lavorare
-                If InStr(i, SaveFileDialog1.FileName, "\") Then
+                If InStr(i, SaveFileDialog1.FileName, IO.Path.DirectorySeparatorChar) Then
                     s1 = Mid$(SaveFileDialog1.FileName, i + 1, SaveFileDialog1.FileName.Length - i)
                     N = s1
                     s1 = Mid$(s1, 1, (InStr(s1, ".", CompareMethod.Text)) - 1)

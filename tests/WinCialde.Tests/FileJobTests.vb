@@ -182,6 +182,7 @@ Public Class FileJobTests
             save.Close()
             Assert.Equal(26011L, New FileInfo(saved).Length)
             Dim data = ReadPrm(saved)
+            Assert.Equal("saved", Text.Encoding.ASCII.GetString(data, 0, 5))
             Assert.Equal("0331AB", Text.Encoding.ASCII.GetString(data, 34, 6))
             Assert.Equal(CByte(33), data(76 + Routine.GetAddr(6844)))
 
