@@ -480,10 +480,10 @@ nob:
                 toByte = toByte & Right("0" & Hex(n Xor &HFF), 2)
                 ' Only the S0 record truncates the outputs (append False). Every later record is
                 ' appended, so S0 must come first in the source.
-                My.Computer.FileSystem.WriteAllText(outfile & ".S19", toByte & vbCrLf, False, System.Text.ASCIIEncoding.Default)
-                My.Computer.FileSystem.WriteAllText(outfile & ".HEX", toByte & vbCrLf, False, System.Text.ASCIIEncoding.Default)
+                My.Computer.FileSystem.WriteAllText(outfile & ".S19", toByte & vbCrLf, False, System.Text.ASCIIEncoding.ASCII)
+                My.Computer.FileSystem.WriteAllText(outfile & ".HEX", toByte & vbCrLf, False, System.Text.ASCIIEncoding.ASCII)
                 If microFile = 5 Or microFile = 6 Or microFile = 7 Then
-                    My.Computer.FileSystem.WriteAllText(outfile & ".UPG", toByte & vbCrLf, False, System.Text.ASCIIEncoding.Default)
+                    My.Computer.FileSystem.WriteAllText(outfile & ".UPG", toByte & vbCrLf, False, System.Text.ASCIIEncoding.ASCII)
                 End If
             ElseIf Left(line, 2) = "S1" Then
                 ' se ci sono settori di programmazione 
@@ -512,16 +512,16 @@ nob:
                         n = ((n + Val("&H" & Mid(toByte, 3 + 2 * i, 2))) And &HFF)
                     Next
                     toByte = toByte & Right("0" & Hex(n Xor &HFF), 2)
-                    My.Computer.FileSystem.WriteAllText(outfile & ".S19", toByte & vbCrLf, True, System.Text.ASCIIEncoding.Default)
-                    My.Computer.FileSystem.WriteAllText(outfile & ".HEX", toByte & vbCrLf, True, System.Text.ASCIIEncoding.Default)
+                    My.Computer.FileSystem.WriteAllText(outfile & ".S19", toByte & vbCrLf, True, System.Text.ASCIIEncoding.ASCII)
+                    My.Computer.FileSystem.WriteAllText(outfile & ".HEX", toByte & vbCrLf, True, System.Text.ASCIIEncoding.ASCII)
                     If microFile = 5 Or microFile = 6 Or microFile = 7 Then
-                        My.Computer.FileSystem.WriteAllText(outfile & ".UPG", toByte & vbCrLf, True, System.Text.ASCIIEncoding.Default)
+                        My.Computer.FileSystem.WriteAllText(outfile & ".UPG", toByte & vbCrLf, True, System.Text.ASCIIEncoding.ASCII)
                     End If
                 Else ' se invece non ci sono settori di programmazione
-                    My.Computer.FileSystem.WriteAllText(outfile & ".S19", line & vbCrLf, True, System.Text.ASCIIEncoding.Default)
+                    My.Computer.FileSystem.WriteAllText(outfile & ".S19", line & vbCrLf, True, System.Text.ASCIIEncoding.ASCII)
                     ' .S19 gets every record. .HEX keeps only records that start below ind_lim.
                     If address < ind_lim Then
-                        My.Computer.FileSystem.WriteAllText(outfile & ".HEX", line & vbCrLf, True, System.Text.ASCIIEncoding.Default)
+                        My.Computer.FileSystem.WriteAllText(outfile & ".HEX", line & vbCrLf, True, System.Text.ASCIIEncoding.ASCII)
                     End If
                     If (microFile = 5 Or microFile = 6 Or microFile = 7) And address < ind_upg Then
 
@@ -546,9 +546,9 @@ nob:
                             Next
                             toByte = toByte & Right("0" & Hex(n Xor &HFF), 2)
 
-                            My.Computer.FileSystem.WriteAllText(outfile & ".UPG", toByte & vbCrLf, True, System.Text.ASCIIEncoding.Default)
+                            My.Computer.FileSystem.WriteAllText(outfile & ".UPG", toByte & vbCrLf, True, System.Text.ASCIIEncoding.ASCII)
                         Else
-                            My.Computer.FileSystem.WriteAllText(outfile & ".UPG", line & vbCrLf, True, System.Text.ASCIIEncoding.Default)
+                            My.Computer.FileSystem.WriteAllText(outfile & ".UPG", line & vbCrLf, True, System.Text.ASCIIEncoding.ASCII)
                         End If
 
                     End If
@@ -557,10 +557,10 @@ nob:
             Else
                 ' S2, S3, termination and other records are copied unchanged to every output. The
                 ' checksums are only ever embedded into S1 records.
-                My.Computer.FileSystem.WriteAllText(outfile & ".S19", line & vbCrLf, True, System.Text.ASCIIEncoding.Default)
-                My.Computer.FileSystem.WriteAllText(outfile & ".HEX", line & vbCrLf, True, System.Text.ASCIIEncoding.Default)
+                My.Computer.FileSystem.WriteAllText(outfile & ".S19", line & vbCrLf, True, System.Text.ASCIIEncoding.ASCII)
+                My.Computer.FileSystem.WriteAllText(outfile & ".HEX", line & vbCrLf, True, System.Text.ASCIIEncoding.ASCII)
                 If microFile = 5 Or microFile = 6 Or microFile = 7 Then
-                    My.Computer.FileSystem.WriteAllText(outfile & ".UPG", line & vbCrLf, True, System.Text.ASCIIEncoding.Default)
+                    My.Computer.FileSystem.WriteAllText(outfile & ".UPG", line & vbCrLf, True, System.Text.ASCIIEncoding.ASCII)
                 End If
 
             End If

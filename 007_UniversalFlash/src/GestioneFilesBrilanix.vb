@@ -119,7 +119,7 @@ Module GestioneFilesBrilanix
                                 MDIForm.Label5.Visible = False
                                 Return False
                             End If
-                            Dim TempString As String = FilePath.Substring(FilePath.LastIndexOf("\") + 3, 6)
+                            Dim TempString As String = FilePath.Substring(FilePath.LastIndexOf(IO.Path.DirectorySeparatorChar) + 3, 6)
                             TempString = TempString.ToUpper
                             If Code = TempString Then
                                 If Val(Code.Substring(0, 4)) = 256 OrElse Val(Code.Substring(0, 4)) = 267 Then
@@ -173,7 +173,7 @@ Module GestioneFilesBrilanix
 
         TrovaDimensioneProgramma()
         MDIForm.Label5.Text = "File loaded"
-        FileName = FilePath.Substring(FilePath.LastIndexOf("\") + 1)
+        FileName = FilePath.Substring(FilePath.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
         Return True
 errorefile:
         MsgBox("Not a valid file", MsgBoxStyle.Exclamation, "Error")

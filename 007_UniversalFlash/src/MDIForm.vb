@@ -36,7 +36,7 @@ Public Class MDIForm
         FileToolStripMenuItem.DropDownItems.AddRange(New ToolStripItem() {OpenToolStripMenuItem, New ToolStripSeparator})
         MenuStrip1 = New MenuStrip
         MenuStrip1.Items.Add(FileToolStripMenuItem)
-        Button1 = New Button With {.Text = "START", .BackColor = Color.Lime, .Location = New Point(430, 40), .Size = New Size(140, 60)}
+        Button1 = New Button With {.Text = "START", .BackColor = Color.Lime, .Enabled = False, .Location = New Point(430, 40), .Size = New Size(140, 60)}
         Button3 = New Button With {.Text = "Make ISO", .Enabled = False, .Location = New Point(430, 110), .Size = New Size(140, 30)}
         Label3 = New Label With {.Location = New Point(12, 40), .AutoSize = True}
         Label4 = New Label With {.Location = New Point(150, 40), .AutoSize = True}
@@ -98,10 +98,14 @@ Public Class MDIForm
         ' I moduli fanno avanzare la barra da 0 (dopo una programmazione resta piena).
         ProgressBar1.Value = 0
         Button3.Enabled = False
+        Button1.Enabled = False
         TextBox1.Text = ""
         ListBox2.Items.Clear()
         If LCase(IO.Path.GetExtension(FilePath)) = ".mhx" Then
             ok = OpenMHX(FilePath)
+            ' START manda la mappa della flash, che solo un'immagine Brilanix riempie (OpenMotorola
+            ' riempie flashdata, che nessun codice manda alla scheda).
+            Button1.Enabled = ok
         Else
             ok = OpenMotorola(FilePath)
         End If
@@ -110,6 +114,9 @@ Public Class MDIForm
             outdir = IO.Path.GetDirectoryName(FilePath)
             getInfoFile(FilePath)
             UpdateList()
+        Else
+            ' Dopo un'apertura rifiutata nessun file e' caricato (OpenMHX ha gia' svuotato la mappa).
+            Me.Text = "Flash Brilanix / Motorola"
         End If
     End Sub
 

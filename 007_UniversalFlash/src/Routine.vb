@@ -105,7 +105,7 @@ Module Routine
                 ' Datac has k + 1 slots and is filled from index 1, so index 0 stays zero. The
                 ' flags persist across passes, so the markers may arrive in separate reads.
                 ReDim Datac(k)
-                seriale.Read(Datac, 1, k)
+                If k > 0 Then seriale.Read(Datac, 1, k)
                 For j As Integer = 0 To k Step 1
                     If Datac(j) = &HAA Then ok_55 = True
                     If Datac(j) = &H65 Then ok_65 = True

@@ -52,6 +52,28 @@ Public Class BoardJobTests
             End Sub)
     End Sub
 
+    ' A line with no board on it: connetti ends in the program's own message. (A byte sent 20 s on
+    ' frees a read that waits for data, so the test ends either way.)
+    <Fact>
+    Public Sub ConnectWithNoBoardSaysSo()
+        Dim f = MainForm()
+        Dim d = TempDir()
+        OnLine(d, Nothing,
+            Sub()
+                Dim wakeUp = Sub(s As Object)
+                                 Using w As New FileStream(Path.Combine(d, "board-COM7"), FileMode.Open, FileAccess.Write)
+                                     w.WriteByte(0)
+                                 End Using
+                             End Sub
+                Using wake As New Threading.Timer(wakeUp, Nothing, 20000, -1), c As New DialogCloser
+                    Dim sw = Stopwatch.StartNew()
+                    Assert.False(connetti(f.SerialPort1, False))
+                    Assert.InRange(sw.ElapsedMilliseconds, 0, 15000)
+                    Assert.Equal({"No target connected: Board not ready or not compatible!"}, c.Seen)
+                End Using
+            End Sub)
+    End Sub
+
     ' START: connect, then the BackgroundWorker's bootloader steps, until the button is START again.
     Private Shared Sub PressStart(ByVal f As MDIForm, ByVal folder As String, ByVal board As BoardStandIn)
         Dim ctx = Threading.SynchronizationContext.Current
@@ -110,16 +132,17 @@ Public Class BoardJobTests
     End Sub
 
     ' A first S2 record with a bad checksum is taken only when the board on the line (GetCode, HW
-    ' revision nibble left out) is the 0256/0267 board named by the file name from its third character.
+    ' revision nibble left out) is the 0256/0267 board named by the file name from its third character;
+    ' a blank 0267 board (0x10B) is connected only for a file named so from its fourth. The path is
+    ' the one the File dialog gives here, with "/".
     <Fact>
     Public Sub BadChecksumImageIsTakenOnlyForTheBoardItNames()
         Dim f = MainForm()
         Dim d = TempDir()
         Dim rec = SRec(2, &H10100, Data)
         Dim lines = {SRec(0, 0, Ascii("FW0267A")), rec.Substring(0, rec.Length - 2) & "00", SRec(8, 0, {})}
-        ' The code cuts the file name at its last "\" (MONO_IOMAP=all opens the path as written).
-        Dim p = d.Replace("/", "\") & "\P10267AB.mhx"
-        File.WriteAllLines(Path.Combine(d, "P10267AB.mhx"), lines)
+        Dim p = Path.Combine(d, "P10267AB.mhx")
+        File.WriteAllLines(p, lines)
         Dim board = NewBoard(18)
         board.Mem(&H10)(&HA) = 0       ' revision letter: 0267 with 0 is "AB"
         board.Mem(&H10)(&HC) = &HB
@@ -129,6 +152,8 @@ Public Class BoardJobTests
                 Using c As New DialogCloser
                     Assert.True(OpenMHX(p))
                     Assert.Equal(&H30, CInt(FlashMem(1, &H100)))
+                    board.Mem(&H10)(&HD) = &H1     ' HW revision 0: the blank 0x10B
+                    Assert.True(connetti(f.SerialPort1, False))
                     board.Mem(&H10)(&HC) = &HC  ' 0268: another board
                     Assert.False(OpenMHX(p))
                     Assert.Equal({"Error: Not a valid file"}, c.Seen)

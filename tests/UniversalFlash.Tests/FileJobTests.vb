@@ -19,16 +19,20 @@ Public Class FileJobTests
         Assert.Equal(1, CInt(SubBlock(1)))
         Assert.Equal(&H10120L, TopBlock(1, 0))
         Assert.Equal(3, BlocchiTotali)      ' 0x10000..0x1011F: 288 bytes, 3 packets
+        Assert.True(f.Button1.Enabled)
 
-        ' A bad checksum in the first S2 record: the code asks the board, and with no port it refuses.
+        ' A bad checksum in the first S2 record: the code asks the board, and with no port it refuses;
+        ' the map is cleared, so neither START nor the title offers the file opened before.
         Dim bad = Path.Combine(d, "P10256B.mhx")
         Dim rec = SRec(2, &H100, data)
         File.WriteAllLines(bad, {SRec(0, 0, Ascii("FW0256A")), rec.Substring(0, rec.Length - 2) & "00"})
         Using c As New DialogCloser
-            Assert.False(OpenMHX(bad))
+            f.ApriFile(bad)
             Assert.Contains("Error COM: No COM port enabled!", c.Seen)
         End Using
         Assert.False(f.Label5.Visible)
+        Assert.False(f.Button1.Enabled)
+        Assert.DoesNotContain("P10256A", f.Text)
     End Sub
 
     ' An AC16 image (lowest address C000): checksum word at C000, range C002/C004, CODSCH at C006,
@@ -54,9 +58,14 @@ Public Class FileJobTests
     Public Sub OpenMotorolaS19ShowsMicroRevisionChecksum()
         Dim f = MainForm()
         Dim d = TempDir()
+        ' After a Brilanix image START is offered; an S19 fills no flash map, so START is not.
+        Dim mhx = Path.Combine(d, "P10256A.mhx")
+        File.WriteAllLines(mhx, {SRec(0, 0, Ascii("FW0256A")), SRec(2, &H10100, {1}), SRec(8, 0, {})})
+        f.ApriFile(mhx)
         Dim p = Path.Combine(d, "fw.s19")
         File.WriteAllLines(p, Ac16Lines())
         f.ApriFile(p)
+        Assert.False(f.Button1.Enabled)
         Assert.Equal(6, microFile)
         Assert.Contains("Micro     AC16", f.TextBox1.Text)
         Assert.Contains("REV       FW0564BC_05", f.TextBox1.Text)
@@ -82,6 +91,8 @@ Public Class FileJobTests
         f.Button3.PerformClick()
         Dim name = Path.Combine(d, "FW0564BC_05")
         Assert.Equal({"FW0564BC_05.HEX", "FW0564BC_05.S19", "FW0564BC_05.UPG"}, f.ListBox2.Items.Cast(Of String)().ToArray())
+        ' Plain single-byte text: each file starts with its S0 record, no byte-order mark.
+        Assert.All({".S19", ".HEX", ".UPG"}, Sub(e) Assert.Equal("S0", Text.Encoding.ASCII.GetString(File.ReadAllBytes(name & e), 0, 2)))
 
         ' The .S19 holds every record, the checksum word patched in at C000; it loads back as valid.
         f.ApriFile(name & ".S19")
