@@ -293,7 +293,7 @@ Public Class Form2
                 FileGet(NF, CarAsc)
                 CntIn += 1
             Next
-            Me.Label4.Text = NameFile.Substring(NameFile.LastIndexOf("\") + 1)
+            Me.Label4.Text = NameFile.Substring(NameFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
             ButtonWrite.Enabled = True
         Catch
             Try

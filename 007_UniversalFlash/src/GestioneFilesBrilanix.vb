@@ -31,7 +31,7 @@ Module GestioneFilesBrilanix
         Else
             My.Computer.FileSystem.WriteAllText(NomeCartella + "\" + My.Application.Info.AssemblyName & ".ini", FilePath + vbCrLf, False, System.Text.Encoding.Default)
         End If
-        MDIForm.Text = "Flash Brilanix / Motorola  -  " & FilePath.Substring(FilePath.LastIndexOf("\") + 1)
+        MDIForm.Text = "Flash Brilanix / Motorola  -  " & FilePath.Substring(FilePath.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
     End Sub
 
     Public Sub UpdateList()

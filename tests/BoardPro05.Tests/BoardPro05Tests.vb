@@ -112,7 +112,7 @@ Public Class BoardPro05Tests
             Ui.Answer(F.OpenFileDialog1, file)
             F.mnuOpen.PerformClick()
             Assert.Empty(Ui.Messages)
-            Assert.EndsWith("board.prm", F.Label4.Text)
+            Assert.Equal("board.prm", F.Label4.Text)
             Assert.Equal(BoardData(line.Board), EepromDati)
             Assert.True(F.ButtonWrite.Enabled)
 

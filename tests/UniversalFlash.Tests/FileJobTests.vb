@@ -11,7 +11,7 @@ Public Class FileJobTests
         f.ApriFile(good)
         Assert.Equal("0256A", Cod_VerBoard)
         Assert.Equal("File loaded", f.Label5.Text)
-        Assert.Contains("P10256A.mhx", f.Text)
+        Assert.Equal("Flash Brilanix / Motorola  -  P10256A.mhx", f.Text)
         Assert.Equal(good, f.FileToolStripMenuItem.DropDownItems(2).Text)
         Assert.Equal(1, CInt(FlashMem(1, &H100)))
         Assert.Equal(16, CInt(FlashMem(1, &H11F)))
