@@ -56,6 +56,7 @@ Public Class MenuTests
                 form.Show()
                 Pump(700)
                 Assert.True(Polled() > before, form.Name & " requested nothing")
+                If TypeOf form Is frmItemNumber3 Then Assert.Equal("Selezione 11", CType(form, frmItemNumber3).Label1_1.Text)
                 form.Close()
                 Pump(100)
                 Assert.True(Polled() = before, form.Name & " kept polling")
