@@ -146,9 +146,9 @@ Partial Class FrmSlaveFreddoA
     ''' </summary>
     Dim ListPar As New System.Collections.ArrayList
     ''' <summary>
-    ''' This starts as False until code in the class sets it.
+    ''' This starts as True, so the values shown at the first read are not written back.
     ''' </summary>
-    Dim OnInit As Boolean
+    Dim OnInit As Boolean = True
     ''' <summary>
     ''' A Byte holds 0 to 255, and this field starts at 0. Converting a value outside that range
     ''' into it throws OverflowException unless integer overflow checks are turned off for the

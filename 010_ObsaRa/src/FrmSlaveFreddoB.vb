@@ -57,9 +57,9 @@ Partial Public Class FrmSlaveFreddoB
     ''' </summary>
     Private ListPar As New ArrayList
     ''' <summary>
-    ''' OnInit is a Boolean field, so it reads False until something sets it.
+    ''' OnInit starts True, so the values shown at the first read are not written back.
     ''' </summary>
-    Private OnInit As Boolean
+    Private OnInit As Boolean = True
     ''' <summary>
     ''' TipoFrigo and TipoVista are Byte: they read 0 until assigned and hold only 0 to 255. With
     ''' Visual Basic's default overflow checking, assigning 256 or -1 raises OverflowException

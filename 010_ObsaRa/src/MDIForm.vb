@@ -28,6 +28,7 @@ Public Class MDIForm
     Private Sub ApriForm_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim nome As String = sender.Name.Replace("ToolStripMenuItem", "")
         Dim frm As Form = My.Forms.GetType().GetProperty(nome).GetValue(My.Forms, Nothing)
+        frm.MdiParent = Me
         frm.Show()
         frm.BringToFront()
     End Sub
@@ -77,7 +78,7 @@ Public Class MDIForm
                 SerialPort1.Open()
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, "COM")
+            MsgBox("Nessuna porta accessibile", MsgBoxStyle.Critical)
             Return
         End Try
         CambioProtocollo()
@@ -134,7 +135,7 @@ Public Class MDIForm
     Private Sub LogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogToolStripMenuItem.Click
         LogToolStripMenuItem.Checked = Not LogToolStripMenuItem.Checked
         Troll = LogToolStripMenuItem.Checked
-        If Troll Then FrmLog.Show()
+        If Troll Then FrmLog.MdiParent = Me : FrmLog.Show()
     End Sub
 
     ''' <summary>

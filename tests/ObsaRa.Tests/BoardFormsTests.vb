@@ -8,17 +8,11 @@ Imports ObsaRa
 ''' </summary>
 <Collection("ObsaRa")>
 Public Class BoardFormsTests
-    ''' <summary>A board whose groups hold IDs 0-99, g + 1 at ID 5 of group g, 0 elsewhere; touch enabled (group 0 ID 52 bit 0).</summary>
+    ''' <summary>A board whose groups 0-29 hold IDs 0-99, g + 1 at ID 5 of group g, 0 elsewhere; touch enabled (group 0 ID 52 bit 0).</summary>
     Private Shared Function Scheda() As BoardStandIn
         Dim board As New BoardStandIn("obsara")
-        Dim obsa = board.Find(Of ObsaRaProtocol)()
-        For Each g In obsa.Params
-            For id = 100 To 255
-                g.Value.Values.Remove(id)
-            Next
-            g.Value.Values(5) = g.Key + 1
-        Next
-        obsa.Params(0).Values(52) = 1
+        CaricaImmagine(board, New Dictionary(Of Integer, IEnumerable(Of Byte)) From {{ObsaRaProtocol.ParamsKey,
+            Enumerable.Range(0, 30).SelectMany(Function(g) Gruppo(g, 2, Enumerable.Range(0, 100).Select(Function(id) If(id = 5, g + 1L, If(g = 0 And id = 52, 1L, 0L))).ToArray()))}})
         Return board
     End Function
 
@@ -65,7 +59,7 @@ Public Class BoardFormsTests
         Loop
     End Sub
 
-    ''' <summary>Each parameter form opens from its menu item and reads its groups from the board.</summary>
+    ''' <summary>Each parameter form opens from its menu item, reads its groups from the board and writes nothing back.</summary>
     <Fact>
     Public Sub EveryParameterFormShowsItsGroupsFromTheBoard()
         Dim tabella = {"FrmConf 0 1 9", "FrmConfGrafica 0", "FrmConfFreddo 20", "FrmTastiProgrammazione 0", "FrmAzionePre 14",
@@ -73,21 +67,28 @@ Public Class BoardFormsTests
             "FrmSistemiPagamento 4 5", "FrmMoneteBanconote 6 4", "FrmPrezzi 7 4", "FrmSconti 7 4", "FrmScontiKey 7 4", "FrmPassword 2 3",
             "FrmTouch 12 7 22 23 4", "FrmMenuRidotto 27 28", "FrmSlaveFreddoA 20 22", "FrmSlaveFreddoB 21 23", "FrmTentativiCassetto 20 21"}
         Dim board = Scheda()
-        Dim obsa = board.Find(Of ObsaRaProtocol)()
-        Connesso(board, Sub()
-                            For Each riga In tabella
-                                Dim nome = riga.Split(" "c)(0)
-                                Dim gg = riga.Split(" "c).Skip(1).Select(AddressOf Integer.Parse).ToList()
-                                For Each g In gg
-                                    Costanti.ListVal(g, 5) = -1
+        Dim m = board.Mem(ObsaRaProtocol.ParamsKey), traccia As New StringWriter
+        board.Trace = TextWriter.Synchronized(traccia)
+        ' A write that the board refuses shows a message box: Risposte closes it.
+        Using r As New Risposte()
+            Connesso(board, Sub()
+                                For Each riga In tabella
+                                    Dim nome = riga.Split(" "c)(0)
+                                    Dim gg = riga.Split(" "c).Skip(1).Select(AddressOf Integer.Parse).ToList()
+                                    For Each g In gg
+                                        Costanti.ListVal(g, 5) = -1
+                                    Next
+                                    Dim f = Apri(nome, Function(x) gg.All(Function(g) Costanti.ListVal(g, 5) <> -1))
+                                    Nascondi(f)
+                                    For Each g In gg
+                                        Assert.True(Valore(m, g, 5) = Costanti.ListVal(g, 5), nome & " group " & g)
+                                    Next
                                 Next
-                                Dim f = Apri(nome, Function(x) gg.All(Function(g) Costanti.ListVal(g, 5) <> -1))
-                                Nascondi(f)
-                                For Each g In gg
-                                    Assert.True(obsa.Params(g).Values(5) = Costanti.ListVal(g, 5), nome & " group " & g)
-                                Next
-                            Next
-                        End Sub)
+                            End Sub)
+        End Using
+        ' None wrote back what it read (a write is F4 sub-command 3, from address 0).
+        Dim ricevuti = String.Join(" ", traccia.ToString().Split(ControlChars.Lf).Where(Function(l) l.StartsWith("<")).Select(Function(l) l.Substring(1).Trim()))
+        Assert.DoesNotContain("00 F4 03", ricevuti)
     End Sub
 
     ''' <summary>
@@ -97,20 +98,20 @@ Public Class BoardFormsTests
     <Fact>
     Public Sub AnEditReachesTheBoardAndRefreshesTheOtherOpenForm()
         Dim board = Scheda()
-        Dim obsa = board.Find(Of ObsaRaProtocol)()
+        Dim m = board.Mem(ObsaRaProtocol.ParamsKey)
         Connesso(board, Sub()
                             Dim prezzi As FrmPrezzi = Apri("FrmPrezzi", Function(x) Costanti.ListVal(7, 5) = 8)
                             Dim sp As FrmSistemiPagamento = Apri("FrmSistemiPagamento", Function(x) Costanti.ListVal(5, 5) = 6)
                             Try
                                 Attendi(Function() sp.FullCtr1.Enabled, 1000)
                                 sp.FullCtr1.Value = 9
-                                Assert.NotEqual(9, obsa.Params(4).Values(2))
-                                Attendi(Function() obsa.Params(4).Values(2) = 9, 2000)
-                                Assert.Equal(9, obsa.Params(4).Values(2))
+                                Assert.NotEqual(9, Valore(m, 4, 2))
+                                Attendi(Function() Valore(m, 4, 2) = 9, 2000)
+                                Assert.Equal(9, Valore(m, 4, 2))
                                 Assert.Equal(9, Costanti.ListVal(4, 2))
                                 Assert.Equal(0, prezzi.FullCtr1.DecimalPlaces)
                                 sp.ComboBox2.SelectedIndex = 2
-                                Assert.Equal(2, obsa.Params(4).Values(1))
+                                Assert.Equal(2, Valore(m, 4, 1))
                                 Assert.Equal(2, prezzi.FullCtr1.DecimalPlaces)
                             Finally
                                 Nascondi(prezzi)
@@ -143,23 +144,18 @@ Public Class BoardFormsTests
                         End Sub)
     End Sub
 
-    ''' <summary>The board's alarm records (group 0C, the newest given by group 0D): two alarms.</summary>
-    Private Shared Sub Allarmi(obsa As ObsaRaProtocol)
-        obsa.OutOfTable(&H1E) = New ObsaRaProtocol.Gruppo(1, 1)
-        obsa.OutOfTable(&HD) = New ObsaRaProtocol.Gruppo(1, 1)
-        obsa.OutOfTable(&HD).Values(0) = 1
-        Dim g As New ObsaRaProtocol.Gruppo(7)
-        ' min, hour, day, month, year - 2000, alarm group, alarm index
-        g.Values(0) = BitConverter.ToInt64({5, 9, 1, 2, 24, 3, 4, 0}, 0)
-        g.Values(1) = BitConverter.ToInt64({45, 17, 28, 2, 24, 8, 2, 0}, 0)
-        obsa.OutOfTable(&HC) = g
+    ''' <summary>The board's alarm records from its image file (group 0C, the newest given by group 0D): two alarms.</summary>
+    Private Shared Sub Allarmi(board As BoardStandIn)
+        ' 0C: min, hour, day, month, year - 2000, alarm group, alarm index
+        CaricaImmagine(board, New Dictionary(Of Integer, IEnumerable(Of Byte)) From {{ObsaRaProtocol.OutOfTableKey, Gruppo(&H1E, 1, 0).Concat(Gruppo(&HD, 1, 1)).Concat(
+            Gruppo(&HC, 7, BitConverter.ToInt64({5, 9, 1, 2, 24, 3, 4, 0}, 0), BitConverter.ToInt64({45, 17, 28, 2, 24, 8, 2, 0}, 0)))}})
     End Sub
 
     ''' <summary>FrmAllarmi lists the board's alarms, newest first; its File > Save writes the .csv.</summary>
     <Fact>
     Public Sub AlarmHistoryIsReadAndSavedAsCsv()
         Dim board = Scheda()
-        Allarmi(board.Find(Of ObsaRaProtocol)())
+        Allarmi(board)
         Dim csv = Path.Combine(Cartella, "allarmi.csv")
         Connesso(board, Sub()
                             Dim f As FrmAllarmi = Apri("FrmAllarmi", Function(x) CType(x, FrmAllarmi).DGV.Rows.Count = 2)
@@ -189,7 +185,7 @@ Public Class BoardFormsTests
     Public Sub TechnicianCommandsAndStatusGoThroughTheBoard()
         Dim board = Scheda()
         Dim obsa = board.Find(Of ObsaRaProtocol)()
-        Allarmi(obsa)
+        Allarmi(board)
         obsa.TestCount = 41
         Connesso(board, Sub()
                             Dim f As FrmTecnico = Apri("FrmTecnico", Function(x) CType(x, FrmTecnico).Label7.Text = "41")
@@ -219,12 +215,9 @@ Public Class BoardFormsTests
     <Fact>
     Public Sub StatisticsFormsShowTheBoardsCounters()
         Dim board = Scheda()
-        Dim obsa = board.Find(Of ObsaRaProtocol)()
         Dim tabella = {"FrmBattuteFreddoA 24 18", "FrmBattuteFreddoB 27 21", "FrmGratisFreddoA 25 19", "FrmGratisFreddoB 28 22", "FrmProvaFreddoA 26 20", "FrmProvaFreddoB 29 23"}
-        For Each g In obsa.OutOfTable
-            g.Value.Values(0) = 1000 + g.Key
-            g.Value.Values(88) = 2000 + g.Key
-        Next
+        CaricaImmagine(board, New Dictionary(Of Integer, IEnumerable(Of Byte)) From {{ObsaRaProtocol.OutOfTableKey,
+            Enumerable.Range(18, 12).SelectMany(Function(g) Gruppo(g, 4, Enumerable.Range(0, 92).Select(Function(id) If(id = 0, 1000L + g, If(id = 88, 2000L + g, 0L))).ToArray()))}})
         Connesso(board, Sub()
                             Dim forms As New List(Of Form)
                             Try
@@ -239,7 +232,7 @@ Public Class BoardFormsTests
                                     ' Only the first keeps reading, so its 3 s refresh has the line to itself.
                                     If forms.Count > 1 Then Nascondi(f)
                                 Next
-                                obsa.OutOfTable(24).Values(0) = 7
+                                Valore(board.Mem(ObsaRaProtocol.OutOfTableKey), 24, 0) = 7
                                 Attendi(Function() forms(0).Controls.Find("TextBox138", True)(0).Text = "7", 4500)
                                 Assert.Equal("7", forms(0).Controls.Find("TextBox138", True)(0).Text)
                             Finally

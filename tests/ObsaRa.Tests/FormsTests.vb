@@ -2,7 +2,7 @@ Imports ObsaRa
 
 ''' <summary>
 ''' Issue 13: every form of ObsaRa is created and shown with its controls (offline, so the
-''' timers' group reads return at once).
+''' timers' group reads return at once); issue 23: and with no placeholder text.
 ''' </summary>
 <Collection("ObsaRa")>
 Public Class FormsTests
@@ -22,13 +22,16 @@ Public Class FormsTests
         Assert.Equal(2051, Costanti.lista.Count)
         Dim tipi = GetType(MDIForm).Assembly.GetTypes().Where(Function(t) t.IsSubclassOf(GetType(Form))).OrderBy(Function(t) t.Name).ToList()
         Assert.True(tipi.Count >= 36)
-        Dim mancanti As New List(Of String)
+        Dim mancanti As New List(Of String), segnaposto As New List(Of String)
         For Each t In tipi
             If t Is GetType(MDIForm) Then Continue For
             Dim f As Form = Activator.CreateInstance(t)
             f.Show()
             Application.DoEvents()
             If Tutti(Of Control)(f).Count = 0 Then mancanti.Add(t.Name)
+            ' No designer's placeholder shows: a title that is the form's own name (the touch keyboards,
+            ' which nothing opens, aside), or an "xx" before the number that the code appends.
+            If (f.Text = t.Name AndAlso Not t.Name.StartsWith("Tastiera")) OrElse Tutti(Of Control)(f).Any(Function(c) c.Text.ToUpper().Contains("XX ")) Then segnaposto.Add(t.Name)
             Select Case t.Name
                 Case "FrmSlaveFreddoA", "FrmSlaveFreddoB"
                     Assert.Equal(4, Tutti(Of TabPage)(f).Count)
@@ -50,5 +53,6 @@ Public Class FormsTests
             Nascoste.Add(f)
         Next
         Assert.Empty(mancanti)
+        Assert.Empty(segnaposto)
     End Sub
 End Class

@@ -79,10 +79,49 @@ Public Class MainWindowTests
         Assert.Equal(7, Costanti.ListVal(3, 0))
     End Sub
 
+    ''' <summary>
+    ''' A form opened from its menu item, and the Log, closed with their X: the program runs on, with
+    ''' no fault from the closed windows as the mouse then moves over the main window.
+    ''' </summary>
     <Fact>
-    Public Sub ConnectSetsTheLinkUpAndWithNoBoardShowsTheError()
+    Public Sub AFormOpenedFromTheMenuClosesAndTheProgramRunsOn()
         Dim w = Finestra()
         Disconnetti()
+        Using r As New Risposte(FilePrm("chiudi.prm", Gruppi()))
+            w.OpenToolStripMenuItem.PerformClick()
+        End Using
+        ' A fault in a window's message, unhandled, ends the program: here it ends the test.
+        Dim termina As Threading.ThreadExceptionEventHandler = Sub(s, e) Throw New InvalidOperationException("The program ends.", e.Exception)
+        AddHandler Application.ThreadException, termina
+        Try
+            For Each nome In {"FrmTempi", "FrmLog"}
+                Voce(If(nome = "FrmLog", "Log", nome) & "ToolStripMenuItem").PerformClick()
+                Dim f As Form = ObsaRa.My.MyProject.Forms.GetType().GetProperty(nome).GetValue(ObsaRa.My.MyProject.Forms, Nothing)
+                Application.DoEvents()
+                Assert.True(f.Visible, nome)
+                f.Close()
+                For i = 0 To 40
+                    Cursor.Position = w.PointToScreen(New Drawing.Point(i * w.ClientSize.Width \ 40, i * w.ClientSize.Height \ 40))
+                    w.Refresh()
+                    Application.DoEvents()
+                Next
+            Next
+        Finally
+            RemoveHandler Application.ThreadException, termina
+            If w.LogToolStripMenuItem.Checked Then w.LogToolStripMenuItem.PerformClick()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConnectSetsTheLinkUpAndWithNoPortOrNoBoardShowsTheError()
+        Dim w = Finestra()
+        Disconnetti()
+        Costanti.Pcom = ""
+        Using r As New Risposte()
+            w.ConnectToolStripMenuItem.PerformClick()
+            Assert.Contains("Nessuna porta accessibile", r.Messaggi)
+        End Using
+        Costanti.Pcom = "COM7"
         Using Line.Open(Cartella, "COM7")
             Using r As New Risposte()
                 w.ConnectToolStripMenuItem.PerformClick()
@@ -92,8 +131,9 @@ Public Class MainWindowTests
         End Using
         Dim board As New BoardStandIn("obsara")
         Dim obsa = board.Find(Of ObsaRaProtocol)()
-        obsa.Params(0).Values(52) = 1
-        obsa.Params(0).Values(7) = 99
+        Dim m = ObsaRaProtocol.Memoria(board, ObsaRaProtocol.ParamsKey)
+        Valore(m, 0, 52) = 1
+        Valore(m, 0, 7) = 99
         Using Line.Open(Cartella, "COM7", board)
             w.ConnectToolStripMenuItem.PerformClick()
             Try
@@ -118,11 +158,7 @@ Public Class MainWindowTests
         Dim w = Finestra()
         Disconnetti()
         Dim board As New BoardStandIn("obsara")
-        Dim obsa = board.Find(Of ObsaRaProtocol)()
-        For g = 4 To 29
-            obsa.Params.Remove(g)
-        Next
-        obsa.Params(3).Values(5) = 1234
+        CaricaImmagine(board, New Dictionary(Of Integer, IEnumerable(Of Byte)) From {{ObsaRaProtocol.ParamsKey, Immagine(Gruppi(), 2).Skip(64)}})
         Dim letto = Path.Combine(Cartella, "letto.prm")
         Using Line.Open(Cartella, "COM7", board)
             w.ConnectToolStripMenuItem.PerformClick()
@@ -143,13 +179,21 @@ Public Class MainWindowTests
         Assert.Equal(1234, Costanti.ListVal(3, 5))
     End Sub
 
+    ''' <summary>
+    ''' Write board sends the open file's groups; the board, whose status (beta level 9 in byte 22)
+    ''' lets groups 20 and up through, then holds them, group 22 with them.
+    ''' </summary>
     <Fact>
     Public Sub WriteBoardSendsTheFileImageThatTheBoardThenHolds()
         Dim w = Finestra()
         Disconnetti()
         Dim board As New BoardStandIn("obsara")
-        Dim obsa = board.Find(Of ObsaRaProtocol)()
-        Using r As New Risposte(FilePrm("scrivi.prm", Gruppi()))
+        Dim stato = Immagine(New Dictionary(Of Integer, Dictionary(Of Integer, Long)), 0)
+        stato(22) = 9 : stato(24) = 64
+        CaricaImmagine(board, New Dictionary(Of Integer, IEnumerable(Of Byte)) From {{ObsaRaProtocol.StatusKey, stato}})
+        Dim dati = Gruppi()
+        dati(22) = New Dictionary(Of Integer, Long) From {{3, 77}}
+        Using r As New Risposte(FilePrm("scrivi.prm", dati))
             w.OpenToolStripMenuItem.PerformClick()
         End Using
         Using Line.Open(Cartella, "COM7", board)
@@ -159,9 +203,11 @@ Public Class MainWindowTests
             End Using
             Finestra().SerialPort1.Close()
         End Using
-        Assert.Equal(1234, obsa.Params(3).Values(5))
-        Assert.Equal(300, obsa.Params(0).Values(4))
-        Assert.Equal(2, obsa.Params(3).Width)
+        Dim m = board.Mem(ObsaRaProtocol.ParamsKey)
+        Assert.Equal(1234, Valore(m, 3, 5))
+        Assert.Equal(300, Valore(m, 0, 4))
+        Assert.Equal(77, Valore(m, 22, 3))
+        Assert.Equal(2, m(ObsaRaProtocol.Trova(m, 3) + 2))
     End Sub
 
     <Fact>

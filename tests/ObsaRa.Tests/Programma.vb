@@ -54,6 +54,30 @@ Friend Module Programma
         Return s.ToArray()
     End Function
 
+    ''' <summary>The value of ID id in group g of the board stand-in's groups m (the group's width, little-endian).</summary>
+    Public Property Valore(m As Byte(), g As Integer, id As Integer) As Long
+        Get
+            Dim v(7) As Byte
+            Array.Copy(m, ObsaRaProtocol.Posto(m, g, id), v, 0, m(ObsaRaProtocol.Trova(m, g) + 2))
+            Return BitConverter.ToInt64(v, 0)
+        End Get
+        Set(v As Long)
+            Array.Copy(BitConverter.GetBytes(v), 0, m, ObsaRaProtocol.Posto(m, g, id), m(ObsaRaProtocol.Trova(m, g) + 2))
+        End Set
+    End Property
+
+    ''' <summary>Group g as the board stand-in and a .prm hold it: IDs 0 to n - 1 with the values given, each in w bytes.</summary>
+    Public Function Gruppo(g As Integer, w As Integer, ParamArray valori() As Long) As IEnumerable(Of Byte)
+        Return Immagine(New Dictionary(Of Integer, Dictionary(Of Integer, Long)) From {{g, Enumerable.Range(0, valori.Length).ToDictionary(Function(id) id, Function(id) valori(id))}}, w).Skip(64)
+    End Function
+
+    ''' <summary>Loads into the board an image file of its memories, one line "key 0000 b0 b1 ..." each.</summary>
+    Public Sub CaricaImmagine(board As BoardStandIn, memorie As Dictionary(Of Integer, IEnumerable(Of Byte)))
+        Dim p = Path.Combine(Cartella, "scheda.img")
+        File.WriteAllLines(p, memorie.Select(Function(kv) kv.Key.ToString("X") & " 0000 " & BitConverter.ToString(kv.Value.ToArray()).Replace("-", " ")))
+        board.LoadImage(p)
+    End Sub
+
     ''' <summary>A .prm file made as the program makes them: the plain stream, then completeCript.</summary>
     Public Function FilePrm(nome As String, gruppi As Dictionary(Of Integer, Dictionary(Of Integer, Long))) As String
         Dim p = Path.Combine(Cartella, nome)
