@@ -4,8 +4,10 @@ set -eo pipefail
 cd "$(dirname "$0")"
 dotnet build Suite.slnx -v q -nologo
 # Preloaded into the test runner: the serial line's modem-ioctl shim for ptys (stubs/ptyshim.c) and
-# the empty-registry stand-in for Advapi32.dll (stubs/advapi32.c).
+# the empty-registry stand-in for Advapi32.dll (stubs/advapi32.c); in a library of its own (one
+# soname a library), the kernel32 calls of WinGaia's licence check (stubs/kernel32.c).
 gcc -shared -fPIC -Wl,-soname,Advapi32.dll -o stubs/ptyshim.so stubs/ptyshim.c stubs/advapi32.c -ldl
+gcc -shared -fPIC -Wl,-soname,kernel32 -o stubs/kernel32.so stubs/kernel32.c
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 log=$(mktemp)
 status=0
@@ -21,7 +23,7 @@ rm -f "$dfile"
 # project's run, and whatever it left running (a serial line, a child program) is stopped with it.
 for dll in tests/*/bin/Debug/*.Tests.dll; do
   one=$(mktemp)
-  MONO_IOMAP=all LD_PRELOAD="$PWD/stubs/ptyshim.so" setsid timeout 1200 \
+  MONO_IOMAP=all LD_PRELOAD="$PWD/stubs/ptyshim.so $PWD/stubs/kernel32.so" setsid timeout 1200 \
     mono "$runner" "$dll" -parallel none -noshadow > "$one" 2>&1 &
   pid=$!
   wait $pid || status=1

@@ -3,7 +3,7 @@
 # <folder>/<COMn>, and the board (stubs/Board, run under Mono) on its other end, <folder>/board-<COMn>.
 #   stubs/line.sh start <folder> <COMn> [image-file]   the board's trace goes to <folder>/board-<COMn>.log
 #   stubs/line.sh stop <folder>                        stops every line started in <folder>
-# Then run the program from <folder>: LD_PRELOAD=<repo>/stubs/ptyshim.so MONO_IOMAP=all mono ...
+# Then run the program from <folder>: LD_PRELOAD="<repo>/stubs/ptyshim.so <repo>/stubs/kernel32.so" MONO_IOMAP=all mono ...
 set -eo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
 folder=$(cd "${2:?folder}" && pwd)
@@ -14,6 +14,7 @@ start)
   board="$here/Board/bin/Debug/Board.exe"
   [ -f "$board" ] || dotnet build "$here/Board/Board.vbproj" -v q -nologo >/dev/null
   [ -f "$here/ptyshim.so" ] || gcc -shared -fPIC -Wl,-soname,Advapi32.dll -o "$here/ptyshim.so" "$here/ptyshim.c" "$here/advapi32.c" -ldl
+  [ -f "$here/kernel32.so" ] || gcc -shared -fPIC -Wl,-soname,kernel32 -o "$here/kernel32.so" "$here/kernel32.c"
   rm -f "$folder/$com" "$folder/board-$com"
   socat "pty,raw,echo=0,link=$folder/$com" "pty,raw,echo=0,link=$folder/board-$com" &
   echo $! >>"$pids"

@@ -23,12 +23,16 @@ LONG = ("RAMA_IN_TEST", "RAMA_OUT_TEST_R", "RAMA_OUT_TEST_W")
 LIVE = ("RAMA_REALPCFLO", "RAMA_IN_TEST", "RAMA_OUT_TEST_R", "RAMA_OUT_TEST_GETT", "RAMA_IO_TEMPC1",
         "RAMA_IO_TEMPC2", "RAMA_IO_STARTSTOP")
 last = max(const)
+first = {name: n for n, name in const.items()}
 epr, ram = 0x20, 0x1000
 cur = "EPMA_"
 rec = bytearray()
 for n in range(1, last + 1):
     cur = const.get(n, cur)
     size = 4 if const.get(n) in LONG else 2 if WORD.search(cur) or const.get(n) == "RAMA_CMDTEST" else 1
+    # The six passwords (EPROM 192-197, RAM twins 198-203): FrmPassword and FrmTecnico take the
+    # first four up to 99999 (3 bytes), the last two up to 9999 (2 bytes).
+    if cur.endswith("_PASSWORD"): size = 3 if n - first[cur] < 4 else 2
     if n == 1:
         addr = 56
     elif cur.startswith(("EPMA", "LINGUA")):
@@ -59,14 +63,25 @@ for f in sorted(glob.glob(SRC + "*.vb")):
     for mm in re.finditer(r'\n\s*Me\.Tag = "(\d+)"', s): tags[c]["$this"] = int(mm.group(1))
     for mm in re.finditer(r'Me\.(\w+)\.Text = "((?:[^"]|"")*)"', s): texts[c][mm.group(1)] = mm.group(2).replace('""', '"')
     for mm in re.finditer(r'\n\s*Me\.Text = "((?:[^"]|"")*)"', s): texts[c]["$this"] = mm.group(1).replace('""', '"')
+# Lines the code reads by offset past its designer's Tags, and Tag lines whose designer text is a
+# placeholder that the code completes with a number: their text from the first commit's own strings
+# (FrmConfFreddo's question, FrmCancella's comment, the captions "Selezione 1" of frmItemNumber1,
+# "Tasto 1" of FrmPrezziPresel, "Settore 71" of FrmDecontatori, FrmPreselezioni's combo items).
+combo = re.search(r'ComboBox1\.Items\.AddRange\(New Object\(\) \{(.*)\}\)', open(SRC + "FrmPreselezioni.Designer.vb", encoding="utf-8").read())
+READ = {"FrmCancella": {5: "Are you sure?", 6: "Done..."},
+        "FrmDosi": {2: "Selezione "}, "FrmPreselezioni": {2: "Tasto "},       # + the button's number
+        "frmItemNumber1": {2: "Selezione"}, "frmItemNumber1_bis": {2: "Selezione"},  # + " " + number
+        "FrmItemNumberSpirali": {2: "Settore"}, "FrmPrezziSpirali": {2: "Settore"}, "FrmExtraTempi": {2: "Settore"}}
+READ["FrmPreselezioni"].update({12 + i: t for i, t in enumerate(re.findall(r'"([^"]*)"', combo.group(1)))})
 lines = []
 for c in sorted(tags):
     if not tags[c]: continue
-    sec = [""] * (max(tags[c].values()) + 1)
+    sec = [""] * (max(list(tags[c].values()) + list(READ.get(c, {}))) + 1)
     sec[0] = "***" + c
     for ctl, t in tags[c].items():
         if t > 0 and not sec[t]: sec[t] = texts[c].get(ctl, ctl)
     if c == "MDIForm": sec[1] = texts[c].get("$this", c)   # the title line
+    for t, text in READ.get(c, {}).items(): sec[t] = text
     lines += sec
 assert len(lines) <= 993
 lines = [l or "-" for l in lines] + ["-"] * (993 - len(lines))

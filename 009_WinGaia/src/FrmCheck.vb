@@ -11,7 +11,7 @@ Public Class FrmCheck
         If (Livello = 0) Then
             Try
                 Dim percorso As String = My.Application.Info.DirectoryPath
-                VB.FileSystem.ChDrive(My.Application.Info.DirectoryPath)
+                ChDrive(My.Application.Info.DirectoryPath)
                 VB.FileSystem.ChDir(percorso)
                 VB.FileSystem.ChDir("..")
                 percorso = VB.FileSystem.CurDir()
@@ -113,16 +113,16 @@ Public Class FrmCheck
         ' name suffix.
         If Not My.Computer.FileSystem.FileExists(VB.Left(lpBuffer.Value, DirSize) + "\REGD" + VB.Right("WSW0155", 4) + ".RES") Then
             newfile = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData
-            newfile = newfile.Substring(0, newfile.LastIndexOf("\"))
+            newfile = newfile.Substring(0, newfile.LastIndexOf(IO.Path.DirectorySeparatorChar))
             lpBuffer.Value = newfile
             DirSize = newfile.Length
             NewFileRES = True
         End If
 
         ' The relative names of the .key and .dat files resolve against the program folder set
-        ' here. AppDir is only the drive, for example "C:".
+        ' here. AppDir is only the drive, for example "C:" (empty for a path with no drive letter).
         VB.FileSystem.ChDir(My.Application.Info.DirectoryPath)
-        AppDir = Mid(My.Application.Info.DirectoryPath, 1, 2)
+        AppDir = Mid(My.Application.Info.DirectoryPath, 1, InStr(My.Application.Info.DirectoryPath, ":"))
         VB.FileSystem.ChDrive(AppDir)
 
         If False Then
@@ -282,7 +282,7 @@ Public Class FrmCheck
         Try
             VB.FileSystem.ChDrive(AppDir)
 
-            VB.FileSystem.ChDir(AppDir)
+            VB.FileSystem.ChDir(My.Application.Info.DirectoryPath)
             FileData = "WSW0155.dat"
             Num_file = VB.FileSystem.FreeFile()
             VB.FileSystem.FileOpen(Num_file, FileData, OpenMode.Input)

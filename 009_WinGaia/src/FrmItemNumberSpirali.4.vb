@@ -15,6 +15,10 @@ Partial Public Class FrmItemNumberSpirali
     Public Sub InitMessaggi()
         'Aggiorna la lingua del Form
         Call AggiornaLabel(Me)
+        ' Each bar's caption gets its sector number, 10 to 79, as in FrmPrezziSpirali.
+        For i = 0 To listaLabel.Count - 1
+            listaLabel(i).Text += " " & i + 10
+        Next
     End Sub
 
     Private Sub FrmItemNumberSpirali_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

@@ -22,6 +22,9 @@ Public Class FrmRead
 
     Private Sub FrmRead_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Seriale.Offdat(EPMA_TIPOMACCHINA)
+        ' The menus follow the board now connected as MDIForm's activation sets them: here (no
+        ' window manager) nothing activates MDIForm again once this window closes.
+        MDIForm.MDIForm_Activated(MDIForm, EventArgs.Empty)
     End Sub
 
     Private Sub LabelA_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slabel0.TextChanged, Slabel1.TextChanged

@@ -65,7 +65,8 @@ Partial Class FrmSeriale
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(125, 45)
         Me.ControlBox = False
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        ' No frame (the designer gave Fixed3D): Load makes the window 0 x 0, where Mono fails to draw a 3D frame (GDI+ error).
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "FrmSeriale"
         Me.Opacity = 0
         Me.Text = "FrmSeriale"

@@ -5,7 +5,9 @@ Imports System.IO
 ''' <summary>
 ''' Main MDI window. It keeps a 4096-byte memory image in dati and a 76-byte file header in
 ''' intestazione, and it enables or disables the configuration menus by connection state and
-''' CostantiCheck.Livello.
+''' CostantiCheck.Livello. Each child form is made its child before it is shown (its own Load does
+''' it too, late: under Mono a form made a child once its window exists keeps a second window that
+''' gets messages after the form is closed, and the first one ends the program).
 ''' </summary>
 Public Class MDIForm
 
@@ -46,7 +48,7 @@ Public Class MDIForm
             End If
         Next
     End Sub
-    Private Sub MDIForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Friend Sub MDIForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Select Case Costanti.Connect
             Case True
                 Select Case CostantiCheck.Livello
@@ -173,6 +175,7 @@ Public Class MDIForm
                 Call DisableMenu()
                 Return
             End If
+            FrmRead.MdiParent = Me
             FrmRead.Show()
 
         Else
@@ -242,50 +245,61 @@ Public Class MDIForm
         End If
     End Sub
     Private Sub ssmnuSlave1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuSlave1.Click
+        FrmConfCaldo.MdiParent = Me
         FrmConfCaldo.Show()
     End Sub
 
     Private Sub smnuMenuRidotto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuMenuRidotto.Click
+        frmMenuRidotto.MdiParent = Me
         frmMenuRidotto.Show()
     End Sub
 
 
     Private Sub DevelopmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DevelopmentToolStripMenuItem.Click
+        frmDevelopment.MdiParent = Me
         frmDevelopment.Show()
 
     End Sub
 
     Private Sub ssmnuGenerale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuGenerale.Click
+        FrmConfGen.MdiParent = Me
         FrmConfGen.Show()
     End Sub
 
     Private Sub smnuOpzioni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuOpzioni.Click
+        FrmOpzioni.MdiParent = Me
         FrmOpzioni.Show()
     End Sub
 
     Private Sub smnuPassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuPassword.Click
+        FrmPassword.MdiParent = Me
         FrmPassword.Show()
     End Sub
 
     Private Sub smnuAzionePreventiva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuAzionePreventiva.Click
+        FrmAzPre.MdiParent = Me
         FrmAzPre.Show()
 
     End Sub
 
     Private Sub smnuDecontatori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuDecontatori.Click
+        FrmDecontatori.MdiParent = Me
         FrmDecontatori.Show()
     End Sub
 
     Private Sub smnuSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuSet.Click
+        FrmTemperatura.MdiParent = Me
         FrmTemperatura.Show()
     End Sub
 
 
     Private Sub smnuTempiSoglie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuTempiSoglie.Click
+        FrmTempi.MdiParent = Me
         FrmTempi.Show()
     End Sub
 
     Private Sub mnuOrologio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOrologio.Click
+        FrmOrologio.MdiParent = Me
         FrmOrologio.Show()
     End Sub
 
@@ -295,13 +309,16 @@ Public Class MDIForm
 
     Private Sub smnuItemNumberSlave1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuItemNumberSlave1.Click
         If Funzioni.Is303(Costanti.TipoMacchina) Then
+            frmItemNumber1_bis.MdiParent = Me
             frmItemNumber1_bis.Show()
         Else
+            frmItemNumber1.MdiParent = Me
             frmItemNumber1.Show()
         End If
     End Sub
 
     Private Sub smnuDosi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuDosi.Click
+        FrmDosi.MdiParent = Me
         FrmDosi.Show()
     End Sub
 
@@ -310,27 +327,33 @@ Public Class MDIForm
     End Sub
 
     Private Sub smnuPreselezioni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuPreselezioni.Click
+        FrmPreselezioni.MdiParent = Me
         FrmPreselezioni.Show()
     End Sub
 
     Private Sub smnuSistemiPagamento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuSistemiPagamento.Click
+        FrmPagamento.MdiParent = Me
         FrmPagamento.Show()
     End Sub
 
     Private Sub smnuMoneteBanconote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuMoneteBanconote.Click
+        FrmMoneteBanconote.MdiParent = Me
         FrmMoneteBanconote.Show()
 
     End Sub
 
     Private Sub ssmnuImpostaPrezzi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuImpostaPrezzi.Click
+        FrmPrezzi.MdiParent = Me
         FrmPrezzi.Show()
     End Sub
 
     Private Sub ssmnuPrezziSelezioni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuPrezziSelezioni.Click
+        FrmPrezziSel.MdiParent = Me
         FrmPrezziSel.Show()
     End Sub
 
     Private Sub ssmnuPrezziBricco_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuPrezziBricco.Click
+        FrmPrezziBricco.MdiParent = Me
         FrmPrezziBricco.Show()
     End Sub
 
@@ -339,38 +362,47 @@ Public Class MDIForm
     End Sub
 
     Private Sub ssmnuImpostaSconti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuImpostaSconti.Click
+        FrmSconti.MdiParent = Me
         FrmSconti.Show()
     End Sub
 
     Private Sub ssmnuScontiChiave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuScontiChiave.Click
+        FrmScontiKey.MdiParent = Me
         FrmScontiKey.Show()
     End Sub
 
     Private Sub ssmnuScontiPreselezioni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuScontiPreselezioni.Click
+        FrmScontiPresel.MdiParent = Me
         FrmScontiPresel.Show()
     End Sub
 
     Private Sub smnuTotali_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuTotali.Click
+        frmTotali.MdiParent = Me
         frmTotali.Show()
     End Sub
 
     Private Sub ssmnuBattuteS1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuBattuteS1.Click
+        frmBattuteCaldo.MdiParent = Me
         frmBattuteCaldo.Show()
     End Sub
 
     Private Sub ssmnuGratisS1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuGratisS1.Click
+        frmGratisCaldo.MdiParent = Me
         frmGratisCaldo.Show()
     End Sub
 
     Private Sub ssmnuProvaS1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuProvaS1.Click
+        frmProvaCaldo.MdiParent = Me
         frmProvaCaldo.Show()
     End Sub
 
     Private Sub smnuBricco_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuBricco.Click
+        frmBricco.MdiParent = Me
         frmBricco.Show()
     End Sub
 
     Private Sub smnuAudit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuAudit.Click
+        frmAudit.MdiParent = Me
         frmAudit.Show()
     End Sub
 
@@ -379,14 +411,17 @@ Public Class MDIForm
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        frmBattutePre.MdiParent = Me
         frmBattutePre.Show()
     End Sub
 
     Private Sub MoneteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoneteToolStripMenuItem.Click
+        frmMonete.MdiParent = Me
         frmMonete.Show()
     End Sub
 
     Private Sub BanconoteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BanconoteToolStripMenuItem.Click
+        frmBanconote.MdiParent = Me
         frmBanconote.Show()
     End Sub
 
@@ -610,7 +645,7 @@ Public Class MDIForm
         fnum = FreeFile()
 
         For i = OpenFileDialog1.FileName.Length To 1 Step -1
-            If InStr(CInt(i), OpenFileDialog1.FileName, "\") <> 0 Then
+            If InStr(CInt(i), OpenFileDialog1.FileName, IO.Path.DirectorySeparatorChar) <> 0 Then
 
                 filename = Mid(OpenFileDialog1.FileName, i + 1, OpenFileDialog1.FileName.Length - i)
                 Exit For
@@ -719,6 +754,7 @@ Public Class MDIForm
         smnuWriteBoard.Enabled = True
         smnuSave.Enabled = True
         MenuStrip1.Enabled = True
+        ForSelOffline.MdiParent = Me
         ForSelOffline.Show()
 
 
@@ -780,43 +816,53 @@ Public Class MDIForm
     End Sub
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+        FrmCancella.MdiParent = Me
         FrmCancella.Show()
 
     End Sub
 
     Private Sub ssmnuSlave2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuSlave2.Click
+        FrmConfFreddo.MdiParent = Me
         FrmConfFreddo.Show()
     End Sub
 
     Private Sub smnuItemNumberSlave2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smnuItemNumberSlave2.Click
+        FrmItemNumberSpirali.MdiParent = Me
         FrmItemNumberSpirali.Show()
     End Sub
 
     Private Sub ssmnuPrezziSettori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuPrezziSettori.Click
+        FrmPrezziSpirali.MdiParent = Me
         FrmPrezziSpirali.Show()
     End Sub
 
     Private Sub ssmnuBattuteS2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuBattuteS2.Click
+        FrmBattureSpirali.MdiParent = Me
         FrmBattureSpirali.Show()
     End Sub
 
     Private Sub ssmnuGratisS2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuGratisS2.Click
+        FrmGratisSpirali.MdiParent = Me
         FrmGratisSpirali.Show()
     End Sub
 
     Private Sub ssmnuProvaS2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ssmnuProvaS2.Click
+        FrmProvaSpirali.MdiParent = Me
         FrmProvaSpirali.Show()
     End Sub
 
     Private Sub ExtraTempiSpiraliToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtraTempiSpiraliToolStripMenuItem.Click
+        FrmExtraTempi.MdiParent = Me
         FrmExtraTempi.Show()
     End Sub
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuTest.Click
+        FrmInOut.MdiParent = Me
         FrmInOut.Show()
     End Sub
 
     Private Sub TecnicoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TecnicoToolStripMenuItem.Click
+        FrmTecnico.MdiParent = Me
         FrmTecnico.Show()
     End Sub
 End Class

@@ -19,12 +19,10 @@ Public Class BoardJobs
 
     Friend Shared Function Connect() As List(Of String)
         Costanti.Pcom = 7
-        ' FrmSeriale makes its window 0 x 0; Mono's own frame drawing fails on a window that
-        ' small (GDI+ GenericError in CPDrawBorder3D), so the test shows it without a frame.
-        Forms.FrmSeriale.FormBorderStyle = FormBorderStyle.None
+        ' Connect shows FrmRead with the machine type; it closes itself after 2 s.
         Return Dialogs(Sub()
                            Menu("smnuConnect")
-                           Pump(1500)
+                           Until(Function() Not Application.OpenForms.OfType(Of FrmRead).Any())
                        End Sub, DialogResult.Cancel)
     End Function
 
@@ -39,7 +37,6 @@ Public Class BoardJobs
         Dim b = MakeBoard()
         Dim a = GetAddr(EPMA_TIPOMACCHINA)
         Using Line.Open(CurDir(), "COM7", b)
-            Child(Forms.FrmRead)
             Dim seen = Connect()
             Try
                 Assert.Empty(seen)
@@ -47,6 +44,10 @@ Public Class BoardJobs
                 Assert.Equal("Disconnect", m.smnuConnect.Text)
                 Assert.Equal(506, Costanti.CSch)
                 Assert.Equal(18, Costanti.CCli)
+                ' The menus follow the board connected (FrmRead has closed).
+                Assert.True(m.mnuDosi.Enabled)
+                Assert.True(m.smnuDatiVendita.Enabled)
+                Assert.True(m.MnuTest.Enabled)
             Finally
                 Disconnect()
             End Try
@@ -60,12 +61,10 @@ Public Class BoardJobs
         Dim a = GetAddr(EPMA_ES1NEV)
         b.Mem(&H50)(a) = 2
         Using Line.Open(CurDir(), "COM7", b)
-            Child(Forms.FrmRead)
             Connect()
             Try
                 Assert.True(Costanti.Connect)
                 Dim f = Forms.FrmConfCaldo
-                Child(f)
                 Menu("ssmnuSlave1")
                 Pump(1500)
                 Assert.Equal("2", Ctl(f, "TextBox1_0").Text)
@@ -92,13 +91,10 @@ Public Class BoardJobs
         mem(GetAddr(EPMA_ASSSETT)) = 5
         Costanti.slaveC = True
         Using Line.Open(CurDir(), "COM7", b)
-            Child(Forms.FrmRead)
             Connect()
             Try
                 Assert.True(Costanti.Connect)
-                m.EnableMenu()
                 Dim f As Form = Forms.FrmOrologio
-                Child(f)
                 Menu("mnuOrologio")
                 Assert.True(Until(Function() Ctl(f, "TextBox3_0").Text = "7"))
                 CType(Ctl(f, "HScrollBar3_0"), HScrollBar).Value = 9
@@ -106,7 +102,6 @@ Public Class BoardJobs
                 f.Close() : Pump()
 
                 f = Forms.FrmItemNumberSpirali
-                Child(f)
                 Menu("smnuItemNumberSlave2")
                 Assert.True(Until(Function() Ctl(f, "TextBox2").Text = "12"))
                 CType(Ctl(f, "HScrollBar2"), HScrollBar).Value = 20
@@ -114,7 +109,6 @@ Public Class BoardJobs
                 f.Close() : Pump()
 
                 f = Forms.FrmConfFreddo
-                Child(f)
                 Menu("ssmnuSlave2")
                 Dim box = Ctl(f, "TextBox2")
                 Assert.True(Until(Function() box.Text = "5"))
@@ -137,7 +131,6 @@ Public Class BoardJobs
         Directory.CreateDirectory(Path.GetDirectoryName(out))
         File.Delete(out)
         Using Line.Open(CurDir(), "COM7", b)
-            Child(Forms.FrmRead)
             Connect()
             Try
                 Assert.True(Costanti.Connect)
@@ -166,13 +159,13 @@ Public Class BoardJobs
         Dim b = MakeBoard()
         Using Line.Open(CurDir(), "COM7", b)
             Costanti.Pcom = 7
-            Forms.FrmSeriale.FormBorderStyle = FormBorderStyle.None
             Dim seen = Dialogs(Sub()
                                    Menu("smnuWriteBoard")
                                    Pump(500)
                                End Sub)
             Try
                 Assert.Contains(seen, Function(s) s.Contains("Writing successfull!"))
+                Assert.True(m.Enabled)
                 For i = 32 To 4095
                     Assert.Equal(mem(i), b.Mem(&H50)(i))
                 Next
@@ -189,12 +182,10 @@ Public Class BoardJobs
         b.Mem(&H50)(GetAddr(TEM_SON)) = 85
         b.Mem(&H50)(GetAddr(TEM_SON2)) = 60
         Using Line.Open(CurDir(), "COM7", b)
-            Child(Forms.FrmRead)
             Connect()
             Try
                 Assert.True(Costanti.Connect)
                 Dim f = Forms.frmGrafico
-                m.smnuGrafico.Enabled = True
                 Menu("smnuGrafico")
                 Pump(1500)
                 ' One tick of its 4 s timer adds a point per series.
@@ -216,13 +207,10 @@ Public Class BoardJobs
         Dim a = GetAddr(EPMA_IMP_TOT)
         b.Mem(&H50)(a) = 1234 And &HFF : b.Mem(&H50)(a + 1) = 1234 \ 256
         Using Line.Open(CurDir(), "COM7", b)
-            Child(Forms.FrmRead)
             Connect()
             Try
                 Assert.True(Costanti.Connect)
                 Dim f = Forms.frmTotali
-                Child(f)
-                m.smnuDatiVendita.Enabled = True
                 Menu("smnuTotali")
                 Pump(1500)
                 Assert.Equal("1234", Ctl(f, "Label4_1").Text)
@@ -240,19 +228,15 @@ Public Class BoardJobs
         Dim a = GetAddr(3904)
         b.Mem(&H50)(a) = 4321 And &HFF : b.Mem(&H50)(a + 1) = 4321 \ 256
         Using Line.Open(CurDir(), "COM7", b)
-            Child(Forms.FrmRead)
             Connect()
             Try
                 Assert.True(Costanti.Connect)
                 Dim f = Forms.frmAudit
-                Child(f)
-                m.smnuDatiVendita.Enabled = True
                 Menu("smnuAudit")
                 Assert.True(Until(Function() Ctl(f, "Label4_1").Text = "4321"), Ctl(f, "Label4_1").Text)
                 f.Close() : Pump()
                 ' Cancella > dati azzerabili: asked Yes, then command 7 in the command cell.
                 Dim c = Forms.FrmCancella
-                Child(c)
                 Menu("ToolStripMenuItem3")
                 Pump()
                 Dim seen = Dialogs(Sub()
@@ -260,7 +244,9 @@ Public Class BoardJobs
                                        Until(Function() b.Mem(&H50)(GetAddr(4035)) = 7)
                                    End Sub, DialogResult.Yes)
                 Assert.Single(seen)
+                Assert.Contains("Are you sure?", seen(0))
                 Assert.Equal(7, CInt(b.Mem(&H50)(GetAddr(4035))))
+                Assert.True(Until(Function() Ctl(c, "Label_Info").Text = "Done..."))
                 c.Close() : Pump()
             Finally
                 Disconnect()
@@ -273,12 +259,10 @@ Public Class BoardJobs
         Dim m = Main
         Dim b = MakeBoard()
         Using Line.Open(CurDir(), "COM7", b)
-            Child(Forms.FrmRead)
             Connect()
             Try
                 Assert.True(Costanti.Connect)
                 Dim f = Forms.FrmDosi
-                Child(f)
                 Menu("smnuDosi")
                 ' The test buttons open once the twelve preselection entries have come in (first
                 ' drink chosen, board copy revision 4 or later).
@@ -304,29 +288,28 @@ Public Class BoardJobs
         Dim m = Main
         Dim b = MakeBoard()
         Dim mem = b.Mem(&H50)
-        ' Inputs 3 and 22 on (32-bit word at 4867); the board reports its I/O test running (4873).
+        ' Inputs 3 and 22 on (32-bit word at 4867).
         Dim a = GetAddr(RAMA_IN_TEST)
         mem(a) = 8 : mem(a + 2) = &H40
-        mem(GetAddr(RAMA_IO_STARTSTOP)) = 1
         Using Line.Open(CurDir(), "COM7", b)
-            Child(Forms.FrmRead)
             Connect()
             Try
                 Assert.True(Costanti.Connect)
                 Dim f = Forms.FrmInOut
-                Child(f)
-                ' What MDIForm's activation does while connected (Xvfb activates no window).
-                m.EnableMenu()
                 Menu("MnuTest")
                 Dim ig22 = CType(Ctl(f, "IG_22"), CheckBox)
                 Assert.True(Until(Function() ig22.ImageIndex = 1))
                 Assert.Equal(1, CType(Ctl(f, "IM_3"), CheckBox).ImageIndex)
                 Assert.Equal(0, CType(Ctl(f, "IM_2"), CheckBox).ImageIndex)
+                ' START TEST: the board enters its I/O test, and the button turns to STOP TEST.
+                CType(Ctl(f, "Button1"), Button).PerformClick()
                 Assert.True(Until(Function() Ctl(f, "Button1").Text = "STOP TEST"))
-                ' Output 3 on: the output word (4869) and the test step (4881, 15361) are written.
-                CType(Ctl(f, "OM_3"), CheckBox).Checked = True
+                ' Output 3 on: the output word (4869) reaches the board, whose outputs (4868) light
+                ' the output's LED.
+                Dim om3 = CType(Ctl(f, "OM_3"), CheckBox)
+                om3.Checked = True
                 Assert.True(Until(Function() mem(GetAddr(RAMA_OUT_TEST_W)) = 8))
-                Assert.True(Until(Function() mem(GetAddr(RAMA_CMDTEST)) + mem(GetAddr(RAMA_CMDTEST) + 1) * 256 = 15361))
+                Assert.True(Until(Function() om3.ImageIndex = 1))
                 f.Close() : Pump()
             Finally
                 Disconnect()

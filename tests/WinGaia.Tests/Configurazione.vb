@@ -1,5 +1,4 @@
 Imports Board
-Imports System.Reflection
 
 ''' <summary>
 ''' Configurazione's Generale, Menu Ridotto and Tecnico forms (issue 12): each shows the values at
@@ -9,7 +8,6 @@ Imports System.Reflection
 <Collection("Gaia")>
 Public Class Configurazione
     Private Shared Function Open(ByVal item As String, ByVal f As Form, Optional ByVal ms As Integer = 400) As Form
-        Child(f)
         Menu(item)
         Pump(ms)
         Assert.True(f.Visible)
@@ -58,19 +56,11 @@ Public Class Configurazione
         b.Mem(&H50)(GetAddr(EPMA_ABPASSW)) = 1
         b.Mem(&H50)(GetAddr(EPMA_PASSWORD + 2)) = 77
         Using Line.Open(CurDir(), "COM7", b)
-            Costanti.Pcom = 7
-            Forms.FrmSeriale.FormBorderStyle = FormBorderStyle.None
-            Child(Forms.FrmRead)
-            Dialogs(Sub()
-                        Menu("smnuConnect")
-                        Pump(1500)
-                    End Sub)
-            ' The Tecnico menu is there for level 5 (MDIForm's Activated shows it).
-            Dim activated = GetType(MDIForm).GetMethod("MDIForm_Activated", BindingFlags.NonPublic Or BindingFlags.Instance)
+            ' The Tecnico menu is there for level 5, once the board is connected.
             CostantiCheck.Livello = 5
+            BoardJobs.Connect()
             Try
                 Assert.True(Costanti.Connect)
-                activated.Invoke(m, {m, EventArgs.Empty})
                 Assert.True(m.TecnicoToolStripMenuItem.Available)
                 Dim f = Open("TecnicoToolStripMenuItem", Forms.FrmTecnico)
                 Assert.True(Until(Function() Ctl(f, "GroupBox1").Enabled))
@@ -82,9 +72,7 @@ Public Class Configurazione
                 f.Close() : Pump()
             Finally
                 CostantiCheck.Livello = 9
-                activated.Invoke(m, {m, EventArgs.Empty})
-                If Costanti.Connect Then Menu("smnuConnect")
-                Pump()
+                BoardJobs.Disconnect()
             End Try
         End Using
     End Sub

@@ -9,8 +9,6 @@ Public Class DatiVendita
     ' Menu item, form, first entry of each tab, entries a tab, decimals; the tabs' totals (Label3,
     ' Label4) where the form has them.
     Private Shared Sub Shows(ByVal b As BoardStandIn, ByVal item As String, ByVal f As Form, ByVal na As Integer, ByVal a As Integer, ByVal n As Integer, Optional ByVal punto As Integer = 0, Optional ByVal tna As Integer = 0, Optional ByVal ta As Integer = 0)
-        Child(f)
-        Main.smnuDatiVendita.Enabled = True
         Menu(item)
         If tna <> 0 Then
             Dim t1 = CStr(b.Mem(&H50)(GetAddr(tna))), t2 = CStr(b.Mem(&H50)(GetAddr(ta)))
@@ -36,19 +34,12 @@ Public Class DatiVendita
 
     Private Shared Sub Connected(ByVal b As BoardStandIn, ByVal job As Action)
         Using Line.Open(CurDir(), "COM7", b)
-            Costanti.Pcom = 7
-            Forms.FrmSeriale.FormBorderStyle = FormBorderStyle.None
-            Child(Forms.FrmRead)
-            Dialogs(Sub()
-                        Menu("smnuConnect")
-                        Pump(1500)
-                    End Sub)
+            BoardJobs.Connect()
             Try
                 Assert.True(Costanti.Connect)
                 job()
             Finally
-                If Costanti.Connect Then Menu("smnuConnect")
-                Pump()
+                BoardJobs.Disconnect()
             End Try
         End Using
     End Sub

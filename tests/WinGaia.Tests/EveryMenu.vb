@@ -25,7 +25,6 @@ Public Class EveryMenu
             If skip.Contains(top.Name) Then Continue For
             For Each it In Leaves(top.DropDownItems).Concat(If(top.DropDownItems.Count = 0, {top}, {})).ToList()
                 If skip.Contains(it.Name) OrElse Not it.Enabled Then Continue For
-                Children()
                 Dim before = Application.OpenForms.Cast(Of Form).ToList()
                 Try
                     Dim seen = Dialogs(Sub()
@@ -65,12 +64,9 @@ Public Class EveryMenu
         Dim m = Main
         Costanti.slaveC = True
         Using Line.Open(CurDir(), "COM7", BoardJobs.MakeBoard())
-            Child(Forms.FrmRead)
             BoardJobs.Connect()
             Try
                 Assert.True(Costanti.Connect)
-                Pump(2500)
-                GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m, {EventArgs.Empty})
                 Dim failed = OpenEvery({"mnuFile", "Lingua", "COM"})
                 Assert.True(failed.Count = 0, String.Join(vbLf, failed))
             Finally

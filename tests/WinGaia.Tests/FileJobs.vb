@@ -38,6 +38,7 @@ Public Class PrmJobs
         For i = 32 To 4095 : Assert.Equal(mem(i), Costanti.DatiEeprom(i)) : Next
         Assert.Equal(4, Costanti.TipoMacchina)
         Assert.True(Main.smnuSave.Enabled)
+        Assert.EndsWith("FileOpen : prova.prm", Main.Text)
 
         ' An edit through the engine (Tipo Macchina, entry 1, lives at byte 56), then Save and Load again.
         WriteControl(EPMA_TIPOMACCHINA, 0, 7)

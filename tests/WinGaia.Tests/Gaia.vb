@@ -7,7 +7,6 @@ Imports System.Linq
 ''' ends the process through its End statement).
 ''' </summary>
 Friend Module Gaia
-    Public UiErrors As Integer
     ' Each box's text is also written out as it is seen (for a run that the program ends).
     Public Echo As Boolean
     ' This run's own folder for the files the tests make, so that two runs at once do not meet.
@@ -19,13 +18,12 @@ Friend Module Gaia
         Get
             Static f As MDIForm
             If f Is Nothing Then
-                ' An error raised while messages are pumped (Mono sends paints to forms already
-                ' closed, this program's or another test project's) would otherwise come out of
-                ' the program's own DoEvents loops, e.g. OpenSconf's, whose error path ends the
-                ' process. It is reported once and let pass.
+                ' An error raised while messages are pumped goes on out of the pump, into the test
+                ' (or the program's own loop that pumps), as in the program; with no handler Mono
+                ' would show its exception dialog and wait.
                 AddHandler Application.ThreadException, Sub(s, e)
-                                                           UiErrors += 1
-                                                           If UiErrors = 1 Then Console.WriteLine("UI thread: " & e.Exception.Message)
+                                                           Console.WriteLine("UI thread: " & e.Exception.ToString())
+                                                           Throw e.Exception
                                                        End Sub
                 CostantiCheck.Livello = 9
                 f = WinGaia.My.MyProject.Forms.MDIForm
@@ -93,42 +91,15 @@ Friend Module Gaia
         Return l
     End Function
 
-    ' Makes a form an MDI child of MDIForm before it is shown (its own Load sets the same parent):
-    ' under Mono a form re-parented after its window exists keeps getting paints once closed.
-    Public Sub Child(ByVal f As Form)
-        If f.MdiParent Is Nothing Then f.MdiParent = Main
-    End Sub
-
-    ' Every form the program shows as an MDI child (its Load sets MdiParent) made a child before a
-    ' menu shows it (see Child).
-    Public Sub Children()
-        Dim notChildren = {"MDIForm", "FrmSeriale", "FrmCheck", "FrmInfo", "frmGrafico", "FrmPrezziPresel"}
-        For Each p In GetType(WinGaia.My.MyProject.MyForms).GetProperties()
-            If Not GetType(Form).IsAssignableFrom(p.PropertyType) OrElse notChildren.Contains(p.Name) Then Continue For
-            Try
-                Child(CType(p.GetValue(Forms), Form))
-            Catch ex As Exception
-                ' A form that cannot be made fails where its menu opens it.
-            End Try
-        Next
-    End Sub
-
-    ' File > New, with the machine-type form it opens made a child beforehand (a previous one is
-    ' closed first, so New shows a fresh one).
+    ' File > New (a previous machine-type form is closed first, so New shows a fresh one).
     Public Sub NewFile()
         Dim m = Main
         If Application.OpenForms.OfType(Of ForSelOffline).Any() Then Forms.ForSelOffline.Close() : Pump()
-        Child(Forms.ForSelOffline)
         Menu("NewFileToolStripMenuItem")
     End Sub
 
-    ' DoEvents, letting through one Mono fault: FrmSeriale makes its window 0 x 0, and Mono's
-    ' classic theme then fails to draw its 3D border (GDI+ GenericError).
     Public Sub Events()
-        Try
-            Application.DoEvents()
-        Catch ex As Exception When ex.StackTrace IsNot Nothing AndAlso ex.StackTrace.Contains("CPDrawBorder3D")
-        End Try
+        Application.DoEvents()
     End Sub
 
     ' Pumps messages until a state is reached (or ms pass): the board's replies come at their own pace.
@@ -185,15 +156,7 @@ Friend Module Prm
         dlg.FileName = path
         GetType(MDIForm).GetProperty(dialogField, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).SetValue(Main, dlg)
         Pump()
-        ' Mono's MdiClient sometimes loses its parent after MDI children were closed, and the title
-        ' that Load sets last then throws in MdiClient.SetParentText (a Mono fault, after the job's
-        ' work is done): only that one is let through here.
-        Dim seen = Dialogs(Sub()
-                               Try
-                                   Menu(menuName)
-                               Catch ex As NullReferenceException When ex.StackTrace.Contains("MdiClient.SetParentText")
-                               End Try
-                           End Sub, DialogResult.OK)
+        Dim seen = Dialogs(Sub() Menu(menuName), DialogResult.OK)
         Return seen
     End Function
 End Module

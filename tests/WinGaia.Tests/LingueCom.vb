@@ -12,7 +12,6 @@ Public Class LingueCom
         File.WriteAllLines(Path.Combine(dir, "Prova.lng"), lines)
         Try
             Dim f = Forms.FrmPassword
-            Child(f)
             Menu("smnuPassword")
             Pump()
             LingueAndCOM.Lingua_Click(New ToolStripMenuItem("Prova"), Nothing)

@@ -25,7 +25,6 @@ Public Class OfflineForms
     End Function
 
     Private Shared Function Open(ByVal item As String, ByVal f As Form) As Form
-        Child(f)
         Menu(item)
         Pump(400)
         Assert.True(f.Visible)
@@ -55,6 +54,20 @@ Public Class OfflineForms
         f.Close() : Pump()
     End Sub
 
+    ' Password: the first four take up to 99999, the last two up to 9999; Enter writes the box.
+    <Fact>
+    Public Sub PasswordWritesItsLargestValues()
+        Dim f = Open("smnuPassword", Forms.FrmPassword)
+        For Each p In {(Box:="TextBox1_0", Value:=99999, Entry:=EPMA_PASSWORD), (Box:="TextBox1_4", Value:=9999, Entry:=EPMA_PASSWORD + 4)}
+            Dim box = Ctl(f, p.Box)
+            box.Text = CStr(p.Value)
+            f.GetType().GetMethod("TextBox_KeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {box, New KeyPressEventArgs(ChrW(13))})
+            Dim a = GetAddr(p.Entry)
+            Assert.Equal(p.Value, Costanti.DatiEeprom(a) + 256 * Costanti.DatiEeprom(a + 1) + If(p.Value > 65535, 65536 * Costanti.DatiEeprom(a + 2), 0))
+        Next
+        f.Close() : Pump()
+    End Sub
+
     <Fact>
     Public Sub MoneteBanconoteShowsAndWritesACoinValue()
         ' Coin values are words offset by 32768 (the slider shows value - 32768).
@@ -70,7 +83,9 @@ Public Class OfflineForms
     Public Sub DosiShowsAndWritesADrinkParameter()
         Poke(EPMA_DOSE1 + 1, 5)
         Dim f = Open("smnuDosi", Forms.FrmDosi)
-        CType(CType(Ctl(f, "FlowLayoutPanel1"), FlowLayoutPanel).Controls(0), Button).PerformClick()
+        Dim drink = CType(CType(Ctl(f, "FlowLayoutPanel1"), FlowLayoutPanel).Controls(0), Button)
+        Assert.Equal("Selezione 1", drink.Text)
+        drink.PerformClick()
         Pump()
         Assert.Equal("5", Ctl(f, "TextBox0_0").Text)
         CType(Ctl(f, "HScrollBar0_0"), HScrollBar).Value = 7
@@ -100,6 +115,7 @@ Public Class OfflineForms
         Poke(EPMA_IN_2 + 1, 12)
         Dim f = Open("smnuItemNumberSlave2", Forms.FrmItemNumberSpirali)
         Assert.Equal("12", Ctl(f, "TextBox2").Text)
+        Assert.Equal("Settore 11", Ctl(f, "Label2").Text)
         CType(Ctl(f, "HScrollBar2"), HScrollBar).Value = 20
         Assert.Equal(20, Peek(EPMA_IN_2 + 1))
         f.Close() : Pump()

@@ -24,17 +24,10 @@ Public Class PrezziSconti
         Next
         mem(GetAddr(EPMA_SCONT1 + 50)) = 777 And &HFF : mem(GetAddr(EPMA_SCONT1 + 50) + 1) = 777 \ 256
         Using Line.Open(CurDir(), "COM7", b)
-            Child(Forms.FrmRead)
-            Costanti.Pcom = 7
-            Forms.FrmSeriale.FormBorderStyle = FormBorderStyle.None
-            Dialogs(Sub()
-                        Menu("smnuConnect")
-                        Pump(1500)
-                    End Sub)
+            BoardJobs.Connect()
             Try
                 Assert.True(Costanti.Connect)
                 Dim f = Forms.FrmSconti
-                Child(f)
                 Menu("ssmnuImpostaSconti")
                 ' The rows unlock once all 51 discounts have come.
                 Assert.True(Until(Function() Ctl(f, "GroupBox1").Enabled, 15000))
@@ -45,8 +38,7 @@ Public Class PrezziSconti
                 Assert.True(Until(Function() Word(mem, GetAddr(RAMA_SCONT1 + 2)) = 500 And Word(mem, GetAddr(EPMA_SCONT1 + 2)) = 500))
                 f.Close() : Pump()
             Finally
-                If Costanti.Connect Then Menu("smnuConnect")
-                Pump()
+                BoardJobs.Disconnect()
             End Try
         End Using
     End Sub
@@ -60,7 +52,6 @@ Public Class PrezziSconti
         Dim a = GetAddr(EPMA_PREZZOSEL + 1)
         Costanti.DatiEeprom(a) = 125 : Costanti.DatiEeprom(a + 1) = 0
         Dim f = Forms.FrmPrezziSel
-        Child(f)
         Menu("ssmnuPrezziSelezioni")
         Pump(400)
         Assert.Equal("12.5", Ctl(f, "TextBox_2").Text)

@@ -27,17 +27,14 @@ Public Class Spirali
                 Next
             Next
         Next
+        ' The Vega menus follow the slave flag (a loaded file's).
+        Costanti.slaveC = True
         Using Line.Open(CurDir(), "COM7", b)
-            Child(Forms.FrmRead)
             BoardJobs.Connect()
             Try
                 Assert.True(Costanti.Connect)
-                For Each it In {m.smnuDatiVendita, m.ssmnuBattuteS2, m.ssmnuGratisS2, m.ssmnuProvaS2}
-                    it.Enabled = True
-                Next
                 For k = 0 To 2
                     Dim f = jobs(k).Item2
-                    Child(f)
                     Menu(jobs(k).Item1)
                     Dim shown = Function() String.Join(",", From p In {0, 1} From s In {0, 1, 2} Where boxes(p, s) IsNot Nothing Select Ctl(f, boxes(p, s)).Text)
                     Dim want = String.Join(",", From p In {0, 1} From s In {0, 1, 2} Where boxes(p, s) IsNot Nothing Select 1 + (k * 2 + p) * 40 + sectors(s) Mod 40)
