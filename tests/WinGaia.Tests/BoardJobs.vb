@@ -113,7 +113,9 @@ Public Class BoardJobs
                 Dim box = Ctl(f, "TextBox2")
                 Assert.True(Until(Function() box.Text = "5"))
                 box.Text = "9"
-                f.GetType().GetMethod("TextBox_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {box, New KeyEventArgs(Keys.Enter)})
+                Assert.True(Until(Function() box.Focus()))
+                Ui.Run("xdotool", "key --window " & CStr(box.Handle.ToInt64()) & " Return")
+                Pump()
                 Assert.True(Until(Function() mem(GetAddr(EPMA_ASSSETT)) = 9))
                 f.Close() : Pump()
             Finally
@@ -188,9 +190,9 @@ Public Class BoardJobs
                 Dim f = Forms.frmGrafico
                 Menu("smnuGrafico")
                 Pump(1500)
-                ' One tick of its 4 s timer adds a point per series.
-                f.GetType().GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+                ' Each tick of its 4 s timer adds a point per series.
                 Dim chart = CType(Ctl(f, "Chart1"), System.Windows.Forms.DataVisualization.Charting.Chart)
+                Assert.True(Until(Function() chart.Series("HOT1").Points.Count > 0, 6000))
                 Assert.Equal(85.0, chart.Series("HOT1").Points(0).YValues(0))
                 Assert.Equal(60.0, chart.Series("HOT2").Points(0).YValues(0))
                 f.Close() : Pump()

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Offline forms after File > New: each shows the value the image holds at its entry's address
 ''' (through Ondat/SendDato and its own Slabel handler), and an edit of its control goes back into
@@ -49,7 +47,9 @@ Public Class OfflineForms
         Assert.Equal("42", box.Text)
         box.Text = "77"
         ' Enter in the box writes it (the form's own KeyPress handler).
-        f.GetType().GetMethod("TextBox_KeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {box, New KeyPressEventArgs(ChrW(13))})
+        box.Focus()
+        Ui.Run("xdotool", "key --window " & CStr(box.Handle.ToInt64()) & " Return")
+        Pump()
         Assert.Equal(77, Peek(EPMA_MATRICOLADIS))
         f.Close() : Pump()
     End Sub
@@ -61,7 +61,9 @@ Public Class OfflineForms
         For Each p In {(Box:="TextBox1_0", Value:=99999, Entry:=EPMA_PASSWORD), (Box:="TextBox1_4", Value:=9999, Entry:=EPMA_PASSWORD + 4)}
             Dim box = Ctl(f, p.Box)
             box.Text = CStr(p.Value)
-            f.GetType().GetMethod("TextBox_KeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {box, New KeyPressEventArgs(ChrW(13))})
+            box.Focus()
+            Ui.Run("xdotool", "key --window " & CStr(box.Handle.ToInt64()) & " Return")
+            Pump()
             Dim a = GetAddr(p.Entry)
             Assert.Equal(p.Value, Costanti.DatiEeprom(a) + 256 * Costanti.DatiEeprom(a + 1) + If(p.Value > 65535, 65536 * Costanti.DatiEeprom(a + 2), 0))
         Next
@@ -134,7 +136,9 @@ Public Class OfflineForms
         Assert.True(CType(Ctl(f, "RadioButton3"), RadioButton).Checked)
         Assert.True(Ctl(f, "GroupBox1").Enabled)
         box.Text = "9"
-        f.GetType().GetMethod("TextBox_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {box, New KeyEventArgs(Keys.Enter)})
+        box.Focus()
+        Ui.Run("xdotool", "key --window " & CStr(box.Handle.ToInt64()) & " Return")
+        Pump()
         Assert.Equal(9, Peek(EPMA_ASSSETT))
         CType(Ctl(f, "RadioButton1"), RadioButton).Checked = True
         Assert.Equal(0, Peek(EPMA_TIPOFR))
