@@ -1,7 +1,9 @@
 #!/usr/bin/env bash
 # The serial line with the board stand-in (stubs/): a socat pty pair whose program end is the link
 # <folder>/<COMn>, and the board (stubs/Board, run under Mono) on its other end, <folder>/board-<COMn>.
-#   stubs/line.sh start <folder> <COMn> [image-file]   the board's trace goes to <folder>/board-<COMn>.log
+#   stubs/line.sh start <folder> <COMn> [image-file [board options]]   the board's trace goes to
+#                                                      <folder>/board-<COMn>.log; the options (e.g.
+#                                                      --protocols=gaia) are passed on to Board.exe
 #   stubs/line.sh stop <folder>                        stops every line started in <folder>
 # Then run the program from <folder>: LD_PRELOAD="<repo>/stubs/ptyshim.so <repo>/stubs/kernel32.so" MONO_IOMAP=all mono ...
 set -eo pipefail
@@ -21,7 +23,7 @@ start)
   for _ in $(seq 100); do [ -e "$folder/$com" ] && [ -e "$folder/board-$com" ] && break; sleep 0.05; done
   image=()
   [ -n "$4" ] && image=("$(cd "$(dirname "$4")" && pwd)/$(basename "$4")")
-  mono "$board" "$folder/board-$com" "${image[@]}" >"$folder/board-$com.log" 2>&1 &
+  mono "$board" "$folder/board-$com" "${image[@]}" "${@:5}" >"$folder/board-$com.log" 2>&1 &
   echo $! >>"$pids"
   echo "line $folder/$com is up (board log: $folder/board-$com.log)"
   ;;
@@ -30,7 +32,7 @@ stop)
   rm -f "$pids"
   ;;
 *)
-  echo "usage: $0 start <folder> <COMn> [image-file] | stop <folder>" >&2
+  echo "usage: $0 start <folder> <COMn> [image-file [board options, e.g. --protocols=gaia]] | stop <folder>" >&2
   exit 2
   ;;
 esac

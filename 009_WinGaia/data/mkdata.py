@@ -9,7 +9,8 @@ SRC = "../src/"
 # --- entry -> address map. The kind of an entry is the prefix of the Costanti.vb constant at or
 # before it (EPMA = EPROM, RAMA/RAM/CKMA/TEM = RAM). EPROM entries fill the 4 KB image from 0x020
 # up (0x038 = byte 56 is the machine type, entry 1); RAM entries go from 0x1000 up. Prices,
-# discounts, coin/note values and masks, and the money totals/audit are words, the rest bytes.
+# discounts, coin/note values and masks, the money totals/audit and the slave board's code (652) are
+# words, the rest bytes.
 const = {}
 for l in open(SRC + "Costanti.vb", encoding="latin-1"):
     m = re.match(r"\s*Public Const ((?:EPMA|RAMA|RAM|CKMA|TEM|LINGUA)\w*)\s*=\s*(\d+)", l)
@@ -29,7 +30,7 @@ cur = "EPMA_"
 rec = bytearray()
 for n in range(1, last + 1):
     cur = const.get(n, cur)
-    size = 4 if const.get(n) in LONG else 2 if WORD.search(cur) or const.get(n) == "RAMA_CMDTEST" else 1
+    size = 4 if const.get(n) in LONG else 2 if WORD.search(cur) or const.get(n) in ("RAMA_CMDTEST", "RAMA_CODSLAVE") else 1
     # The six passwords (EPROM 192-197, RAM twins 198-203): FrmPassword and FrmTecnico take the
     # first four up to 99999 (3 bytes), the last two up to 9999 (2 bytes).
     if cur.endswith("_PASSWORD"): size = 3 if n - first[cur] < 4 else 2

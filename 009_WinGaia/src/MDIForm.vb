@@ -221,7 +221,7 @@ Public Class MDIForm
         mnuOrologio.Enabled = True
 
         ' slaveC turns on the second-slave screens. It is set from header byte 69 when a file is
-        ' loaded.
+        ' loaded, and from the board's second-slave cell on Connect (FrmRead).
         If Costanti.slaveC = True Then
             ssmnuSlave2.Enabled = True
             smnuItemNumberSlave2.Enabled = True

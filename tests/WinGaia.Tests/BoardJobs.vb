@@ -89,7 +89,7 @@ Public Class BoardJobs
         mem(GetAddr(EPMA_ORAI1)) = 7
         mem(GetAddr(EPMA_IN_2 + 1)) = 12
         mem(GetAddr(EPMA_ASSSETT)) = 5
-        Costanti.slaveC = True
+        mem(GetAddr(RAMA_SLAVE2)) = 1
         Using Line.Open(CurDir(), "COM7", b)
             Connect()
             Try
@@ -122,6 +122,44 @@ Public Class BoardJobs
                 Disconnect()
             End Try
         End Using
+    End Sub
+
+    ' Connect takes the machine type, the second slave and the slave board's code from the board:
+    ' with a second slave of code 652 the Slave 2 menus and the rows the code keeps for 652 are on;
+    ' with none they stay off.
+    <Fact>
+    Public Sub ConnectTakesTheMachineTypeAndTheSlavesFromTheBoard()
+        Dim m = Main
+        For Each code As Integer In {652, 0}
+            Dim b = MakeBoard()
+            Dim mem = b.Mem(&H50)
+            mem(GetAddr(EPMA_TIPOMACCHINA)) = 4
+            mem(GetAddr(RAMA_SLAVE1)) = 1
+            mem(GetAddr(RAMA_SLAVE2)) = If(code = 0, 0, 1)
+            mem(GetAddr(RAMA_CODSLAVE)) = code And &HFF : mem(GetAddr(RAMA_CODSLAVE) + 1) = code \ 256
+            Using Line.Open(CurDir(), "COM7", b)
+                Connect()
+                Try
+                    Assert.True(Costanti.Connect)
+                    Assert.Equal(4, Costanti.TipoMacchina)
+                    Assert.Equal(code = 652, m.ssmnuSlave2.Enabled)
+                    Assert.Equal(code = 652, m.smnuItemNumberSlave2.Enabled)
+                    Dim f As Form = Forms.FrmTempi
+                    Menu("smnuTempiSoglie")
+                    ' The form enables its tabs once its values are in.
+                    Assert.True(Until(Function() Ctl(f, "TabControl1").Enabled, 10000))
+                    Assert.Equal(code = 652, Ctl(f, "TextBox2_13").Enabled)
+                    f.Close() : Pump()
+                    f = Forms.FrmOpzioni
+                    Menu("smnuOpzioni")
+                    Assert.True(Until(Function() Ctl(f, "GroupBox2").Enabled, 10000))
+                    Assert.Equal(code = 652, Ctl(f, "ENAV_3").Enabled)
+                    f.Close() : Pump()
+                Finally
+                    Disconnect()
+                End Try
+            End Using
+        Next
     End Sub
 
     <Fact>

@@ -62,8 +62,9 @@ Public Class EveryMenu
     <Fact>
     Public Sub EveryFormOpensConnected()
         Dim m = Main
-        Costanti.slaveC = True
-        Using Line.Open(CurDir(), "COM7", BoardJobs.MakeBoard())
+        Dim b = BoardJobs.MakeBoard()
+        b.Mem(&H50)(GetAddr(RAMA_SLAVE2)) = 1
+        Using Line.Open(CurDir(), "COM7", b)
             BoardJobs.Connect()
             Try
                 Assert.True(Costanti.Connect)

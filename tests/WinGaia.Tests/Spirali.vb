@@ -27,8 +27,8 @@ Public Class Spirali
                 Next
             Next
         Next
-        ' The Vega menus follow the slave flag (a loaded file's).
-        Costanti.slaveC = True
+        ' The Vega menus follow the board's second slave.
+        b.Mem(&H50)(GetAddr(RAMA_SLAVE2)) = 1
         Using Line.Open(CurDir(), "COM7", b)
             BoardJobs.Connect()
             Try
