@@ -71,7 +71,8 @@ Public Class FrmSave
             ' Without a connection nothing is read; the bar only runs to 100, and the file is
             ' written from DatiEeprom as it stands.
             For i = 0 To &H277338
-                ProgressBar1.Value = (i * 100) \ &H277338
+                ' Mono's ProgressBar repaints on each set, even of its own value (minutes here).
+                If ProgressBar1.Value <> (i * 100) \ &H277338 Then ProgressBar1.Value = (i * 100) \ &H277338
             Next i
         End If
         Call SaveFile()

@@ -6,7 +6,7 @@ Imports WinCialde
 <Collection("WinCialde")>
 Public Class BoardTests
     Private Shared Sub ClickConnect(ByVal f As MDIForm)
-        f.GetType.GetMethod("ConnectToolStripMenuItem_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {f.smnuConnect, EventArgs.Empty})
+        f.smnuConnect.PerformClick()
     End Sub
 
     <Fact>
@@ -21,13 +21,10 @@ Public Class BoardTests
         m(6) = 1 : m(8) = 18 : m(12) = &H4B : m(13) = 1   ' version 1, client 18, type 331
         m(Routine.GetAddr(6611)) = 42
         m(Routine.GetAddr(10501)) = &HD2 : m(Routine.GetAddr(10501) + 1) = 4   ' FrmPrezzi: price 1 = 1234
-        ' The licence check that sets the level is not in the program: the test sets it itself.
-        CostantiCheck.Livello = 1
         Dim answer As New ModalAnswerer(Nothing)
         Try
             Using Global.Board.Line.Open(folder, "COM4", stand)
                 Variabili.Pcom = 4
-                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
                 ClickConnect(f)
                 Pump(2500)
                 Assert.Equal(331, Variabili.CSch)
@@ -57,7 +54,6 @@ Public Class BoardTests
             End Using
         Finally
             answer.Stop()
-            CostantiCheck.Livello = 0
             Variabili.Connect = False
             CloseChildren()
         End Try
@@ -69,12 +65,10 @@ Public Class BoardTests
         CloseChildren()
         Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
         Directory.SetCurrentDirectory(folder)
-        CostantiCheck.Livello = 1
         Dim answer As New ModalAnswerer(Nothing)
         Try
             Using Global.Board.Line.Open(folder, "COM4")
                 Variabili.Pcom = 4
-                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
                 ClickConnect(f)
                 Pump(500)
                 Assert.Contains("Board Not Ready", answer.All)
@@ -83,7 +77,6 @@ Public Class BoardTests
             End Using
         Finally
             answer.Stop()
-            CostantiCheck.Livello = 0
             Variabili.Connect = False
             CloseChildren()
         End Try
@@ -115,14 +108,12 @@ Public Class BoardTests
         Directory.SetCurrentDirectory(folder)
         Dim stand = PatternBoard()
         Dim m = stand.Mem(&H50)
-        CostantiCheck.Livello = 1
         Dim saved = Path.Combine(Temp, "wincialde-board.prm")
         File.Delete(saved)
         Dim answer As ModalAnswerer = Nothing
         Try
             Using Global.Board.Line.Open(folder, "COM4", stand)
                 Variabili.Pcom = 4
-                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
                 answer = New ModalAnswerer(Nothing)
                 ClickConnect(f)
                 Pump(2500)
@@ -144,7 +135,6 @@ Public Class BoardTests
             End Using
         Finally
             answer?.Stop()
-            CostantiCheck.Livello = 0
             Variabili.Connect = False
             CloseChildren()
         End Try
@@ -155,7 +145,6 @@ Public Class BoardTests
         Dim f = Start()
         CloseChildren()
         Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
-        CostantiCheck.Livello = 1
         Dim e(12927) As Byte
         For a = 0 To 12927
             e(a) = CByte((a * 13 + 5) And 255)
@@ -192,7 +181,6 @@ Public Class BoardTests
             End Using
         Finally
             answer.Stop()
-            CostantiCheck.Livello = 0
             Variabili.Connect = False
             CloseChildren()
         End Try
@@ -209,12 +197,10 @@ Public Class BoardTests
         m(0) = 1 : m(1) = 1 : m(2) = 1                  ' units 1-3 present: the chart gets four channels
         m(Routine.GetAddr(10471)) = &HFE                ' input 0 active (0), input 1 not (1)
         m(Routine.GetAddr(10393)) = 21 : m(Routine.GetAddr(10394)) = 34
-        CostantiCheck.Livello = 1
         Dim answer As New ModalAnswerer(Nothing)
         Try
             Using Global.Board.Line.Open(folder, "COM4", stand)
                 Variabili.Pcom = 4
-                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
                 ClickConnect(f)
                 Pump(2500)
                 Assert.True(Variabili.Connect)
@@ -240,7 +226,6 @@ Public Class BoardTests
             End Using
         Finally
             answer.Stop()
-            CostantiCheck.Livello = 0
             Variabili.Connect = False
             CloseChildren()
         End Try
@@ -256,12 +241,10 @@ Public Class BoardTests
         m(Routine.GetAddr(10483)) = 1                   ' the board is in test: the outputs are enabled
         m(Routine.GetAddr(10477)) = 0                   ' output readback: all off
         m(Routine.GetAddr(10479)) = 4 : m(Routine.GetAddr(10479) + 1) = 0   ' output word: Out3 on
-        CostantiCheck.Livello = 1
         Dim answer As New ModalAnswerer(Nothing)
         Try
             Using Global.Board.Line.Open(folder, "COM4", stand)
                 Variabili.Pcom = 4
-                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
                 ClickConnect(f)
                 Pump(2500)
                 Assert.True(Variabili.Connect)
@@ -277,7 +260,6 @@ Public Class BoardTests
             End Using
         Finally
             answer.Stop()
-            CostantiCheck.Livello = 0
             Variabili.Connect = False
             CloseChildren()
         End Try
@@ -294,12 +276,10 @@ Public Class BoardTests
         m(Routine.GetAddr(8833)) = &H34 : m(Routine.GetAddr(8833) + 1) = &H12           ' Audit: permanent amount 1 = 4660
         m(Routine.GetAddr(8840)) = 99 : m(Routine.GetAddr(8840) + 1) = 0                ' Audit: a plain count
         m(Routine.GetAddr(8687)) = &HD2 : m(Routine.GetAddr(8687) + 1) = 4              ' Totali: first amount = 1234
-        CostantiCheck.Livello = 1
         Dim answer As New ModalAnswerer(Nothing)
         Try
             Using Global.Board.Line.Open(folder, "COM4", stand)
                 Variabili.Pcom = 4
-                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
                 ClickConnect(f)
                 Pump(2500)
                 Assert.True(Variabili.Connect)
@@ -318,7 +298,6 @@ Public Class BoardTests
         Finally
             answer.Stop()
             Variabili.RPUNTO = 0                        ' the decimals Audit and Totali keep for every form
-            CostantiCheck.Livello = 0
             Variabili.Connect = False
             CloseChildren()
         End Try
@@ -331,12 +310,10 @@ Public Class BoardTests
         Directory.SetCurrentDirectory(folder)
         Dim stand = PatternBoard()
         Dim m = stand.Mem(&H50)
-        CostantiCheck.Livello = 1
         Dim answer As New ModalAnswerer(Nothing)
         Try
             Using Global.Board.Line.Open(folder, "COM4", stand)
                 Variabili.Pcom = 4
-                f.smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
                 ClickConnect(f)
                 Pump(2500)
                 Assert.True(Variabili.Connect)
@@ -359,7 +336,6 @@ Public Class BoardTests
             End Using
         Finally
             answer.Stop()
-            CostantiCheck.Livello = 0
             Variabili.Connect = False
             CloseChildren()
         End Try

@@ -16,8 +16,6 @@ Public Class ControlTests
         f.smnuLoad.PerformClick()
         Pump(1500)
         answer.Stop()
-        ' The licence check that sets the level is not in the program: the test sets it itself (SAVE is behind it).
-        CostantiCheck.Livello = 1
         Dim gsm = OpenForm(f.smnuModemGSM, "frmGSM")
         ' Offline the form waits for OPEN of a .tlm: 492 bytes, each followed by a filler byte,
         ' then chkLow, 7, chkHigh (987 bytes, the older of the two lengths OpenFile takes).
@@ -51,7 +49,6 @@ Public Class ControlTests
         save.PerformClick()
         Pump(500)
         answer.Stop()
-        CostantiCheck.Livello = 0
         Dim raw = File.ReadAllBytes(saved)
         Dim logical = Enumerable.Range(0, (raw.Length - 3) \ 2).Select(Function(i) raw(2 * i)).ToArray
         Assert.Equal(CByte(2), logical(279))

@@ -19,6 +19,9 @@ Public Module Driver
         ' missing, as in a new machine's empty home.
         Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim f = Main
+        ' The licence check that sets the level is not in the program: the tests set level 1 before
+        ' the window starts, as it would; the DEMO start (level 0) runs in a child test run of its own.
+        If Not f.Visible AndAlso Environment.GetEnvironmentVariable("WINCIALDE_DEMO") Is Nothing Then CostantiCheck.Livello = 1
         If Not f.Visible Then f.Show()
         Pump(300)
         Return f
@@ -123,9 +126,10 @@ Public Module Controls_
         Return f.GetType.GetField(name, all).GetValue(f)
     End Function
 
-    ''' <summary>A user's click on a control: its OnClick runs as the mouse would run it.</summary>
+    ''' <summary>A user's click on a control: the mouse pressed over it, through X (xdotool).</summary>
     Public Sub UserClick(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+        Ui.Run("xdotool", "mousemove --window " & CStr(c.Handle.ToInt64()) & " 3 3 click 1")
+        Pump(300)
     End Sub
 
     Public Function OpenForm(ByVal item As ToolStripMenuItem, ByVal name As String) As Form

@@ -24,22 +24,47 @@ Public Class FileJobTests
         Return answer.All
     End Function
 
+    ' The start with nothing setting the level (DEMO), with lines on COM1 and COM3 in the
+    ' program's folder: this test again, in a child test run of its own (WINCIALDE_DEMO).
     <Fact>
-    Public Sub StartOpensInDemoWithOnlyLoadLingueComAndInfo()
-        Dim f = Start()
-        CloseChildren()
-        ' The window may already hold a file another test loaded (closing it would end the
-        ' process): its Load, the program's start sequence, runs again.
-        f.GetType.GetMethod("MDIForm_Load", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {f, EventArgs.Empty})
-        Pump(300)
-        Assert.EndsWith(" - DEMO", f.Text)
-        Assert.True(f.smnuLoad.Enabled)
-        Assert.False(f.smnuConnect.Enabled)
-        Assert.False(f.smnuWriteBoard.Enabled)
-        Assert.False(f.mnuConfigurazione.Enabled)
-        Assert.True(f.mnuLingue.Enabled)
-        ' The language file's menu row is applied: column 2 is Load.
-        Assert.Equal("Load", f.smnuLoad.Text)
+    Public Sub StartOpensInDemoProbesTheComPortsAndLoadsWithoutSaveOrWriteBoard()
+        If Environment.GetEnvironmentVariable("WINCIALDE_DEMO") Is Nothing Then
+            Dim psi As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" -method WinCialde.Tests.FileJobTests.StartOpensInDemoProbesTheComPortsAndLoadsWithoutSaveOrWriteBoard -noshadow -parallel none", Environment.GetCommandLineArgs()(0), GetType(FileJobTests).Assembly.Location)) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            psi.EnvironmentVariables("WINCIALDE_DEMO") = "1"
+            Dim p = Process.Start(psi)
+            Dim out = p.StandardOutput.ReadToEndAsync()
+            If Not p.WaitForExit(120000) Then p.Kill()
+            Assert.True(out.Result.Contains("Total: 1, Errors: 0, Failed: 0"), out.Result)
+            Return
+        End If
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        Directory.SetCurrentDirectory(folder)
+        Using com1 = Board.Line.Open(folder, "COM1"), com3 = Board.Line.Open(folder, "COM3")
+            Dim f = Start()
+            Assert.EndsWith(" - DEMO", f.Text)
+            Assert.True(f.smnuLoad.Enabled)
+            Assert.False(f.smnuConnect.Enabled)
+            Assert.False(f.smnuWriteBoard.Enabled)
+            Assert.False(f.mnuConfigurazione.Enabled)
+            Assert.True(f.mnuLingue.Enabled)
+            ' The language file's menu row is applied: column 2 is Load.
+            Assert.Equal("Load", f.smnuLoad.Text)
+            ' The start's port probe ticks the first port that opens and disables those that don't.
+            Assert.True(f.smnuCOM1.Checked)
+            Assert.False(f.smnuCOM2.Enabled)
+            ' Com > Com 3 opens it and ticks it alone.
+            f.smnuCOM3.PerformClick()
+            Pump(200)
+            Assert.True(f.smnuCOM3.Checked)
+            Assert.False(f.smnuCOM1.Checked)
+            Assert.Equal(3, Variabili.Pcom)
+            WinCialde.My.MyProject.Forms.FrmSeriale.SerialPort1.Close()
+            ' A file loaded in DEMO keeps Save and Write Board off.
+            LoadPrm(f, "demo.prm", Image())
+            Assert.True(f.mnuConfigurazione.Enabled)
+            Assert.False(f.smnuSave.Enabled)
+            Assert.False(f.smnuWriteBoard.Enabled)
+        End Using
     End Sub
 
     <Fact>
@@ -53,8 +78,6 @@ Public Class FileJobTests
         Assert.Contains("FileOpen : good.prm", f.Text)
         Assert.Equal(1, CInt(Variabili.Slave(1)))
         Assert.True(f.mnuConfigurazione.Enabled)
-        ' DEMO keeps Write Board and Save off.
-        Assert.False(f.smnuWriteBoard.Enabled)
         CloseChildren()
     End Sub
 
@@ -161,8 +184,6 @@ Public Class FileJobTests
     Public Sub SaveBehindTheLevelWritesTheImageThatLoadsBack()
         Dim f = Start()
         CloseChildren()
-        ' The licence check that sets the level is not in the program: the test sets it itself.
-        CostantiCheck.Livello = 1
         Try
             Dim e = Image()
             e(Routine.GetAddr(6844)) = 17
@@ -172,14 +193,18 @@ Public Class FileJobTests
             Routine.WriteControl(6844, 0, 33)
             Dim saved = Path.Combine(Dir, "saved.prm")
             File.Delete(saved)
-            ' File > Save opens FrmSave, whose offline path runs a 2.6-million-step progress loop
-            ' (minutes under Mono) before its SaveFile: the test calls SaveFile itself.
+            ' File > Save: FrmSave's offline path runs its progress bar to 100 (minutes under Mono
+            ' before its mend), then asks for the file.
             Dim answer As New ModalAnswerer(saved)
-            Dim save = WinCialde.My.MyProject.Forms.FrmSave
-            save.GetType.GetMethod("SaveFile", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(save, Nothing)
-            Pump(300)
+            f.smnuSave.PerformClick()
+            Dim t = Environment.TickCount
+            Do
+                Pump(200)
+            Loop Until File.Exists(saved) OrElse Environment.TickCount - t > 30000
+            ' The file is asked for within seconds, not after minutes of a frozen window.
+            Assert.True(Environment.TickCount - t < 30000, "File > Save took " & (Environment.TickCount - t) & " ms")
+            Pump(500)
             answer.Stop()
-            save.Close()
             Assert.Equal(26011L, New FileInfo(saved).Length)
             Dim data = ReadPrm(saved)
             Assert.Equal("saved", Text.Encoding.ASCII.GetString(data, 0, 5))
@@ -194,13 +219,12 @@ Public Class FileJobTests
             Assert.DoesNotContain("Errore File", answer.All)
             Assert.Equal(CByte(33), DatiEeprom(Routine.GetAddr(6844)))
         Finally
-            CostantiCheck.Livello = 0
             CloseChildren()
         End Try
     End Sub
 
     <Fact>
-    Public Sub LingueRecaptionsOpenFormsAndComTicksAPort()
+    Public Sub LingueRecaptionsOpenForms()
         Dim f = Start()
         CloseChildren()
         LoadPrm(f, "lingue.prm", Image())
@@ -213,25 +237,5 @@ Public Class FileJobTests
         Assert.Equal(If(other.Text = "English", "Configuration", "Configurazione"), f.mnuConfigurazione.Text)
         Assert.NotEqual("?", tempi.Text)
         CloseChildren()
-
-        ' Com: with a line on COM3 in the program's folder, the start's port probe ticks it, and
-        ' Com > Com 3 opens it and ticks it alone.
-        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
-        ' The program is started from its folder; the file dialogs of other tests may have moved it.
-        Directory.SetCurrentDirectory(folder)
-        Using Board.Line.Open(folder, "COM3")
-            f.GetType.GetMethod("MDIForm_Load", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {f, EventArgs.Empty})
-            Pump(300)
-            Assert.True(f.smnuCOM3.Checked)
-            ' The first start of this test process had no line, so its probe disabled the item: the
-            ' menu's handler is called as a click on it calls it.
-            f.smnuCOM1.Checked = True
-            f.GetType.GetMethod("SelectCOM_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {f.smnuCOM3, EventArgs.Empty})
-            Pump(200)
-            Assert.True(f.smnuCOM3.Checked)
-            Assert.False(f.smnuCOM1.Checked)
-            Assert.Equal(3, Variabili.Pcom)
-            WinCialde.My.MyProject.Forms.FrmSeriale.SerialPort1.Close()
-        End Using
     End Sub
 End Class
