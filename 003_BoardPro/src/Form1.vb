@@ -210,12 +210,12 @@ Public Class Form1
                     SSS = "BoardPro05"
                     ' Level 1 is passed as "A" and level 10 as "J". Substring(3) drops "COM", so
                     ' "COM4" passes "4".
-                    command = My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe /F" + Chr(Asc("A") + Livello - 1) + Pcom.Substring(3)
+                    command = Chr(34) + My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe" + Chr(34) + " /F" + Chr(Asc("A") + Livello - 1) + Pcom.Substring(3)
 
                 Else
 
                     SSS = "BoardPro256"
-                    command = My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe /F" + Chr(Asc("A") + Livello - 1)
+                    command = Chr(34) + My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe" + Chr(34) + " /F" + Chr(Asc("A") + Livello - 1)
 
                 End If
 
@@ -223,12 +223,12 @@ Public Class Form1
                 If AUTO Then
 
                     SSS = "BoardPro05"
-                    command = My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe /F" + Chr(Asc("A") + Livello - 1) + Pcom.Substring(3)
+                    command = Chr(34) + My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe" + Chr(34) + " /F" + Chr(Asc("A") + Livello - 1) + Pcom.Substring(3)
 
                 Else
 
                     SSS = "BoardPro267"
-                    command = My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe /F" + Chr(Asc("A") + Livello - 1)
+                    command = Chr(34) + My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe" + Chr(34) + " /F" + Chr(Asc("A") + Livello - 1)
 
                 End If
             Case 309
@@ -241,10 +241,10 @@ Public Class Form1
                     SSS = "BoardPro309"
 
                 End If
-                command = My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe /F" + Chr(Asc("A") + Livello - 1) + Pcom.Substring(3)
+                command = Chr(34) + My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe" + Chr(34) + " /F" + Chr(Asc("A") + Livello - 1) + Pcom.Substring(3)
             Case Else
                 SSS = "BoardPro05"
-                command = My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe /F" + Chr(Asc("A") + Livello - 1) + Pcom.Substring(3)
+                command = Chr(34) + My.Application.Info.DirectoryPath + "\" + SSS + "\" + SSS + ".exe" + Chr(34) + " /F" + Chr(Asc("A") + Livello - 1) + Pcom.Substring(3)
         End Select
         Pricass = command
         Try
@@ -264,7 +264,7 @@ Public Class Form1
         My.Computer.FileSystem.CurrentDirectory = My.Application.Info.DirectoryPath
         ' The suite executable is expected in the parent of the launcher folder.
         ChDir("..")
-        command = My.Computer.FileSystem.CurrentDirectory + "\" & "WINRALTATO.EXE"
+        command = Chr(34) + My.Computer.FileSystem.CurrentDirectory + "\" & "WINRALTATO.EXE" + Chr(34)
         Try
             Shell(command, AppWinStyle.NormalFocus)
         Catch

@@ -555,7 +555,7 @@ Fine:
         ' failed launch is ignored.
         ChDir("..")
         ChDir("..")
-        szApp = My.Computer.FileSystem.CurrentDirectory & "\WINRALTATO.EXE"
+        szApp = Chr(34) & My.Computer.FileSystem.CurrentDirectory & "\WINRALTATO.EXE" & Chr(34)
         Try
             Shell(szApp, AppWinStyle.NormalFocus, False)
         Catch 'All

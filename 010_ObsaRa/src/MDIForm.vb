@@ -144,7 +144,7 @@ Public Class MDIForm
     Private Sub MDIForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             If SerialPort1.IsOpen Then SerialPort1.Close()
-            Shell(IO.Path.GetDirectoryName(My.Application.Info.DirectoryPath) & "\WINRALTATO.EXE", AppWinStyle.NormalFocus)
+            Shell(Chr(34) & IO.Path.GetDirectoryName(My.Application.Info.DirectoryPath) & "\WINRALTATO.EXE" & Chr(34), AppWinStyle.NormalFocus)
         Catch
         End Try
     End Sub
