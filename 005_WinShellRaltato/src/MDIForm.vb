@@ -190,7 +190,7 @@ Public Class MDIForm
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
-        FileName = Directory & "\WinGaia\WinGaia.exe"
+        FileName = Chr(34) & Directory & "\WinGaia\WinGaia.exe" & Chr(34)
         StartSW()
     End Sub
 
@@ -200,38 +200,38 @@ Public Class MDIForm
         FileName = ""
         Select Case Button
             Case "WinPririNix"
-                FileName = Directory & "\" & Button & "\WinPririNix.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\WinPririNix.exe" & Chr(34)
             Case "FlashMotorola"
                 Passaggio = " /F" & Livello_tmp & "3"
-                FileName = Directory & "\" & Button & "\Flash_HC908-19.exe" & Passaggio
+                FileName = Chr(34) & Directory & "\" & Button & "\Flash_HC908-19.exe" & Chr(34) & Passaggio
             Case "FlashBrilanix"
                 Passaggio = " /F" & Livello_tmp & "3"
-                FileName = Directory & "\" & Button & "\Flash-Brilanix.exe" & Passaggio
+                FileName = Chr(34) & Directory & "\" & Button & "\Flash-Brilanix.exe" & Chr(34) & Passaggio
             Case "WinMonza"
-                FileName = Directory & "\" & Button & "\WinMonza.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\WinMonza.exe" & Chr(34)
             Case "Lattine&Bottiglie"
-                FileName = Directory & "\" & "WinLattine&Bottiglie" & "\WinVendo.exe"
+                FileName = Chr(34) & Directory & "\" & "WinLattine&Bottiglie" & "\WinVendo.exe" & Chr(34)
             Case "WinSofia"
-                FileName = Directory & "\" & Button & "\WinSofia.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\WinSofia.exe" & Chr(34)
             Case "WinCialde"
-                FileName = Directory & "\" & Button & "\WinCialde.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\WinCialde.exe" & Chr(34)
             Case "WinInCup"
-                FileName = Directory & "\" & Button & "\WinLyovel.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\WinLyovel.exe" & Chr(34)
             Case "WinGaia"
-                FileName = Directory & "\" & Button & "\WinGaia.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\WinGaia.exe" & Chr(34)
             Case "WinVend"
-                FileName = Directory & "\" & Button & "\WinVendare.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\WinVendare.exe" & Chr(34)
             Case "ChipCard"
-                FileName = Directory & "\" & Button & "\Prog_Chipcard.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\Prog_Chipcard.exe" & Chr(34)
             Case "VSPS"
-                FileName = Directory & "\" & Button & "\VSPS.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\VSPS.exe" & Chr(34)
             Case "WinModem"
-                FileName = Directory & "\" & Button & "\ModemGSM.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\ModemGSM.exe" & Chr(34)
             Case "WinKey"
-                FileName = Directory & "\" & Button & "\WinKey.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\WinKey.exe" & Chr(34)
             Case "WinBVM"
                 Passaggio = " /" & Button
-                FileName = Directory & "\" & "SoftwareAperto" & "\" & "NuovaMaster.exe" & Passaggio
+                FileName = Chr(34) & Directory & "\" & "SoftwareAperto" & "\" & "NuovaMaster.exe" & Chr(34) & Passaggio
             Case "WinFENNOTO"
                 ' Read calls DoEvents, so the form stays disabled to block a second click during
                 ' probing.
@@ -239,24 +239,24 @@ Public Class MDIForm
                 Dim BoardCode As String = GetBoardCode()
                 If BoardCode = "0581AA" Then
                     Passaggio = " /" & Button
-                    FileName = Directory & "\" & "SoftwareAperto" & "\" & "NuovaMaster.exe" & Passaggio
+                    FileName = Chr(34) & Directory & "\" & "SoftwareAperto" & "\" & "NuovaMaster.exe" & Chr(34) & Passaggio
                 ElseIf BoardCode = "0581AB" Then
-                    FileName = Directory & "\" & "ObsaRa" & "\" & "ObsaRa.exe"
+                    FileName = Chr(34) & Directory & "\" & "ObsaRa" & "\" & "ObsaRa.exe" & Chr(34)
                 Else
                     FrmOffline.ShowDialog()
                 End If
                 Me.Enabled = True
             Case "BoardPro"
                 Passaggio = " /F" & Livello_tmp & "1"
-                FileName = Directory & "\" & Button & "\BoardPro.exe" & Passaggio
+                FileName = Chr(34) & Directory & "\" & Button & "\BoardPro.exe" & Chr(34) & Passaggio
             Case "MsgEeprom"
                 Passaggio = " /F" & Livello_tmp & "1"
-                FileName = Directory & "\" & Button & "\MsgEeprom.exe" & Passaggio
+                FileName = Chr(34) & Directory & "\" & Button & "\MsgEeprom.exe" & Chr(34) & Passaggio
             Case "ProgMess"
-                FileName = Directory & "\" & Button & "\NewProgMess.exe"
+                FileName = Chr(34) & Directory & "\" & Button & "\NewProgMess.exe" & Chr(34)
             Case "ProgMess_old"
                 Passaggio = " /F" & Livello_tmp
-                FileName = Directory & "\" & Button & "\ProgMess.exe" & Passaggio
+                FileName = Chr(34) & Directory & "\" & Button & "\ProgMess.exe" & Chr(34) & Passaggio
         End Select
         If FileName <> "" Then StartSW()
     End Sub
@@ -316,6 +316,10 @@ Public Class MDIForm
                     If boardCode = "0581AA" OrElse boardCode = "0581AB" Then Exit For
                 End If
             Catch
+                Try
+                    If SerialPort1.IsOpen Then SerialPort1.Close()
+                Catch
+                End Try
             End Try
         Next
         Return boardCode

@@ -5,8 +5,8 @@ Imports Board
 ' code at device &H10, address &HA, and starts ObsaRa, NuovaMaster, or shows FrmOffline.
 Public Class ProbeTests
     <Theory>
-    <InlineData("01 00 45 02", "\ObsaRa\ObsaRa.exe")>
-    <InlineData("00 00 45 02", "\SoftwareAperto\NuovaMaster.exe /WinFENNOTO")>
+    <InlineData("01 00 45 02", "\ObsaRa\ObsaRa.exe""")>
+    <InlineData("00 00 45 02", "\SoftwareAperto\NuovaMaster.exe"" /WinFENNOTO")>
     <InlineData("01 00 46 02", Nothing)>
     <InlineData(Nothing, Nothing)>
     Public Sub WinFennotoStartsTheProgramForTheBoardCode(code As String, child As String)
@@ -33,7 +33,7 @@ Public Class ProbeTests
                     Assert.StartsWith("Offline|", seen())
                     Assert.Equal("", shell.FileName)
                 Else
-                    Assert.Equal(exeDir & child, shell.FileName)
+                    Assert.Equal("""" & exeDir & child, shell.FileName)
                     Assert.Contains("Program not available", seen())
                 End If
             Finally

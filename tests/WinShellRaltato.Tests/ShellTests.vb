@@ -50,7 +50,7 @@ Public Class ShellTests
             Dim boxText = CloseNextModal(f)
             ' The test folder holds no BoardPro child, so Shell fails before End and the code's own message shows.
             ShellButton(f, "BoardPro").PerformClick()
-            Assert.Equal(My.Application.Info.DirectoryPath & "\BoardPro\BoardPro.exe /F01", f.FileName)
+            Assert.Equal("""" & My.Application.Info.DirectoryPath & "\BoardPro\BoardPro.exe"" /F01", f.FileName)
             Assert.Contains("Program not available", boxText())
         Finally
             f.Close()
