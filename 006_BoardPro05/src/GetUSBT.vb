@@ -127,6 +127,7 @@ Module GetUSBT
             Next WRegEnumIndex
             lMax = WRegEnumIndex - 1
             Array.Copy(sArray, sCopy, lMax)
+            sCopy(lMax + 1) = ""
             RegEnumKey = sCopy
         Else
             RegEnumKey = "0"
@@ -162,9 +163,14 @@ Module GetUSBT
         HardW = "HardWareKey"
         KEYV = "Config Manager\Enum"
         RetVal = RegOpenKeyEx(HDD, KEYV, 0, KRD, phkResult)
+        Dim subKeys As Object = Nothing
         If RetVal = 0 Then
+            subKeys = RegEnumKey(phkResult)
+            RegCloseKey(phkResult)
+        End If
+        If TypeOf subKeys Is String() Then
             n = 0
-            x = RegEnumKey(phkResult)
+            x = subKeys
             Do
                 szBuffer = KEYV & "\" & x(n)
                 GetHardW()
@@ -205,7 +211,10 @@ Module GetUSBT
     Private Function GetHardW() As String
         ldataBuffSize = 255
         RetVal = RegOpenKeyEx(HDD, szBuffer, 0, KRD, phkResult)
-        RetVal = RegQueryValueEx(phkResult, HardW, 0, 0, dataBuff, ldataBuffSize)
+        If RetVal = 0 Then
+            RetVal = RegQueryValueEx(phkResult, HardW, 0, 0, dataBuff, ldataBuffSize)
+            RegCloseKey(phkResult)
+        End If
         If RetVal = 0 Then
             GetHW = ConvertString(dataBuff, ldataBuffSize)
 
@@ -217,7 +226,10 @@ Module GetUSBT
     Private Function GetPname() As String
         ldataBuffSize = 255
         RetVal = RegOpenKeyEx(HLM, szBuffer, 0, KRD, phkResult)
-        RetVal = RegQueryValueEx(phkResult, Value, 0, 0, dataBuff, ldataBuffSize)
+        If RetVal = 0 Then
+            RetVal = RegQueryValueEx(phkResult, Value, 0, 0, dataBuff, ldataBuffSize)
+            RegCloseKey(phkResult)
+        End If
         If RetVal = 0 Then
             GetUSB_1 = ConvertString(dataBuff, ldataBuffSize)
 
@@ -229,7 +241,10 @@ Module GetUSBT
     Private Function GetService() As String
         ldataBuffSize = 255
         RetVal = RegOpenKeyEx(HLM, szBuffer, 0, KRD, phkResult)
-        RetVal = RegQueryValueEx(phkResult, Service, 0, 0, dataBuff, ldataBuffSize)
+        If RetVal = 0 Then
+            RetVal = RegQueryValueEx(phkResult, Service, 0, 0, dataBuff, ldataBuffSize)
+            RegCloseKey(phkResult)
+        End If
         If RetVal = 0 Then
             GetServ = ConvertString(dataBuff, ldataBuffSize)
         Else
