@@ -249,9 +249,8 @@ Module Routine
         ' gestisce le letture successive in manuale 
         Static cntrnovalid As Byte
 
-        ' cntrnovalid is static and shared by all calls. It is reset only after a successful read,
-        ' so once three attempts have failed, later calls return False on their first failure
-        ' until a read succeeds.
+        ' cntrnovalid is static and shared by all calls. It is reset at the start of each call, so
+        ' every call gets up to three retries.
         On Error GoTo erroreFatale
 
         Dim result As Object
@@ -267,6 +266,7 @@ Module Routine
         Dim CodExt As Byte
         Dim Timeoutr As Integer
 
+        cntrnovalid = 0
 reistart:
         seriale.DiscardInBuffer()
         seriale.DiscardOutBuffer()
@@ -353,9 +353,9 @@ reistart:
                 CSbin = CSbin + DatasR(i)
             Next
         Else
-            ' In IRDA mode only the data bytes after the five leading bytes are summed. In both
+            ' In IRDA mode only the data bytes after the leading bytes are summed. In both
             ' modes the checksum sits at NumByte + result.
-            For i As Integer = 5 To NumByte + result - 1
+            For i As Integer = result To NumByte + result - 1
                 CSbin = CSbin + DatasR(i)
             Next
         End If
@@ -396,7 +396,7 @@ erroreFatale:
         ' gestisce le scritture successive in manuale 
         Static cntrnovalid As Object
 
-        ' The retry counter is static and reset only on success, as in ReadS.
+        ' The retry counter is static and reset at the start of each call, as in ReadS.
         On Error GoTo erroreFatale
 
         Dim Start As Long
@@ -412,6 +412,7 @@ erroreFatale:
         Dim Risp() As Byte
         Dim NumByte As Byte
         Dim Count As Integer
+        cntrnovalid = 0
 retry:
         seriale.DiscardInBuffer()
         seriale.DiscardOutBuffer()
