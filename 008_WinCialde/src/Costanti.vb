@@ -827,7 +827,7 @@ Public Const RAMA_TEMPVES4 As Integer = 10234
 
 Public Const EPMA_TIPMACCH As Integer = 10237
 Public Const EPMA_GECAL1S2 As Integer = 10235
-Public Const EPMA_GECAL2S2 As Integer = 10235
+Public Const EPMA_GECAL2S2 As Integer = 10236
 Public Const EPMA_ABIMACC1S2 As Integer = 10238
 
 Public Const RAMA_TEMP470 As Integer = 10239
