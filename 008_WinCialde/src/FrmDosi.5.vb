@@ -79,6 +79,9 @@ Partial Public Class FrmDosi
             Seriale.Offdat(8627 + i)
             Seriale.Offdat(8567 + i)
         Next
+        Seriale.Offdat(6260)
+        Seriale.Offdat(6262)
+        Seriale.Offdat(6265)
 
     End Sub
 
