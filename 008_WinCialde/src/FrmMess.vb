@@ -131,11 +131,10 @@ Public Class FrmMess
                 r = r + 1
             Case 7598
                 Nlingua2 = Kcx
-                ' vLingua has slots 0 to 9. Larger values pin the bar at its maximum and return
-                ' before r is counted, leaving NoWrite True.
+                ' vLingua has slots 0 to 9. Larger values pin the bar at its maximum and still
+                ' count toward r.
                 If Nlingua2 > 9 Then
                     HScrollBar1.Value = HScrollBar1.Maximum
-                    Exit Sub
                 Else
                     ' The language name is shown only once all nine names, 6732 to 6740, have been
                     ' received.
@@ -151,7 +150,7 @@ Public Class FrmMess
             Case 6732 To 6740
                 ISins = II - 6732
                 vLingua(ISins) = Kcx
-                If OkDat(7598) Then TextBox1.Text = vLingua(Nlingua2)
+                If OkDat(7598) AndAlso Nlingua2 <= 9 Then TextBox1.Text = vLingua(Nlingua2)
         End Select
         NoWrite = False
         ' Only the six replies for 7593 to 7598 count toward r; the editing controls and the close
@@ -248,7 +247,7 @@ Public Class FrmMess
         Next I
         ' Digits only, so the accepted range is 0 to 4. Empty text is rejected, and "004" is
         ' accepted as 4.
-        If Len(sender.text) = 0 OrElse CInt(sender.text) > 4 Then
+        If Len(sender.text) = 0 OrElse CStr(sender.text).TrimStart("0"c).Length > 1 OrElse CInt(sender.text) > 4 Then
             sender.backcolor = Color.Red
             sender.text = sender.tag
             MsgBox("Error Value out of Range", MsgBoxStyle.Critical)
