@@ -10,6 +10,7 @@ Public Class FrmPreselezioni
     Private Sub FrmPreselezioni_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' This turns off the seven 30-address blocks from 440 to 649 that this form may have
         ' requested.
+        Seriale.Offdat(6267)
         For y As Byte = 0 To 29
             Seriale.Offdat(440 + y)
             Seriale.Offdat(470 + y)
@@ -285,6 +286,9 @@ Public Class FrmPreselezioni
             tasto.BackColor = SystemColors.Control
         Next
         Nome = sender.Name
+        For k As Integer = 0 To 6
+            Seriale.Offdat(440 + 30 * k + Indice)
+        Next
         Indice = CInt(Mid(Nome, InStr(Nome, "_") + 1, Len(Nome) - InStr(Nome, "_")))
         sender.BackColor = Color.GreenYellow
         ' Requesting the type starts the chain at 1064 that loads the rest of the key.
