@@ -184,6 +184,7 @@ Public Class FrmSave
             FNum = FreeFile()
             'Apre il file su stream
             FileOpen(CInt(FNum), SaveFileDialog1.FileName, OpenMode.Binary, OpenAccess.Write)
+            Try
             CkX_ = 0
             CkSep = 7
             s1 = ""
@@ -248,7 +249,7 @@ Public Class FrmSave
             Ck1 = &H41
             FilePut(CInt(FNum), Ck1)
             GetCkX(CkX_, Ck1, FNum)
-            s2 = Val("&h" + CStr(DatiEeprom(6)))
+            s2 = Val(CStr(DatiEeprom(6)))
             ' s2 above 0xBE overflows the Byte.
             Ck1 = (s2 + &H41)
             FilePut(CInt(FNum), Ck1)
@@ -361,8 +362,10 @@ Public Class FrmSave
 
             FilePut(CInt(FNum), CkH)
 
+            Finally
             'chiude il file
             FileClose(CInt(FNum))
+            End Try
             'Ripulisce la title col nome del file aperto
             MDIForm.Text = ""
             MDIForm.Text = My.Application.Info.AssemblyName + "-- FileOpen : " + N
