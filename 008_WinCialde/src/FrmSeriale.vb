@@ -39,6 +39,8 @@ Public Class FrmSeriale
                     Pcom = Com
                 Catch IOExc As IOException
                     ErroreSeriale = True
+                Catch UnauthExc As UnauthorizedAccessException
+                    ErroreSeriale = True
                 End Try
 
             Else
@@ -56,7 +58,7 @@ Public Class FrmSeriale
                         End Select
                         OKCom = True
                         Pcom = Com
-                    Catch IO_Exc As System.IO.IOException
+                    Catch IO_Exc As Exception When TypeOf IO_Exc Is System.IO.IOException OrElse TypeOf IO_Exc Is UnauthorizedAccessException
                         Select Case Com
                             Case 1 : MDIForm.smnuCOM1.Enabled = False
                             Case 2 : MDIForm.smnuCOM2.Enabled = False
