@@ -82,6 +82,7 @@ Public Class FrmTempi
         Me.TopMost = True
     End Sub
     Dim zAck As Byte
+    Dim zSeen(29) As Boolean
 
     Sub InitMessaggi()
         Dim C As New Collection
@@ -210,9 +211,14 @@ Public Class FrmTempi
 				End Select
 		End Select
         NoWrite = False
-        ' This counts events, not distinct addresses. Every 30th event re-enables the tabs and
-        ' restarts the count.
-        zAck += 1
+        ' This counts distinct addresses from 6844 to 6873. When all 30 have arrived it re-enables
+        ' the tabs and restarts the count.
+        If Add >= 6844 And Add <= 6873 Then
+            If Not zSeen(Add - 6844) Then
+                zSeen(Add - 6844) = True
+                zAck += 1
+            End If
+        End If
         If zAck = 30 Then
             TabControl1.Enabled = True
             zAck = 0
