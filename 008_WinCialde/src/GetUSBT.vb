@@ -92,6 +92,7 @@ Module GetUSBT
                 El(ASVal) = Left(H, CSVal)
             Next ASVal
             Array.Copy(x, El, ASVal - 1)
+            El(ASVal) = ""
             EF = El
         Else
             EF = "0"
@@ -113,7 +114,11 @@ Module GetUSBT
         RetVal = RegOpenKeyEx(HDD, KEYV, 0, KRD, phkResult)
         If RetVal = E_OK Then
             n = 0
-            x = RegEnumKey(phkResult)
+            M = 0
+            Dim keys As Object = RegEnumKey(phkResult)
+            RegCloseKey(phkResult)
+            If TypeOf keys Is String() Then
+                x = keys
             ' The first entry is checked before any end test; the loop stops at the first
             ' HardWareKey containing FTDIBUS or at the empty slot after the last name.
             Do 'Enumera subllaves en busca de la clave deseada.
@@ -123,6 +128,7 @@ Module GetUSBT
                 M = InStr(GetHW, "FTDIBUS", CompareMethod.Binary)
                 n = n + 1
             Loop While (Not x(n) = "") And (M = 0)
+            End If
             If M <> 0 Then
                 szBuffer = "Enum\" + GetHW
                 GetPname()
@@ -145,7 +151,7 @@ Module GetUSBT
             End If
         End If
         ' Reaching here means neither path found a port name.
-        ReVBack = GetUSB_1
+        ReVBack = ""
 EndIT:
         Return ReVBack
     End Function
@@ -155,7 +161,9 @@ EndIT:
         ' every query or a shorter earlier value would cut the next read.
         ldataBuffSize = SDB
         RetVal = RegOpenKeyEx(HDD, szBuffer, 0, KRD, phkResult)
+        If RetVal <> E_OK Then phkResult = 0
         RetVal = RegQueryValueEx(phkResult, HardW, 0, 0, dataBuff, ldataBuffSize)
+        If phkResult <> 0 Then RegCloseKey(phkResult)
         If RetVal = E_OK Then
             GetHW = ConvertString(dataBuff, ldataBuffSize)
         Else
@@ -168,7 +176,9 @@ EndIT:
         ''Tomar el listado de puertos USB. UPT
         ldataBuffSize = SDB
         RetVal = RegOpenKeyEx(HLM, szBuffer, 0, KRD, phkResult)
+        If RetVal <> E_OK Then phkResult = 0
         RetVal = RegQueryValueEx(phkResult, Value, 0, 0, dataBuff, ldataBuffSize)
+        If phkResult <> 0 Then RegCloseKey(phkResult)
         If RetVal = E_OK Then 'Muestre la clave.
             GetUSB_1 = ConvertString(dataBuff, ldataBuffSize)
         Else 'Clave USB no dio resutlado
@@ -180,7 +190,9 @@ EndIT:
     Private Function GetService() As String
         ldataBuffSize = SDB
         RetVal = RegOpenKeyEx(HLM, szBuffer, 0, KRD, phkResult)
+        If RetVal <> E_OK Then phkResult = 0
         RetVal = RegQueryValueEx(phkResult, Service, 0, 0, dataBuff, ldataBuffSize)
+        If phkResult <> 0 Then RegCloseKey(phkResult)
         If RetVal = E_OK Then 'Muestre la clave.
             GetServ = ConvertString(dataBuff, ldataBuffSize)
         Else 'Clave USB no diio resutlado
