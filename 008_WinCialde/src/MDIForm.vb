@@ -53,7 +53,7 @@ Public Class MDIForm
             ChDir(cC)
             ChDir("..")
             prgc = CurDir()
-            prgshell = prgc + "\WINRALTATO.EXE"
+            prgshell = Chr(34) + prgc + "\WINRALTATO.EXE" + Chr(34)
             PGC = Shell(prgshell, 1, False)
         Catch
         End Try
@@ -125,6 +125,8 @@ Public Class MDIForm
             If ErroreSeriale = True Then
                 FrmSeriale.Close()
                 ErroreSeriale = False
+                Connect = False
+                smnuLoad.Enabled = True
                 smnuConnect.Text = MessaggiLingue.Matrice(0, 5)
                 Exit Sub
             End If
@@ -476,7 +478,7 @@ Public Class MDIForm
 
 
             FileOpen(FResult, OpenFileDialog1.FileName, OpenMode.Binary, OpenAccess.Read)
-            If FileLen(OpenFileDialog1.FileName) = 25854 Then
+            If FileLen(OpenFileDialog1.FileName) = 25854 Or FileLen(OpenFileDialog1.FileName) > 2 * (UBound(Addloop) + 1) + 3 Then
                 MsgBox("File non Valido. Lunghezza non Valida", MsgBoxStyle.Critical, "Errore File")
                 FileClose(FResult)
                 MenuStrip1.Enabled = True
