@@ -257,7 +257,7 @@ again:
 		' Bit 1 of the flags means the entry is polled; otherwise it is skipped.
 		If n1 And 2 Then
 			nl = Asc(Mid(riga, 4, 1))
-			If nl <> 0 And Not (n1 And 128) Then
+			If nl <> 0 And (n1 And 128) = 0 Then
 				' Position 4 holds a skip counter. Its high nibble drops by 16 on each pass
 				' without a send, and when it reaches zero the low nibble reloads it. Example:
 				' &H03 becomes &H33 and is sent, then &H23, &H13 and &H03 are skipped, so the
@@ -309,7 +309,7 @@ Prosegui: 'legge il canale
 Prodim: ' prosegue nel loop
         ' Passing the last entry wraps to 0 and rearms Timer1 without sending.
         Variabili.Cntadd = Variabili.Cntadd + 1
-        If Variabili.Cntadd < Variabili.Addmax Then GoTo again
+        If Variabili.Cntadd <= Variabili.Addmax Then GoTo again
         'chiude il loop
         Variabili.Cntadd = 0
         FrmSeriale.Timer1.Enabled = True
@@ -491,7 +491,7 @@ Prodim2:
 Vai2:
 Vai:
         Variabili.Cntadd = Variabili.Cntadd + 1
-        If Variabili.Cntadd = Variabili.Addmax Then
+        If Variabili.Cntadd > Variabili.Addmax Then
             Variabili.Cntadd = 0
         End If
         Variabili.Sbusy = True
@@ -509,7 +509,7 @@ Vai:
                 For i = 0 To Variabili.NUdat
                     ' Byte i has weight 256^i, so bytes &H34, &H12 give 4660; seven bytes fit in a
                     ' Long.
-                    t2 = t2 + Asc(Mid(Rdat, i + 1, 1)) * 2 ^ (8 * i)
+                    t2 = t2 + Asc(Mid(Rdat, i + 1, 1) & Chr(0)) * 2 ^ (8 * i)
                 Next i
                 Variabili.Valore = t2
             Else
