@@ -1982,7 +1982,7 @@ Partial Class frmBattuteS3
         '
         Me.GroupBox4.Controls.Add(Me.Label8)
         Me.GroupBox4.Controls.Add(Me.Label4)
-        Me.GroupBox4.Location = New System.Drawing.Point(435, 483)
+        Me.GroupBox4.Location = New System.Drawing.Point(441, 420)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(181, 45)
         Me.GroupBox4.TabIndex = 832
