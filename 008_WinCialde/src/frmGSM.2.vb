@@ -150,7 +150,7 @@ Partial Public Class frmGSM
 		ReadDatiNOCNT(mDati, 1)
 		mDati = 10216
 		ReadDatiNOCNT(mDati, 1)
-		ReadDatiNOCNT(mDati, 16)
+		ReadDatiNOCNT(mDati, 1)
 		mDati = 10217
 		ReadDatiNOCNT(mDati, 16)
 		mDati = 10218
