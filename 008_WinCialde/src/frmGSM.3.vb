@@ -18,7 +18,7 @@ Partial Public Class frmGSM
 
         Dim T As Long
         Dim num As Object
-        Dim M As Byte
+        Dim M As Integer
         Dim Iz As Long
 
         ' Slabel0 carries the parameter code and Slabel1 its value. A non-numeric code gives 0 and
@@ -87,10 +87,9 @@ Partial Public Class frmGSM
                 Else
                     TextBox5_7.Text = Testo
                 End If
-                ' M is a Byte, so an empty value makes the loop limit -1, which cannot convert to
-                ' Byte. The resulting error 6 is dropped silently in ErrHandler, so the field
-                ' refresh and the counter increment are skipped for that code. The same applies to
-                ' every text loop below.
+                ' An empty value makes the loop limit -1, so the loop runs no times and the field
+                ' refresh and the counter increment still happen. The same applies to every text
+                ' loop below.
                 For M = 0 To Len(TextBox5_7.Text) - 1
                     ' Each text value is copied one character per byte into a fixed slot of DatoX.
                     ' This slot is 8 bytes wide (100 to 107), because the next slot starts at 108.
@@ -264,7 +263,7 @@ Partial Public Class frmGSM
                         Case 2   '   SETTIMANA
 
                             If FGio > 7 Then
-                                Exit Sub
+                                Exit Select
                             End If
                             ' This maps a weekly day to a Matrice index. Day 1 goes last, and the
                             ' other days shift down by two. For example, day 2 gives 25 + 0 = 25,
@@ -314,7 +313,7 @@ Partial Public Class frmGSM
                         Label2_3.Enabled = True
                         Label2_2.Text = Matrice(ThisForm, 10)
                         HScrollBar0.Maximum = 7
-                        If FGio > 7 Then Exit Sub
+                        If FGio > 7 Then Exit Select
                         If FGio = 1 Then M = 6 Else M = FGio - 2
 
                         Label2_3.Text = Matrice(ThisForm, 25 + M)
@@ -365,7 +364,7 @@ Partial Public Class frmGSM
                         Case 2   '   SETTIMANA
 
                             If FGioC > 7 Then
-                                Exit Sub
+                                Exit Select
                             End If
                             If FGioC = 1 Then M = 6 Else M = FGioC - 2
 
@@ -411,7 +410,7 @@ Partial Public Class frmGSM
                         Label3_3.Enabled = True
                         Label3_2.Text = Matrice(ThisForm, 10)
                         HScrollBar1.Maximum = 7
-                        If FGioC > 7 Then Exit Sub
+                        If FGioC > 7 Then Exit Select
                         If FGioC = 1 Then M = 6 Else M = FGioC - 2
 
                         Label3_3.Text = Matrice(ThisForm, 25 + M)
@@ -644,8 +643,8 @@ Partial Public Class frmGSM
 
 ErrHandler:
         Nowrite = False
-        ' Error 5 is what Asc raises on an empty Testo, and error 6 is a Byte overflow in a text
-        ' loop. Both end the handler quietly. Any other error, such as CInt on non-numeric text,
+        ' Error 5 is what Asc raises on an empty Testo, and error 6 is an overflow. Both end the
+        ' handler quietly. Any other error, such as CInt on non-numeric text,
         ' shows its number in a message box.
         If Err.Number = 5 Or Err.Number = 6 Then
             Exit Sub
