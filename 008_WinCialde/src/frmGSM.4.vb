@@ -324,8 +324,8 @@ uscita:
             TextBox2_2.BackColor = Color.Red
             GoTo Continua3
         End If
-        ' The text is converted to a number for this comparison. Values up to 59 pass.
-        If TextBox2_2.Text > 59 Then
+        ' The text is converted to a number for this comparison. Values from 0 to 59 pass.
+        If TextBox2_2.Text > 59 OrElse TextBox2_2.Text < 0 Then
             MsgBox(" Value out of range", MsgBoxStyle.Critical)
             TextBox2_2.BackColor = Color.Red
             GoTo Continua3
@@ -379,7 +379,7 @@ Continua3:
             TextBox2_1.BackColor = Color.Red
             GoTo Continua2
         End If
-        If TextBox2_1.Text > 24 Then
+        If TextBox2_1.Text > 24 OrElse TextBox2_1.Text < 0 Then
             MsgBox(" Value out of range", MsgBoxStyle.Critical)
             TextBox2_1.BackColor = Color.Red
             GoTo Continua2
@@ -1084,7 +1084,7 @@ Continua:
             TextBox3_2.BackColor = Color.Red
             GoTo Continua
         End If
-        If TextBox3_2.Text > 59 Then
+        If TextBox3_2.Text > 59 OrElse TextBox3_2.Text < 0 Then
             MsgBox(" Value out of range", MsgBoxStyle.Critical)
             TextBox3_2.BackColor = Color.Red
             GoTo Continua
