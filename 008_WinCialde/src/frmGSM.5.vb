@@ -21,9 +21,9 @@ Partial Public Class frmGSM
                 ' until the next key press.
                 Exit Sub
             End If
-            ' The text is compared as a number here, so accepted values are at most 24. An empty
+            ' The text is compared as a number here, so accepted values are 0 to 24. An empty
             ' box has already been skipped and a non-number marked red.
-            If TextBox3_1.Text > 24 Then
+            If TextBox3_1.Text > 24 OrElse TextBox3_1.Text < 0 Then
                 MsgBox(" Value out of range", MsgBoxStyle.Critical)
                 TextBox3_1.BackColor = Color.Red
                 Exit Sub
@@ -460,9 +460,9 @@ Partial Public Class frmGSM
 
                 If Name = "" Or Name = "*.tlm" Then Exit Sub
 
-                Dim Delaystop As Long
-                Delaystop = DateAndTime.Timer + 0.1
-                Do Until DateAndTime.Timer > Delaystop
+                Dim Delaystop As Date
+                Delaystop = DateTime.Now.AddSeconds(0.1)
+                Do Until DateTime.Now > Delaystop
                     Application.DoEvents()
                 Loop 'Lasciare sempre questa istruzione. Permette di leggere il buffer dei carratteri in arrivo
 
