@@ -21,7 +21,7 @@ Partial Public Class frmGSM
 		' to 13 bytes. "MACHINE.cfg" gives 7 characters and 6 pad bytes. With no dot, InStr gives
 		' 0 and all 13 bytes are &HFF.
 		i = InStr(1, FileON, ".")
-        If i >= 13 Then
+        If i > 13 Then
             FileON = Mid(FileON, 1, 13)
             i = Len(FileON) + 1
         End If
@@ -300,13 +300,14 @@ Partial Public Class frmGSM
         Do
             System.Windows.Forms.Application.DoEvents()
             ProgressBar1.Value = 100
-        Loop Until Timer > t
+        Loop Until Timer > t Or Timer < t - 1
         ProgressBar1.Value = 0
         SaveFile = True
         Exit Function
 
 Errore: ''''errore apertura file
         SaveFile = False
+        FileClose(1)
         ButtonOPEN.Enabled = True
         ButtonSAVE.Enabled = True
         If Variabili.Connect = True Then ButtonWRITEALL.Enabled = True
@@ -393,7 +394,7 @@ Errore: ''''errore apertura file
         If LenFile = MaxLFLFIX_old Then
             ' For the short format this also clears the checksum bytes read into DatoX(492) and
             ' DatoX(493). The loop ends with X at 703, so 702 is returned.
-            For X = i To 702
+            For X = (LenFile - 3) \ 2 To 702
                 DatoX(X) = 0
             Next
             i = X - 1
@@ -405,7 +406,7 @@ Errore: ''''errore apertura file
         Do
             System.Windows.Forms.Application.DoEvents()
             ProgressBar1.Value = 100
-        Loop Until Timer > t
+        Loop Until Timer > t Or Timer < t - 1
         ProgressBar1.Value = 0
         ' Returns 0 when the size or checksum is rejected, since the function exits before this
         ' assignment.
