@@ -1,5 +1,6 @@
 Public Class frmGrafico
     Private TimerStart As Boolean = False
+    Private CanaliAggiunti As Boolean = False
     Private SLAVE_1 As Boolean = False
     Private VEGA_A As Boolean = False
     Private VEGA_B As Boolean = False
@@ -100,6 +101,7 @@ Public Class frmGrafico
                     If VEGA_B Then
                         AxiStripChartX1.AddChannel(Matrice(ThisForm, 6), &HFF00FF, 0, 2)
                     End If
+                    CanaliAggiunti = True
                 End If
                 contatore = contatore + 1
             Case 10393
@@ -116,9 +118,10 @@ Public Class frmGrafico
                 contatore = contatore + 1
         End Select
 
-        ' Plotting starts after seven value updates of any kind have arrived, repeats included.
+        ' Plotting starts after seven value updates of any kind have arrived, repeats included,
+        ' once the channels have been added.
         If contatore = 7 Then
-            TimerStart = True
+            TimerStart = CanaliAggiunti
             contatore = 0
         End If
     End Sub
