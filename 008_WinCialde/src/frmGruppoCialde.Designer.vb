@@ -233,7 +233,7 @@ Partial Class frmGruppoCialde
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(25, 13)
         Me.Label16.TabIndex = 220
-        Me.Label16.Text = "11\"
+        Me.Label16.Text = "11"
         '
         'Label15
         '
