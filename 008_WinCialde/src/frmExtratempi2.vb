@@ -123,11 +123,10 @@ Partial Public Class frmExtratempi2
     ''' </summary>
     Private NoWrite As Boolean
     ''' <summary>
-    ''' Dim at class level makes this field Private. A Byte holds 0 to 255, which covers the 70
-    ''' numbered sets. Visual Basic checks integer overflow by default, so stepping past 255 raises
-    ''' OverflowException rather than wrapping to 0.
+    ''' Dim at class level makes this field Private. Every accepted reading adds one, the echoes
+    ''' of the operator's own slider moves included, so it goes on rising past 70.
     ''' </summary>
-    Dim contatore As Byte
+    Dim contatore As Integer
     ''' <summary>
     ''' This Private field holds Nothing until code assigns it, and it keeps its last control
     ''' between calls because it lives on the form, not inside a method.

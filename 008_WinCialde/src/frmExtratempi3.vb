@@ -55,10 +55,10 @@ Partial Public Class frmExtratempi3
     ''' </summary>
     Private NoWrite As Boolean
     ''' <summary>
-    ''' Byte holds only 0 to 255, and Visual Basic checks integer overflow by default, so adding 1
-    ''' to 255 raises OverflowException instead of wrapping to 0.
+    ''' Every accepted reading adds one, the echoes of the operator's own slider moves included, so
+    ''' it goes on rising past 70.
     ''' </summary>
-    Private contatore As Byte
+    Private contatore As Integer
     ''' <summary>
     ''' Starts as Nothing until assigned. Reading a member through it before then raises
     ''' NullReferenceException.

@@ -107,7 +107,7 @@ Public Class frmGruppoCialde
     End Sub
 
     Private Sub LabelA_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Slabel0.TextChanged, Slabel1.TextChanged
-        Static Temp As Byte
+        Static Temp As Integer
         Dim Indirizzo As Long
         Dim Valore As Long
         Dim ctrla As Control
