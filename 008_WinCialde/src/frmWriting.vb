@@ -262,7 +262,8 @@ Public Class FrmWriting
             End If
 
 
-        Catch
+        Catch ex As Exception
+            MsgBox(" Communication Error " & ex.Message, MsgBoxStyle.Critical)
             Me.Close()
         End Try
 
