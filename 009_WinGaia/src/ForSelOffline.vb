@@ -34,7 +34,7 @@ Public Class ForSelOffline
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
 
-        slaveC = True
+        slaveC = CheckBox1.Checked
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
