@@ -61,6 +61,7 @@ Public Class FrmAzPre
 
 
     Dim cont As Byte
+    Dim ricevuti As New System.Collections.Generic.List(Of Long)
     ''' <summary>
     ''' Slabel0 carries the address and Slabel1 the value. Either text change runs this, so the pair
     ''' is read together here.
@@ -79,6 +80,7 @@ Public Class FrmAzPre
 
         NAdd = Val(Slabel0.Text)
         NAdvalue = Val(Slabel1.Text)
+        Dim contPrima As Byte = cont
 
         Select Case NAdd
             Case 204                 'nome depuratore
@@ -124,9 +126,9 @@ Public Class FrmAzPre
                 TextBox1_6.BackColor = Color.White
                 cont += 1
             Case 211                 'Fondi
-                TextBox1_7.Tag = TextBox1_7.Text
                 TextBox1_7.BackColor = Color.White
                 TextBox1_7.Text = NAdvalue
+                TextBox1_7.Tag = TextBox1_7.Text
                 cont += 1
             Case 212                 'Ricarica fondi
                 EditControl(TextBox1_8, HScrollBar1_8, NAdvalue, False, True)
@@ -135,9 +137,9 @@ Public Class FrmAzPre
                 cont += 1
 
             Case 4028                ' valore decalcificazione
-                TextBox1_9.Tag = TextBox1_9.Text
                 TextBox1_9.BackColor = Color.White
                 TextBox1_9.Text = NAdvalue
+                TextBox1_9.Tag = TextBox1_9.Text
                 cont += 1
             Case 4029                'n_caff/10 ricarica decalcificazione
                 EditControl(TextBox1_10, HScrollBar1_10, NAdvalue, False, True)
@@ -154,9 +156,12 @@ Public Class FrmAzPre
                 End If
 
         End Select
+        If cont <> contPrima Then
+            If ricevuti.Contains(NAdd) Then cont = contPrima Else ricevuti.Add(NAdd)
+        End If
         NoWrite = False
 
-        ' Twelve cases count, but a repeated reply also counts, so the group can unlock before
+        ' Twelve cases count, each address only once, so the group unlocks only after
         ' every address has answered.
         If cont >= 12 Then
             ControlBox = True
