@@ -129,7 +129,7 @@ Partial Public Class FrmConfFreddo
 
             If IsNumeric(sender.text) Then
                 ' Only 0..70 inclusive is accepted; IsNumeric rejects empty text.
-                If Val(sender.text) >= 0 And Val(sender.text) < 71 Then
+                If Val(sender.text) >= 0 And Math.Round(Val(sender.text)) < 71 Then
                     sender.backcolor = Color.Lime
                     ' CLng rounds a fractional entry such as 5.5 to 6.
                     WriteControl(NAdd, NAddR, CLng(Val(sender.text)))
