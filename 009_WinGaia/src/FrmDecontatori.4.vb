@@ -44,7 +44,7 @@ Partial Public Class FrmDecontatori
 
                 ' Box 1 accepts up to 999999, box 2 up to 65535.
                 If n = 1 Then
-                    If CInt(sender.text) > 999999 Then
+                    If CDbl(sender.text) > 999999 Then
                         sender.backcolor = System.Drawing.Color.Red
                         sender.text = sender.tag
                         MsgBox("Error Value out of Range", MsgBoxStyle.Critical)
@@ -52,7 +52,7 @@ Partial Public Class FrmDecontatori
                         Exit Sub
                     End If
                 Else
-                    If CInt(sender.text) > 65535 Then
+                    If CDbl(sender.text) > 65535 Then
                         sender.backcolor = System.Drawing.Color.Red
                         sender.text = sender.tag
                         MsgBox("Error Value out of Range", MsgBoxStyle.Critical)
