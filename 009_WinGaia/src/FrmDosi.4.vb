@@ -35,6 +35,7 @@ Partial Public Class FrmDosi
             HScrollBar1_0.Maximum = Valore
             HScrollBar2_0.Maximum = Valore
             HScrollBar3_0.Maximum = Valore
+            noWrite = False
             Exit Sub
         ElseIf indice = 2964 Or indice = 2971 Or indice = 2978 Or indice = 2985 Or indice = 2992 Or indice = 2999 Or indice = 3006 Or indice = 3013 Or indice = 3020 Or indice = 3027 Or indice = 3034 Or indice = 3041 Then
             cnt = cnt + 1
