@@ -148,7 +148,7 @@ Public Class FrmPagamento
             Case 3152
                 ' Punto Decimale
 
-                If Valore > 3 Then Exit Sub
+                If Valore > 3 Then Nowrite = False : Exit Sub
                 Select Case Valore
                     Case 0
                         DEC_0.Checked = True
@@ -174,7 +174,7 @@ Public Class FrmPagamento
 
             Case 3132
                 ' Sistema di Gettone
-                If Valore > 5 Then Exit Sub
+                If Valore > 5 Then Nowrite = False : Exit Sub
                 Select Case Valore
                     Case 0
                         GEN_0.Checked = True
