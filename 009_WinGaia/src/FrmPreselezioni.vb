@@ -72,10 +72,11 @@ Public Class FrmPreselezioni
         Dim num0 As Long = Val(Slabel0.Text)
         Dim num1 As Long = Val(Slabel1.Text)
         Dim multiplo As Integer
-        ' Only replies from the first block (2964..3047) update the window; each button owns 7
+        ' Only replies for the selected button's addresses in the first block (2964..3047) update
+        ' the window; each button owns 7
         ' consecutive addresses, so the remainder picks the field, e.g. 2985 is offset 0 of button
         ' 3 (tag 3).
-        If num0 > 2963 And num0 < 3048 Then
+        If num0 > 2963 + selezionato * 7 And num0 < 2971 + selezionato * 7 Then
 
             multiplo = (num0 - 2964) Mod 7
 
