@@ -43,6 +43,8 @@ Public Class FrmSeriale
                         Pcom = Com
                     Catch ex As IO.IOException
                         ErroreSeriale = True
+                    Catch ex As UnauthorizedAccessException
+                        ErroreSeriale = True
                     End Try
 
 
@@ -175,7 +177,7 @@ Public Class FrmSeriale
             ' answering.
             Timer2.Enabled = False : Timer6.Enabled = False : Timer6.Stop()
 
-            bt = SerialPort1.Read(InData, puntatore, Me.SerialPort1.BytesToRead)
+            bt = SerialPort1.Read(InData, 0, Math.Min(Me.SerialPort1.BytesToRead, InData.Length))
             puntatore += bt
             SerialPort1.DiscardInBuffer() : Me.SerialPort1.DiscardOutBuffer()
             ReturnStr = ""
