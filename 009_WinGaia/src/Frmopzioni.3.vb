@@ -77,7 +77,7 @@ Partial Public Class FrmOpzioni
                 nlingua = dato
                 ' A language index above 6 moves the scroll bar to its maximum and leaves the text
                 ' unchanged. Nowrite is still True here, so the move sends nothing.
-                If nlingua > 6 Then HS1_0.Value = HS1_0.Maximum : Exit Sub
+                If nlingua > 6 Then HS1_0.Value = HS1_0.Maximum : Exit Select
                 If Connect Then
                     ' When connected, the language name is shown only after all six names
                     ' (186-191) have arrived.
