@@ -80,8 +80,8 @@ Module GetUSBT
                 ' lpcbClass receives its length without the terminator.
                 Call RegEnumKeyEx(hKey, I, lpClass, lpcbClass, 0, lpName, lpcbName, lpftLastWriteTime)
 
-                ' Growing the array to I + 1 leaves an unset entry after the last name. The loop
-                ' in GetUSB stops there, because Nothing compares equal to "".
+                ' Growing the array to I + 1 leaves an entry after the last name, emptied after
+                ' the loop. The loop in GetUSB stops there.
                 ReDim Preserve szBuffer(I + 1)
                 ReDim Preserve ReturnNames(I + 1)
 
@@ -89,6 +89,7 @@ Module GetUSBT
                 ReturnNames(I) = Left(lpClass, lpcbClass)
             Next I
             Array.Copy(szBuffer, ReturnNames, I - 1)
+            ReturnNames(I) = ""
             RegEnumKey = ReturnNames
         Else
             ' With no subkeys the result is the string "0", not an array.
@@ -113,12 +114,16 @@ Module GetUSBT
         KEYV = "Config Manager\Enum"
         ' HDD is HKEY_DYN_DATA. When this open fails, only the FTSER2K lookup below runs.
         RetVal = RegOpenKeyEx(HDD, KEYV, 0, KRD, phkResult)
-
+        Dim subKeys As Object = Nothing
         If RetVal = E_OK Then
+            subKeys = RegEnumKey(phkResult)
+            RegCloseKey(phkResult)
+        End If
+        If TypeOf subKeys Is String() Then
 
             n = 0
 
-            x = RegEnumKey(phkResult)
+            x = subKeys
 
             ' The loop runs at least once. After a match, n is already one past it, but GetHW
             ' still holds the matching hardware key.
@@ -157,7 +162,7 @@ Module GetUSBT
 
         End If
 
-        GetUSB = GetUSB_1
+        GetUSB = ""
 
     End Function
 
@@ -166,7 +171,10 @@ Module GetUSBT
         ' 255-character capacity of dataBuff before every read.
         ldataBuffSize = 255
         RetVal = RegOpenKeyEx(HDD, szBuffer, 0, KRD, phkResult)
-        RetVal = RegQueryValueEx(phkResult, HardW, 0, 0, dataBuff, ldataBuffSize)
+        If RetVal = E_OK Then
+            RetVal = RegQueryValueEx(phkResult, HardW, 0, 0, dataBuff, ldataBuffSize)
+            RegCloseKey(phkResult)
+        End If
 
         If RetVal = E_OK Then
             GetHW = ConvertString(dataBuff, ldataBuffSize)
@@ -180,7 +188,10 @@ Module GetUSBT
     Private Function GetPname() As String
         ldataBuffSize = 255
         RetVal = RegOpenKeyEx(HLM, szBuffer, 0, KRD, phkResult)
-        RetVal = RegQueryValueEx(phkResult, Value, 0, 0, dataBuff, ldataBuffSize)
+        If RetVal = E_OK Then
+            RetVal = RegQueryValueEx(phkResult, Value, 0, 0, dataBuff, ldataBuffSize)
+            RegCloseKey(phkResult)
+        End If
 
         If RetVal = E_OK Then
             GetUSB_1 = ConvertString(dataBuff, ldataBuffSize)
@@ -196,7 +207,10 @@ Module GetUSBT
 
         ldataBuffSize = 255
         RetVal = RegOpenKeyEx(HLM, szBuffer, 0, KRD, phkResult)
-        RetVal = RegQueryValueEx(phkResult, Service, 0, 0, dataBuff, ldataBuffSize)
+        If RetVal = E_OK Then
+            RetVal = RegQueryValueEx(phkResult, Service, 0, 0, dataBuff, ldataBuffSize)
+            RegCloseKey(phkResult)
+        End If
 
         If RetVal = E_OK Then
             GetServ = ConvertString(dataBuff, ldataBuffSize)
