@@ -33,8 +33,10 @@ Module LingueAndCOM
         Else 'esiste il file
             'carica la lingua indicata a start
             Dim strl() As String = File.ReadAllLines(s & "\" & My.Application.Info.ProductName & ".ini", System.Text.Encoding.Default)
+            Dim trovata As Boolean = False
             For i = 0 To tutte_lingue.Count - 1
                 If tutte_lingue(i).ToString.Equals(strl(0)) Then
+                    trovata = True
                     ' A saved language that is now disabled falls back to the first enabled one.
                     If CType(tutte_lingue(i), ToolStripMenuItem).Enabled Then
                         Lingua_Click(tutte_lingue(i), Nothing)
@@ -45,6 +47,8 @@ Module LingueAndCOM
                     End If
                 End If
             Next
+            ' A saved language with no matching file falls back to the first enabled one.
+            If Not trovata Then Lingua_Click(tutte_lingue(j), Nothing)
         End If
 
         OpenSconf()
@@ -149,7 +153,7 @@ Module LingueAndCOM
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(STR, FileIO.SearchOption.SearchTopLevelOnly, "*.lng")
             Dim j As Integer = 0
             'cerco il nome della lingua
-            Dim sep As Integer = foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar) : Dim sep2 As Integer = foundFile.LastIndexOf(".lng")
+            Dim sep As Integer = foundFile.LastIndexOf(IO.Path.DirectorySeparatorChar) : Dim sep2 As Integer = foundFile.LastIndexOf(".lng", StringComparison.OrdinalIgnoreCase)
             ' The language name is the file name between the last "\" and ".lng"; the menu item
             ' goes into tutte_lingue at index i, which the code below relies on.
             Dim nome = foundFile.Substring(sep + 1, sep2 - sep - 1) : tutte_lingue.Add(MDIForm.Lingua.DropDownItems.Add(nome))
