@@ -120,7 +120,7 @@ Public Class MDIForm
             cartella = CurDir()
             Dim file As String
             Dim prog As Integer
-            file = cartella & "\WINRALTATO.EXE"
+            file = Chr(34) & cartella & "\WINRALTATO.EXE" & Chr(34)
             prog = Shell(file, AppWinStyle.NormalFocus)
         Catch
         End Try
@@ -441,7 +441,7 @@ Public Class MDIForm
         Dim f1 As Integer
         Dim f2 As Integer
         Dim F3 As Integer
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         Dim if1 As Integer
         Dim j As Long
         If SaveFileDialog1.FileName.Length = 0 Then Exit Sub
@@ -454,7 +454,11 @@ Public Class MDIForm
         If Costanti.Connect Then
             FrmSeriale.SerialPort1.Close()
 
-            If ReadWrite.TestComMDI(Costanti.Pcom, False) = False Then Exit Sub
+            If ReadWrite.TestComMDI(Costanti.Pcom, False) = False Then
+                Me.Enabled = True
+                FrmSeriale.SerialPort1.Open()
+                Exit Sub
+            End If
             For if1 = 0 To Dimensione Step 16
                 ToolStripProgressBar1.Value = if1
                 an = ReadWrite.Read(Hex(if1), 16, 80)
@@ -769,7 +773,12 @@ Public Class MDIForm
         Me.Enabled = False
         FrmSeriale.Show()
         FrmSeriale.SerialPort1.Close()
-        If ReadWrite.TestComMDI(Costanti.Pcom, False) = False Then Exit Sub
+        If ReadWrite.TestComMDI(Costanti.Pcom, False) = False Then
+            FrmSeriale.Close()
+            Costanti.Connect = False
+            Me.Enabled = True
+            Exit Sub
+        End If
         ToolStripProgressBar1.Maximum = 4095
         Dim txt(15) As Byte
 
