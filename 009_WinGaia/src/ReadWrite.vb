@@ -189,6 +189,10 @@ Module ReadWrite
                         Pcom = Com
                     Catch ex As System.IO.IOException
                         ErroreSeriale = True
+                    Catch ex As UnauthorizedAccessException
+                        ErroreSeriale = True
+                    Catch ex As ArgumentException
+                        ErroreSeriale = True
                     End Try
                 Case True
                     ' Test Connessione Seriale
