@@ -69,7 +69,7 @@ Module Routine
             Addr = (GetAddr(NAdd))
 
             Dim HexStr As String = Hex(Asc(Mid(Addloop(NAdd), 3, 1)))
-            NByte = Mid(HexStr, 2, 1)
+            NByte = Mid(HexStr, Len(HexStr), 1)
             Select Case NByte
                 Case 0
                     DatiEeprom(Addr) = Valore
