@@ -240,7 +240,7 @@ Ripeti:
         'gestione eeprom
         If Reg And 2 Then
             R2 = Asc(Mid$(Stringa, 4, 1))
-            If R2 <> 0 And (Not (Reg And 128)) Then
+            If R2 <> 0 And ((Reg And 128) = 0) Then
                 'Read (Not start)
                 'mem stat temp
                 If (R2 And 240) Then
@@ -298,7 +298,7 @@ TimeOut:
         End If
 
         Cntadd = Cntadd + 1
-        If Cntadd >= Addmax Then Cntadd = 0 : FrmSeriale.Timer1.Enabled = True : Exit Sub
+        If Cntadd > Addmax Then Cntadd = 0 : FrmSeriale.Timer1.Enabled = True : Exit Sub
         GoTo Ripeti
 
 OK1:
@@ -583,7 +583,7 @@ endloop:
         Cntadd = Cntadd + 1
 
         'ptr loop reset over limit index
-        If Cntadd = Addmax Then Cntadd = 0
+        If Cntadd > Addmax Then Cntadd = 0
 
         Sbusy = True
 
