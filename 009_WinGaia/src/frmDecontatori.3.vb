@@ -303,7 +303,7 @@ Handles ENAB_0.ValueChanged, ENAB_1.ValueChanged
 			Next
 
 			' By this point the text has only digits, so its accepted range is 0..1000.
-			If CInt(sender.text) > 1000 Then
+			If Len(sender.text) = 0 OrElse Val(sender.text) > 1000 Then
 
 				sender.backcolor = Color.Red
 				sender.text = sender.tag
