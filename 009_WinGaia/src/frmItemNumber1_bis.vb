@@ -2,6 +2,7 @@ Public Class frmItemNumber1_bis
 
     Dim NoWrite As Boolean
     Dim contatore As Integer
+    Dim caricati(23) As Boolean
     Private Sub frmItemNumber1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' IL LOAD SERVE SOLO PER INIZIALIZZARE E MOSTRARE IL FORM...NON DEVE FARE ALTRO, SOPRATTUTTO NON DEVE SCRIVERE SULLA SERIALE!!!
 
@@ -64,6 +65,10 @@ Public Class frmItemNumber1_bis
         i = Val(Slabel1.Text)
         Select Case ind
             Case 324 To 347
+                If Not caricati(CInt(ind - 324)) Then
+                    caricati(CInt(ind - 324)) = True
+                    contatore += 1
+                End If
                 ' Values over 254 are skipped because every slider's Maximum is 254.
                 If i > 254 Then
                     Exit Select
@@ -147,10 +152,8 @@ Public Class frmItemNumber1_bis
             Case Else
                 ' Messaggio errato
         End Select
-        contatore += 1
         ' Only the exact count of 24 enables the sliders, so it happens once; later messages push
-        ' the counter past 24 and skip this. Any message reaching here counts, whatever its
-        ' address.
+        ' the counter past 24 and skip this. Each slider address 324 to 347 counts only once.
         If contatore = 24 Then
             For Each c As Control In Me.GroupBox1.Controls
                 If c.Name.Contains("HScrollBar1") Then
