@@ -56,7 +56,7 @@ Partial Public Class FrmOpzioni
                 End If
 
 			Next curpos
-			If CLng(sender.text) > max Then
+			If Lung = 0 OrElse CLng(sender.text) > max Then
 				sender.backcolor = Red
 				' The value is checked against max only after every character has passed as
 				' numeric.
