@@ -6,6 +6,7 @@ Public Class FrmAllarmi
     ''' </summary>
     Public DimAlmBlocks As Byte() = {0, 16, 16, 16, 16, 16, 16, 16, 32, 24, 8, 8, 96, 24, 8, 8, 96, 24}
     Private ListAlmS As New List(Of ArrayList)
+    Private ReadFinished As Boolean = False
 
     Private Sub FrmAllarmi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = MDIForm
@@ -193,8 +194,8 @@ Public Class FrmAllarmi
                     risp = SendCommand(0, 244, Message)
                     If risp.ErrorCode > 0 OrElse risp.ReturnedArray Is Nothing Then Exit Sub
                     ' Chunks are appended in order. If a chunk would run past the end of the
-                    ' buffer, ConstrainedCopy throws, and the Catch below reports it.
-                    Array.ConstrainedCopy(risp.ReturnedArray, 0, ArrayData, TotalBlockReading, risp.ReturnedArray.Length)
+                    ' buffer, only the part that fits is copied.
+                    Array.ConstrainedCopy(risp.ReturnedArray, 0, ArrayData, TotalBlockReading, Math.Min(risp.ReturnedArray.Length, ArrayData.Length - TotalBlockReading))
                     TotalBlockReading += risp.ReturnedArray.Length
                     ' Keeps the bar within its maximum when the last chunk overshoots.
                     If TotalBlockReading <= ProgressBar1.Maximum Then
@@ -248,6 +249,8 @@ Public Class FrmAllarmi
             End If
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Critical, "ERROR")
+        Finally
+            ReadFinished = True
         End Try
     End Sub
 
@@ -304,8 +307,8 @@ Public Class FrmAllarmi
     End Sub
 
     Private Sub FrmAllarmi_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' The form cannot close while the Save button is disabled, which is until a read has
-        ' completed.
-        e.Cancel = Not ToolStripSplitButton1.Enabled
+        ' The form cannot close while the Save button is disabled and the read attempt has not
+        ' yet ended.
+        e.Cancel = Not (ToolStripSplitButton1.Enabled OrElse ReadFinished)
     End Sub
 End Class
