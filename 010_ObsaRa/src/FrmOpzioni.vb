@@ -356,7 +356,7 @@ Public Class FrmOpzioni
 
     Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
         If e.KeyCode = Keys.Enter Then
-            If TextBox1.Text.Length > 0 AndAlso IsNumeric(TextBox1.Text) Then
+            If TextBox1.Text.Length > 0 AndAlso IsNumeric(TextBox1.Text) AndAlso CDbl(TextBox1.Text) >= 0 AndAlso CDbl(TextBox1.Text) < 9999999999.5 Then
                 ' Input is padded to ten digits before it is split. 12345 becomes "0000012345", so
                 ' parameter 79 gets 0 and parameter 88 gets 5.
                 Dim S As String = Format(CLng(TextBox1.Text), "0000000000")
@@ -365,7 +365,7 @@ Public Class FrmOpzioni
                 Next
                 TextBox1.Text = S
             Else
-                ' Empty or non-numeric input puts back the stored digits and writes nothing.
+                ' Empty, non-numeric, negative or over-ten-digit input puts back the stored digits and writes nothing.
                 TextBox1.Clear()
                 For i = 0 To 9
                     TextBox1.AppendText(ListVal(10, 79 + i))
