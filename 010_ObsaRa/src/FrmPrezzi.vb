@@ -98,11 +98,12 @@ Public Class FrmPrezzi
                         ' Suppress the write-back in FullCtr_ValueChanged while every control is
                         ' set to the same value; otherwise each of the fifty controls would write
                         ' its own parameter.
+                        Dim prevInit As Boolean = OnInit
                         OnInit = True
                         For Each p As Par In ListPar
                             p.Controllo.SetDecimal(val1)
                         Next
-                        OnInit = False
+                        OnInit = prevInit
 
                     Case 3
                         abi1 = ListVal(4, 3)
