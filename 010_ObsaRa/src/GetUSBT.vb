@@ -129,9 +129,14 @@ Module GetUSBT
         HardW = "HardWareKey"
         KEYV = "Config Manager\Enum"
         RetVal = RegOpenKeyEx(HDD, KEYV, 0, KRD, phkResult)
+        Dim subKeys As Object = Nothing
         If RetVal = 0 Then
+            subKeys = RegEnumKey(phkResult)
+            RegCloseKey(phkResult)
+        End If
+        If TypeOf subKeys Is String() Then
             n = 0
-            x = RegEnumKey(phkResult)
+            x = subKeys
             ' Stops at the first subkey whose HardWareKey contains "FTDIBUS", or at the first
             ' empty name. n already points at the next candidate when the condition is tested.
             Do
@@ -139,13 +144,14 @@ Module GetUSBT
                 GetHardW()
                 M = InStr(GetHW, "FTDIBUS")
                 n = n + 1
-            Loop While Not x(n) = "" And M = 0
+            Loop While Not Trim(x(n)) = "" And M = 0
             If Not M = 0 Then
                 ' The HardWareKey value is a path relative to Enum.
                 szBuffer = "Enum\" + GetHW
                 GetPname()
                 If GetUSB_1 <> "" Then
                     GetUSB = GetUSB_1
+                    GetUSB_1 = ""
                     Exit Function
                 End If
             End If
@@ -172,7 +178,10 @@ Module GetUSBT
     Private Function GetHardW() As String
         ldataBuffSize = SDB
         RetVal = RegOpenKeyEx(HDD, szBuffer, 0, KRD, phkResult)
-        RetVal = RegQueryValueEx(phkResult, HardW, 0, 0, dataBuff, ldataBuffSize)
+        If RetVal = 0 Then
+            RetVal = RegQueryValueEx(phkResult, HardW, 0, 0, dataBuff, ldataBuffSize)
+            RegCloseKey(phkResult)
+        End If
         ' Any non-zero return, including one left over from a failed open, yields an empty result.
         If RetVal = 0 Then
             GetHW = ConvertString(dataBuff, ldataBuffSize)
@@ -188,7 +197,10 @@ Module GetUSBT
 
         RetVal = RegOpenKeyEx(HLM, szBuffer, 0, KRD, phkResult)
 
-        RetVal = RegQueryValueEx(phkResult, Value, 0, 0, dataBuff, ldataBuffSize)
+        If RetVal = 0 Then
+            RetVal = RegQueryValueEx(phkResult, Value, 0, 0, dataBuff, ldataBuffSize)
+            RegCloseKey(phkResult)
+        End If
 
         If RetVal = 0 Then
             GetUSB_1 = ConvertString(dataBuff, ldataBuffSize)
@@ -202,7 +214,10 @@ Module GetUSBT
         ldataBuffSize = SDB
         'Open RegKey Under KEY_LOCAL_MACHINE
         RetVal = RegOpenKeyEx(HLM, szBuffer, 0, KRD, phkResult)
-        RetVal = RegQueryValueEx(phkResult, Service, 0, 0, dataBuff, ldataBuffSize)
+        If RetVal = 0 Then
+            RetVal = RegQueryValueEx(phkResult, Service, 0, 0, dataBuff, ldataBuffSize)
+            RegCloseKey(phkResult)
+        End If
 
         If RetVal = 0 Then
             GetServ = ConvertString(dataBuff, ldataBuffSize)
