@@ -41,11 +41,12 @@ Module LingueAndCOM
 
             Dim startLine() As String = System.IO.File.ReadAllLines(startUpPath & "\" & My.Application.Info.ProductName & ".ini", System.Text.Encoding.Default)
 
+            Dim trovata As Boolean = False
             For i As Integer = 0 To tutte_lingue.Count - 1 Step +1
                 ' The first line of the ini is matched against the menu texts. A saved language
-                ' that is now disabled falls back to index_en. If no text matches, Lingua_Click is
-                ' not called here.
+                ' that is now disabled falls back to index_en.
                 If tutte_lingue.Item(i).ToString.Equals(startLine(0)) Then
+                    trovata = True
                     Dim tmp As ToolStripMenuItem = tutte_lingue(i)
                     If tmp.Enabled Then
                         Lingua_Click(tmp, Nothing)
@@ -57,6 +58,8 @@ Module LingueAndCOM
                     End If
                 End If
             Next
+            ' A saved language with no matching file falls back to index_en.
+            If Not trovata Then Lingua_Click(tutte_lingue(index_en), Nothing)
 
         End If
 
@@ -64,6 +67,7 @@ Module LingueAndCOM
         trova_porte()
         If MDIForm.COM.DropDownItems.Count = 0 Then
             MsgBox("Nessuna porta accessibile", MsgBoxStyle.Critical)
+            AddHandler MDIForm.COM.Click, AddressOf COM_Click_1
             Exit Sub
         End If
         ' The first port is checked by default, and the USB one replaces it when present.
@@ -204,7 +208,7 @@ Module LingueAndCOM
             ' leggo il numero di righe file 
             Dim rige_totali As Integer = 0
             Dim i_start As Integer = currentFile.LastIndexOf(IO.Path.DirectorySeparatorChar)
-            Dim i_end As Integer = currentFile.LastIndexOf(".lng")
+            Dim i_end As Integer = currentFile.LastIndexOf(".lng", StringComparison.OrdinalIgnoreCase)
             ' The language name is the file name without ".lng", e.g. "C:\App\en.lng" gives "en".
             Dim nome_lingua As String = currentFile.Substring(i_start + 1, i_end - i_start - 1)
 
