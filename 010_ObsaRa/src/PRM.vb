@@ -183,7 +183,7 @@ Module PRM
         For idx As Integer = 0 To 255
             For tempIdx As Integer = 0 To 255
                 param = idx + tempIdx * 256
-                ReDim tempE(0)
+                ReDim tempE(4)
                 If Not DimParGR(param) = 0 Then
 
                     ReDim tempBytes(4)
@@ -381,8 +381,15 @@ sfig:
 
 
         Nbeta = LeggiStatus.ReturnedArray(22)
-        ' This clearing runs before the board check, so a rejected board still leaves groups 20
-        ' and up emptied in memory. Groups 0-19 are kept.
+        ' The board code is status bytes 20-21, little-endian, and only 581 with byte 18 equal to
+        ' 1 is accepted, the same rule OpenPRM applies to files.
+        If Not nBoards = 581 Or Not LeggiStatus.ReturnedArray(18) = 1 Then
+            MsgBox("Board not Compatible", MsgBoxStyle.Critical, "Error")
+            MDIForm.MenuStrip1.Enabled = True
+            Return
+        End If
+        ' This clearing runs after the board check, so a rejected board keeps all groups in
+        ' memory. Groups 0-19 are kept.
         If Nbeta <= 8 Then
             For arr As Integer = 20 To 65535
 
@@ -393,13 +400,6 @@ sfig:
                     Next
                 End If
             Next
-        End If
-        ' The board code is status bytes 20-21, little-endian, and only 581 with byte 18 equal to
-        ' 1 is accepted, the same rule OpenPRM applies to files.
-        If Not nBoards = 581 Or Not LeggiStatus.ReturnedArray(18) = 1 Then
-            MsgBox("Board not Compatible", MsgBoxStyle.Critical, "Error")
-            MDIForm.MenuStrip1.Enabled = True
-            Return
         End If
 
         'scrive file prm temporaneo
