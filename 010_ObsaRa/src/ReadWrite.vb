@@ -90,7 +90,7 @@ SARAI:
                 FrmLog.TextBox1.AppendText(vbNewLine & vbNewLine)
             End If
             ''' No Read
-            If AddrDevice = 0 AndAlso cmd = 4 AndAlso Dati.Length = 1 AndAlso Dati(0) = 0 Then
+            If AddrDevice = 0 AndAlso cmd = 4 AndAlso Dati IsNot Nothing AndAlso Dati.Length = 1 AndAlso Dati(0) = 0 Then
                 Led(1)
                 busy = False
                 Return exitval
@@ -225,7 +225,7 @@ SARAI:
                     Led(2)
                     Led(3)
 
-                    If Dati(0) = 3 Then MsgBox("Parameter not supported by firmware", MsgBoxStyle.Critical)
+                    If Dati IsNot Nothing AndAlso Dati(0) = 3 Then MsgBox("Parameter not supported by firmware", MsgBoxStyle.Critical)
 
                     busy = False
                     Return res
