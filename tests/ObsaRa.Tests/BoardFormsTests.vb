@@ -177,6 +177,22 @@ Public Class BoardFormsTests
         Assert.Contains("2;01/02/2024;09:05;Allarme 3.4;", righe)
     End Sub
 
+    ''' <summary>FrmAllarmi on a board that keeps no alarm history: the read fails, and the form still closes.</summary>
+    <Fact>
+    Public Sub AlarmFormClosesAfterAFailedRead()
+        Connesso(Scheda(), Sub()
+                               Dim f As FrmAllarmi = Apri("FrmAllarmi", Function(x) Not CType(x, FrmAllarmi).Timer1.Enabled AndAlso Not ReadWrite.busy)
+                               Assert.False(f.ToolStripSplitButton1.Enabled)
+                               f.Close()
+                               Application.DoEvents()
+                               Try
+                                   Assert.False(f.Visible, "FrmAllarmi stays open")
+                               Finally
+                                   If Not f.IsDisposed Then Nascondi(f)
+                               End Try
+                           End Sub)
+    End Sub
+
     ''' <summary>
     ''' FrmTecnico: START and STOP of a test dispense, the two resets, the live status and the text
     ''' of the last alarm as the board reports them.
