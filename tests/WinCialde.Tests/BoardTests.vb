@@ -59,6 +59,37 @@ Public Class BoardTests
         End Try
     End Sub
 
+    ' The poll loop reaches the table's last row (10640, frmMenuRidotto's row 20), which is filled at index Addmax.
+    <Fact>
+    Public Sub ConnectedFormShowsTheTablesLastParameter()
+        Dim f = Start()
+        CloseChildren()
+        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
+        Directory.SetCurrentDirectory(folder)
+        Dim stand = PatternBoard()
+        stand.Mem(&H50)(Routine.GetAddr(10640)) = 77
+        Dim answer As New ModalAnswerer(Nothing)
+        Try
+            Using Global.Board.Line.Open(folder, "COM4", stand)
+                Variabili.Pcom = 4
+                ClickConnect(f)
+                Pump(2500)
+                Assert.True(Variabili.Connect, answer.All)
+                Assert.Equal(10640, Variabili.Addmax)
+                Dim ridotto = OpenForm(f.smnuMenuRidotto, "frmMenuRidotto")
+                Pump(2000)
+                Assert.Equal("77", ridotto.Controls("TextBox19").Text)
+                ridotto.Close()
+                ClickConnect(f)
+                Pump(300)
+            End Using
+        Finally
+            answer.Stop()
+            Variabili.Connect = False
+            CloseChildren()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ConnectWithNoBoardOnTheLineIsRefused()
         Dim f = Start()

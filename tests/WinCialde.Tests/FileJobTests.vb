@@ -82,6 +82,37 @@ Public Class FileJobTests
     End Sub
 
     <Fact>
+    Public Sub LoadRefusesAFileLongerThanAPrm()
+        Dim f = Start()
+        CloseChildren()
+        Directory.CreateDirectory(Dir)
+        Dim p = Path.Combine(Dir, "long.prm")
+        WritePrm(p, Image())
+        Using s = File.Open(p, FileMode.Append) : s.Write(New Byte() {0, 0}, 0, 2) : End Using
+        Dim answer As New ModalAnswerer(p)
+        f.smnuLoad.PerformClick()
+        Pump(1500)
+        answer.Stop()
+        Assert.Contains("Lunghezza non Valida", answer.All)
+        Assert.True(f.MenuStrip1.Enabled)
+    End Sub
+
+    ' A language number above the nine slots (7598) still unlocks FrmMess and its close box.
+    <Fact>
+    Public Sub MessaggiCustomUnlocksWithALanguageNumberAboveNine()
+        Dim f = Start()
+        CloseChildren()
+        Dim e = Image()
+        e(Routine.GetAddr(7598)) = 12
+        LoadPrm(f, "mess.prm", e)
+        Dim mess = OpenForm(f.smnuMessaggiCustom, "FrmMess")
+        Pump(1500)
+        Assert.True(mess.ControlBox)
+        Assert.True(Ctl(mess, "GroupBox1").Enabled)
+        CloseChildren()
+    End Sub
+
+    <Fact>
     Public Sub OfflineFormsShowTheFileAndEditTheImage()
         Dim f = Start()
         CloseChildren()
