@@ -269,4 +269,28 @@ Public Class FileJobTests
         Assert.NotEqual("?", tempi.Text)
         CloseChildren()
     End Sub
+
+    ' Each move of a slider comes back through the form's own labels as a reading, and these forms
+    ' count the readings they take.
+    <Fact>
+    Public Sub ManySliderMovesKeepTheFormsWritingTheImage()
+        Dim f = Start()
+        CloseChildren()
+        Dim e = Image()
+        e(2) = 1                              ' unit 3 too, for its extra times
+        LoadPrm(f, "moves.prm", e)
+        For Each job In {({f.ssmnuGruppoCialde, "frmGruppoCialde", "HScrollBar1", "HScrollBar2", 10240}),
+                         ({f.ssmnuET2, "frmExtratempi2", "HScrollBar1_1", "HScrollBar1_2", 8367}),
+                         ({f.ssmnuET3, "frmExtratempi3", "HScrollBar1_1", "HScrollBar1_2", 8467})}
+            Dim form = OpenForm(job(0), job(1))
+            Pump(500)
+            For i = 1 To 150
+                Ctl(form, job(2)).Value = 3 + i Mod 2
+                Ctl(form, job(3)).Value = 5 + i Mod 2
+            Next
+            Assert.Equal(CByte(3), DatiEeprom(Routine.GetAddr(job(4))))
+            Assert.Equal(CByte(5), DatiEeprom(Routine.GetAddr(job(4) + 1)))
+            form.Close()
+        Next
+    End Sub
 End Class
