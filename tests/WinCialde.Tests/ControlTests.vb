@@ -57,4 +57,41 @@ Public Class ControlTests
         Assert.Equal(sum, raw(raw.Length - 3) + 256 * raw(raw.Length - 1))
         CloseChildren()
     End Sub
+
+    ' A monthly schedule on day 15 switched to weekly: the form stays editable.
+    <Fact>
+    Public Sub GsmWeeklyModeOverADayAboveSevenLeavesTheFormEditable()
+        Dim f = Start()
+        CloseChildren()
+        Dim e(12927) As Byte
+        e(0) = 1 : e(6) = 1
+        Dim p = Path.Combine(Temp, "wincialde-gsm2.prm")
+        WritePrm(p, e)
+        Dim answer As New ModalAnswerer(p)
+        f.smnuLoad.PerformClick()
+        Pump(1500)
+        answer.Stop()
+        Dim gsm = OpenForm(f.smnuModemGSM, "frmGSM")
+        Dim tlm = Path.Combine(Temp, "wincialde-monthly.tlm")
+        Dim data As New List(Of Byte)
+        Dim chk = 0
+        For i = 0 To 491
+            Dim b As Byte = If(i = 278, 15, If(i = 279, 3, 0))   ' day 15 (10211), monthly (10212)
+            data.Add(b) : data.Add(&H33)
+            chk = (chk + b + &H33) And &HFFFF
+        Next
+        data.Add(CByte(chk And 255)) : data.Add(7) : data.Add(CByte(chk >> 8))
+        File.WriteAllBytes(tlm, data.ToArray)
+        answer = New ModalAnswerer(tlm)
+        CType(Ctl(gsm, "ButtonOPEN"), ToolStripButton).PerformClick()
+        Pump(1500)
+        answer.Stop()
+        Dim slider = Ctl(gsm, "AxiSwitchSliderX0")
+        Assert.Equal(3, slider.Position)
+        slider.Position = 2
+        slider.Position = 1
+        Dim datoX = CType(gsm.GetType.GetField("DatoX", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(gsm), Byte())
+        Assert.Equal(CByte(1), datoX(279))
+        CloseChildren()
+    End Sub
 End Class
