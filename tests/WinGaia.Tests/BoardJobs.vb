@@ -215,6 +215,27 @@ Public Class BoardJobs
         End Using
     End Sub
 
+    ' Write Board with no board on the chosen port: the port test fails, and the program is back
+    ' offline with its window usable.
+    <Fact>
+    Public Sub WriteBoardWithNoPortLeavesTheWindowUsable()
+        Dim m = Main
+        NewFile()
+        Pump()
+        Costanti.Pcom = 98
+        Try
+            Dialogs(Sub()
+                        Menu("smnuWriteBoard")
+                        Pump(500)
+                    End Sub)
+            Assert.True(m.Enabled)
+            Assert.False(Costanti.Connect)
+        Finally
+            m.Enabled = True
+            Costanti.Connect = False
+        End Try
+    End Sub
+
     <Fact>
     Public Sub GraficoChartsThePolledTemperatures()
         Dim m = Main

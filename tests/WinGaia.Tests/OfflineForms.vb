@@ -70,6 +70,23 @@ Public Class OfflineForms
         f.Close() : Pump()
     End Sub
 
+    ' Azione Preventiva stays usable through a long session: each value written comes back to
+    ' the form through its labels.
+    <Fact>
+    Public Sub AzionePreventivaTakesManyWrites()
+        Dim f = Open("smnuAzionePreventiva", Forms.FrmAzPre)
+        Dim box = Ctl(f, "TextBox1_0")
+        box.Text = "5"
+        box.Focus()
+        Ui.Run("xdotool", "key --delay 0 --repeat 260 --window " & CStr(box.Handle.ToInt64()) & " Return")
+        Pump(1000)
+        box.Text = "9"
+        Ui.Run("xdotool", "key --window " & CStr(box.Handle.ToInt64()) & " Return")
+        Pump()
+        Assert.Equal(9, Peek(EPMA_DECDEP))
+        f.Close() : Pump()
+    End Sub
+
     <Fact>
     Public Sub MoneteBanconoteShowsAndWritesACoinValue()
         ' Coin values are words offset by 32768 (the slider shows value - 32768).
