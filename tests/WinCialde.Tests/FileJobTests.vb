@@ -82,6 +82,37 @@ Public Class FileJobTests
     End Sub
 
     <Fact>
+    Public Sub LoadRefusesAFileLongerThanAPrm()
+        Dim f = Start()
+        CloseChildren()
+        Directory.CreateDirectory(Dir)
+        Dim p = Path.Combine(Dir, "long.prm")
+        WritePrm(p, Image())
+        Using s = File.Open(p, FileMode.Append) : s.Write(New Byte() {0, 0}, 0, 2) : End Using
+        Dim answer As New ModalAnswerer(p)
+        f.smnuLoad.PerformClick()
+        Pump(1500)
+        answer.Stop()
+        Assert.Contains("Lunghezza non Valida", answer.All)
+        Assert.True(f.MenuStrip1.Enabled)
+    End Sub
+
+    ' A language number above the nine slots (7598) still unlocks FrmMess and its close box.
+    <Fact>
+    Public Sub MessaggiCustomUnlocksWithALanguageNumberAboveNine()
+        Dim f = Start()
+        CloseChildren()
+        Dim e = Image()
+        e(Routine.GetAddr(7598)) = 12
+        LoadPrm(f, "mess.prm", e)
+        Dim mess = OpenForm(f.smnuMessaggiCustom, "FrmMess")
+        Pump(1500)
+        Assert.True(mess.ControlBox)
+        Assert.True(Ctl(mess, "GroupBox1").Enabled)
+        CloseChildren()
+    End Sub
+
+    <Fact>
     Public Sub OfflineFormsShowTheFileAndEditTheImage()
         Dim f = Start()
         CloseChildren()
@@ -237,5 +268,29 @@ Public Class FileJobTests
         Assert.Equal(If(other.Text = "English", "Configuration", "Configurazione"), f.mnuConfigurazione.Text)
         Assert.NotEqual("?", tempi.Text)
         CloseChildren()
+    End Sub
+
+    ' Each move of a slider comes back through the form's own labels as a reading, and these forms
+    ' count the readings they take.
+    <Fact>
+    Public Sub ManySliderMovesKeepTheFormsWritingTheImage()
+        Dim f = Start()
+        CloseChildren()
+        Dim e = Image()
+        e(2) = 1                              ' unit 3 too, for its extra times
+        LoadPrm(f, "moves.prm", e)
+        For Each job In {({f.ssmnuGruppoCialde, "frmGruppoCialde", "HScrollBar1", "HScrollBar2", 10240}),
+                         ({f.ssmnuET2, "frmExtratempi2", "HScrollBar1_1", "HScrollBar1_2", 8367}),
+                         ({f.ssmnuET3, "frmExtratempi3", "HScrollBar1_1", "HScrollBar1_2", 8467})}
+            Dim form = OpenForm(job(0), job(1))
+            Pump(500)
+            For i = 1 To 150
+                Ctl(form, job(2)).Value = 3 + i Mod 2
+                Ctl(form, job(3)).Value = 5 + i Mod 2
+            Next
+            Assert.Equal(CByte(3), DatiEeprom(Routine.GetAddr(job(4))))
+            Assert.Equal(CByte(5), DatiEeprom(Routine.GetAddr(job(4) + 1)))
+            form.Close()
+        Next
     End Sub
 End Class
