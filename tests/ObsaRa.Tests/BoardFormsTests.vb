@@ -3,7 +3,7 @@ Imports Board
 Imports ObsaRa
 
 ''' <summary>
-''' Issue 15: the parameter, clock, alarm, technician and statistics forms against the board
+''' The parameter, clock, alarm, technician and statistics forms against the board
 ''' stand-in on a pty, each opened from its menu item of the main window.
 ''' </summary>
 <Collection("ObsaRa")>

@@ -1,8 +1,8 @@
 Imports ObsaRa
 
 ''' <summary>
-''' Issue 13: every form of ObsaRa is created and shown with its controls (offline, so the
-''' timers' group reads return at once); issue 23: and with no placeholder text.
+''' Every form of ObsaRa is created and shown with its controls (offline, so the
+''' timers' group reads return at once), and with no placeholder text.
 ''' </summary>
 <Collection("ObsaRa")>
 Public Class FormsTests

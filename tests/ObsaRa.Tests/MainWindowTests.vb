@@ -3,7 +3,7 @@ Imports Board
 Imports ObsaRa
 
 ''' <summary>
-''' Issue 14: the main window's jobs (start, File > Open / Save, Connect, Read board > file, Write
+''' The main window's jobs (start, File > Open / Save, Connect, Read board > file, Write
 ''' board, COM and Lingua), through MDIForm's menus, against the board stand-in on a pty.
 ''' </summary>
 <Collection("ObsaRa")>

@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports System.IO
 Imports WinCialde
 
-''' <summary>Issue 8: WinCialde connected to the board stand-in on a pty (bus16: reads and writes of device &H50, the command the .inx rows give).</summary>
+''' <summary>WinCialde connected to the board stand-in on a pty (bus16: reads and writes of device &H50, the command the .inx rows give).</summary>
 <Collection("WinCialde")>
 Public Class BoardTests
     Private Shared Sub ClickConnect(ByVal f As MDIForm)
@@ -40,7 +40,7 @@ Public Class BoardTests
                 Pump(2000)
                 Assert.Equal(CByte(60), m(Routine.GetAddr(6611)))
                 gen.Close()
-                ' Issue 21: a plain form (FrmParametri) shows the board's value and writes its edit.
+                ' A plain form (FrmParametri) shows the board's value and writes its edit.
                 Dim prezzi = OpenForm(f.ssmnuImpostaPrezzi, "FrmPrezzi")
                 Pump(2000)
                 Assert.Equal("1234", prezzi.Controls("TextBox0").Text)
@@ -240,7 +240,7 @@ Public Class BoardTests
                 Pump(1500)
                 Assert.Equal(Color.Lime, CType(Ctl(io, "LabelLedX0"), Control).BackColor)
                 Assert.NotEqual(Color.Lime, CType(Ctl(io, "LabelLedX1"), Control).BackColor)
-                ' Issue 21: the outputs' captions come from the form's row of the language file.
+                ' The outputs' captions come from the form's row of the language file.
                 Assert.Equal("Motoriduttore 1", Ctl(io, "Label18").Text)
                 io.Close()
 

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports WinCialde
 
-''' <summary>Issue 6: the ActiveX stand-ins on WinCialde's forms (the toggle's OnChange is in FileJobTests' offline test).</summary>
+''' <summary>The ActiveX stand-ins on WinCialde's forms (the toggle's OnChange is in FileJobTests' offline test).</summary>
 <Collection("WinCialde")>
 Public Class ControlTests
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports WinCialde
 
-''' <summary>Issue 7: start, File > Load of a .prm, offline editing, File > Save, Lingue and Com, through WinCialde's own forms.</summary>
+''' <summary>Start, File > Load of a .prm, offline editing, File > Save, Lingue and Com, through WinCialde's own forms.</summary>
 <Collection("WinCialde")>
 Public Class FileJobTests
     Private Shared ReadOnly Dir As String = Path.Combine(Temp, "wincialde-tests")
@@ -132,7 +132,7 @@ Public Class FileJobTests
         bar.Value = 60
         Assert.Equal(CByte(bar.Value), DatiEeprom(Routine.GetAddr(6611)))
         Assert.NotEqual(CByte(42), DatiEeprom(Routine.GetAddr(6611)))
-        ' Issue 6: a click on the toggle flips it, and its OnChange writes ABILGEN bit 0 through WriteControl.
+        ' A click on the toggle flips it, and its OnChange writes ABILGEN bit 0 through WriteControl.
         Dim toggle = Ctl(gen, "AxiSwitchToggleX2_0")
         Assert.False(toggle.Active)
         UserClick(toggle)
@@ -149,7 +149,7 @@ Public Class FileJobTests
         Dim monete = OpenForm(f.smnuMoneteBanconote, "FrmMoneteBanconote")
         Assert.Equal("500", Ctl(monete, "TextBox1_0").Text)
         monete.Close()
-        ' Issue 21: a plain form shows the file's value, and its bar writes the image.
+        ' A plain form shows the file's value, and its bar writes the image.
         Dim prezzi = OpenForm(f.ssmnuImpostaPrezzi, "FrmPrezzi")
         Assert.Equal("1234", prezzi.Controls("TextBox0").Text)
         CType(prezzi.Controls("HScrollBar0"), HScrollBar).Value = 2000

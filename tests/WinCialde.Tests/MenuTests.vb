@@ -1,7 +1,7 @@
 Imports System.IO
 Imports WinCialde
 
-''' <summary>Issue 9: every menu item of WinCialde opens its form without an error, offline after File > Load.</summary>
+''' <summary>Every menu item of WinCialde opens its form without an error, offline after File > Load.</summary>
 <Collection("WinCialde")>
 Public Class MenuTests
     <Fact>

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue 7/8: what ends in End, run on the built program as its own process (out/WinCialde/WinCialde.exe
+''' What ends in End, run on the built program as its own process (out/WinCialde/WinCialde.exe
 ''' in a copy of the shell's layout), clicked with xdotool.
 ''' </summary>
 Public Class ProcessTests
