@@ -1,7 +1,7 @@
 Imports Board
 
 ''' <summary>
-''' Configurazione's Generale, Menu Ridotto and Tecnico forms (issue 12): each shows the values at
+''' Configurazione's Generale, Menu Ridotto and Tecnico forms: each shows the values at
 ''' its entries and writes an edit back, offline into the image after File > New, connected to the
 ''' board stand-in.
 ''' </summary>
