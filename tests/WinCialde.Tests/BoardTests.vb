@@ -21,6 +21,7 @@ Public Class BoardTests
         m(6) = 1 : m(8) = 18 : m(12) = &H4B : m(13) = 1   ' version 1, client 18, type 331
         m(Routine.GetAddr(6611)) = 42
         m(Routine.GetAddr(10501)) = &HD2 : m(Routine.GetAddr(10501) + 1) = 4   ' FrmPrezzi: price 1 = 1234
+        m(Routine.GetAddr(10640)) = 77                    ' the table's last row: frmMenuRidotto's row 20
         Dim answer As New ModalAnswerer(Nothing)
         Try
             Using Global.Board.Line.Open(folder, "COM4", stand)
@@ -48,40 +49,14 @@ Public Class BoardTests
                 Pump(2000)
                 Assert.Equal(2000, m(Routine.GetAddr(10501)) + 256 * m(Routine.GetAddr(10501) + 1))
                 prezzi.Close()
-                ClickConnect(f)
-                Pump(300)
-                Assert.False(Variabili.Connect)
-            End Using
-        Finally
-            answer.Stop()
-            Variabili.Connect = False
-            CloseChildren()
-        End Try
-    End Sub
-
-    ' The poll loop reaches the table's last row (10640, frmMenuRidotto's row 20), which is filled at index Addmax.
-    <Fact>
-    Public Sub ConnectedFormShowsTheTablesLastParameter()
-        Dim f = Start()
-        CloseChildren()
-        Dim folder = WinCialde.My.MyProject.Application.Info.DirectoryPath
-        Directory.SetCurrentDirectory(folder)
-        Dim stand = PatternBoard()
-        stand.Mem(&H50)(Routine.GetAddr(10640)) = 77
-        Dim answer As New ModalAnswerer(Nothing)
-        Try
-            Using Global.Board.Line.Open(folder, "COM4", stand)
-                Variabili.Pcom = 4
-                ClickConnect(f)
-                Pump(2500)
-                Assert.True(Variabili.Connect, answer.All)
-                Assert.Equal(10640, Variabili.Addmax)
+                ' The poll loop reaches the table's last row, which is filled at index Addmax.
                 Dim ridotto = OpenForm(f.smnuMenuRidotto, "frmMenuRidotto")
                 Pump(2000)
                 Assert.Equal("77", ridotto.Controls("TextBox19").Text)
                 ridotto.Close()
                 ClickConnect(f)
                 Pump(300)
+                Assert.False(Variabili.Connect)
             End Using
         Finally
             answer.Stop()
