@@ -62,8 +62,10 @@ Public Class MainWindowTests
     Public Sub SaveWritesTheValuesThatOpenReadsBack()
         Dim w = Finestra()
         Disconnetti()
+        Dim dati = Gruppi()
+        dati(6) = New Dictionary(Of Integer, Long)        ' a group the file holds with no parameters
         Dim salvato = Path.Combine(Cartella, "salvato.prm")
-        Using r As New Risposte(FilePrm("origine.prm", Gruppi()), salvato)
+        Using r As New Risposte(FilePrm("origine.prm", dati), salvato)
             w.OpenToolStripMenuItem.PerformClick()
             Routine.writePar(3, 5, 4321)
             w.SaveToolStripMenuItem.PerformClick()
@@ -77,28 +79,6 @@ Public Class MainWindowTests
         End Using
         Assert.Equal(4321, Costanti.ListVal(3, 5))
         Assert.Equal(7, Costanti.ListVal(3, 0))
-    End Sub
-
-    ''' <summary>A group the file holds with no parameters (a record of count 0) is saved and opens again with its width.</summary>
-    <Fact>
-    Public Sub SaveKeepsAGroupWithNoParameters()
-        Dim w = Finestra()
-        Disconnetti()
-        Dim dati = Gruppi()
-        dati(6) = New Dictionary(Of Integer, Long)
-        Dim salvato = Path.Combine(Cartella, "vuoto.prm")
-        Using r As New Risposte(FilePrm("vuoto0.prm", dati), salvato)
-            w.OpenToolStripMenuItem.PerformClick()
-            w.SaveToolStripMenuItem.PerformClick()
-            Assert.Empty(r.Messaggi)
-        End Using
-        Assert.True(Routine.verifyCheck(salvato))
-        Costanti.ListVal(3, 5) = 0
-        Using r As New Risposte(salvato)
-            w.OpenToolStripMenuItem.PerformClick()
-            Assert.Empty(r.Messaggi)
-        End Using
-        Assert.Equal(1234, Costanti.ListVal(3, 5))
         Assert.Equal(2, Costanti.DimParGR(6))
     End Sub
 
