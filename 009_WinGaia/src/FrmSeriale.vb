@@ -147,6 +147,9 @@ Public Class FrmSeriale
 
     Private Sub SerialPort1_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Static Num As Integer
+        ' The port raises DataReceived on a thread of its own; the reply is handled on the form's
+        ' thread, which owns the timers and the flags that the poll loop shares.
+        If InvokeRequired Then BeginInvoke(New System.IO.Ports.SerialDataReceivedEventHandler(AddressOf SerialPort1_DataReceived), sender, e) : Exit Sub
         Dim InData(17) As Byte
         Try
             Dim Scrk, Mex As Object
