@@ -383,7 +383,7 @@ nob:
                 microFileD = "AC60, AW60" ' RVS e beta differenti nella definizione del nome hex
         End Select
         Locro = "Micro     " & microFileD
-        If microFile > 0 Then
+        If microFile > 0 And presente Then
             If EMU Then
                 Locro = Locro & vbNewLine & "EMU       " & CStr(1)
             Else

@@ -79,6 +79,14 @@ Public Class FileJobTests
             Assert.Contains("Error: Not a valid  file", c.Seen)
         End Using
         Assert.False(f.Button3.Enabled)
+
+        ' The same image without the FA00 record is still AC16 but unmarked: nothing is computed for
+        ' it, so only the Micro line shows and Make ISO stays off (no values left from fw.s19).
+        Dim plain = Path.Combine(d, "plain.s19")
+        File.WriteAllLines(plain, Ac16Lines().Where(Function(l) Not l.StartsWith("S113FA00")).ToArray())
+        f.ApriFile(plain)
+        Assert.Equal("Micro     AC16", f.TextBox1.Text)
+        Assert.False(f.Button3.Enabled)
     End Sub
 
     <Fact>
