@@ -506,6 +506,7 @@ Fine:
 
         NameFile = SaveFileDialog1.FileName
         Dim NF As Integer = FreeFile()
+        IO.File.Delete(NameFile)
         FileOpen(NF, NameFile, OpenMode.Binary)
 
         ' Each field is followed by a filler byte from GetRND. Both kinds of byte are added to the

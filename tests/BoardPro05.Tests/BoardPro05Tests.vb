@@ -84,10 +84,15 @@ Public Class BoardPro05Tests
     <Fact>
     Public Sub SaveWritesThePrmFile()
         Dim file = Path.Combine(Work, "board.prm")
+        ' A larger old file at the target, put there once the dialog has taken the name (the Ui can't
+        ' answer Mono's overwrite prompt: it is shown inside the Ui's own timer tick).
+        Dim oldFile As ComponentModel.CancelEventHandler = Sub() IO.File.WriteAllBytes(file, New Byte(2999) {})
+        AddHandler F.SaveFileDialog1.FileOk, oldFile
         Using line = Board.Line.Open(Work, "COM7", NewBoard())
             ReadBoard()
             Save(file)
         End Using
+        RemoveHandler F.SaveFileDialog1.FileOk, oldFile
         Assert.Equal("File saved", Ui.Messages.Last())
         Dim bytes = IO.File.ReadAllBytes(file)
         Assert.Equal(Length * 2 + 152 + 3, bytes.Length)
