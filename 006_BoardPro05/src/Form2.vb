@@ -419,11 +419,11 @@ Fine:
         ' The write block length comes from the identification bytes read during the last Open.
         Lung = Anagrafica(22)
 
-        ' Integer division by Lung. Only whole blocks go through the loop.
-        sequenze = EepromDati.Length \ Lung
+        ' Division by Lung rounded up. The last block holds what is left, which may be less than Lung.
+        sequenze = (EepromDati.Length + Lung - 1) \ Lung
         For i = 1 To sequenze
-            ReDim LastBlock(Lung - 1)
-            Array.ConstrainedCopy(EepromDati, (i - 1) * Lung, LastBlock, 0, Lung)
+            ReDim LastBlock(Math.Min(Lung, EepromDati.Length - (i - 1) * Lung) - 1)
+            Array.ConstrainedCopy(EepromDati, (i - 1) * Lung, LastBlock, 0, LastBlock.Length)
             If Seriale.WriteBlock(i - 1, LastBlock) = False Then
                 MsgBox(Mess(14), MsgBoxStyle.Critical, Mess(18))
                 GoTo Fine

@@ -7,7 +7,7 @@
 '   &H20          ANA: the 29-byte identity record ([0..3] data length big-endian, [4] HW rev << 4 |
 '                 type high nibble, [5] type low byte, [6] SW rev, [22] write block size ...)
 '   &H80 nH nL    ReadBlock: the 64 data bytes of block n
-'   &H40 nH nL d  WriteBlock: stores d (its length is the block size) as block n, answers no data
+'   &H40 nH nL d  WriteBlock: stores d from block n on (blocks of ANA [22] bytes), answers no data
 ' They live in the memory image at key Key: ANA at 0, MNE at &H20, the data from &H100 on.
 ' Another command is added as one more Case of Answer's Select (e.g. 007's GetSlave, CMD 2).
 Public Class Cmd8
@@ -59,7 +59,7 @@ Public Class Cmd8
                     Case &H40
                         If data.Length < 4 Then Return Nothing
                         Dim size = data.Length - 3
-                        Dim addr = AddrData + (data(1) * 256 + data(2)) * size
+                        Dim addr = AddrData + (data(1) * 256 + data(2)) * m(AddrANA + 22)
                         If addr + size > m.Length Then Return Nothing
                         Array.Copy(data, 3, m, addr, size)
                         Return New Byte() {}

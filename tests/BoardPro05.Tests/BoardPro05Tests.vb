@@ -8,7 +8,7 @@ Imports System.IO
 Public Class BoardPro05Tests
     Implements IDisposable
 
-    Private Const Length As Integer = 200          ' 3 blocks of 64 and 8 bytes more; 25 write blocks of 8
+    Private Const Length As Integer = 200          ' 3 blocks of 64 and 8 bytes more; 4 write blocks of 48 and 8 more
     Private ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "bp05-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly OldDir As String = Environment.CurrentDirectory
     Private ReadOnly Ui As New Ui
@@ -41,7 +41,7 @@ Public Class BoardPro05Tests
         For i = 7 To Cmd8.LenANA - 1
             m(Cmd8.AddrANA + i) = 100 + i
         Next
-        m(Cmd8.AddrANA + 22) = 8
+        m(Cmd8.AddrANA + 22) = 48
         Text.Encoding.ASCII.GetBytes("TEST BOARD").CopyTo(m, Cmd8.AddrMNE)
         For i = 0 To Length - 1
             m(Cmd8.AddrData + i) = (i * 7) And &HFF
