@@ -1,5 +1,6 @@
 Public Class FrmSave
     Dim Contatore As Byte
+    Dim Incompleto As Boolean
 
     Const DEV_BRILANIX_EEPROM = 80
     Const DEV_BRILANIX_BOARD = 16
@@ -45,6 +46,7 @@ Public Class FrmSave
     Private Sub ReadSave()
         Dim i, Nr, Nint
         If Connect = True Then
+            Incompleto = False
             Saving = True
             ' FrmSeriale.SerialPort1.ReceivedBytesThreshold = 100: left out, Mono's SerialPort does not implement it (Saving holds DataReceived off meanwhile)
             FrmSeriale.Timer1.Stop()
@@ -75,6 +77,7 @@ Public Class FrmSave
                 If ProgressBar1.Value <> (i * 100) \ &H277338 Then ProgressBar1.Value = (i * 100) \ &H277338
             Next i
         End If
+        If Incompleto Then MsgBox("Error Com or Board Not Ready", MsgBoxStyle.Critical, "Serial Error") : Exit Sub
         Call SaveFile()
     End Sub
 
@@ -83,6 +86,7 @@ Public Class FrmSave
     ''' ByVal, so the caller's value does not move.
     ''' </summary>
     Private Sub ReadEEpromData(ByVal Addr, ByVal Nint, ByVal Nint1)
+        If Incompleto Then Exit Sub
         Dim r, s As Byte
         Dim v1(100) As Byte
         Dim v2(100) As Byte
@@ -114,13 +118,14 @@ Public Class FrmSave
                 Application.DoEvents()
                 stoptime = DateAndTime.Timer
             Loop Until FrmSeriale.SerialPort1.BytesToRead > 16 Or stoptime > Timetmp
+            If FrmSeriale.SerialPort1.BytesToRead <= 16 Then Incompleto = True : Exit Sub
             ReturnStr = FrmSeriale.SerialPort1.Read(v2, puntatore, (FrmSeriale.SerialPort1.BytesToRead))
             puntatore = puntatore + (ReturnStr)
             FrmSeriale.SerialPort1.DiscardInBuffer()
             FrmSeriale.SerialPort1.DiscardOutBuffer()
 
-            ' On a short reply, the v3 entries not refilled keep the previous block's values and
-            ' are still copied.
+            ' A short or missing reply (fewer than the 16 bytes and the sum) has left before the
+            ' read: nothing stale is copied, and ReadSave saves no file.
             For i1 = 0 To (ReturnStr - 2) Step 1
                 v3(i1) = CStr(Asc(Chr(CStr(v2(i1)))))
             Next i1
@@ -149,6 +154,7 @@ Public Class FrmSave
                 Application.DoEvents()
                 stoptime = DateAndTime.Timer
             Loop Until FrmSeriale.SerialPort1.BytesToRead > Nint1 Or stoptime > Timetmp
+            If FrmSeriale.SerialPort1.BytesToRead <= Nint1 Then Incompleto = True : Exit Sub
             ReturnStr = FrmSeriale.SerialPort1.Read(v2, puntatore, (FrmSeriale.SerialPort1.BytesToRead))
             puntatore = puntatore + (ReturnStr)
             FrmSeriale.SerialPort1.DiscardInBuffer()

@@ -136,6 +136,14 @@ Public Class BoardTests
                 Dim data = ReadPrm(saved)
                 Dim wrong = SavedAddresses().Where(Function(a) data(76 + a) <> m(a)).ToList
                 Assert.True(wrong.Count = 0, wrong.Count & " bytes differ, first at " & Hex(wrong.FirstOrDefault))
+                ' A board that stops answering: Save shows the serial error and writes no file.
+                File.Delete(saved)
+                answer = New ModalAnswerer(saved)
+                stand.Stop()
+                f.smnuSave.PerformClick()
+                Pump(4000)
+                Assert.Contains("Board Not Ready", answer.All)
+                Assert.False(File.Exists(saved))
                 ClickConnect(f)
                 Pump(300)
             End Using
