@@ -188,6 +188,7 @@ Public Class FrmSave
 
         If SaveFileDialog1.FileName <> "" Then
             FNum = FreeFile()
+            IO.File.Delete(SaveFileDialog1.FileName)
             'Apre il file su stream
             FileOpen(CInt(FNum), SaveFileDialog1.FileName, OpenMode.Binary, OpenAccess.Write)
             Try

@@ -76,7 +76,7 @@ Public Module Driver
     End Function
 End Module
 
-''' <summary>Answers modal windows until stopped: a file dialog gets the file name and OK, any other (a message box) is closed. Their texts are kept.</summary>
+''' <summary>Answers modal windows until stopped: a file dialog gets the file name and OK (and OK to overwrite a file), any other (a message box) is closed. Their texts are kept.</summary>
 Public Class ModalAnswerer
     Public ReadOnly Texts As New List(Of String)
     Private ReadOnly T As New Timer With {.Interval = 100}
@@ -89,7 +89,8 @@ Public Class ModalAnswerer
     End Sub
 
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+        ' The newest first: a file dialog's question whether to overwrite is answered before the dialog.
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse.ToArray
             If f.Modal AndAlso f.Visible Then
                 Dim strings = f.GetType.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))
                 Texts.Add(f.Text & "|" & String.Join("|", strings))
@@ -97,7 +98,11 @@ Public Class ModalAnswerer
                 If FileName IsNot Nothing AndAlso box IsNot Nothing Then
                     box.Text = FileName
                     FileName = Nothing
-                    AllControls(f).OfType(Of Button).First(Function(b) b.Text.Contains("Open") OrElse b.Text.Contains("Save")).PerformClick()
+                    ' Clicked after this tick, so that the next tick can answer that question.
+                    Dim ok = AllControls(f).OfType(Of Button).First(Function(b) b.Text.Contains("Open") OrElse b.Text.Contains("Save"))
+                    f.BeginInvoke(New MethodInvoker(AddressOf ok.PerformClick))
+                ElseIf Texts.Last.Contains("Do you want to overwrite it?") Then
+                    AllControls(f).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
                 Else
                     f.Close()
                 End If

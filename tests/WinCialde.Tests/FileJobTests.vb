@@ -223,7 +223,7 @@ Public Class FileJobTests
             ' The edit goes into the in-memory image, as FrmTempi's scrollbar puts it there.
             Routine.WriteControl(6844, 0, 33)
             Dim saved = Path.Combine(Dir, "saved.prm")
-            File.Delete(saved)
+            File.WriteAllBytes(saved, New Byte(29999) {})     ' a longer file stands there
             ' File > Save: FrmSave's offline path runs its progress bar to 100 (minutes under Mono
             ' before its mend), then asks for the file.
             Dim answer As New ModalAnswerer(saved)
@@ -231,7 +231,7 @@ Public Class FileJobTests
             Dim t = Environment.TickCount
             Do
                 Pump(200)
-            Loop Until File.Exists(saved) OrElse Environment.TickCount - t > 30000
+            Loop Until Application.OpenForms("FrmSave") Is Nothing OrElse Environment.TickCount - t > 30000
             ' The file is asked for within seconds, not after minutes of a frozen window.
             Assert.True(Environment.TickCount - t < 30000, "File > Save took " & (Environment.TickCount - t) & " ms")
             Pump(500)
