@@ -15,6 +15,7 @@ Partial Public Class frmGSM
 
 		ProgressBar1.Value = 0
 		SaveFile = False
+		IO.File.Delete(FileONP)
 		FileOpen(1, FileONP, OpenMode.Binary) 'apro File Eeprom
 
 		' The name is the file name up to its first dot, cut to 13 characters and padded with &HFF

@@ -46,12 +46,13 @@ Public Class ControlTests
         Assert.True(save.Enabled)
         Ctl(gsm, "TextBox1_1").Text = "apn.saved"
         Dim saved = Path.Combine(Temp, "wincialde-saved.tlm")
-        File.Delete(saved)
+        File.WriteAllBytes(saved, New Byte(1499) {})     ' a longer file stands there
         answer = New ModalAnswerer(saved)
         save.PerformClick()
         Pump(500)
         answer.Stop()
         Dim raw = File.ReadAllBytes(saved)
+        Assert.Equal(1403, raw.Length)
         Dim logical = Enumerable.Range(0, (raw.Length - 3) \ 2).Select(Function(i) raw(2 * i)).ToArray
         Assert.Equal(CByte(1), logical(279))
         Assert.Contains("apn.saved", System.Text.Encoding.ASCII.GetString(logical))
